@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SLabel5 As System.Windows.Forms.Label
+    Friend WithEvents PushGraph1 As CustomUIControls.Graphing.C2DPushGraph
+    Friend WithEvents ApparenceGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents FillRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GridSizeRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GridRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents ZoomGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ZoomButton1 As System.Windows.Forms.Button
+    Friend WithEvents ZoomButton2 As System.Windows.Forms.Button
+    Friend WithEvents ZoomButton3 As System.Windows.Forms.Button
+    Friend WithEvents TimeBaseGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents TimeBaseFastButton As System.Windows.Forms.Button
+    Friend WithEvents TimebaseMidButton As System.Windows.Forms.Button
+    Friend WithEvents TimeBaseSlowButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Sgauge As AGauge.AGauge
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents LoadVfoLabel As System.Windows.Forms.Label
+    Friend WithEvents OnFlyLoadButton0 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyLoadButton4 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyLoadButton3 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyLoadButton2 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyLoadButton1 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyStoreButton4 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyStoreButton3 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyStoreButton2 As System.Windows.Forms.Button
+    Friend WithEvents OnFlyStoreButton1 As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents BandGraphControl As ZedGraph.ZedGraphControl
+    Friend WithEvents RxScanGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents AisoBbutton As System.Windows.Forms.Button
+    Friend WithEvents Band2SelLabel As System.Windows.Forms.Label
+    Friend WithEvents LoopButton As System.Windows.Forms.Button
+    Friend WithEvents AfollowBbutton As System.Windows.Forms.Button
+    Friend WithEvents CopyBtoAButton As System.Windows.Forms.Button
+    Friend WithEvents CopyAtoBbutton As System.Windows.Forms.Button
+    Friend WithEvents ScanVofBButton As System.Windows.Forms.Button
+    Friend WithEvents BandSelLabel As System.Windows.Forms.Label
+    Friend WithEvents ScanVfoAButton As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents SelectedFreqGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents KhzSelLabel As System.Windows.Forms.Label
+    Friend WithEvents BandRangeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents BandButton12 As System.Windows.Forms.Button
+    Friend WithEvents BandButton11 As System.Windows.Forms.Button
+    Friend WithEvents BandButton10 As System.Windows.Forms.Button
+    Friend WithEvents BandButton9 As System.Windows.Forms.Button
+    Friend WithEvents BandButton8 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CarrierCwButton As System.Windows.Forms.Button
+    Friend WithEvents CarrierFmButton As System.Windows.Forms.Button
+    Friend WithEvents CarrierRttyButton As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents StartSwrGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SwrButton As System.Windows.Forms.Button
+    Friend WithEvents StopSwrButton As System.Windows.Forms.Button
+    Friend WithEvents SwrBandsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SwrBandButton12 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton11 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton10 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton9 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton8 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton7 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton6 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton5 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton4 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton3 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton2 As System.Windows.Forms.Button
+    Friend WithEvents SwrBandButton1 As System.Windows.Forms.Button
+    Friend WithEvents SwrPowerGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MinPwrButton As System.Windows.Forms.Button
+    Friend WithEvents FullPwrButton As System.Windows.Forms.Button
+    Friend WithEvents HalfPwrButton As System.Windows.Forms.Button
+    Friend WithEvents TraceBGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SwrPlotButtonB As System.Windows.Forms.Button
+    Friend WithEvents PoPlotButtonB As System.Windows.Forms.Button
+    Friend WithEvents VdPlotButtonB As System.Windows.Forms.Button
+    Friend WithEvents IdPlotButtonB As System.Windows.Forms.Button
+    Friend WithEvents SwrGraphControl As ZedGraph.ZedGraphControl
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents QuickSplitGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SplitLabel As System.Windows.Forms.Label
+    Friend WithEvents QuickSplitTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents QuickSplitButton As System.Windows.Forms.Button
+    Friend WithEvents DialedGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DialFreqMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents SwapVfoGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents TxWatchButton As System.Windows.Forms.Button
+    Friend WithEvents RxVfoSelGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents VfoARxButton As System.Windows.Forms.Button
+    Friend WithEvents VfoBRxButton As System.Windows.Forms.Button
+    Friend WithEvents TxVfoSelGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents VfoBTxButton As System.Windows.Forms.Button
+    Friend WithEvents VfoATxButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents AmSwlOnOffCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AmSwlComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BandGenButton As System.Windows.Forms.Button
+    Friend WithEvents SixtyMeterGroupBox As System.Windows.Forms.GroupBox
+End Class

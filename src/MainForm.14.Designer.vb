@@ -1,0 +1,53 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SixtyOnOffCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SixtyDescriptionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SixtyFreqTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SixtyNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents HamBandsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents BandSelButton10 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton1 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton9 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton2 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton8 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton3 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton7 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton4 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton6 As System.Windows.Forms.Button
+    Friend WithEvents BandSelButton5 As System.Windows.Forms.Button
+    Friend WithEvents DialKeypadGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DialButtonB As System.Windows.Forms.Button
+    Friend WithEvents DialButtonA As System.Windows.Forms.Button
+    Friend WithEvents DialButtonBkspc As System.Windows.Forms.Button
+    Friend WithEvents DialButton0 As System.Windows.Forms.Button
+    Friend WithEvents DialButtonEnt As System.Windows.Forms.Button
+    Friend WithEvents DialButtonClr As System.Windows.Forms.Button
+    Friend WithEvents DialButton8 As System.Windows.Forms.Button
+    Friend WithEvents DialButton9 As System.Windows.Forms.Button
+    Friend WithEvents DialButton7 As System.Windows.Forms.Button
+    Friend WithEvents DialButton5 As System.Windows.Forms.Button
+    Friend WithEvents DialButton6 As System.Windows.Forms.Button
+    Friend WithEvents DialButton4 As System.Windows.Forms.Button
+    Friend WithEvents DialButton2 As System.Windows.Forms.Button
+    Friend WithEvents DialButton3 As System.Windows.Forms.Button
+    Friend WithEvents DialButton1 As System.Windows.Forms.Button
+    Friend WithEvents VfoAtoVfoBbutton As System.Windows.Forms.Button
+    Friend WithEvents SwapVfoButton As System.Windows.Forms.Button
+    Friend WithEvents VfoBtoVfoAbutton As System.Windows.Forms.Button
+    Friend WithEvents VfoAtoMemoryButton As System.Windows.Forms.Button
+    Friend WithEvents MemoryToVfoAButton As System.Windows.Forms.Button
+    Friend WithEvents MemoryDownButton As System.Windows.Forms.Button
+    Friend WithEvents MemoryUpButton As System.Windows.Forms.Button
+    Friend WithEvents MemoryChannelKnob As KnobControl.KnobControl
+    Friend WithEvents MemoryChannel As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MemoryWriteButton As System.Windows.Forms.Button
+    Friend WithEvents QRutton As System.Windows.Forms.Button
+    Friend WithEvents QIbutton As System.Windows.Forms.Button
+    Friend WithEvents ClearClarButton As System.Windows.Forms.Button
+    Friend WithEvents ClarTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents ClarOffsetLabel As System.Windows.Forms.Label
+    Friend WithEvents RxClarButton As System.Windows.Forms.Button
+    Friend WithEvents TxClarButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,181 @@
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Loads preset number Setting from ContourPreset. The preset is a comma list of contour
+    ''' frequency, gain, Q, AF width and custom width button (0 to 9). Fewer than five fields throws
+    ''' IndexOutOfRangeException below.
+    ''' </summary>
+    Public Sub ProcessContourLoad(ByVal Setting As Object)
+        'Setting contains the index # of the setting to call from the array of user settings
+
+        Dim InputString As String = ContourPreset(Setting)
+        Dim SingleSettingArray() As String
+        Dim AfWidth As String
+
+
+        Dim delimStr As String = ","
+        Dim delimiter As Char() = delimStr.ToCharArray()
+
+        SingleSettingArray = InputString.Split(delimiter)
+
+        ' Val gives 0 for a field that isn't numeric. TrackBar.Value throws
+        ' ArgumentOutOfRangeException if the result is outside the bar's Minimum..Maximum.
+        TrackBarContourFreq.Value = Val(SingleSettingArray(0))
+        DisplayContourFreq.Text = TrackBarContourFreq.Value * 100
+
+        ContourFreq = TrackBarContourFreq.Value 'global variable carries current contour Freq setting
+        ' Pads to two digits for the radio command, e.g. 5 becomes "05". The label shows the value
+        ' times 100, e.g. 20 shows 2000.
+        If Val(ContourFreq) < 10 Then ContourFreq = "0" & TrackBarContourFreq.Value
+
+        TrackBarContourGain.Value = Val(SingleSettingArray(1))
+
+        ContourGain = TrackBarContourGain.Value 'global variable carries current contour Gain setting
+        ' The order of these three checks matters. Each rewrite keeps the sign, so later checks
+        ' don't fire again. -5 becomes "-05" (Mid takes the digit after the minus), 7 becomes
+        ' "+07", 12 becomes "+12". -10 and lower stay as they are, e.g. "-12".
+        If Val(ContourGain) < 0 And Val(ContourGain) > -10 Then ContourGain = "-0" & Mid(TrackBarContourGain.Value, 2, 1)
+        If Val(ContourGain) >= 0 And Val(ContourGain) < 10 Then ContourGain = "+0" & TrackBarContourGain.Value
+        If Val(ContourGain) >= 10 Then ContourGain = "+" & TrackBarContourGain.Value
+        DisplayContourGain.Text = ContourGain
+
+        TrackBarContourQ.Value = Val(SingleSettingArray(2))
+
+        ContourQ = TrackBarContourQ.Value 'global variable carries current contour Q setting
+        ' Pads to two digits, e.g. 6 becomes "06". The label keeps the unpadded value.
+        If Val(ContourQ) < 10 Then ContourQ = "0" & TrackBarContourQ.Value
+        DisplayContourQ.Text = TrackBarContourQ.Value
+
+        'automatically turn contour button on
+        'also updates the radio
+        ContourOnOffButton.Checked = True
+        ContourOnOffButton.BackColor = Color.LightCyan
+        ' Switches the contour on at the radio before the current settings are sent and the curve
+        ' is redrawn.
+        RS232.WriteLine("CO0001")
+
+        SendCurrentContour()
+
+        PlotMyContour()
+
+        'AF width is not displayed on the Audio tab but is part of the audio "setting"
+        'so the updates are done here at invisible level.
+
+        AfTrackBar2.Value = Val(SingleSettingArray(3))
+
+        AfWidth = AfTrackBar2.Value
+        AfTrackBar.Value = AfWidth
+
+        ' The AF width is padded to three digits before the "AG0" prefix. 7 gives "AG0007" and 45
+        ' gives "AG0045".
+        If Val(AfWidth) < 10 Then AfWidth = "00" & AfWidth
+        If Val(AfWidth) >= 10 And Val(AfWidth) < 100 Then AfWidth = "0" & AfWidth
+        RS232.WriteLine("AG0" & AfWidth)
+
+        'reset CustomWidth buttons to White
+        CustomWidthButton1.BackColor = Color.White
+        CustomWidthButton2.BackColor = Color.White
+        CustomWidthButton3.BackColor = Color.White
+        CustomWidthButton4.BackColor = Color.White
+        CustomWidthButton5.BackColor = Color.White
+        CustomWidthButton6.BackColor = Color.White
+        CustomWidthButton7.BackColor = Color.White
+        CustomWidthButton8.BackColor = Color.White
+        CustomWidthButton9.BackColor = Color.White
+
+        'changes Width Custom button to BLUE if it is a custom setting
+        Select Case SingleSettingArray(4)
+            Case 0
+            Case 1
+                CustomWidthButton1.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 3
+                RS232.WriteLine("SH003")
+                WidthLabel.Text = 3
+            Case 2
+                CustomWidthButton2.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 4
+                RS232.WriteLine("SH004")
+                WidthLabel.Text = 4
+            Case 3
+                CustomWidthButton3.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 5
+                RS232.WriteLine("SH005")
+                WidthLabel.Text = 5
+            Case 4
+                CustomWidthButton4.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 7
+                RS232.WriteLine("SH007")
+                WidthLabel.Text = 7
+            Case 5
+                CustomWidthButton5.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 10
+                RS232.WriteLine("SH010")
+                WidthLabel.Text = 10
+            Case 6
+                CustomWidthButton6.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 14
+                RS232.WriteLine("SH014")
+                WidthLabel.Text = 14
+            Case 7
+                CustomWidthButton7.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 23
+                RS232.WriteLine("SH023")
+                WidthLabel.Text = 23
+            Case 8
+                CustomWidthButton8.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 27
+                RS232.WriteLine("SH027")
+                WidthLabel.Text = 27
+            Case 9
+                CustomWidthButton9.BackColor = Color.LightBlue
+                WidthTrackBar.Value = 31
+                RS232.WriteLine("SH031")
+                WidthLabel.Text = 31
+        End Select
+
+    End Sub
+
+    Private Sub ContourResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContourResetButton.Click
+
+        'reset Frequency to midpoint, Gain to zero, Q to 0.6 
+        TrackBarContourFreq.Value = 20
+        DisplayContourFreq.Text = TrackBarContourFreq.Value * 100
+        ContourFreq = TrackBarContourFreq.Value 'global variable carries current contour setting
+        TrackBarContourGain.Value = 0
+        ' Shown in the same signed two-digit form that ProcessContourLoad produces.
+        DisplayContourGain.Text = "+00"
+        ContourGain = TrackBarContourGain.Value 'global variable carries current contour setting
+        TrackBarContourQ.Value = 6
+        DisplayContourQ.Text = TrackBarContourQ.Value
+        ContourQ = TrackBarContourQ.Value 'global variable carries current contour Q setting
+        PlotMyContour()
+
+        ' The reset value 20 is already two digits, so no padding is needed here. This sends
+        ' "CO0120".
+        RS232.WriteLine("CO01" & ContourFreq)
+        RS232.WriteLine(CatConGain & "+00")
+        RS232.WriteLine(CatConBndw & "06")
+
+        WidthTrackBar.Value = 16
+        Dim AfTrackBarWidth As String
+        AfTrackBarWidth = WidthTrackBar.Value
+        ' "SH0" plus the two-digit width 16 gives "SH016".
+        RS232.WriteLine("SH0" & AfTrackBarWidth)
+        WidthLabel.Text = AfTrackBarWidth
+
+        'reset CustomWidth buttons to White per the next statements
+        CustomWidthButton1.BackColor = Color.White
+        CustomWidthButton2.BackColor = Color.White
+        CustomWidthButton3.BackColor = Color.White
+        CustomWidthButton4.BackColor = Color.White
+        CustomWidthButton5.BackColor = Color.White
+        CustomWidthButton6.BackColor = Color.White
+        CustomWidthButton7.BackColor = Color.White
+        CustomWidthButton8.BackColor = Color.White
+        CustomWidthButton9.BackColor = Color.White
+
+    End Sub
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelGainHigh As System.Windows.Forms.Label
+    Friend WithEvents LabelGainMid As System.Windows.Forms.Label
+    Friend WithEvents LabelGainLow As System.Windows.Forms.Label
+    Friend WithEvents LabelFreqHigh As System.Windows.Forms.Label
+    Friend WithEvents LabelFreqMid As System.Windows.Forms.Label
+    Friend WithEvents LabelFreqLow As System.Windows.Forms.Label
+    Friend WithEvents DisplayHighQ As System.Windows.Forms.Label
+    Friend WithEvents DisplayMidQ As System.Windows.Forms.Label
+    Friend WithEvents DisplayLowQ As System.Windows.Forms.Label
+    Friend WithEvents DisplayHighGain As System.Windows.Forms.Label
+    Friend WithEvents DisplayMidGain As System.Windows.Forms.Label
+    Friend WithEvents DisplayLowGain As System.Windows.Forms.Label
+    Friend WithEvents DisplayHighFreq As System.Windows.Forms.Label
+    Friend WithEvents DisplayMidFreq As System.Windows.Forms.Label
+    Friend WithEvents DisplayLowFreq As System.Windows.Forms.Label
+    Friend WithEvents TrackBarQhigh As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarGainHigh As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarFreqHigh As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarQmid As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarGainMid As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarFreqMid As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarQlow As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarGainLow As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarFreqLow As System.Windows.Forms.TrackBar
+    Friend WithEvents EqOffGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EqualizerOffButton As System.Windows.Forms.Button
+    Friend WithEvents MemoriesGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents MemoryNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoadButton As System.Windows.Forms.Button
+    Friend WithEvents UpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents AutoLoadCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SendGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents RealTimeLabel As System.Windows.Forms.Label
+    Friend WithEvents SEND_Button As System.Windows.Forms.Button
+    Friend WithEvents RealTimeOFFRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RealTimeONRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents MainViewGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SwitchToEqualizerButton As System.Windows.Forms.Button
+    Friend WithEvents SwitchToProcEquButton As System.Windows.Forms.Button
+    Friend WithEvents TxGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents MonitorRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents MoxRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents TxBandwidthGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_0003000 As System.Windows.Forms.Button
+    Friend WithEvents Button_4002600 As System.Windows.Forms.Button
+    Friend WithEvents Button_3002700 As System.Windows.Forms.Button
+    Friend WithEvents Button_2002800 As System.Windows.Forms.Button
+    Friend WithEvents Button_1002900 As System.Windows.Forms.Button
+    Friend WithEvents Button_0503000 As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents LsbRxCarrierLabel As System.Windows.Forms.Label
+    Friend WithEvents UsbRxCarrierLabel As System.Windows.Forms.Label
+
+End Class

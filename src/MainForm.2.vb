@@ -1,0 +1,8 @@
+Imports System.IO.Ports
+Imports ZedGraph
+Imports System.Security.Permissions
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RfGainTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DimGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DimLabel2 As System.Windows.Forms.Label
+    Friend WithEvents DimLabel1 As System.Windows.Forms.Label
+    Friend WithEvents DimDispTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DimMeterTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DimButton As System.Windows.Forms.Button
+    Friend WithEvents AntGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents AtuOnOffButton As System.Windows.Forms.Button
+    Friend WithEvents AtuButton As System.Windows.Forms.Button
+    Friend WithEvents Antenna2Button As System.Windows.Forms.Button
+    Friend WithEvents Antenna1Button As System.Windows.Forms.Button
+    Friend WithEvents TXGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents MonitorTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents VoxButton As System.Windows.Forms.Button
+    Friend WithEvents MoxRadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MonitorRadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents DspGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents AfRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NbWidthRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NbRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NbTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents NotchWidthRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents AfTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents NotchTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents NotchRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents DnrRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents DnrTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DnfRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents AgcGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents OffAgcButton As System.Windows.Forms.Button
+    Friend WithEvents AgcCurveRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents FastAgcButton As System.Windows.Forms.Button
+    Friend WithEvents MidAgcButton As System.Windows.Forms.Button
+    Friend WithEvents SlowAgcButton As System.Windows.Forms.Button
+    Friend WithEvents AgcPeakLabel As System.Windows.Forms.Label
+    Friend WithEvents AgcLabel2 As System.Windows.Forms.Label
+    Friend WithEvents AgcDelayLabel As System.Windows.Forms.Label
+    Friend WithEvents AgcLabel1 As System.Windows.Forms.Label
+    Friend WithEvents AgcDelayTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents AgcPeakTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents VoicePlaybackGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents VoiceDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents AbortRepeatButton As System.Windows.Forms.Button
+    Friend WithEvents TxPlyRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents VoiceProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents VoiceSelector As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RptRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents BKINRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents TrackBar15 As System.Windows.Forms.TrackBar
+    Friend WithEvents DvMem1Button As System.Windows.Forms.Button
+End Class

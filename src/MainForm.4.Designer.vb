@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MediumButton As System.Windows.Forms.Button
+    Friend WithEvents SteepButton As System.Windows.Forms.Button
+    Friend WithEvents AttGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents AttButton As System.Windows.Forms.Button
+    Friend WithEvents Amp1Button As System.Windows.Forms.Button
+    Friend WithEvents Amp2Button As System.Windows.Forms.Button
+    Friend WithEvents IpoButton As System.Windows.Forms.Button
+    Friend WithEvents VrfGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents VrfProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents VrfSubButton As System.Windows.Forms.Button
+    Friend WithEvents VrfAddButton As System.Windows.Forms.Button
+    Friend WithEvents VrfRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents IFGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents IfModeButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents WidthLabel As System.Windows.Forms.Label
+    Friend WithEvents ShiftLabel As System.Windows.Forms.Label
+    Friend WithEvents ShiftTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents WidthTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents BeaconGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwBeaconSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CwBfoGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwAutoBfoButton As System.Windows.Forms.Button
+    Friend WithEvents CwLsbBfoButton As System.Windows.Forms.Button
+    Friend WithEvents CwUsbBfoButton As System.Windows.Forms.Button
+    Friend WithEvents CwRxDspGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwSlopeLabel As System.Windows.Forms.Label
+    Friend WithEvents CwShapeLabel As System.Windows.Forms.Label
+    Friend WithEvents CwSharpButton As System.Windows.Forms.Button
+    Friend WithEvents CwSoftButton As System.Windows.Forms.Button
+    Friend WithEvents CwGentleButton As System.Windows.Forms.Button
+    Friend WithEvents CwMediumButton As System.Windows.Forms.Button
+    Friend WithEvents CwSteepButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents MonitorRadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RearJackGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents RearJackButton0 As System.Windows.Forms.Button
+    Friend WithEvents RearJackButton5 As System.Windows.Forms.Button
+    Friend WithEvents RearJackButton2 As System.Windows.Forms.Button
+    Friend WithEvents RearJackButton4 As System.Windows.Forms.Button
+    Friend WithEvents RearJackButton3 As System.Windows.Forms.Button
+    Friend WithEvents RearJackButton1 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents FrontJackButton0 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackButton5 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackButton2 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackButton4 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackButton3 As System.Windows.Forms.Button
+    Friend WithEvents FrontJackButton1 As System.Windows.Forms.Button
+    Friend WithEvents CwReadoutGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwPitchDispButton As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CwFreqDispButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents ProsignButton As System.Windows.Forms.Button
+    Friend WithEvents CwCodeButton As System.Windows.Forms.Button
+    Friend WithEvents SendCwMemGroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents CwStoreAllButton As System.Windows.Forms.Button
+    Friend WithEvents BankGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwRtxBankButton As System.Windows.Forms.Button
+    Friend WithEvents BankAButton As System.Windows.Forms.Button
+    Friend WithEvents StoreEButton As System.Windows.Forms.Button
+    Friend WithEvents BankBButton As System.Windows.Forms.Button
+    Friend WithEvents StoreDButton As System.Windows.Forms.Button
+    Friend WithEvents BankCButton As System.Windows.Forms.Button
+    Friend WithEvents StoreCButton As System.Windows.Forms.Button
+    Friend WithEvents BankDButton As System.Windows.Forms.Button
+    Friend WithEvents StoreBButton As System.Windows.Forms.Button
+    Friend WithEvents BankEButton As System.Windows.Forms.Button
+    Friend WithEvents StoreAButton As System.Windows.Forms.Button
+    Friend WithEvents CwModeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwNButton As System.Windows.Forms.Button
+    Friend WithEvents CwRButton As System.Windows.Forms.Button
+    Friend WithEvents CwSpotCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TimingGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CarrierLabel As System.Windows.Forms.Label
+    Friend WithEvents QskLabel As System.Windows.Forms.Label
+    Friend WithEvents CarrierWaveShapeTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents QskDelLabel As System.Windows.Forms.Label
+    Friend WithEvents QskTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents CarrierWaveLabel As System.Windows.Forms.Label
+    Friend WithEvents KeyerGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents BkInTypeButton As System.Windows.Forms.Button
+    Friend WithEvents KeyerButton As System.Windows.Forms.Button
+    Friend WithEvents BreakInButton As System.Windows.Forms.Button
+    Friend WithEvents ContestGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwNumUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CwAutoRefreshButton As System.Windows.Forms.Button
+    Friend WithEvents KeyerMemoriesGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CwMessage1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CwStoreButton1 As System.Windows.Forms.Button
+    Friend WithEvents CwPlayButton5 As System.Windows.Forms.Button
+    Friend WithEvents CwPlayButton1 As System.Windows.Forms.Button
+    Friend WithEvents CwPlayButton4 As System.Windows.Forms.Button
+    Friend WithEvents CwMessage2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CwPlayButton3 As System.Windows.Forms.Button
+    Friend WithEvents CwMessage3 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CwPlayButton2 As System.Windows.Forms.Button
+    Friend WithEvents CwMessage4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CwStoreButton5 As System.Windows.Forms.Button
+    Friend WithEvents CwMessage5 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CwStoreButton4 As System.Windows.Forms.Button
+    Friend WithEvents CwStoreButton2 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataDisplayOffsetTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents VoxDataButton As System.Windows.Forms.Button
+    Friend WithEvents VoxMicButton As System.Windows.Forms.Button
+    Friend WithEvents RttyOutGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents VfoArttyOutButton As System.Windows.Forms.Button
+    Friend WithEvents VfoBrttyOutButton As System.Windows.Forms.Button
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents BfOutGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents VfoAbfOutButton As System.Windows.Forms.Button
+    Friend WithEvents VfoBbfOutButton As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents RttyRxDspGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents RttySharpButton As System.Windows.Forms.Button
+    Friend WithEvents RttySoftButton As System.Windows.Forms.Button
+    Friend WithEvents RttyGentleButton As System.Windows.Forms.Button
+    Friend WithEvents RttyMediumButton As System.Windows.Forms.Button
+    Friend WithEvents RttySteepButton As System.Windows.Forms.Button
+    Friend WithEvents AfskRxDspGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents AfskSharpButton As System.Windows.Forms.Button
+    Friend WithEvents AfskSoftButton As System.Windows.Forms.Button
+    Friend WithEvents AfskGentleButton As System.Windows.Forms.Button
+    Friend WithEvents AfskMediumButton As System.Windows.Forms.Button
+    Friend WithEvents AfskSteepButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents RttyShiftRadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyShiftRadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyShiftRadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyShiftRadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents RttyLowTonesRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyHighTonesRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents RttyRxRevRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyRxNorRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents RttyTxRevRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyTxNorRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RttyOutLabel As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents RttyLevelOutTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DataVoxGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DataVoxGainLabel As System.Windows.Forms.Label
+    Friend WithEvents DataVoxDelayLabel As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents DataVoxGainTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents DataVoxDelayTrackBar As System.Windows.Forms.TrackBar
+End Class
