@@ -153,6 +153,45 @@ Partial Public Class MainForm
 
     End Sub
 
+    ''' <summary>
+    ''' The pass band on BwGraph: the slider runs from 0 (widest) to 1488 (narrowest), 48 steps a
+    ''' width code. The IF read-back calls it with sender 0 only to redraw; a user's scroll also
+    ''' sets the rig's width.
+    ''' </summary>
+    Private Sub BwWidthTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles BwWidthTrackBar.Scroll
+        If TypeOf sender Is TrackBar Then
+            WidthTrackBar.Value = 31 - BwWidthTrackBar.Value \ 48
+            WidthTrackBar_Scroll(sender, e)
+        End If
+        PlotMyBandwidth()
+    End Sub
+
+    Private Sub BwShiftTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles BwShiftTrackBar.Scroll
+        If TypeOf sender Is TrackBar Then
+            ShiftTrackBar.Value = BwShiftTrackBar.Value
+            ShiftTrackBar_Scroll(sender, e)
+        End If
+        PlotMyBandwidth()
+    End Sub
+
+    ''' <summary>
+    ''' Draws the pass band as a trapezoid around 1000 Hz moved by the shift, half as wide as 1500
+    ''' less the width slider.
+    ''' </summary>
+    Private Sub PlotMyBandwidth()
+        Dim list As ZedGraph.IPointListEdit = BwGraph.GraphPane.CurveList("Bandwidth").Points
+        Dim Center As Double = 1000 + BwShiftTrackBar.Value
+        Dim Half As Double = 1500 - BwWidthTrackBar.Value
+        Dim Xs() As Double = {-2000, Center - Half - 150, Center - Half, Center - Half / 2, Center, Center + Half / 2, Center + Half, Center + Half + 150, 4000, 4000}
+        Dim Ys() As Double = {0, 0, 80, 90, 90, 90, 80, 0, 0, 0}
+        For i As Integer = 0 To 9
+            list(i).X = Xs(i)
+            list(i).Y = Ys(i)
+        Next
+        BwGraph.AxisChange()
+        BwGraph.Invalidate()
+    End Sub
+
     Private Sub IpoButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IpoButton.Click
 
         Amp1Button.BackColor = System.Drawing.Color.White

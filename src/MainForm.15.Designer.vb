@@ -54,6 +54,5 @@ Partial Class MainForm
     Friend WithEvents DmuSpectButton As System.Windows.Forms.Button
     Friend WithEvents DmuBandButton As System.Windows.Forms.Button
     Friend WithEvents DmuClockButton As System.Windows.Forms.Button
-    Public WithEvents vox As SpeechLib.SpVoice
 
 End Class

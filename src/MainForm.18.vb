@@ -334,6 +334,18 @@ Partial Public Class MainForm
 #Region "CW event"
 
 
+    Sub SwitchOffCustomFilter()
+        CustomWidthButton1.BackColor = Color.White
+        CustomWidthButton2.BackColor = Color.White
+        CustomWidthButton3.BackColor = Color.White
+        CustomWidthButton4.BackColor = Color.White
+        CustomWidthButton5.BackColor = Color.White
+        CustomWidthButton6.BackColor = Color.White
+        CustomWidthButton7.BackColor = Color.White
+        CustomWidthButton8.BackColor = Color.White
+        CustomWidthButton9.BackColor = Color.White
+    End Sub
+
     Private Sub CustomWidthButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomWidthButton1.Click
         'Set default filter preset to 3Khz
         WidthTrackBar.Value = 3

@@ -3,6 +3,16 @@ Partial Public Class MainForm
 
 
     ''' <summary>
+    ''' Sends the contour frequency, gain and width held in ContourFreq, ContourGain and ContourQ,
+    ''' as the contour sliders do.
+    ''' </summary>
+    Sub SendCurrentContour()
+        RS232.WriteLine("CO01" + ContourFreq)
+        RS232.WriteLine(CatConGain + ContourGain)
+        RS232.WriteLine(CatConBndw + ContourQ)
+    End Sub
+
+    ''' <summary>
     ''' Loads preset number Setting from ContourPreset. The preset is a comma list of contour
     ''' frequency, gain, Q, AF width and custom width button (0 to 9). Fewer than five fields throws
     ''' IndexOutOfRangeException below.

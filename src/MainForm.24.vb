@@ -315,6 +315,21 @@ Partial Public Class MainForm
 
     End Sub
 
+    Sub AllModeButtonOff()
+        LsbButton.BackColor = Color.White
+        UsbButton.BackColor = Color.White
+        Cw1Button.BackColor = Color.White
+        Cw2Button.BackColor = Color.White
+        FmButton.BackColor = Color.White
+        AmButton.BackColor = Color.White
+        RttylButton.BackColor = Color.White
+        RttyuButton.BackColor = Color.White
+        PktlButton.BackColor = Color.White
+        PktfButton.BackColor = Color.White
+        FmnButton.BackColor = Color.White
+        PktuButton.BackColor = Color.White
+    End Sub
+
     Private Sub FmNorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmNorButton.Click
 
         ' "MD04" is normal FM and "MD0B" is narrow FM. These are the same codes

@@ -353,7 +353,7 @@ Partial Public Class MainForm
         BwGp.YAxis.MajorGrid.Color = Color.Beige
 
         '***************************************
-        Dim BwP2 As LineItem = ContGp.AddCurve("Bandwidth", bw0, Color.LimeGreen, SymbolType.None)
+        Dim BwP2 As LineItem = BwGp.AddCurve("Bandwidth", bw0, Color.LimeGreen, SymbolType.None)
         BwP2.Line.Width = 2
         BwP2.Line.IsAntiAlias = True 'Hight definition antialo drawing line
         BwP2.Line.SmoothTension = 0.2 ' Tension or smooth of line path

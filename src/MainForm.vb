@@ -257,6 +257,8 @@ Partial Public Class MainForm
     Private Volume As Byte
     Private FoundEOM As Boolean
     Private Cycle As Byte
+    Delegate Sub SetProgBarOnForm(ByVal Pos As Byte, ByVal MaxScale As Byte)
+    Delegate Sub SetFmFreqOnForm(ByVal Frq As String)
     Private FmStartFrequencyKHz As Integer
     ''' <summary>
     ''' Counting up from 0 in a Byte, the 256th increment throws OverflowException; it does not wrap
