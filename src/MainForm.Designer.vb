@@ -1420,7 +1420,7 @@ Partial Class MainForm
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(1024, 700)
+        Me.TabControl1.Size = New System.Drawing.Size(1180, 720)
         Me.TabControl1.Visible = False
         '
         'TabPage1
@@ -1511,7 +1511,7 @@ Partial Class MainForm
         Me.GroupBox3.Controls.Add(Me.ProcLevelLabel2)
         Me.GroupBox3.Location = New System.Drawing.Point(742, 106)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(185, 175)
+        Me.GroupBox3.Size = New System.Drawing.Size(250, 154)
         Me.GroupBox3.Text = "Mic / processor"
         '
         'ProcLevelCursor2
@@ -1555,14 +1555,14 @@ Partial Class MainForm
         'MiGainLabel2
         '
         Me.MiGainLabel2.AutoSize = True
-        Me.MiGainLabel2.Location = New System.Drawing.Point(6, 150)
+        Me.MiGainLabel2.Location = New System.Drawing.Point(174, 70)
         Me.MiGainLabel2.Name = "MiGainLabel2"
         Me.MiGainLabel2.Text = "Mic gain"
         '
         'ProcLevelLabel2
         '
         Me.ProcLevelLabel2.AutoSize = True
-        Me.ProcLevelLabel2.Location = New System.Drawing.Point(74, 150)
+        Me.ProcLevelLabel2.Location = New System.Drawing.Point(170, 34)
         Me.ProcLevelLabel2.Name = "ProcLevelLabel2"
         Me.ProcLevelLabel2.Text = "Proc level"
         '
@@ -1595,134 +1595,134 @@ Partial Class MainForm
         Me.EqualizerGroup.Controls.Add(Me.TrackBarQlow)
         Me.EqualizerGroup.Controls.Add(Me.TrackBarGainLow)
         Me.EqualizerGroup.Controls.Add(Me.TrackBarFreqLow)
-        Me.EqualizerGroup.Location = New System.Drawing.Point(6, 355)
+        Me.EqualizerGroup.Location = New System.Drawing.Point(742, 266)
         Me.EqualizerGroup.Name = "EqualizerGroup"
-        Me.EqualizerGroup.Size = New System.Drawing.Size(368, 320)
+        Me.EqualizerGroup.Size = New System.Drawing.Size(368, 482)
         Me.EqualizerGroup.Text = "Equalizer"
         '
         'LabelQhigh
         '
         Me.LabelQhigh.AutoSize = True
-        Me.LabelQhigh.Location = New System.Drawing.Point(6, 19)
+        Me.LabelQhigh.Location = New System.Drawing.Point(6, 34)
         Me.LabelQhigh.Name = "LabelQhigh"
         Me.LabelQhigh.Text = "Q high"
         '
         'LabelQmid
         '
         Me.LabelQmid.AutoSize = True
-        Me.LabelQmid.Location = New System.Drawing.Point(60, 19)
+        Me.LabelQmid.Location = New System.Drawing.Point(6, 85)
         Me.LabelQmid.Name = "LabelQmid"
         Me.LabelQmid.Text = "Q mid"
         '
         'LabelQlow
         '
         Me.LabelQlow.AutoSize = True
-        Me.LabelQlow.Location = New System.Drawing.Point(106, 19)
+        Me.LabelQlow.Location = New System.Drawing.Point(6, 136)
         Me.LabelQlow.Name = "LabelQlow"
         Me.LabelQlow.Text = "Q low"
         '
         'LabelGainHigh
         '
         Me.LabelGainHigh.AutoSize = True
-        Me.LabelGainHigh.Location = New System.Drawing.Point(152, 19)
+        Me.LabelGainHigh.Location = New System.Drawing.Point(6, 187)
         Me.LabelGainHigh.Name = "LabelGainHigh"
         Me.LabelGainHigh.Text = "Gain high"
         '
         'LabelGainMid
         '
         Me.LabelGainMid.AutoSize = True
-        Me.LabelGainMid.Location = New System.Drawing.Point(226, 19)
+        Me.LabelGainMid.Location = New System.Drawing.Point(6, 238)
         Me.LabelGainMid.Name = "LabelGainMid"
         Me.LabelGainMid.Text = "Gain mid"
         '
         'LabelGainLow
         '
         Me.LabelGainLow.AutoSize = True
-        Me.LabelGainLow.Location = New System.Drawing.Point(294, 19)
+        Me.LabelGainLow.Location = New System.Drawing.Point(6, 289)
         Me.LabelGainLow.Name = "LabelGainLow"
         Me.LabelGainLow.Text = "Gain low"
         '
         'LabelFreqHigh
         '
         Me.LabelFreqHigh.AutoSize = True
-        Me.LabelFreqHigh.Location = New System.Drawing.Point(6, 40)
+        Me.LabelFreqHigh.Location = New System.Drawing.Point(6, 340)
         Me.LabelFreqHigh.Name = "LabelFreqHigh"
         Me.LabelFreqHigh.Text = "Freq high"
         '
         'LabelFreqMid
         '
         Me.LabelFreqMid.AutoSize = True
-        Me.LabelFreqMid.Location = New System.Drawing.Point(80, 40)
+        Me.LabelFreqMid.Location = New System.Drawing.Point(6, 391)
         Me.LabelFreqMid.Name = "LabelFreqMid"
         Me.LabelFreqMid.Text = "Freq mid"
         '
         'LabelFreqLow
         '
         Me.LabelFreqLow.AutoSize = True
-        Me.LabelFreqLow.Location = New System.Drawing.Point(148, 40)
+        Me.LabelFreqLow.Location = New System.Drawing.Point(6, 442)
         Me.LabelFreqLow.Name = "LabelFreqLow"
         Me.LabelFreqLow.Text = "Freq low"
         '
         'DisplayHighQ
         '
         Me.DisplayHighQ.AutoSize = True
-        Me.DisplayHighQ.Location = New System.Drawing.Point(216, 40)
+        Me.DisplayHighQ.Location = New System.Drawing.Point(220, 34)
         Me.DisplayHighQ.Name = "DisplayHighQ"
         Me.DisplayHighQ.Text = "0"
         '
         'DisplayMidQ
         '
         Me.DisplayMidQ.AutoSize = True
-        Me.DisplayMidQ.Location = New System.Drawing.Point(248, 40)
+        Me.DisplayMidQ.Location = New System.Drawing.Point(213, 85)
         Me.DisplayMidQ.Name = "DisplayMidQ"
         Me.DisplayMidQ.Text = "0"
         '
         'DisplayLowQ
         '
         Me.DisplayLowQ.AutoSize = True
-        Me.DisplayLowQ.Location = New System.Drawing.Point(280, 40)
+        Me.DisplayLowQ.Location = New System.Drawing.Point(213, 136)
         Me.DisplayLowQ.Name = "DisplayLowQ"
         Me.DisplayLowQ.Text = "0"
         '
         'DisplayHighGain
         '
         Me.DisplayHighGain.AutoSize = True
-        Me.DisplayHighGain.Location = New System.Drawing.Point(312, 40)
+        Me.DisplayHighGain.Location = New System.Drawing.Point(241, 187)
         Me.DisplayHighGain.Name = "DisplayHighGain"
         Me.DisplayHighGain.Text = "0"
         '
         'DisplayMidGain
         '
         Me.DisplayMidGain.AutoSize = True
-        Me.DisplayMidGain.Location = New System.Drawing.Point(6, 61)
+        Me.DisplayMidGain.Location = New System.Drawing.Point(234, 238)
         Me.DisplayMidGain.Name = "DisplayMidGain"
         Me.DisplayMidGain.Text = "0"
         '
         'DisplayLowGain
         '
         Me.DisplayLowGain.AutoSize = True
-        Me.DisplayLowGain.Location = New System.Drawing.Point(38, 61)
+        Me.DisplayLowGain.Location = New System.Drawing.Point(234, 289)
         Me.DisplayLowGain.Name = "DisplayLowGain"
         Me.DisplayLowGain.Text = "0"
         '
         'DisplayHighFreq
         '
         Me.DisplayHighFreq.AutoSize = True
-        Me.DisplayHighFreq.Location = New System.Drawing.Point(70, 61)
+        Me.DisplayHighFreq.Location = New System.Drawing.Point(241, 340)
         Me.DisplayHighFreq.Name = "DisplayHighFreq"
         Me.DisplayHighFreq.Text = "0"
         '
         'DisplayMidFreq
         '
         Me.DisplayMidFreq.AutoSize = True
-        Me.DisplayMidFreq.Location = New System.Drawing.Point(102, 61)
+        Me.DisplayMidFreq.Location = New System.Drawing.Point(234, 391)
         Me.DisplayMidFreq.Name = "DisplayMidFreq"
         Me.DisplayMidFreq.Text = "0"
         '
         'DisplayLowFreq
         '
         Me.DisplayLowFreq.AutoSize = True
-        Me.DisplayLowFreq.Location = New System.Drawing.Point(134, 61)
+        Me.DisplayLowFreq.Location = New System.Drawing.Point(234, 442)
         Me.DisplayLowFreq.Name = "DisplayLowFreq"
         Me.DisplayLowFreq.Text = "0"
         '
@@ -1732,7 +1732,7 @@ Partial Class MainForm
         Me.TrackBarQhigh.Minimum = 5
         Me.TrackBarQhigh.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarQhigh.Value = 5
-        Me.TrackBarQhigh.Location = New System.Drawing.Point(166, 61)
+        Me.TrackBarQhigh.Location = New System.Drawing.Point(56, 19)
         Me.TrackBarQhigh.Name = "TrackBarQhigh"
         Me.TrackBarQhigh.Size = New System.Drawing.Size(160, 45)
         '
@@ -1741,7 +1741,7 @@ Partial Class MainForm
         Me.TrackBarGainHigh.Maximum = 200
         Me.TrackBarGainHigh.Minimum = -200
         Me.TrackBarGainHigh.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarGainHigh.Location = New System.Drawing.Point(6, 112)
+        Me.TrackBarGainHigh.Location = New System.Drawing.Point(77, 172)
         Me.TrackBarGainHigh.Name = "TrackBarGainHigh"
         Me.TrackBarGainHigh.Size = New System.Drawing.Size(160, 45)
         '
@@ -1750,7 +1750,7 @@ Partial Class MainForm
         Me.TrackBarFreqHigh.Maximum = 50
         Me.TrackBarFreqHigh.Minimum = -50
         Me.TrackBarFreqHigh.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarFreqHigh.Location = New System.Drawing.Point(174, 112)
+        Me.TrackBarFreqHigh.Location = New System.Drawing.Point(77, 325)
         Me.TrackBarFreqHigh.Name = "TrackBarFreqHigh"
         Me.TrackBarFreqHigh.Size = New System.Drawing.Size(160, 45)
         '
@@ -1760,7 +1760,7 @@ Partial Class MainForm
         Me.TrackBarQmid.Minimum = 5
         Me.TrackBarQmid.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarQmid.Value = 5
-        Me.TrackBarQmid.Location = New System.Drawing.Point(6, 163)
+        Me.TrackBarQmid.Location = New System.Drawing.Point(49, 70)
         Me.TrackBarQmid.Name = "TrackBarQmid"
         Me.TrackBarQmid.Size = New System.Drawing.Size(160, 45)
         '
@@ -1769,7 +1769,7 @@ Partial Class MainForm
         Me.TrackBarGainMid.Maximum = 200
         Me.TrackBarGainMid.Minimum = -200
         Me.TrackBarGainMid.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarGainMid.Location = New System.Drawing.Point(174, 163)
+        Me.TrackBarGainMid.Location = New System.Drawing.Point(70, 223)
         Me.TrackBarGainMid.Name = "TrackBarGainMid"
         Me.TrackBarGainMid.Size = New System.Drawing.Size(160, 45)
         '
@@ -1778,7 +1778,7 @@ Partial Class MainForm
         Me.TrackBarFreqMid.Maximum = 50
         Me.TrackBarFreqMid.Minimum = -50
         Me.TrackBarFreqMid.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarFreqMid.Location = New System.Drawing.Point(6, 214)
+        Me.TrackBarFreqMid.Location = New System.Drawing.Point(70, 376)
         Me.TrackBarFreqMid.Name = "TrackBarFreqMid"
         Me.TrackBarFreqMid.Size = New System.Drawing.Size(160, 45)
         '
@@ -1788,7 +1788,7 @@ Partial Class MainForm
         Me.TrackBarQlow.Minimum = 5
         Me.TrackBarQlow.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarQlow.Value = 5
-        Me.TrackBarQlow.Location = New System.Drawing.Point(174, 214)
+        Me.TrackBarQlow.Location = New System.Drawing.Point(49, 121)
         Me.TrackBarQlow.Name = "TrackBarQlow"
         Me.TrackBarQlow.Size = New System.Drawing.Size(160, 45)
         '
@@ -1797,7 +1797,7 @@ Partial Class MainForm
         Me.TrackBarGainLow.Maximum = 200
         Me.TrackBarGainLow.Minimum = -200
         Me.TrackBarGainLow.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarGainLow.Location = New System.Drawing.Point(6, 265)
+        Me.TrackBarGainLow.Location = New System.Drawing.Point(70, 274)
         Me.TrackBarGainLow.Name = "TrackBarGainLow"
         Me.TrackBarGainLow.Size = New System.Drawing.Size(160, 45)
         '
@@ -1806,14 +1806,14 @@ Partial Class MainForm
         Me.TrackBarFreqLow.Maximum = 50
         Me.TrackBarFreqLow.Minimum = -50
         Me.TrackBarFreqLow.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarFreqLow.Location = New System.Drawing.Point(174, 265)
+        Me.TrackBarFreqLow.Location = New System.Drawing.Point(70, 427)
         Me.TrackBarFreqLow.Name = "TrackBarFreqLow"
         Me.TrackBarFreqLow.Size = New System.Drawing.Size(160, 45)
         '
         'EqOffGroupBox
         '
         Me.EqOffGroupBox.Controls.Add(Me.EqualizerOffButton)
-        Me.EqOffGroupBox.Location = New System.Drawing.Point(742, 287)
+        Me.EqOffGroupBox.Location = New System.Drawing.Point(6, 355)
         Me.EqOffGroupBox.Name = "EqOffGroupBox"
         Me.EqOffGroupBox.Size = New System.Drawing.Size(170, 52)
         Me.EqOffGroupBox.Text = "Equalizer off"
@@ -1834,7 +1834,7 @@ Partial Class MainForm
         Me.MemoriesGroup.Controls.Add(Me.UpDown1)
         Me.MemoriesGroup.Controls.Add(Me.SaveButton)
         Me.MemoriesGroup.Controls.Add(Me.AutoLoadCheckBox)
-        Me.MemoriesGroup.Location = New System.Drawing.Point(742, 345)
+        Me.MemoriesGroup.Location = New System.Drawing.Point(184, 355)
         Me.MemoriesGroup.Name = "MemoriesGroup"
         Me.MemoriesGroup.Size = New System.Drawing.Size(170, 130)
         Me.MemoriesGroup.Text = "Presets"
@@ -1884,7 +1884,7 @@ Partial Class MainForm
         Me.SendGroup.Controls.Add(Me.SEND_Button)
         Me.SendGroup.Controls.Add(Me.RealTimeOFFRadioButton)
         Me.SendGroup.Controls.Add(Me.RealTimeONRadioButton)
-        Me.SendGroup.Location = New System.Drawing.Point(382, 355)
+        Me.SendGroup.Location = New System.Drawing.Point(362, 355)
         Me.SendGroup.Name = "SendGroup"
         Me.SendGroup.Size = New System.Drawing.Size(170, 78)
         Me.SendGroup.Text = "Send"
@@ -1923,7 +1923,7 @@ Partial Class MainForm
         '
         Me.MainViewGroup.Controls.Add(Me.SwitchToEqualizerButton)
         Me.MainViewGroup.Controls.Add(Me.SwitchToProcEquButton)
-        Me.MainViewGroup.Location = New System.Drawing.Point(560, 355)
+        Me.MainViewGroup.Location = New System.Drawing.Point(540, 355)
         Me.MainViewGroup.Name = "MainViewGroup"
         Me.MainViewGroup.Size = New System.Drawing.Size(170, 52)
         Me.MainViewGroup.Text = "View"
@@ -1950,7 +1950,7 @@ Partial Class MainForm
         '
         Me.TxGroup.Controls.Add(Me.MonitorRadioButton)
         Me.TxGroup.Controls.Add(Me.MoxRadioButton)
-        Me.TxGroup.Location = New System.Drawing.Point(560, 413)
+        Me.TxGroup.Location = New System.Drawing.Point(6, 413)
         Me.TxGroup.Name = "TxGroup"
         Me.TxGroup.Size = New System.Drawing.Size(170, 52)
         Me.TxGroup.Text = "TX"
@@ -1985,7 +1985,7 @@ Partial Class MainForm
         Me.TxBandwidthGroup.Controls.Add(Me.Button_2002800)
         Me.TxBandwidthGroup.Controls.Add(Me.Button_1002900)
         Me.TxBandwidthGroup.Controls.Add(Me.Button_0503000)
-        Me.TxBandwidthGroup.Location = New System.Drawing.Point(382, 439)
+        Me.TxBandwidthGroup.Location = New System.Drawing.Point(540, 413)
         Me.TxBandwidthGroup.Name = "TxBandwidthGroup"
         Me.TxBandwidthGroup.Size = New System.Drawing.Size(170, 110)
         Me.TxBandwidthGroup.Text = "TX pass band"
@@ -2069,7 +2069,7 @@ Partial Class MainForm
         Me.GroupBox33.Controls.Add(Me.UsbRxCarrierTrackBar)
         Me.GroupBox33.Location = New System.Drawing.Point(6, 19)
         Me.GroupBox33.Name = "GroupBox33"
-        Me.GroupBox33.Size = New System.Drawing.Size(172, 146)
+        Me.GroupBox33.Size = New System.Drawing.Size(200, 146)
         Me.GroupBox33.Text = "RX carrier"
         '
         'Label32
@@ -2089,14 +2089,14 @@ Partial Class MainForm
         'LsbRxCarrierLabel
         '
         Me.LsbRxCarrierLabel.AutoSize = True
-        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(70, 19)
+        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(170, 55)
         Me.LsbRxCarrierLabel.Name = "LsbRxCarrierLabel"
         Me.LsbRxCarrierLabel.Text = "0"
         '
         'UsbRxCarrierLabel
         '
         Me.UsbRxCarrierLabel.AutoSize = True
-        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(102, 19)
+        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(170, 106)
         Me.UsbRxCarrierLabel.Name = "UsbRxCarrierLabel"
         Me.UsbRxCarrierLabel.Text = "0"
         '
@@ -2127,7 +2127,7 @@ Partial Class MainForm
         Me.GroupBox31.Controls.Add(Me.Label101)
         Me.GroupBox31.Controls.Add(Me.Label15)
         Me.GroupBox31.Controls.Add(Me.BwGraph)
-        Me.GroupBox31.Location = New System.Drawing.Point(186, 19)
+        Me.GroupBox31.Location = New System.Drawing.Point(214, 19)
         Me.GroupBox31.Name = "GroupBox31"
         Me.GroupBox31.Size = New System.Drawing.Size(440, 394)
         Me.GroupBox31.Text = "IF width / shift"
@@ -2185,7 +2185,7 @@ Partial Class MainForm
         '
         'ContGraph
         '
-        Me.ContGraph.Location = New System.Drawing.Point(6, 419)
+        Me.ContGraph.Location = New System.Drawing.Point(662, 19)
         Me.ContGraph.Name = "ContGraph"
         Me.ContGraph.Size = New System.Drawing.Size(420, 220)
         '
@@ -2193,7 +2193,7 @@ Partial Class MainForm
         '
         Me.GroupBox14.Controls.Add(Me.WidthShiftRestoreButton)
         Me.GroupBox14.Controls.Add(Me.IfModeButton2)
-        Me.GroupBox14.Location = New System.Drawing.Point(634, 19)
+        Me.GroupBox14.Location = New System.Drawing.Point(6, 171)
         Me.GroupBox14.Name = "GroupBox14"
         Me.GroupBox14.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox14.Text = "IF"
@@ -2229,7 +2229,7 @@ Partial Class MainForm
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton7)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton4)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton1)
-        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(812, 19)
+        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(6, 229)
         Me.CustomRxFilterGroup.Name = "CustomRxFilterGroup"
         Me.CustomRxFilterGroup.Size = New System.Drawing.Size(170, 168)
         Me.CustomRxFilterGroup.Text = "Custom width"
@@ -2255,7 +2255,7 @@ Partial Class MainForm
         'NotImplementedLabel
         '
         Me.NotImplementedLabel.AutoSize = True
-        Me.NotImplementedLabel.Location = New System.Drawing.Point(634, 193)
+        Me.NotImplementedLabel.Location = New System.Drawing.Point(662, 245)
         Me.NotImplementedLabel.Name = "NotImplementedLabel"
         Me.NotImplementedLabel.Text = "Not available on this rig"
         Me.NotImplementedLabel.Visible = False
@@ -2326,7 +2326,7 @@ Partial Class MainForm
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.AfTrackBar2)
-        Me.GroupBox2.Location = New System.Drawing.Point(634, 214)
+        Me.GroupBox2.Location = New System.Drawing.Point(848, 245)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(172, 74)
         Me.GroupBox2.Text = "AF gain"
@@ -2353,9 +2353,9 @@ Partial Class MainForm
         Me.ContourGroupBox.Controls.Add(Me.TrackBarContourFreq)
         Me.ContourGroupBox.Controls.Add(Me.TrackBarContourGain)
         Me.ContourGroupBox.Controls.Add(Me.TrackBarContourQ)
-        Me.ContourGroupBox.Location = New System.Drawing.Point(634, 294)
+        Me.ContourGroupBox.Location = New System.Drawing.Point(662, 325)
         Me.ContourGroupBox.Name = "ContourGroupBox"
-        Me.ContourGroupBox.Size = New System.Drawing.Size(303, 342)
+        Me.ContourGroupBox.Size = New System.Drawing.Size(303, 350)
         Me.ContourGroupBox.Text = "Contour"
         '
         'ContourResetButton
@@ -2468,42 +2468,42 @@ Partial Class MainForm
         'DisplayContourFreq
         '
         Me.DisplayContourFreq.AutoSize = True
-        Me.DisplayContourFreq.Location = New System.Drawing.Point(252, 19)
+        Me.DisplayContourFreq.Location = New System.Drawing.Point(241, 208)
         Me.DisplayContourFreq.Name = "DisplayContourFreq"
         Me.DisplayContourFreq.Text = "0"
         '
         'LabelFreqContour
         '
         Me.LabelFreqContour.AutoSize = True
-        Me.LabelFreqContour.Location = New System.Drawing.Point(78, 164)
+        Me.LabelFreqContour.Location = New System.Drawing.Point(6, 208)
         Me.LabelFreqContour.Name = "LabelFreqContour"
         Me.LabelFreqContour.Text = "Frequency"
         '
         'DisplayContourGain
         '
         Me.DisplayContourGain.AutoSize = True
-        Me.DisplayContourGain.Location = New System.Drawing.Point(252, 40)
+        Me.DisplayContourGain.Location = New System.Drawing.Point(206, 259)
         Me.DisplayContourGain.Name = "DisplayContourGain"
         Me.DisplayContourGain.Text = "0"
         '
         'LabelGainContour
         '
         Me.LabelGainContour.AutoSize = True
-        Me.LabelGainContour.Location = New System.Drawing.Point(252, 61)
+        Me.LabelGainContour.Location = New System.Drawing.Point(6, 259)
         Me.LabelGainContour.Name = "LabelGainContour"
         Me.LabelGainContour.Text = "Gain"
         '
         'DisplayContourQ
         '
         Me.DisplayContourQ.AutoSize = True
-        Me.DisplayContourQ.Location = New System.Drawing.Point(252, 82)
+        Me.DisplayContourQ.Location = New System.Drawing.Point(213, 310)
         Me.DisplayContourQ.Name = "DisplayContourQ"
         Me.DisplayContourQ.Text = "0"
         '
         'LabelQContour
         '
         Me.LabelQContour.AutoSize = True
-        Me.LabelQContour.Location = New System.Drawing.Point(252, 103)
+        Me.LabelQContour.Location = New System.Drawing.Point(6, 310)
         Me.LabelQContour.Name = "LabelQContour"
         Me.LabelQContour.Text = "Width"
         '
@@ -2513,7 +2513,7 @@ Partial Class MainForm
         Me.TrackBarContourFreq.Minimum = 1
         Me.TrackBarContourFreq.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourFreq.Value = 1
-        Me.TrackBarContourFreq.Location = New System.Drawing.Point(78, 185)
+        Me.TrackBarContourFreq.Location = New System.Drawing.Point(77, 193)
         Me.TrackBarContourFreq.Name = "TrackBarContourFreq"
         Me.TrackBarContourFreq.Size = New System.Drawing.Size(160, 45)
         '
@@ -2522,7 +2522,7 @@ Partial Class MainForm
         Me.TrackBarContourGain.Maximum = 20
         Me.TrackBarContourGain.Minimum = -40
         Me.TrackBarContourGain.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarContourGain.Location = New System.Drawing.Point(6, 236)
+        Me.TrackBarContourGain.Location = New System.Drawing.Point(42, 244)
         Me.TrackBarContourGain.Name = "TrackBarContourGain"
         Me.TrackBarContourGain.Size = New System.Drawing.Size(160, 45)
         '
@@ -2532,7 +2532,7 @@ Partial Class MainForm
         Me.TrackBarContourQ.Minimum = 1
         Me.TrackBarContourQ.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourQ.Value = 1
-        Me.TrackBarContourQ.Location = New System.Drawing.Point(6, 287)
+        Me.TrackBarContourQ.Location = New System.Drawing.Point(49, 295)
         Me.TrackBarContourQ.Name = "TrackBarContourQ"
         Me.TrackBarContourQ.Size = New System.Drawing.Size(160, 45)
         '
@@ -2896,7 +2896,7 @@ Partial Class MainForm
         'SmeterLabel
         '
         Me.SmeterLabel.AutoSize = True
-        Me.SmeterLabel.Location = New System.Drawing.Point(354, 90)
+        Me.SmeterLabel.Location = New System.Drawing.Point(350, 136)
         Me.SmeterLabel.Name = "SmeterLabel"
         Me.SmeterLabel.Text = "S"
         '
@@ -2988,7 +2988,7 @@ Partial Class MainForm
         Me.RFgroup.Controls.Add(Me.RfGainTrackBar)
         Me.RFgroup.Location = New System.Drawing.Point(6, 99)
         Me.RFgroup.Name = "RFgroup"
-        Me.RFgroup.Size = New System.Drawing.Size(250, 269)
+        Me.RFgroup.Size = New System.Drawing.Size(250, 276)
         Me.RFgroup.Text = "RF / Mic"
         '
         'Label1
@@ -3001,7 +3001,7 @@ Partial Class MainForm
         'RfLabel
         '
         Me.RfLabel.AutoSize = True
-        Me.RfLabel.Location = New System.Drawing.Point(74, 19)
+        Me.RfLabel.Location = New System.Drawing.Point(170, 55)
         Me.RfLabel.Name = "RfLabel"
         Me.RfLabel.Text = "0"
         '
@@ -3028,7 +3028,7 @@ Partial Class MainForm
         Me.ProcessorLevelRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.ProcessorLevelRadioButton.AutoCheck = False
         Me.ProcessorLevelRadioButton.BackColor = System.Drawing.Color.White
-        Me.ProcessorLevelRadioButton.Location = New System.Drawing.Point(174, 19)
+        Me.ProcessorLevelRadioButton.Location = New System.Drawing.Point(174, 91)
         Me.ProcessorLevelRadioButton.Name = "ProcessorLevelRadioButton"
         Me.ProcessorLevelRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.ProcessorLevelRadioButton.Text = "PROC"
@@ -3039,7 +3039,7 @@ Partial Class MainForm
         Me.MicGainRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.MicGainRadioButton.AutoCheck = False
         Me.MicGainRadioButton.BackColor = System.Drawing.Color.White
-        Me.MicGainRadioButton.Location = New System.Drawing.Point(174, 48)
+        Me.MicGainRadioButton.Location = New System.Drawing.Point(174, 120)
         Me.MicGainRadioButton.Name = "MicGainRadioButton"
         Me.MicGainRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.MicGainRadioButton.Text = "MIC"
@@ -3049,21 +3049,21 @@ Partial Class MainForm
         '
         Me.MicGainCursor.Maximum = 255
         Me.MicGainCursor.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.MicGainCursor.Location = New System.Drawing.Point(6, 142)
+        Me.MicGainCursor.Location = New System.Drawing.Point(6, 149)
         Me.MicGainCursor.Name = "MicGainCursor"
         Me.MicGainCursor.Size = New System.Drawing.Size(160, 45)
         '
         'MicGainLabel
         '
         Me.MicGainLabel.AutoSize = True
-        Me.MicGainLabel.Location = New System.Drawing.Point(174, 77)
+        Me.MicGainLabel.Location = New System.Drawing.Point(170, 164)
         Me.MicGainLabel.Name = "MicGainLabel"
         Me.MicGainLabel.Text = "Mic gain"
         '
         'ProcLvlLabel
         '
         Me.ProcLvlLabel.AutoSize = True
-        Me.ProcLvlLabel.Location = New System.Drawing.Point(6, 193)
+        Me.ProcLvlLabel.Location = New System.Drawing.Point(6, 200)
         Me.ProcLvlLabel.Name = "ProcLvlLabel"
         Me.ProcLvlLabel.Text = "Proc level"
         '
@@ -3126,7 +3126,7 @@ Partial Class MainForm
         '
         Me.RfGainTrackBar.Maximum = 255
         Me.RfGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.RfGainTrackBar.Location = New System.Drawing.Point(6, 214)
+        Me.RfGainTrackBar.Location = New System.Drawing.Point(6, 221)
         Me.RfGainTrackBar.Name = "RfGainTrackBar"
         Me.RfGainTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3187,7 +3187,7 @@ Partial Class MainForm
         Me.AntGroupBox.Controls.Add(Me.AtuButton)
         Me.AntGroupBox.Controls.Add(Me.Antenna2Button)
         Me.AntGroupBox.Controls.Add(Me.Antenna1Button)
-        Me.AntGroupBox.Location = New System.Drawing.Point(6, 374)
+        Me.AntGroupBox.Location = New System.Drawing.Point(6, 381)
         Me.AntGroupBox.Name = "AntGroupBox"
         Me.AntGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.AntGroupBox.Text = "Antenna"
@@ -3427,7 +3427,7 @@ Partial Class MainForm
         Me.AgcGroupBox.Controls.Add(Me.AgcPeakTrackBar)
         Me.AgcGroupBox.Location = New System.Drawing.Point(276, 541)
         Me.AgcGroupBox.Name = "AgcGroupBox"
-        Me.AgcGroupBox.Size = New System.Drawing.Size(203, 212)
+        Me.AgcGroupBox.Size = New System.Drawing.Size(203, 254)
         Me.AgcGroupBox.Text = "AGC"
         '
         'OffAgcButton
@@ -3480,28 +3480,28 @@ Partial Class MainForm
         'AgcPeakLabel
         '
         Me.AgcPeakLabel.AutoSize = True
-        Me.AgcPeakLabel.Location = New System.Drawing.Point(142, 19)
+        Me.AgcPeakLabel.Location = New System.Drawing.Point(170, 121)
         Me.AgcPeakLabel.Name = "AgcPeakLabel"
         Me.AgcPeakLabel.Text = "0"
         '
         'AgcLabel2
         '
         Me.AgcLabel2.AutoSize = True
-        Me.AgcLabel2.Location = New System.Drawing.Point(142, 40)
+        Me.AgcLabel2.Location = New System.Drawing.Point(6, 157)
         Me.AgcLabel2.Name = "AgcLabel2"
         Me.AgcLabel2.Text = "Hold"
         '
         'AgcDelayLabel
         '
         Me.AgcDelayLabel.AutoSize = True
-        Me.AgcDelayLabel.Location = New System.Drawing.Point(142, 61)
+        Me.AgcDelayLabel.Location = New System.Drawing.Point(170, 193)
         Me.AgcDelayLabel.Name = "AgcDelayLabel"
         Me.AgcDelayLabel.Text = "0"
         '
         'AgcLabel1
         '
         Me.AgcLabel1.AutoSize = True
-        Me.AgcLabel1.Location = New System.Drawing.Point(74, 77)
+        Me.AgcLabel1.Location = New System.Drawing.Point(6, 229)
         Me.AgcLabel1.Name = "AgcLabel1"
         Me.AgcLabel1.Text = "Delay"
         '
@@ -3513,7 +3513,7 @@ Partial Class MainForm
         Me.AgcDelayTrackBar.SmallChange = 20
         Me.AgcDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.AgcDelayTrackBar.Value = 20
-        Me.AgcDelayTrackBar.Location = New System.Drawing.Point(6, 106)
+        Me.AgcDelayTrackBar.Location = New System.Drawing.Point(6, 178)
         Me.AgcDelayTrackBar.Name = "AgcDelayTrackBar"
         Me.AgcDelayTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3523,7 +3523,7 @@ Partial Class MainForm
         Me.AgcPeakTrackBar.Maximum = 2000
         Me.AgcPeakTrackBar.SmallChange = 20
         Me.AgcPeakTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.AgcPeakTrackBar.Location = New System.Drawing.Point(6, 157)
+        Me.AgcPeakTrackBar.Location = New System.Drawing.Point(6, 106)
         Me.AgcPeakTrackBar.Name = "AgcPeakTrackBar"
         Me.AgcPeakTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3705,7 +3705,7 @@ Partial Class MainForm
         Me.VrfGroupBox.Controls.Add(Me.VrfSubButton)
         Me.VrfGroupBox.Controls.Add(Me.VrfAddButton)
         Me.VrfGroupBox.Controls.Add(Me.VrfRadioButton)
-        Me.VrfGroupBox.Location = New System.Drawing.Point(692, 631)
+        Me.VrfGroupBox.Location = New System.Drawing.Point(870, 544)
         Me.VrfGroupBox.Name = "VrfGroupBox"
         Me.VrfGroupBox.Size = New System.Drawing.Size(172, 103)
         Me.VrfGroupBox.Text = "VRF"
@@ -3758,9 +3758,9 @@ Partial Class MainForm
         Me.IFGroup.Controls.Add(Me.ShiftLabel)
         Me.IFGroup.Controls.Add(Me.ShiftTrackBar)
         Me.IFGroup.Controls.Add(Me.WidthTrackBar)
-        Me.IFGroup.Location = New System.Drawing.Point(692, 740)
+        Me.IFGroup.Location = New System.Drawing.Point(692, 653)
         Me.IFGroup.Name = "IFGroup"
-        Me.IFGroup.Size = New System.Drawing.Size(178, 167)
+        Me.IFGroup.Size = New System.Drawing.Size(200, 154)
         Me.IFGroup.Text = "IF"
         '
         'IfModeButton
@@ -3791,14 +3791,14 @@ Partial Class MainForm
         'WidthLabel
         '
         Me.WidthLabel.AutoSize = True
-        Me.WidthLabel.Location = New System.Drawing.Point(74, 40)
+        Me.WidthLabel.Location = New System.Drawing.Point(170, 63)
         Me.WidthLabel.Name = "WidthLabel"
         Me.WidthLabel.Text = "0"
         '
         'ShiftLabel
         '
         Me.ShiftLabel.AutoSize = True
-        Me.ShiftLabel.Location = New System.Drawing.Point(106, 40)
+        Me.ShiftLabel.Location = New System.Drawing.Point(170, 114)
         Me.ShiftLabel.Name = "ShiftLabel"
         Me.ShiftLabel.Text = "0"
         '
@@ -3807,7 +3807,7 @@ Partial Class MainForm
         Me.ShiftTrackBar.Maximum = 1000
         Me.ShiftTrackBar.Minimum = -1000
         Me.ShiftTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.ShiftTrackBar.Location = New System.Drawing.Point(6, 61)
+        Me.ShiftTrackBar.Location = New System.Drawing.Point(6, 99)
         Me.ShiftTrackBar.Name = "ShiftTrackBar"
         Me.ShiftTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3815,7 +3815,7 @@ Partial Class MainForm
         '
         Me.WidthTrackBar.Maximum = 31
         Me.WidthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.WidthTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.WidthTrackBar.Location = New System.Drawing.Point(6, 48)
         Me.WidthTrackBar.Name = "WidthTrackBar"
         Me.WidthTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -4062,7 +4062,7 @@ Partial Class MainForm
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton4)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton3)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton1)
-        Me.FrontJackGroupBox.Location = New System.Drawing.Point(6, 74)
+        Me.FrontJackGroupBox.Location = New System.Drawing.Point(896, 19)
         Me.FrontJackGroupBox.Name = "FrontJackGroupBox"
         Me.FrontJackGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.FrontJackGroupBox.Text = "Front jack"
@@ -4125,7 +4125,7 @@ Partial Class MainForm
         '
         Me.CwReadoutGroupBox.Controls.Add(Me.CwPitchDispButton)
         Me.CwReadoutGroupBox.Controls.Add(Me.CwFreqDispButton)
-        Me.CwReadoutGroupBox.Location = New System.Drawing.Point(540, 77)
+        Me.CwReadoutGroupBox.Location = New System.Drawing.Point(6, 74)
         Me.CwReadoutGroupBox.Name = "CwReadoutGroupBox"
         Me.CwReadoutGroupBox.Size = New System.Drawing.Size(170, 52)
         Me.CwReadoutGroupBox.Text = "CW readout"
@@ -4152,7 +4152,7 @@ Partial Class MainForm
         '
         Me.GroupBox16.Controls.Add(Me.ProsignButton)
         Me.GroupBox16.Controls.Add(Me.CwCodeButton)
-        Me.GroupBox16.Location = New System.Drawing.Point(184, 106)
+        Me.GroupBox16.Location = New System.Drawing.Point(540, 77)
         Me.GroupBox16.Name = "GroupBox16"
         Me.GroupBox16.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox16.Text = "CW code"
@@ -4178,7 +4178,7 @@ Partial Class MainForm
         'SendCwMemGroupBox4
         '
         Me.SendCwMemGroupBox4.Controls.Add(Me.CwStoreAllButton)
-        Me.SendCwMemGroupBox4.Location = New System.Drawing.Point(362, 135)
+        Me.SendCwMemGroupBox4.Location = New System.Drawing.Point(184, 106)
         Me.SendCwMemGroupBox4.Name = "SendCwMemGroupBox4"
         Me.SendCwMemGroupBox4.Size = New System.Drawing.Size(170, 52)
         Me.SendCwMemGroupBox4.Text = "Send to rig"
@@ -4205,7 +4205,7 @@ Partial Class MainForm
         Me.BankGroupBox.Controls.Add(Me.StoreBButton)
         Me.BankGroupBox.Controls.Add(Me.BankEButton)
         Me.BankGroupBox.Controls.Add(Me.StoreAButton)
-        Me.BankGroupBox.Location = New System.Drawing.Point(540, 135)
+        Me.BankGroupBox.Location = New System.Drawing.Point(6, 132)
         Me.BankGroupBox.Name = "BankGroupBox"
         Me.BankGroupBox.Size = New System.Drawing.Size(170, 197)
         Me.BankGroupBox.Text = "Message banks"
@@ -4314,7 +4314,7 @@ Partial Class MainForm
         Me.CwModeGroupBox.Controls.Add(Me.CwNButton)
         Me.CwModeGroupBox.Controls.Add(Me.CwRButton)
         Me.CwModeGroupBox.Controls.Add(Me.CwSpotCheckBox)
-        Me.CwModeGroupBox.Location = New System.Drawing.Point(718, 135)
+        Me.CwModeGroupBox.Location = New System.Drawing.Point(362, 135)
         Me.CwModeGroupBox.Name = "CwModeGroupBox"
         Me.CwModeGroupBox.Size = New System.Drawing.Size(170, 78)
         Me.CwModeGroupBox.Text = "CW mode"
@@ -4352,9 +4352,9 @@ Partial Class MainForm
         Me.TimingGroupBox.Controls.Add(Me.QskDelLabel)
         Me.TimingGroupBox.Controls.Add(Me.QskTrackBar)
         Me.TimingGroupBox.Controls.Add(Me.CarrierWaveLabel)
-        Me.TimingGroupBox.Location = New System.Drawing.Point(6, 193)
+        Me.TimingGroupBox.Location = New System.Drawing.Point(718, 135)
         Me.TimingGroupBox.Name = "TimingGroupBox"
-        Me.TimingGroupBox.Size = New System.Drawing.Size(174, 188)
+        Me.TimingGroupBox.Size = New System.Drawing.Size(200, 167)
         Me.TimingGroupBox.Text = "Timing"
         '
         'CarrierLabel
@@ -4367,7 +4367,7 @@ Partial Class MainForm
         'QskLabel
         '
         Me.QskLabel.AutoSize = True
-        Me.QskLabel.Location = New System.Drawing.Point(108, 19)
+        Me.QskLabel.Location = New System.Drawing.Point(170, 55)
         Me.QskLabel.Name = "QskLabel"
         Me.QskLabel.Text = "0"
         '
@@ -4375,14 +4375,14 @@ Partial Class MainForm
         '
         Me.CarrierWaveShapeTrackBar.Maximum = 3
         Me.CarrierWaveShapeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 91)
         Me.CarrierWaveShapeTrackBar.Name = "CarrierWaveShapeTrackBar"
         Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'QskDelLabel
         '
         Me.QskDelLabel.AutoSize = True
-        Me.QskDelLabel.Location = New System.Drawing.Point(6, 91)
+        Me.QskDelLabel.Location = New System.Drawing.Point(6, 142)
         Me.QskDelLabel.Name = "QskDelLabel"
         Me.QskDelLabel.Text = "QSK"
         '
@@ -4390,14 +4390,14 @@ Partial Class MainForm
         '
         Me.QskTrackBar.Maximum = 3
         Me.QskTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QskTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.QskTrackBar.Location = New System.Drawing.Point(6, 40)
         Me.QskTrackBar.Name = "QskTrackBar"
         Me.QskTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CarrierWaveLabel
         '
         Me.CarrierWaveLabel.AutoSize = True
-        Me.CarrierWaveLabel.Location = New System.Drawing.Point(6, 163)
+        Me.CarrierWaveLabel.Location = New System.Drawing.Point(38, 142)
         Me.CarrierWaveLabel.Name = "CarrierWaveLabel"
         Me.CarrierWaveLabel.Text = "0"
         '
@@ -4406,7 +4406,7 @@ Partial Class MainForm
         Me.KeyerGroupBox.Controls.Add(Me.BkInTypeButton)
         Me.KeyerGroupBox.Controls.Add(Me.KeyerButton)
         Me.KeyerGroupBox.Controls.Add(Me.BreakInButton)
-        Me.KeyerGroupBox.Location = New System.Drawing.Point(188, 193)
+        Me.KeyerGroupBox.Location = New System.Drawing.Point(926, 135)
         Me.KeyerGroupBox.Name = "KeyerGroupBox"
         Me.KeyerGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.KeyerGroupBox.Text = "Keyer"
@@ -4442,7 +4442,7 @@ Partial Class MainForm
         '
         Me.ContestGroupBox.Controls.Add(Me.CwNumUpDown)
         Me.ContestGroupBox.Controls.Add(Me.CwAutoRefreshButton)
-        Me.ContestGroupBox.Location = New System.Drawing.Point(718, 219)
+        Me.ContestGroupBox.Location = New System.Drawing.Point(184, 164)
         Me.ContestGroupBox.Name = "ContestGroupBox"
         Me.ContestGroupBox.Size = New System.Drawing.Size(170, 78)
         Me.ContestGroupBox.Text = "Contest number"
@@ -4481,7 +4481,7 @@ Partial Class MainForm
         Me.KeyerMemoriesGroupBox.Controls.Add(Me.CwStoreButton4)
         Me.KeyerMemoriesGroupBox.Controls.Add(Me.CwStoreButton2)
         Me.KeyerMemoriesGroupBox.Controls.Add(Me.CwStoreButton3)
-        Me.KeyerMemoriesGroupBox.Location = New System.Drawing.Point(188, 338)
+        Me.KeyerMemoriesGroupBox.Location = New System.Drawing.Point(184, 248)
         Me.KeyerMemoriesGroupBox.Name = "KeyerMemoriesGroupBox"
         Me.KeyerMemoriesGroupBox.Size = New System.Drawing.Size(392, 298)
         Me.KeyerMemoriesGroupBox.Text = "Messages"
@@ -4625,7 +4625,7 @@ Partial Class MainForm
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwPitchLabel)
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwBreakinTimeTrackBar)
         Me.KeyerSettinGroupBox.Controls.Add(Me.BreakinTimeLabel)
-        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(718, 303)
+        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(584, 308)
         Me.KeyerSettinGroupBox.Name = "KeyerSettinGroupBox"
         Me.KeyerSettinGroupBox.Size = New System.Drawing.Size(246, 269)
         Me.KeyerSettinGroupBox.Text = "Keyer settings"
@@ -4647,21 +4647,21 @@ Partial Class MainForm
         'CwLabel2
         '
         Me.CwLabel2.AutoSize = True
-        Me.CwLabel2.Location = New System.Drawing.Point(170, 19)
+        Me.CwLabel2.Location = New System.Drawing.Point(6, 40)
         Me.CwLabel2.Name = "CwLabel2"
         Me.CwLabel2.Text = "Pitch"
         '
         'WeightLabel
         '
         Me.WeightLabel.AutoSize = True
-        Me.WeightLabel.Location = New System.Drawing.Point(6, 40)
+        Me.WeightLabel.Location = New System.Drawing.Point(166, 19)
         Me.WeightLabel.Name = "WeightLabel"
         Me.WeightLabel.Text = "0"
         '
         'CwLabel1
         '
         Me.CwLabel1.AutoSize = True
-        Me.CwLabel1.Location = New System.Drawing.Point(38, 40)
+        Me.CwLabel1.Location = New System.Drawing.Point(52, 40)
         Me.CwLabel1.Name = "CwLabel1"
         Me.CwLabel1.Text = "Speed"
         '
@@ -4688,7 +4688,7 @@ Partial Class MainForm
         'CwSpeedLabel
         '
         Me.CwSpeedLabel.AutoSize = True
-        Me.CwSpeedLabel.Location = New System.Drawing.Point(174, 40)
+        Me.CwSpeedLabel.Location = New System.Drawing.Point(170, 127)
         Me.CwSpeedLabel.Name = "CwSpeedLabel"
         Me.CwSpeedLabel.Text = "0"
         '
@@ -4703,7 +4703,7 @@ Partial Class MainForm
         'CwPitchLabel
         '
         Me.CwPitchLabel.AutoSize = True
-        Me.CwPitchLabel.Location = New System.Drawing.Point(206, 40)
+        Me.CwPitchLabel.Location = New System.Drawing.Point(170, 178)
         Me.CwPitchLabel.Name = "CwPitchLabel"
         Me.CwPitchLabel.Text = "0"
         '
@@ -4720,7 +4720,7 @@ Partial Class MainForm
         'BreakinTimeLabel
         '
         Me.BreakinTimeLabel.AutoSize = True
-        Me.BreakinTimeLabel.Location = New System.Drawing.Point(174, 61)
+        Me.BreakinTimeLabel.Location = New System.Drawing.Point(202, 19)
         Me.BreakinTimeLabel.Name = "BreakinTimeLabel"
         Me.BreakinTimeLabel.Text = "0"
         '
@@ -4922,7 +4922,7 @@ Partial Class MainForm
         'GroupBox17
         '
         Me.GroupBox17.Controls.Add(Me.ContourToHrdButton)
-        Me.GroupBox17.Location = New System.Drawing.Point(698, 77)
+        Me.GroupBox17.Location = New System.Drawing.Point(876, 19)
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox17.Text = "Contour export"
@@ -4939,7 +4939,7 @@ Partial Class MainForm
         'GroupBox13
         '
         Me.GroupBox13.Controls.Add(Me.Label7)
-        Me.GroupBox13.Location = New System.Drawing.Point(6, 106)
+        Me.GroupBox13.Location = New System.Drawing.Point(698, 77)
         Me.GroupBox13.Name = "GroupBox13"
         Me.GroupBox13.Size = New System.Drawing.Size(275, 44)
         Me.GroupBox13.Text = "Note"
@@ -4956,7 +4956,7 @@ Partial Class MainForm
         Me.SettingGroupBox.Controls.Add(Me.MenuProgressBar)
         Me.SettingGroupBox.Controls.Add(Me.UploadButton)
         Me.SettingGroupBox.Controls.Add(Me.DownloadButton)
-        Me.SettingGroupBox.Location = New System.Drawing.Point(288, 128)
+        Me.SettingGroupBox.Location = New System.Drawing.Point(6, 106)
         Me.SettingGroupBox.Name = "SettingGroupBox"
         Me.SettingGroupBox.Size = New System.Drawing.Size(172, 103)
         Me.SettingGroupBox.Text = "Rig menu settings"
@@ -4991,7 +4991,7 @@ Partial Class MainForm
         Me.MemUpDownGroupBox.Controls.Add(Me.MemReadButton)
         Me.MemUpDownGroupBox.Controls.Add(Me.MemProgressBar)
         Me.MemUpDownGroupBox.Controls.Add(Me.MemWriteButton)
-        Me.MemUpDownGroupBox.Location = New System.Drawing.Point(698, 135)
+        Me.MemUpDownGroupBox.Location = New System.Drawing.Point(698, 127)
         Me.MemUpDownGroupBox.Name = "MemUpDownGroupBox"
         Me.MemUpDownGroupBox.Size = New System.Drawing.Size(172, 103)
         Me.MemUpDownGroupBox.Text = "Memory channels"
@@ -5025,7 +5025,7 @@ Partial Class MainForm
         '
         Me.DiskGroup.Controls.Add(Me.ExportButton)
         Me.DiskGroup.Controls.Add(Me.ImportButton)
-        Me.DiskGroup.Location = New System.Drawing.Point(6, 156)
+        Me.DiskGroup.Location = New System.Drawing.Point(878, 127)
         Me.DiskGroup.Name = "DiskGroup"
         Me.DiskGroup.Size = New System.Drawing.Size(170, 52)
         Me.DiskGroup.Text = "Presets file"
@@ -5051,7 +5051,7 @@ Partial Class MainForm
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.HrdButton)
-        Me.GroupBox1.Location = New System.Drawing.Point(6, 214)
+        Me.GroupBox1.Location = New System.Drawing.Point(186, 128)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox1.Text = "EQ export"
@@ -5322,7 +5322,7 @@ Partial Class MainForm
         Me.MaxOutPwrGroupBox.Controls.Add(Me.PowerButton3)
         Me.MaxOutPwrGroupBox.Controls.Add(Me.PowerButton2)
         Me.MaxOutPwrGroupBox.Controls.Add(Me.PowerButton1)
-        Me.MaxOutPwrGroupBox.Location = New System.Drawing.Point(540, 77)
+        Me.MaxOutPwrGroupBox.Location = New System.Drawing.Point(896, 19)
         Me.MaxOutPwrGroupBox.Name = "MaxOutPwrGroupBox"
         Me.MaxOutPwrGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.MaxOutPwrGroupBox.Text = "Maximum power"
@@ -5368,7 +5368,7 @@ Partial Class MainForm
         Me.TuningStepGroupBox.Controls.Add(Me.DialStepButton3)
         Me.TuningStepGroupBox.Controls.Add(Me.DialStepButton2)
         Me.TuningStepGroupBox.Controls.Add(Me.DialStepButton1)
-        Me.TuningStepGroupBox.Location = New System.Drawing.Point(184, 106)
+        Me.TuningStepGroupBox.Location = New System.Drawing.Point(540, 77)
         Me.TuningStepGroupBox.Name = "TuningStepGroupBox"
         Me.TuningStepGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.TuningStepGroupBox.Text = "Dial step"
@@ -5405,7 +5405,7 @@ Partial Class MainForm
         Me.HeadPhonesGroupBox.Controls.Add(Me.HeadphoneButton2)
         Me.HeadPhonesGroupBox.Controls.Add(Me.HeadphoneButton1)
         Me.HeadPhonesGroupBox.Controls.Add(Me.HeadphoneButton0)
-        Me.HeadPhonesGroupBox.Location = New System.Drawing.Point(718, 106)
+        Me.HeadPhonesGroupBox.Location = New System.Drawing.Point(184, 106)
         Me.HeadPhonesGroupBox.Name = "HeadPhonesGroupBox"
         Me.HeadPhonesGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.HeadPhonesGroupBox.Text = "Headphones"
@@ -5452,9 +5452,9 @@ Partial Class MainForm
         Me.VoxGroupBox.Controls.Add(Me.VoxAntiTrackBar)
         Me.VoxGroupBox.Controls.Add(Me.VoxGainTrackBar)
         Me.VoxGroupBox.Controls.Add(Me.VoxOnButton)
-        Me.VoxGroupBox.Location = New System.Drawing.Point(362, 164)
+        Me.VoxGroupBox.Location = New System.Drawing.Point(718, 106)
         Me.VoxGroupBox.Name = "VoxGroupBox"
-        Me.VoxGroupBox.Size = New System.Drawing.Size(233, 276)
+        Me.VoxGroupBox.Size = New System.Drawing.Size(233, 255)
         Me.VoxGroupBox.Text = "VOX"
         '
         'VoxOffButton
@@ -5469,49 +5469,49 @@ Partial Class MainForm
         'VoxDelayLabel
         '
         Me.VoxDelayLabel.AutoSize = True
-        Me.VoxDelayLabel.Location = New System.Drawing.Point(78, 19)
+        Me.VoxDelayLabel.Location = New System.Drawing.Point(170, 63)
         Me.VoxDelayLabel.Name = "VoxDelayLabel"
         Me.VoxDelayLabel.Text = "0"
         '
         'VoxAntiLabel
         '
         Me.VoxAntiLabel.AutoSize = True
-        Me.VoxAntiLabel.Location = New System.Drawing.Point(110, 19)
+        Me.VoxAntiLabel.Location = New System.Drawing.Point(170, 114)
         Me.VoxAntiLabel.Name = "VoxAntiLabel"
         Me.VoxAntiLabel.Text = "0"
         '
         'VoxGainLabel
         '
         Me.VoxGainLabel.AutoSize = True
-        Me.VoxGainLabel.Location = New System.Drawing.Point(142, 19)
+        Me.VoxGainLabel.Location = New System.Drawing.Point(170, 165)
         Me.VoxGainLabel.Name = "VoxGainLabel"
         Me.VoxGainLabel.Text = "0"
         '
         'Label35
         '
         Me.Label35.AutoSize = True
-        Me.Label35.Location = New System.Drawing.Point(174, 19)
+        Me.Label35.Location = New System.Drawing.Point(6, 201)
         Me.Label35.Name = "Label35"
         Me.Label35.Text = "Delay"
         '
         'Label34
         '
         Me.Label34.AutoSize = True
-        Me.Label34.Location = New System.Drawing.Point(78, 40)
+        Me.Label34.Location = New System.Drawing.Point(52, 201)
         Me.Label34.Name = "Label34"
         Me.Label34.Text = "Anti trip"
         '
         'Label33
         '
         Me.Label33.AutoSize = True
-        Me.Label33.Location = New System.Drawing.Point(152, 40)
+        Me.Label33.Location = New System.Drawing.Point(126, 201)
         Me.Label33.Name = "Label33"
         Me.Label33.Text = "Gain"
         '
         'VoxDataButton2
         '
         Me.VoxDataButton2.BackColor = System.Drawing.Color.White
-        Me.VoxDataButton2.Location = New System.Drawing.Point(6, 48)
+        Me.VoxDataButton2.Location = New System.Drawing.Point(6, 222)
         Me.VoxDataButton2.Name = "VoxDataButton2"
         Me.VoxDataButton2.Size = New System.Drawing.Size(60, 23)
         Me.VoxDataButton2.Text = "Data"
@@ -5520,7 +5520,7 @@ Partial Class MainForm
         'VoxMicButton2
         '
         Me.VoxMicButton2.BackColor = System.Drawing.Color.White
-        Me.VoxMicButton2.Location = New System.Drawing.Point(74, 61)
+        Me.VoxMicButton2.Location = New System.Drawing.Point(74, 222)
         Me.VoxMicButton2.Name = "VoxMicButton2"
         Me.VoxMicButton2.Size = New System.Drawing.Size(60, 23)
         Me.VoxMicButton2.Text = "Mic"
@@ -5532,7 +5532,7 @@ Partial Class MainForm
         Me.VoxDelayTrackBar.Minimum = 1
         Me.VoxDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.VoxDelayTrackBar.Value = 1
-        Me.VoxDelayTrackBar.Location = New System.Drawing.Point(6, 90)
+        Me.VoxDelayTrackBar.Location = New System.Drawing.Point(6, 48)
         Me.VoxDelayTrackBar.Name = "VoxDelayTrackBar"
         Me.VoxDelayTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5540,7 +5540,7 @@ Partial Class MainForm
         '
         Me.VoxAntiTrackBar.Maximum = 100
         Me.VoxAntiTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.VoxAntiTrackBar.Location = New System.Drawing.Point(6, 141)
+        Me.VoxAntiTrackBar.Location = New System.Drawing.Point(6, 99)
         Me.VoxAntiTrackBar.Name = "VoxAntiTrackBar"
         Me.VoxAntiTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5548,14 +5548,14 @@ Partial Class MainForm
         '
         Me.VoxGainTrackBar.Maximum = 255
         Me.VoxGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.VoxGainTrackBar.Location = New System.Drawing.Point(6, 192)
+        Me.VoxGainTrackBar.Location = New System.Drawing.Point(6, 150)
         Me.VoxGainTrackBar.Name = "VoxGainTrackBar"
         Me.VoxGainTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'VoxOnButton
         '
         Me.VoxOnButton.BackColor = System.Drawing.Color.White
-        Me.VoxOnButton.Location = New System.Drawing.Point(6, 243)
+        Me.VoxOnButton.Location = New System.Drawing.Point(142, 222)
         Me.VoxOnButton.Name = "VoxOnButton"
         Me.VoxOnButton.Size = New System.Drawing.Size(60, 23)
         Me.VoxOnButton.Text = "VOX ON"
@@ -5587,7 +5587,7 @@ Partial Class MainForm
         Me.OffsetCarrierGroupBox.Controls.Add(Me.DataDisplayOffsetTrackBar)
         Me.OffsetCarrierGroupBox.Location = New System.Drawing.Point(6, 19)
         Me.OffsetCarrierGroupBox.Name = "OffsetCarrierGroupBox"
-        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(172, 167)
+        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(200, 146)
         Me.OffsetCarrierGroupBox.Text = "PKT offset / carrier"
         '
         'Label30
@@ -5614,7 +5614,7 @@ Partial Class MainForm
         'DataOffsetLabel
         '
         Me.DataOffsetLabel.AutoSize = True
-        Me.DataOffsetLabel.Location = New System.Drawing.Point(6, 40)
+        Me.DataOffsetLabel.Location = New System.Drawing.Point(170, 55)
         Me.DataOffsetLabel.Name = "DataOffsetLabel"
         Me.DataOffsetLabel.Text = "0"
         '
@@ -5623,7 +5623,7 @@ Partial Class MainForm
         Me.DataCarrierPointFrequencyTrackBar.Maximum = 300
         Me.DataCarrierPointFrequencyTrackBar.Minimum = -300
         Me.DataCarrierPointFrequencyTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(6, 61)
+        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(6, 91)
         Me.DataCarrierPointFrequencyTrackBar.Name = "DataCarrierPointFrequencyTrackBar"
         Me.DataCarrierPointFrequencyTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5632,7 +5632,7 @@ Partial Class MainForm
         Me.DataDisplayOffsetTrackBar.Maximum = 300
         Me.DataDisplayOffsetTrackBar.Minimum = -300
         Me.DataDisplayOffsetTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(6, 40)
         Me.DataDisplayOffsetTrackBar.Name = "DataDisplayOffsetTrackBar"
         Me.DataDisplayOffsetTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5640,7 +5640,7 @@ Partial Class MainForm
         '
         Me.GroupBox32.Controls.Add(Me.VoxDataButton)
         Me.GroupBox32.Controls.Add(Me.VoxMicButton)
-        Me.GroupBox32.Location = New System.Drawing.Point(186, 19)
+        Me.GroupBox32.Location = New System.Drawing.Point(214, 19)
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox32.Text = "VOX source"
@@ -5668,7 +5668,7 @@ Partial Class MainForm
         Me.RttyOutGroupBox.Controls.Add(Me.VfoArttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.VfoBrttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.Label27)
-        Me.RttyOutGroupBox.Location = New System.Drawing.Point(364, 19)
+        Me.RttyOutGroupBox.Location = New System.Drawing.Point(392, 19)
         Me.RttyOutGroupBox.Name = "RttyOutGroupBox"
         Me.RttyOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.RttyOutGroupBox.Text = "RTTY out"
@@ -5704,7 +5704,7 @@ Partial Class MainForm
         Me.BfOutGroupBox.Controls.Add(Me.VfoAbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.VfoBbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.Label17)
-        Me.BfOutGroupBox.Location = New System.Drawing.Point(542, 19)
+        Me.BfOutGroupBox.Location = New System.Drawing.Point(570, 19)
         Me.BfOutGroupBox.Name = "BfOutGroupBox"
         Me.BfOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.BfOutGroupBox.Text = "BF out"
@@ -5744,7 +5744,7 @@ Partial Class MainForm
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyGentleButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyMediumButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttySteepButton)
-        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(720, 19)
+        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(748, 19)
         Me.RttyRxDspGroupBox.Name = "RttyRxDspGroupBox"
         Me.RttyRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.RttyRxDspGroupBox.Text = "RTTY RX DSP"
@@ -5817,7 +5817,7 @@ Partial Class MainForm
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskGentleButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskMediumButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskSteepButton)
-        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(186, 77)
+        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(926, 19)
         Me.AfskRxDspGroupBox.Name = "AfskRxDspGroupBox"
         Me.AfskRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.AfskRxDspGroupBox.Text = "AFSK RX DSP"
@@ -5890,7 +5890,7 @@ Partial Class MainForm
         Me.GroupBox15.Controls.Add(Me.RttyOutLabel)
         Me.GroupBox15.Controls.Add(Me.Label26)
         Me.GroupBox15.Controls.Add(Me.RttyLevelOutTrackBar)
-        Me.GroupBox15.Location = New System.Drawing.Point(364, 98)
+        Me.GroupBox15.Location = New System.Drawing.Point(214, 98)
         Me.GroupBox15.Name = "GroupBox15"
         Me.GroupBox15.Size = New System.Drawing.Size(288, 320)
         Me.GroupBox15.Text = "RTTY"
@@ -6033,36 +6033,36 @@ Partial Class MainForm
         Me.DataVoxGroupBox.Controls.Add(Me.Label20)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxGainTrackBar)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxDelayTrackBar)
-        Me.DataVoxGroupBox.Location = New System.Drawing.Point(660, 135)
+        Me.DataVoxGroupBox.Location = New System.Drawing.Point(510, 98)
         Me.DataVoxGroupBox.Name = "DataVoxGroupBox"
-        Me.DataVoxGroupBox.Size = New System.Drawing.Size(172, 146)
+        Me.DataVoxGroupBox.Size = New System.Drawing.Size(200, 146)
         Me.DataVoxGroupBox.Text = "Data VOX"
         '
         'DataVoxGainLabel
         '
         Me.DataVoxGainLabel.AutoSize = True
-        Me.DataVoxGainLabel.Location = New System.Drawing.Point(6, 19)
+        Me.DataVoxGainLabel.Location = New System.Drawing.Point(170, 34)
         Me.DataVoxGainLabel.Name = "DataVoxGainLabel"
         Me.DataVoxGainLabel.Text = "0"
         '
         'DataVoxDelayLabel
         '
         Me.DataVoxDelayLabel.AutoSize = True
-        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(38, 19)
+        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(170, 85)
         Me.DataVoxDelayLabel.Name = "DataVoxDelayLabel"
         Me.DataVoxDelayLabel.Text = "0"
         '
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(70, 19)
+        Me.Label21.Location = New System.Drawing.Point(6, 121)
         Me.Label21.Name = "Label21"
         Me.Label21.Text = "Gain"
         '
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(110, 19)
+        Me.Label20.Location = New System.Drawing.Point(46, 121)
         Me.Label20.Name = "Label20"
         Me.Label20.Text = "Delay"
         '
@@ -6070,7 +6070,7 @@ Partial Class MainForm
         '
         Me.DataVoxGainTrackBar.Maximum = 100
         Me.DataVoxGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.DataVoxGainTrackBar.Name = "DataVoxGainTrackBar"
         Me.DataVoxGainTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -6080,7 +6080,7 @@ Partial Class MainForm
         Me.DataVoxDelayTrackBar.Minimum = 3
         Me.DataVoxDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.DataVoxDelayTrackBar.Value = 3
-        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(6, 70)
         Me.DataVoxDelayTrackBar.Name = "DataVoxDelayTrackBar"
         Me.DataVoxDelayTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -6092,7 +6092,7 @@ Partial Class MainForm
         Me.AfskGroupBox.Controls.Add(Me.DataInLabel)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelOutTrackBar)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelInTrackBar)
-        Me.AfskGroupBox.Location = New System.Drawing.Point(6, 192)
+        Me.AfskGroupBox.Location = New System.Drawing.Point(718, 135)
         Me.AfskGroupBox.Name = "AfskGroupBox"
         Me.AfskGroupBox.Size = New System.Drawing.Size(172, 146)
         Me.AfskGroupBox.Text = "Data levels"
@@ -6294,7 +6294,7 @@ Partial Class MainForm
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(446, 304)
+        Me.Label8.Location = New System.Drawing.Point(886, 19)
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "Rig menu browser"
         '
@@ -6464,42 +6464,42 @@ Partial Class MainForm
         'IdProgressBar
         '
         Me.IdProgressBar.Maximum = 255
-        Me.IdProgressBar.Location = New System.Drawing.Point(238, 40)
+        Me.IdProgressBar.Location = New System.Drawing.Point(870, 19)
         Me.IdProgressBar.Name = "IdProgressBar"
         Me.IdProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'SwrProgressBar
         '
         Me.SwrProgressBar.Maximum = 255
-        Me.SwrProgressBar.Location = New System.Drawing.Point(678, 40)
+        Me.SwrProgressBar.Location = New System.Drawing.Point(238, 40)
         Me.SwrProgressBar.Name = "SwrProgressBar"
         Me.SwrProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'SunitsProgressBar
         '
         Me.SunitsProgressBar.Maximum = 255
-        Me.SunitsProgressBar.Location = New System.Drawing.Point(6, 41)
+        Me.SunitsProgressBar.Location = New System.Drawing.Point(678, 40)
         Me.SunitsProgressBar.Name = "SunitsProgressBar"
         Me.SunitsProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'PwrProgressBar
         '
         Me.PwrProgressBar.Maximum = 255
-        Me.PwrProgressBar.Location = New System.Drawing.Point(406, 41)
+        Me.PwrProgressBar.Location = New System.Drawing.Point(6, 41)
         Me.PwrProgressBar.Name = "PwrProgressBar"
         Me.PwrProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'AlcProgressBar
         '
         Me.AlcProgressBar.Maximum = 255
-        Me.AlcProgressBar.Location = New System.Drawing.Point(174, 62)
+        Me.AlcProgressBar.Location = New System.Drawing.Point(406, 41)
         Me.AlcProgressBar.Name = "AlcProgressBar"
         Me.AlcProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'CompProgressBar
         '
         Me.CompProgressBar.Maximum = 255
-        Me.CompProgressBar.Location = New System.Drawing.Point(574, 62)
+        Me.CompProgressBar.Location = New System.Drawing.Point(846, 41)
         Me.CompProgressBar.Name = "CompProgressBar"
         Me.CompProgressBar.Size = New System.Drawing.Size(160, 16)
         '
@@ -6509,7 +6509,7 @@ Partial Class MainForm
         Me.MainSignalGroupBox.Controls.Add(Me.MainSubSignalButton)
         Me.MainSignalGroupBox.Controls.Add(Me.StartSmeterGraphRadioButton)
         Me.MainSignalGroupBox.Controls.Add(Me.HoldRadioButton)
-        Me.MainSignalGroupBox.Location = New System.Drawing.Point(742, 62)
+        Me.MainSignalGroupBox.Location = New System.Drawing.Point(174, 62)
         Me.MainSignalGroupBox.Name = "MainSignalGroupBox"
         Me.MainSignalGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.MainSignalGroupBox.Text = "Signal"
@@ -6557,7 +6557,7 @@ Partial Class MainForm
         Me.GroupBox25.Controls.Add(Me.PoGroupBox)
         Me.GroupBox25.Controls.Add(Me.GroupBox18)
         Me.GroupBox25.Controls.Add(Me.PushGraph1)
-        Me.GroupBox25.Location = New System.Drawing.Point(6, 84)
+        Me.GroupBox25.Location = New System.Drawing.Point(352, 63)
         Me.GroupBox25.Name = "GroupBox25"
         Me.GroupBox25.Size = New System.Drawing.Size(432, 280)
         Me.GroupBox25.Text = "S-meter graph"
@@ -6700,7 +6700,7 @@ Partial Class MainForm
         Me.ApparenceGroupBox.Controls.Add(Me.FillRadioButton)
         Me.ApparenceGroupBox.Controls.Add(Me.GridSizeRadioButton)
         Me.ApparenceGroupBox.Controls.Add(Me.GridRadioButton)
-        Me.ApparenceGroupBox.Location = New System.Drawing.Point(446, 84)
+        Me.ApparenceGroupBox.Location = New System.Drawing.Point(792, 63)
         Me.ApparenceGroupBox.Name = "ApparenceGroupBox"
         Me.ApparenceGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.ApparenceGroupBox.Text = "Appearance"
@@ -6744,7 +6744,7 @@ Partial Class MainForm
         Me.ZoomGroupBox.Controls.Add(Me.ZoomButton1)
         Me.ZoomGroupBox.Controls.Add(Me.ZoomButton2)
         Me.ZoomGroupBox.Controls.Add(Me.ZoomButton3)
-        Me.ZoomGroupBox.Location = New System.Drawing.Point(624, 149)
+        Me.ZoomGroupBox.Location = New System.Drawing.Point(970, 63)
         Me.ZoomGroupBox.Name = "ZoomGroupBox"
         Me.ZoomGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.ZoomGroupBox.Text = "Zoom"
@@ -6782,7 +6782,7 @@ Partial Class MainForm
         Me.TimeBaseGroupBox.Controls.Add(Me.TimeBaseFastButton)
         Me.TimeBaseGroupBox.Controls.Add(Me.TimebaseMidButton)
         Me.TimeBaseGroupBox.Controls.Add(Me.TimeBaseSlowButton)
-        Me.TimeBaseGroupBox.Location = New System.Drawing.Point(802, 149)
+        Me.TimeBaseGroupBox.Location = New System.Drawing.Point(6, 149)
         Me.TimeBaseGroupBox.Name = "TimeBaseGroupBox"
         Me.TimeBaseGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.TimeBaseGroupBox.Text = "Time base"
@@ -6817,7 +6817,7 @@ Partial Class MainForm
         'GroupBox26
         '
         Me.GroupBox26.Controls.Add(Me.Sgauge)
-        Me.GroupBox26.Location = New System.Drawing.Point(446, 236)
+        Me.GroupBox26.Location = New System.Drawing.Point(792, 150)
         Me.GroupBox26.Name = "GroupBox26"
         Me.GroupBox26.Size = New System.Drawing.Size(268, 229)
         Me.GroupBox26.Text = "S-meter"
@@ -6976,7 +6976,7 @@ Partial Class MainForm
         Me.RxScanGroupBox.Controls.Add(Me.BandSelLabel)
         Me.RxScanGroupBox.Controls.Add(Me.ScanVfoAButton)
         Me.RxScanGroupBox.Controls.Add(Me.Label11)
-        Me.RxScanGroupBox.Location = New System.Drawing.Point(6, 214)
+        Me.RxScanGroupBox.Location = New System.Drawing.Point(892, 19)
         Me.RxScanGroupBox.Name = "RxScanGroupBox"
         Me.RxScanGroupBox.Size = New System.Drawing.Size(170, 210)
         Me.RxScanGroupBox.Text = "Scan"
@@ -7087,7 +7087,7 @@ Partial Class MainForm
         '
         Me.SelectedFreqGroupBox.Controls.Add(Me.Label13)
         Me.SelectedFreqGroupBox.Controls.Add(Me.KhzSelLabel)
-        Me.SelectedFreqGroupBox.Location = New System.Drawing.Point(184, 355)
+        Me.SelectedFreqGroupBox.Location = New System.Drawing.Point(6, 214)
         Me.SelectedFreqGroupBox.Name = "SelectedFreqGroupBox"
         Me.SelectedFreqGroupBox.Size = New System.Drawing.Size(170, 44)
         Me.SelectedFreqGroupBox.Text = "Selected"
@@ -7120,7 +7120,7 @@ Partial Class MainForm
         Me.BandRangeGroupBox.Controls.Add(Me.BandButton3)
         Me.BandRangeGroupBox.Controls.Add(Me.BandButton2)
         Me.BandRangeGroupBox.Controls.Add(Me.BandButton1)
-        Me.BandRangeGroupBox.Location = New System.Drawing.Point(362, 355)
+        Me.BandRangeGroupBox.Location = New System.Drawing.Point(892, 235)
         Me.BandRangeGroupBox.Name = "BandRangeGroupBox"
         Me.BandRangeGroupBox.Size = New System.Drawing.Size(172, 197)
         Me.BandRangeGroupBox.Text = "Band"
@@ -7237,7 +7237,7 @@ Partial Class MainForm
         '
         Me.GroupBox27.Controls.Add(Me.BandScopeStartButton)
         Me.GroupBox27.Controls.Add(Me.BandScopeStopButton)
-        Me.GroupBox27.Location = New System.Drawing.Point(542, 355)
+        Me.GroupBox27.Location = New System.Drawing.Point(6, 264)
         Me.GroupBox27.Name = "GroupBox27"
         Me.GroupBox27.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox27.Text = "Sweep"
@@ -7265,7 +7265,7 @@ Partial Class MainForm
         Me.ScanApparenceGroupBox.Controls.Add(Me.TrackSubRadioButton)
         Me.ScanApparenceGroupBox.Controls.Add(Me.TrackMainRadioButton)
         Me.ScanApparenceGroupBox.Controls.Add(Me.TrackEnableRadioButton)
-        Me.ScanApparenceGroupBox.Location = New System.Drawing.Point(720, 355)
+        Me.ScanApparenceGroupBox.Location = New System.Drawing.Point(6, 322)
         Me.ScanApparenceGroupBox.Name = "ScanApparenceGroupBox"
         Me.ScanApparenceGroupBox.Size = New System.Drawing.Size(170, 78)
         Me.ScanApparenceGroupBox.Text = "Tracking"
@@ -7302,7 +7302,7 @@ Partial Class MainForm
         Me.BandSpeedGroupBox.Controls.Add(Me.BandSpeedButton1)
         Me.BandSpeedGroupBox.Controls.Add(Me.BandSpeedButton2)
         Me.BandSpeedGroupBox.Controls.Add(Me.BandSpeedButton3)
-        Me.BandSpeedGroupBox.Location = New System.Drawing.Point(184, 405)
+        Me.BandSpeedGroupBox.Location = New System.Drawing.Point(184, 355)
         Me.BandSpeedGroupBox.Name = "BandSpeedGroupBox"
         Me.BandSpeedGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.BandSpeedGroupBox.Text = "Speed"
@@ -7557,7 +7557,7 @@ Partial Class MainForm
         Me.RptGroupBox2.Controls.Add(Me.FmRptButton13)
         Me.RptGroupBox2.Controls.Add(Me.FmRptButton12)
         Me.RptGroupBox2.Controls.Add(Me.FmRptButton11)
-        Me.RptGroupBox2.Location = New System.Drawing.Point(184, 77)
+        Me.RptGroupBox2.Location = New System.Drawing.Point(948, 19)
         Me.RptGroupBox2.Name = "RptGroupBox2"
         Me.RptGroupBox2.Size = New System.Drawing.Size(170, 139)
         Me.RptGroupBox2.Text = "Repeaters"
@@ -7715,7 +7715,7 @@ Partial Class MainForm
         'FmDevGroupBox
         '
         Me.FmDevGroupBox.Controls.Add(Me.FmDevTrackBar)
-        Me.FmDevGroupBox.Location = New System.Drawing.Point(790, 77)
+        Me.FmDevGroupBox.Location = New System.Drawing.Point(6, 144)
         Me.FmDevGroupBox.Name = "FmDevGroupBox"
         Me.FmDevGroupBox.Size = New System.Drawing.Size(172, 74)
         Me.FmDevGroupBox.Text = "Deviation"
@@ -7735,7 +7735,7 @@ Partial Class MainForm
         Me.CtcssGroupBox.Controls.Add(Me.ToneOffRadioButton)
         Me.CtcssGroupBox.Controls.Add(Me.ToneListBox)
         Me.CtcssGroupBox.Controls.Add(Me.ToneButton1)
-        Me.CtcssGroupBox.Location = New System.Drawing.Point(6, 144)
+        Me.CtcssGroupBox.Location = New System.Drawing.Point(790, 164)
         Me.CtcssGroupBox.Name = "CtcssGroupBox"
         Me.CtcssGroupBox.Size = New System.Drawing.Size(170, 179)
         Me.CtcssGroupBox.Text = "CTCSS"
@@ -7772,7 +7772,7 @@ Partial Class MainForm
         'SquelchGroupBox
         '
         Me.SquelchGroupBox.Controls.Add(Me.SquelchTrackBar)
-        Me.SquelchGroupBox.Location = New System.Drawing.Point(790, 157)
+        Me.SquelchGroupBox.Location = New System.Drawing.Point(968, 164)
         Me.SquelchGroupBox.Name = "SquelchGroupBox"
         Me.SquelchGroupBox.Size = New System.Drawing.Size(172, 74)
         Me.SquelchGroupBox.Text = "Squelch"
@@ -7792,15 +7792,15 @@ Partial Class MainForm
         Me.ShiftGroupBox.Controls.Add(Me.RevShfCheckBox)
         Me.ShiftGroupBox.Controls.Add(Me.SimShfCheckBox)
         Me.ShiftGroupBox.Controls.Add(Me.NorShfCheckBox)
-        Me.ShiftGroupBox.Location = New System.Drawing.Point(790, 237)
+        Me.ShiftGroupBox.Location = New System.Drawing.Point(6, 224)
         Me.ShiftGroupBox.Name = "ShiftGroupBox"
-        Me.ShiftGroupBox.Size = New System.Drawing.Size(172, 121)
+        Me.ShiftGroupBox.Size = New System.Drawing.Size(200, 100)
         Me.ShiftGroupBox.Text = "Shift"
         '
         'ShiftHzLabel
         '
         Me.ShiftHzLabel.AutoSize = True
-        Me.ShiftHzLabel.Location = New System.Drawing.Point(6, 19)
+        Me.ShiftHzLabel.Location = New System.Drawing.Point(170, 34)
         Me.ShiftHzLabel.Name = "ShiftHzLabel"
         Me.ShiftHzLabel.Text = "0"
         '
@@ -7808,27 +7808,27 @@ Partial Class MainForm
         '
         Me.ShiftHzTrackBar.Maximum = 100
         Me.ShiftHzTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.ShiftHzTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.ShiftHzTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.ShiftHzTrackBar.Name = "ShiftHzTrackBar"
         Me.ShiftHzTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'RevShfCheckBox
         '
-        Me.RevShfCheckBox.Location = New System.Drawing.Point(6, 91)
+        Me.RevShfCheckBox.Location = New System.Drawing.Point(6, 70)
         Me.RevShfCheckBox.Name = "RevShfCheckBox"
         Me.RevShfCheckBox.Size = New System.Drawing.Size(31, 20)
         Me.RevShfCheckBox.Text = "+"
         '
         'SimShfCheckBox
         '
-        Me.SimShfCheckBox.Location = New System.Drawing.Point(44, 91)
+        Me.SimShfCheckBox.Location = New System.Drawing.Point(44, 70)
         Me.SimShfCheckBox.Name = "SimShfCheckBox"
         Me.SimShfCheckBox.Size = New System.Drawing.Size(73, 20)
         Me.SimShfCheckBox.Text = "Simplex"
         '
         'NorShfCheckBox
         '
-        Me.NorShfCheckBox.Location = New System.Drawing.Point(124, 91)
+        Me.NorShfCheckBox.Location = New System.Drawing.Point(124, 70)
         Me.NorShfCheckBox.Name = "NorShfCheckBox"
         Me.NorShfCheckBox.Size = New System.Drawing.Size(31, 20)
         Me.NorShfCheckBox.Text = "-"
@@ -7839,7 +7839,7 @@ Partial Class MainForm
         Me.RptGroupBox.Controls.Add(Me.FmPrpButton3)
         Me.RptGroupBox.Controls.Add(Me.FmPrpButton2)
         Me.RptGroupBox.Controls.Add(Me.FmPrpButton1)
-        Me.RptGroupBox.Location = New System.Drawing.Point(184, 222)
+        Me.RptGroupBox.Location = New System.Drawing.Point(968, 244)
         Me.RptGroupBox.Name = "RptGroupBox"
         Me.RptGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.RptGroupBox.Text = "Repeater offset"
@@ -7891,7 +7891,7 @@ Partial Class MainForm
         Me.SimplexGroupBox.Controls.Add(Me.FmButton4)
         Me.SimplexGroupBox.Controls.Add(Me.FmButton6)
         Me.SimplexGroupBox.Controls.Add(Me.FmButton5)
-        Me.SimplexGroupBox.Location = New System.Drawing.Point(362, 270)
+        Me.SimplexGroupBox.Location = New System.Drawing.Point(214, 270)
         Me.SimplexGroupBox.Name = "SimplexGroupBox"
         Me.SimplexGroupBox.Size = New System.Drawing.Size(170, 168)
         Me.SimplexGroupBox.Text = "Simplex"
@@ -8154,7 +8154,7 @@ Partial Class MainForm
         Me.SwrTxModeGroupBox.Controls.Add(Me.CarrierFmButton)
         Me.SwrTxModeGroupBox.Controls.Add(Me.CarrierRttyButton)
         Me.SwrTxModeGroupBox.Controls.Add(Me.Label14)
-        Me.SwrTxModeGroupBox.Location = New System.Drawing.Point(184, 69)
+        Me.SwrTxModeGroupBox.Location = New System.Drawing.Point(896, 19)
         Me.SwrTxModeGroupBox.Name = "SwrTxModeGroupBox"
         Me.SwrTxModeGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.SwrTxModeGroupBox.Text = "TX mode"
@@ -8197,7 +8197,7 @@ Partial Class MainForm
         '
         Me.StartSwrGroupBox.Controls.Add(Me.SwrButton)
         Me.StartSwrGroupBox.Controls.Add(Me.StopSwrButton)
-        Me.StartSwrGroupBox.Location = New System.Drawing.Point(6, 77)
+        Me.StartSwrGroupBox.Location = New System.Drawing.Point(184, 69)
         Me.StartSwrGroupBox.Name = "StartSwrGroupBox"
         Me.StartSwrGroupBox.Size = New System.Drawing.Size(170, 52)
         Me.StartSwrGroupBox.Text = "Sweep"
@@ -8352,7 +8352,7 @@ Partial Class MainForm
         Me.SwrPowerGroupBox.Controls.Add(Me.MinPwrButton)
         Me.SwrPowerGroupBox.Controls.Add(Me.FullPwrButton)
         Me.SwrPowerGroupBox.Controls.Add(Me.HalfPwrButton)
-        Me.SwrPowerGroupBox.Location = New System.Drawing.Point(542, 106)
+        Me.SwrPowerGroupBox.Location = New System.Drawing.Point(6, 77)
         Me.SwrPowerGroupBox.Name = "SwrPowerGroupBox"
         Me.SwrPowerGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.SwrPowerGroupBox.Text = "Power"
@@ -8390,7 +8390,7 @@ Partial Class MainForm
         Me.TraceBGroupBox.Controls.Add(Me.PoPlotButtonB)
         Me.TraceBGroupBox.Controls.Add(Me.VdPlotButtonB)
         Me.TraceBGroupBox.Controls.Add(Me.IdPlotButtonB)
-        Me.TraceBGroupBox.Location = New System.Drawing.Point(720, 106)
+        Me.TraceBGroupBox.Location = New System.Drawing.Point(542, 106)
         Me.TraceBGroupBox.Name = "TraceBGroupBox"
         Me.TraceBGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.TraceBGroupBox.Text = "Trace B"
@@ -8583,7 +8583,7 @@ Partial Class MainForm
         Me.GroupBox34.Controls.Add(Me.AmSwlOnOffCheckBox)
         Me.GroupBox34.Controls.Add(Me.AmSwlComboBox)
         Me.GroupBox34.Controls.Add(Me.BandGenButton)
-        Me.GroupBox34.Location = New System.Drawing.Point(186, 77)
+        Me.GroupBox34.Location = New System.Drawing.Point(898, 19)
         Me.GroupBox34.Name = "GroupBox34"
         Me.GroupBox34.Size = New System.Drawing.Size(172, 105)
         Me.GroupBox34.Text = "AM broadcast"
@@ -8620,7 +8620,7 @@ Partial Class MainForm
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyDescriptionTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyFreqTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyNumericUpDown)
-        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(366, 77)
+        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(186, 74)
         Me.SixtyMeterGroupBox.Name = "SixtyMeterGroupBox"
         Me.SixtyMeterGroupBox.Size = New System.Drawing.Size(170, 127)
         Me.SixtyMeterGroupBox.Text = "60 m channels"
@@ -8666,7 +8666,7 @@ Partial Class MainForm
         Me.HamBandsGroupBox.Controls.Add(Me.BandSelButton4)
         Me.HamBandsGroupBox.Controls.Add(Me.BandSelButton6)
         Me.HamBandsGroupBox.Controls.Add(Me.BandSelButton5)
-        Me.HamBandsGroupBox.Location = New System.Drawing.Point(544, 77)
+        Me.HamBandsGroupBox.Location = New System.Drawing.Point(364, 77)
         Me.HamBandsGroupBox.Name = "HamBandsGroupBox"
         Me.HamBandsGroupBox.Size = New System.Drawing.Size(170, 168)
         Me.HamBandsGroupBox.Text = "Bands"
@@ -8778,7 +8778,7 @@ Partial Class MainForm
         Me.DialKeypadGroupBox.Controls.Add(Me.DialButton2)
         Me.DialKeypadGroupBox.Controls.Add(Me.DialButton3)
         Me.DialKeypadGroupBox.Controls.Add(Me.DialButton1)
-        Me.DialKeypadGroupBox.Location = New System.Drawing.Point(722, 77)
+        Me.DialKeypadGroupBox.Location = New System.Drawing.Point(542, 77)
         Me.DialKeypadGroupBox.Name = "DialKeypadGroupBox"
         Me.DialKeypadGroupBox.Size = New System.Drawing.Size(193, 255)
         Me.DialKeypadGroupBox.Text = "Keypad"
@@ -9083,7 +9083,7 @@ Partial Class MainForm
         Me.GroupBox36.Controls.Add(Me.VMbutton2)
         Me.GroupBox36.Controls.Add(Me.MemCopyToBButton)
         Me.GroupBox36.Controls.Add(Me.MemCopyToAButton)
-        Me.GroupBox36.Location = New System.Drawing.Point(6, 188)
+        Me.GroupBox36.Location = New System.Drawing.Point(742, 130)
         Me.GroupBox36.Name = "GroupBox36"
         Me.GroupBox36.Size = New System.Drawing.Size(216, 254)
         Me.GroupBox36.Text = "Memory"
@@ -9093,7 +9093,7 @@ Partial Class MainForm
         Me.GroupBox35.Controls.Add(Me.VfoAtoVfoBbutton)
         Me.GroupBox35.Controls.Add(Me.SwapVfoButton)
         Me.GroupBox35.Controls.Add(Me.VfoBtoVfoAbutton)
-        Me.GroupBox35.Location = New System.Drawing.Point(230, 210)
+        Me.GroupBox35.Location = New System.Drawing.Point(966, 130)
         Me.GroupBox35.Name = "GroupBox35"
         Me.GroupBox35.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox35.Text = "VFO copy"
@@ -9107,7 +9107,7 @@ Partial Class MainForm
         Me.GroupBox37.Controls.Add(Me.TxClarButton)
         Me.GroupBox37.Controls.Add(Me.ClarDecButton)
         Me.GroupBox37.Controls.Add(Me.ClarIncButton)
-        Me.GroupBox37.Location = New System.Drawing.Point(408, 251)
+        Me.GroupBox37.Location = New System.Drawing.Point(6, 207)
         Me.GroupBox37.Name = "GroupBox37"
         Me.GroupBox37.Size = New System.Drawing.Size(272, 161)
         Me.GroupBox37.Text = "Clarifier"
@@ -9201,7 +9201,7 @@ Partial Class MainForm
         '
         Me.MainSubVfoGroupBox.Controls.Add(Me.MainVfoDisplay)
         Me.MainSubVfoGroupBox.Controls.Add(Me.SubVfoDisplay)
-        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(688, 338)
+        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(286, 338)
         Me.MainSubVfoGroupBox.Name = "MainSubVfoGroupBox"
         Me.MainSubVfoGroupBox.Size = New System.Drawing.Size(272, 115)
         Me.MainSubVfoGroupBox.Text = "Main / sub VFO"
@@ -9252,7 +9252,7 @@ Partial Class MainForm
         '
         Me.LostGroupBox.Controls.Add(Me.LostButton)
         Me.LostGroupBox.Controls.Add(Me.LostProgressBar)
-        Me.LostGroupBox.Location = New System.Drawing.Point(184, 237)
+        Me.LostGroupBox.Location = New System.Drawing.Point(878, 185)
         Me.LostGroupBox.Name = "LostGroupBox"
         Me.LostGroupBox.Size = New System.Drawing.Size(172, 74)
         Me.LostGroupBox.Text = "Lost settings"
@@ -9271,7 +9271,7 @@ Partial Class MainForm
         Me.DvRecGroupBox.Controls.Add(Me.LMButton4)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton3)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton2)
-        Me.DvRecGroupBox.Location = New System.Drawing.Point(276, 759)
+        Me.DvRecGroupBox.Location = New System.Drawing.Point(900, 653)
         Me.DvRecGroupBox.Name = "DvRecGroupBox"
         Me.DvRecGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.DvRecGroupBox.Text = "Voice record"
@@ -9323,14 +9323,14 @@ Partial Class MainForm
         '
         'AnalogClock1
         '
-        Me.AnalogClock1.Location = New System.Drawing.Point(698, 244)
+        Me.AnalogClock1.Location = New System.Drawing.Point(186, 186)
         Me.AnalogClock1.Name = "AnalogClock1"
         Me.AnalogClock1.Size = New System.Drawing.Size(130, 130)
         '
         'GmtLabel
         '
         Me.GmtLabel.AutoSize = True
-        Me.GmtLabel.Location = New System.Drawing.Point(878, 19)
+        Me.GmtLabel.Location = New System.Drawing.Point(1058, 19)
         Me.GmtLabel.Name = "GmtLabel"
         Me.GmtLabel.Text = "GMT"
         '
@@ -9342,7 +9342,7 @@ Partial Class MainForm
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton1)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton2)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton3)
-        Me.DmuColorGroupBox.Location = New System.Drawing.Point(570, 304)
+        Me.DmuColorGroupBox.Location = New System.Drawing.Point(886, 40)
         Me.DmuColorGroupBox.Name = "DmuColorGroupBox"
         Me.DmuColorGroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DmuColorGroupBox.Text = "DMU colours"
@@ -9410,7 +9410,7 @@ Partial Class MainForm
         Me.DMU2GroupBox.Controls.Add(Me.F3Button)
         Me.DMU2GroupBox.Controls.Add(Me.F2Button)
         Me.DMU2GroupBox.Controls.Add(Me.F1Button)
-        Me.DMU2GroupBox.Location = New System.Drawing.Point(748, 304)
+        Me.DMU2GroupBox.Location = New System.Drawing.Point(886, 185)
         Me.DMU2GroupBox.Name = "DMU2GroupBox"
         Me.DMU2GroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DMU2GroupBox.Text = "DMU keys"
@@ -9487,7 +9487,7 @@ Partial Class MainForm
         Me.DMUGroupBox.Controls.Add(Me.DmuSpectButton)
         Me.DMUGroupBox.Controls.Add(Me.DmuBandButton)
         Me.DMUGroupBox.Controls.Add(Me.DmuClockButton)
-        Me.DMUGroupBox.Location = New System.Drawing.Point(6, 399)
+        Me.DMUGroupBox.Location = New System.Drawing.Point(446, 304)
         Me.DMUGroupBox.Name = "DMUGroupBox"
         Me.DMUGroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DMUGroupBox.Text = "DMU pages"
@@ -9592,7 +9592,7 @@ Partial Class MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1024, 700)
+        Me.ClientSize = New System.Drawing.Size(1180, 720)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.PowerButton)
         Me.Controls.Add(Me.ChangeRtxButton)
