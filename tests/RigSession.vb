@@ -1,0 +1,52 @@
+' Test helper: a virtual cable (socat) whose program end is listed among the serial ports, the
+' rig stand-in serving its other end in this process, and the program's window connected to it
+' with its own Connect button.
+Public Class RigSession
+    Implements IDisposable
+
+    Public Const Port As String = "/dev/ttyUSB7"
+    Public ReadOnly Rig As RigStandIn.Rig
+    Public ReadOnly Form As AlsaRia.MainForm
+    Private ReadOnly Cable As Process
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+
+    Public Sub New(model As String, Optional connect As Boolean = True)
+        Directory.CreateDirectory(Folder)
+        Dim rigEnd = Path.Combine(Folder, "rig")
+        If File.Exists(Port) OrElse Directory.Exists(Port) Then File.Delete(Port)
+        Cable = Process.Start(New ProcessStartInfo("socat", "pty,link=" & Port & ",raw,echo=0 pty,link=" & rigEnd & ",raw,echo=0") With {.UseShellExecute = False})
+        For i = 1 To 100
+            If File.Exists(Port) AndAlso File.Exists(rigEnd) Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Rig = New RigStandIn.Rig(model)
+        Dim serve As New Threading.Thread(Sub() Rig.Serve(rigEnd)) With {.IsBackground = True}
+        serve.Start()
+        AlsaRia.My.MySettings.Default.Reset()
+        AlsaRia.My.MySettings.Default.Rtx_preset = If(model = "950", "FT 950", "FT 2000")
+        Form = New AlsaRia.MainForm()
+        Form.Show()
+        Form.ListBox1.SelectedItem = Port
+        If connect Then Form.ButtonConnect.PerformClick()
+    End Sub
+
+    ''' <summary>A read through the program's own port: when it answers, the rig has handled
+    ''' everything sent before it.</summary>
+    Public Function Ask(command As String) As String
+        Form.RS232.WriteLine(command)
+        Return Form.RS232.ReadLine()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Timer1.Stop()
+        Form.Timer2.Stop()
+        Form.Timer3.Stop()
+        Form.Timer4.Stop()
+        If Form.RS232.IsOpen Then Form.RS232.Close()
+        Form.Dispose()
+        If Not Cable.HasExited Then Cable.Kill()
+        Cable.WaitForExit()
+        Directory.Delete(Folder, True)
+    End Sub
+
+End Class
