@@ -4,7 +4,7 @@
 Public Class RigSession
     Implements IDisposable
 
-    Public Const Port As String = "/dev/ttyUSB7"
+    Public Shared ReadOnly Port As String = If(Environment.GetEnvironmentVariable("ALSARIA_TEST_PORT"), "/dev/ttyUSB7")
     Public ReadOnly Rig As RigStandIn.Rig
     Public ReadOnly Form As AlsaRia.MainForm
     Private ReadOnly Cable As Process

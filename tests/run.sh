@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Builds the program, the stand-ins and the tests, then runs the tests under Xvfb with the
+# pseudo-terminal library preloaded; each test makes its own virtual cable to the rig stand-in.
+set -euo pipefail
+root="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
+mkdir -p "$root/build"
+gcc -shared -fPIC -o "$root/build/ptyioctl.so" "$root/stubs/ptyioctl.c" -ldl
+dotnet build "$root/tests/AlsaRia.Tests.vbproj" -nologo -v q
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all
+cd "$root/tests/bin/Debug/net48"
+timeout 1800 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@"
