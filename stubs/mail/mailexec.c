@@ -1,8 +1,9 @@
 /* Mail hand-off shim for the program under Mono 6.8, preloaded with LD_PRELOAD beside
    ptyioctl.so. This Mono's Process.Start("mailto:...") looks up xdg-open on PATH but never
    runs it; it only tries to run the URL itself as a program. So here access() of a path that
-   holds "mailto:" answers yes, stat() shows an executable file, and execve() of such a path runs xdg-open from PATH (the mail
-   stand-in stubs/mail/xdg-open) with the URL. Every other call goes through untouched. */
+   holds "mailto:" answers yes, stat() shows an executable file, and execve() of such a path
+   runs xdg-open from PATH (the mail stand-in stubs/mail/xdg-open) with the URL. Every other
+   call goes through untouched. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <string.h>
