@@ -345,34 +345,40 @@ Partial Public Class MainForm
 
             SerialDebugLog &= "RIG : " & My.Settings.Rtx_preset & "%0D%0A"
 
-            SerialDebugLog &= "Port Name   : " & RS232.PortName & "%0D%0A"
-            SerialDebugLog &= "Is Open     : " & RS232.IsOpen & "%0D%0A"
-            SerialDebugLog &= "Baud Rate   : " & RS232.BaudRate & "%0D%0A"
-            SerialDebugLog &= "Data Bits   : " & RS232.DataBits & "%0D%0A"
-            SerialDebugLog &= "Parity      : " & RS232.Parity & "%0D%0A"
-            SerialDebugLog &= "Stop Bits   : " & RS232.StopBits & "%0D%0A"
-            SerialDebugLog &= "Cd Holding  : " & RS232.CDHolding & "%0D%0A"
-            SerialDebugLog &= "Cts Holding : " & RS232.CtsHolding & "%0D%0A"
-            SerialDebugLog &= "Dsr Holding : " & RS232.DsrHolding & "%0D%0A"
-            ' DTR and RTS are logged only without handshake, matching the case in which the
-            ' connect code sets them.
-            If RS232.Handshake = IO.Ports.Handshake.None Then ' Cts and Dsr say when serial port is working then set and cannot be tested...
-                SerialDebugLog &= "Dtr Enable  : " & RS232.DtrEnable & "%0D%0A"
-                SerialDebugLog &= "Rts Enable  : " & RS232.RtsEnable & "%0D%0A"
-            End If
-            SerialDebugLog &= "Handshake   : " & RS232.Handshake & "%0D%0A"
-            SerialDebugLog &= "Break State  : " & RS232.BreakState & "%0D%0A"
-            SerialDebugLog &= "Discard null : " & RS232.DiscardNull & "%0D%0A"
-            ' Asc gives the code of the first character of NewLine, 59 for ";".
-            SerialDebugLog &= "New Line Asc : " & Asc(RS232.NewLine) & "%0D%0A"
-            SerialDebugLog &= "Bytes to Read    : " & RS232.BytesToRead & "%0D%0A"
-            SerialDebugLog &= "Read Buffer Size : " & RS232.ReadBufferSize & "%0D%0A"
-            SerialDebugLog &= "Read Timeout     : " & RS232.ReadTimeout & "%0D%0A"
-            SerialDebugLog &= "Rx Bytes Thrshld : " & RS232.ReceivedBytesThreshold & "%0D%0A"
-            SerialDebugLog &= "Bytes to Write    : " & RS232.BytesToWrite & "%0D%0A"
-            SerialDebugLog &= "Write Buffer Size : " & RS232.WriteBufferSize & "%0D%0A"
-            SerialDebugLog &= "Write Timeout     : " & RS232.WriteTimeout & "%0D%0A"
-            SerialDebugLog &= "Parity Replace    : " & RS232.ParityReplace & "%0D%0A"
+            ' A port that never opened, or a runtime that lacks one of these readings, ends the
+            ' list with the reason instead of leaving the log unsent.
+            Try
+                SerialDebugLog &= "Port Name   : " & RS232.PortName & "%0D%0A"
+                SerialDebugLog &= "Is Open     : " & RS232.IsOpen & "%0D%0A"
+                SerialDebugLog &= "Baud Rate   : " & RS232.BaudRate & "%0D%0A"
+                SerialDebugLog &= "Data Bits   : " & RS232.DataBits & "%0D%0A"
+                SerialDebugLog &= "Parity      : " & RS232.Parity & "%0D%0A"
+                SerialDebugLog &= "Stop Bits   : " & RS232.StopBits & "%0D%0A"
+                SerialDebugLog &= "Cd Holding  : " & RS232.CDHolding & "%0D%0A"
+                SerialDebugLog &= "Cts Holding : " & RS232.CtsHolding & "%0D%0A"
+                SerialDebugLog &= "Dsr Holding : " & RS232.DsrHolding & "%0D%0A"
+                ' DTR and RTS are logged only without handshake, matching the case in which the
+                ' connect code sets them.
+                If RS232.Handshake = IO.Ports.Handshake.None Then ' Cts and Dsr say when serial port is working then set and cannot be tested...
+                    SerialDebugLog &= "Dtr Enable  : " & RS232.DtrEnable & "%0D%0A"
+                    SerialDebugLog &= "Rts Enable  : " & RS232.RtsEnable & "%0D%0A"
+                End If
+                SerialDebugLog &= "Handshake   : " & RS232.Handshake & "%0D%0A"
+                SerialDebugLog &= "Break State  : " & RS232.BreakState & "%0D%0A"
+                SerialDebugLog &= "Discard null : " & RS232.DiscardNull & "%0D%0A"
+                ' Asc gives the code of the first character of NewLine, 59 for ";".
+                SerialDebugLog &= "New Line Asc : " & Asc(RS232.NewLine) & "%0D%0A"
+                SerialDebugLog &= "Bytes to Read    : " & RS232.BytesToRead & "%0D%0A"
+                SerialDebugLog &= "Read Buffer Size : " & RS232.ReadBufferSize & "%0D%0A"
+                SerialDebugLog &= "Read Timeout     : " & RS232.ReadTimeout & "%0D%0A"
+                SerialDebugLog &= "Rx Bytes Thrshld : " & RS232.ReceivedBytesThreshold & "%0D%0A"
+                SerialDebugLog &= "Bytes to Write    : " & RS232.BytesToWrite & "%0D%0A"
+                SerialDebugLog &= "Write Buffer Size : " & RS232.WriteBufferSize & "%0D%0A"
+                SerialDebugLog &= "Write Timeout     : " & RS232.WriteTimeout & "%0D%0A"
+                SerialDebugLog &= "Parity Replace    : " & RS232.ParityReplace & "%0D%0A"
+            Catch StatusError As Exception
+                SerialDebugLog &= StatusError.Message & "%0D%0A"
+            End Try
             SerialDebugLog &= "Ports available   : "
             For Each SerialStatusString In IO.Ports.SerialPort.GetPortNames
                 SerialDebugLog &= SerialStatusString & " "
@@ -394,8 +400,10 @@ Partial Public Class MainForm
             Process.Start("mailto:" + MailTo + "?Subject=" + MailSubject + "&Body=" + MailBody)
 
             ' After the report the port is released and the program ends.
-            RS232.DiscardInBuffer()
-            RS232.DiscardOutBuffer()
+            If RS232.IsOpen Then
+                RS232.DiscardInBuffer()
+                RS232.DiscardOutBuffer()
+            End If
             RS232.Dispose()
             RS232.Close()
             End

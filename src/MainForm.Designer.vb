@@ -1354,14 +1354,14 @@ Partial Class MainForm
         'BaudRateLabel
         '
         Me.BaudRateLabel.AutoSize = True
-        Me.BaudRateLabel.Location = New System.Drawing.Point(6, 120)
+        Me.BaudRateLabel.Location = New System.Drawing.Point(134, 120)
         Me.BaudRateLabel.Name = "BaudRateLabel"
         Me.BaudRateLabel.Text = "Baud rate"
         '
         'ComPortLabel
         '
         Me.ComPortLabel.AutoSize = True
-        Me.ComPortLabel.Location = New System.Drawing.Point(80, 120)
+        Me.ComPortLabel.Location = New System.Drawing.Point(6, 120)
         Me.ComPortLabel.Name = "ComPortLabel"
         Me.ComPortLabel.Text = "Serial port"
         '

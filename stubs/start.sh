@@ -40,6 +40,6 @@ done
 [ -e "$ready" ] || { echo "start: the cable is not ready after 30 s" >&2; exit 1; }
 
 status=0
-xvfb-run -a env LD_PRELOAD="$build/ptyioctl.so $build/mailexec.so" MONO_IOMAP=all \
+xvfb-run -a -s "-screen 0 1600x1200x24" env LD_PRELOAD="$build/ptyioctl.so $build/mailexec.so" MONO_IOMAP=all \
     PATH="$here/mail:$PATH" mono "$app" "$@" || status=$?
 exit "$status"
