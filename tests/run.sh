@@ -9,4 +9,8 @@ dotnet build "$root/tests/AlsaRia.Tests.vbproj" -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all
 cd "$root/tests/bin/Debug/net48"
-timeout 1800 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@"
+status=0
+timeout 1800 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" \
+    | tee "$root/build/tests.log" || status=$?
+awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$root/build/tests.log"
+exit "$status"
