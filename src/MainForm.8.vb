@@ -153,8 +153,8 @@ Partial Public Class MainForm
 
             CatDataInLvl = "EX050"
             CatDataOutLvl = "EX051"
-            CatDataVoxDel = "EX051"
-            CatDataVoxGain = "EX052"
+            CatDataVoxDel = "EX052"
+            CatDataVoxGain = "EX053"
 
             CatRttyOutLvl = "EX061"
             CatRttyTxPol = "EX060"
