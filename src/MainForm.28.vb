@@ -58,7 +58,7 @@ Partial Public Class MainForm
             ' The three range tests on the trackbar value do not overlap, so exactly one of them
             ' sets Temp for any value of zero or more.
             If DataDisplayOffsetTrackBar.Value < 10 Then
-                Temp = "00" + CStr(DataDisplayOffsetTrackBar.Value * 10)
+                Temp = Format(DataDisplayOffsetTrackBar.Value * 10, "0000")
             End If
             If DataDisplayOffsetTrackBar.Value >= 10 And DataDisplayOffsetTrackBar.Value < 100 Then
                 Temp = "0" + CStr(DataDisplayOffsetTrackBar.Value * 10)
@@ -108,7 +108,7 @@ Partial Public Class MainForm
         If (Temp >= 0) Then
 
             If DataCarrierPointFrequencyTrackBar.Value < 10 Then
-                Temp = "00" + CStr(DataCarrierPointFrequencyTrackBar.Value * 10)
+                Temp = Format(DataCarrierPointFrequencyTrackBar.Value * 10, "0000")
             End If
             If DataCarrierPointFrequencyTrackBar.Value >= 10 And DataCarrierPointFrequencyTrackBar.Value < 100 Then
                 Temp = "0" + CStr(DataCarrierPointFrequencyTrackBar.Value * 10)
