@@ -102,6 +102,72 @@ Partial Public Class MainForm
         RS232.WriteLine("EX1032")
     End Sub
 
+    Private Sub AfskSoftButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfskSoftButton.Click
+        AfskSoftButton.BackColor = System.Drawing.Color.LightBlue
+        AfskSharpButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX0960")
+    End Sub
+
+    Private Sub AfskSharpButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfskSharpButton.Click
+        AfskSoftButton.BackColor = System.Drawing.Color.White
+        AfskSharpButton.BackColor = System.Drawing.Color.LightBlue
+        RS232.WriteLine("EX0961")
+    End Sub
+
+    Private Sub AfskSteepButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfskSteepButton.Click
+        AfskSteepButton.BackColor = System.Drawing.Color.LightBlue
+        AfskMediumButton.BackColor = System.Drawing.Color.White
+        AfskGentleButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX0970")
+    End Sub
+
+    Private Sub AfskMediumButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfskMediumButton.Click
+        AfskSteepButton.BackColor = System.Drawing.Color.White
+        AfskMediumButton.BackColor = System.Drawing.Color.LightBlue
+        AfskGentleButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX0971")
+    End Sub
+
+    Private Sub AfskGentleButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AfskGentleButton.Click
+        AfskSteepButton.BackColor = System.Drawing.Color.White
+        AfskMediumButton.BackColor = System.Drawing.Color.White
+        AfskGentleButton.BackColor = System.Drawing.Color.LightBlue
+        RS232.WriteLine("EX0972")
+    End Sub
+
+    Private Sub RttySoftButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RttySoftButton.Click
+        RttySoftButton.BackColor = System.Drawing.Color.LightBlue
+        RttySharpButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX0990")
+    End Sub
+
+    Private Sub RttySharpButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RttySharpButton.Click
+        RttySoftButton.BackColor = System.Drawing.Color.White
+        RttySharpButton.BackColor = System.Drawing.Color.LightBlue
+        RS232.WriteLine("EX0991")
+    End Sub
+
+    Private Sub RttySteepButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RttySteepButton.Click
+        RttySteepButton.BackColor = System.Drawing.Color.LightBlue
+        RttyMediumButton.BackColor = System.Drawing.Color.White
+        RttyGentleButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX1000")
+    End Sub
+
+    Private Sub RttyMediumButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RttyMediumButton.Click
+        RttySteepButton.BackColor = System.Drawing.Color.White
+        RttyMediumButton.BackColor = System.Drawing.Color.LightBlue
+        RttyGentleButton.BackColor = System.Drawing.Color.White
+        RS232.WriteLine("EX1001")
+    End Sub
+
+    Private Sub RttyGentleButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RttyGentleButton.Click
+        RttySteepButton.BackColor = System.Drawing.Color.White
+        RttyMediumButton.BackColor = System.Drawing.Color.White
+        RttyGentleButton.BackColor = System.Drawing.Color.LightBlue
+        RS232.WriteLine("EX1002")
+    End Sub
+
     Private Sub WidthTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles WidthTrackBar.Scroll
         Dim shid As String
         shid = WidthTrackBar.Value
