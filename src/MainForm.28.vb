@@ -38,6 +38,14 @@ Partial Public Class MainForm
         VoxDataButton2.BackColor = Color.LightBlue
     End Sub
 
+    Private Sub VoxMicButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VoxMicButton.Click
+        RS232.WriteLine(CatVoxOperation + "0")
+        VoxMicButton.BackColor = Color.LightBlue
+        VoxDataButton.BackColor = Color.White
+        VoxMicButton2.BackColor = Color.LightBlue
+        VoxDataButton2.BackColor = Color.White
+    End Sub
+
 #End Region
 
 #Region " PKT Frequency Offset Trackbar Scroll "
@@ -137,6 +145,118 @@ Partial Public Class MainForm
 
         End If
 
+    End Sub
+
+#End Region
+
+#Region " Data and RTTY Level Trackbar Scrolls "
+
+    ''' <summary>
+    ''' Levels and the data VOX gain go out as three digits, the data VOX delay as four digits at
+    ''' 10 ms per step. The labels show what the readers show.
+    ''' </summary>
+    Private Sub DataLevelInTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles DataLevelInTrackBar.Scroll
+        RS232.WriteLine(CatDataInLvl + Format(DataLevelInTrackBar.Value, "000"))
+        DataInLabel.Text = DataLevelInTrackBar.Value
+    End Sub
+
+    Private Sub DataLevelOutTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles DataLevelOutTrackBar.Scroll
+        RS232.WriteLine(CatDataOutLvl + Format(DataLevelOutTrackBar.Value, "000"))
+        DataOutLabel.Text = DataLevelOutTrackBar.Value
+    End Sub
+
+    Private Sub DataVoxDelayTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles DataVoxDelayTrackBar.Scroll
+        RS232.WriteLine(CatDataVoxDel + Format(DataVoxDelayTrackBar.Value * 10, "0000"))
+        DataVoxDelayLabel.Text = (DataVoxDelayTrackBar.Value * 10) & " ms"
+    End Sub
+
+    Private Sub DataVoxGainTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles DataVoxGainTrackBar.Scroll
+        RS232.WriteLine(CatDataVoxGain + Format(DataVoxGainTrackBar.Value, "000"))
+        DataVoxGainLabel.Text = DataVoxGainTrackBar.Value
+    End Sub
+
+    Private Sub RttyLevelOutTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles RttyLevelOutTrackBar.Scroll
+        RS232.WriteLine(CatRttyOutLvl + Format(RttyLevelOutTrackBar.Value, "000"))
+        RttyOutLabel.Text = RttyLevelOutTrackBar.Value
+    End Sub
+
+#End Region
+
+#Region " RTTY Polarity, Tones and Shift Radio Buttons "
+
+    ''' <summary>
+    ''' Each radio button sends its digit only when it becomes checked, and only once the tabs are
+    ''' shown, so the readers filling them at Connect send nothing.
+    ''' </summary>
+    Private Sub RttyTxNorRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyTxNorRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyTxNorRadioButton.Checked Then RS232.WriteLine(CatRttyTxPol + "0")
+    End Sub
+
+    Private Sub RttyTxRevRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyTxRevRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyTxRevRadioButton.Checked Then RS232.WriteLine(CatRttyTxPol + "1")
+    End Sub
+
+    Private Sub RttyRxNorRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyRxNorRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyRxNorRadioButton.Checked Then RS232.WriteLine(CatRttyRxPol + "0")
+    End Sub
+
+    Private Sub RttyRxRevRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyRxRevRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyRxRevRadioButton.Checked Then RS232.WriteLine(CatRttyRxPol + "1")
+    End Sub
+
+    Private Sub RttyLowTonesRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyLowTonesRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyLowTonesRadioButton.Checked Then RS232.WriteLine(CatRttyTones + "0")
+    End Sub
+
+    Private Sub RttyHighTonesRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyHighTonesRadioButton.CheckedChanged
+        If TabControl1.Visible And RttyHighTonesRadioButton.Checked Then RS232.WriteLine(CatRttyTones + "1")
+    End Sub
+
+    Private Sub RttyShiftRadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyShiftRadioButton1.CheckedChanged
+        If TabControl1.Visible And RttyShiftRadioButton1.Checked Then RS232.WriteLine(CatRttyShift + "0")
+    End Sub
+
+    Private Sub RttyShiftRadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyShiftRadioButton2.CheckedChanged
+        If TabControl1.Visible And RttyShiftRadioButton2.Checked Then RS232.WriteLine(CatRttyShift + "1")
+    End Sub
+
+    Private Sub RttyShiftRadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyShiftRadioButton3.CheckedChanged
+        If TabControl1.Visible And RttyShiftRadioButton3.Checked Then RS232.WriteLine(CatRttyShift + "2")
+    End Sub
+
+    Private Sub RttyShiftRadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyShiftRadioButton4.CheckedChanged
+        If TabControl1.Visible And RttyShiftRadioButton4.Checked Then RS232.WriteLine(CatRttyShift + "3")
+    End Sub
+
+#End Region
+
+#Region " BF and RTTY Out VFO Button Clicks "
+
+    ''' <summary>
+    ''' FT 2000 only: 0 feeds the output from VFO A, 1 from VFO B.
+    ''' </summary>
+    Private Sub VfoAbfOutButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VfoAbfOutButton.Click
+        RS232.WriteLine("EX0660")
+        VfoAbfOutButton.BackColor = Color.LightBlue
+        VfoBbfOutButton.BackColor = Color.White
+    End Sub
+
+    Private Sub VfoBbfOutButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VfoBbfOutButton.Click
+        RS232.WriteLine("EX0661")
+        VfoAbfOutButton.BackColor = Color.White
+        VfoBbfOutButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub VfoArttyOutButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VfoArttyOutButton.Click
+        RS232.WriteLine("EX0780")
+        VfoArttyOutButton.BackColor = Color.LightBlue
+        VfoBrttyOutButton.BackColor = Color.White
+    End Sub
+
+    Private Sub VfoBrttyOutButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VfoBrttyOutButton.Click
+        RS232.WriteLine("EX0781")
+        VfoArttyOutButton.BackColor = Color.White
+        VfoBrttyOutButton.BackColor = Color.LightBlue
     End Sub
 
 #End Region
