@@ -217,6 +217,14 @@ Partial Public Class MainForm
 	End Sub
 	
 	''' <summary>
+	''' The knob (0 to 9) presses the channel buttons above in frequency order, 29.520 to 29.650.
+	''' </summary>
+	Private Sub FmKnob_ValueChanged(ByVal ValueChangedEventHandler As Object) Handles FmKnob.ValueChanged
+		Dim Channel() As Button = {FmButton1, FmButton2, FmButton3, FmButton4, FmButton0, FmButton5, FmButton6, FmButton7, FmButton8, FmButton9}
+		Channel(FmKnob.Value).PerformClick()
+	End Sub
+	
+	''' <summary>
 	''' Switches the radio to simplex and brings the shift boxes and offset bar in line with it.
 	''' Callers send the frequency first.
 	''' </summary>
@@ -460,6 +468,19 @@ Partial Public Class MainForm
 	Private Sub ToneEncDecRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToneEncDecRadioButton.Click
 		RS232.WriteLine("CT01")
 		FmLabel6.Text = "CTCSS : Encoder On  - Decoder On "
+	End Sub
+	
+	''' <summary>
+	''' Tone turns the CTCSS encoder on, or CTCSS off when it is on, as the Enc and Off buttons do.
+	''' </summary>
+	Private Sub ToneButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToneButton1.Click
+		If ToneOffRadioButton.Checked = True Then
+			ToneEncRadioButton.Checked = True
+			ToneEncRadioButton_Click(sender, e)
+		Else
+			ToneOffRadioButton.Checked = True
+			ToneOffRadioButton_Click(sender, e)
+		End If
 	End Sub
 	
 	Private Sub FmDevTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmDevTrackBar.Scroll

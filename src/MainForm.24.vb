@@ -452,6 +452,35 @@ Partial Public Class MainForm
 
     End Sub
 
+    ' BackgroundWorker3_DoWork reads the hold time on a busy channel from these colours.
+    Private Sub FmDelayButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmDelayButton1.Click
+        FmDelayButton1.BackColor = Color.LightBlue
+        FmDelayButton2.BackColor = Color.White
+        FmDelayButton3.BackColor = Color.White
+        FmDelayButton4.BackColor = Color.White
+    End Sub
+
+    Private Sub FmDelayButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmDelayButton2.Click
+        FmDelayButton1.BackColor = Color.White
+        FmDelayButton2.BackColor = Color.LightBlue
+        FmDelayButton3.BackColor = Color.White
+        FmDelayButton4.BackColor = Color.White
+    End Sub
+
+    Private Sub FmDelayButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmDelayButton3.Click
+        FmDelayButton1.BackColor = Color.White
+        FmDelayButton2.BackColor = Color.White
+        FmDelayButton3.BackColor = Color.LightBlue
+        FmDelayButton4.BackColor = Color.White
+    End Sub
+
+    Private Sub FmDelayButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmDelayButton4.Click
+        FmDelayButton1.BackColor = Color.White
+        FmDelayButton2.BackColor = Color.White
+        FmDelayButton3.BackColor = Color.White
+        FmDelayButton4.BackColor = Color.LightBlue
+    End Sub
+
     ''' <summary>
     ''' This runs on the UI thread after DoWork has returned. It undoes every change
     ''' StartScanFmButton_Click made.
@@ -535,89 +564,89 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub DmuClockButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuClockButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuClockButton.Click
         RS232.WriteLine("DP0")
     End Sub
 
-    Private Sub DmuBandButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuBandButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuBandButton.Click
         RS232.WriteLine("DP1")
     End Sub
 
-    Private Sub DmuSpectButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuSpectButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuSpectButton.Click
         RS232.WriteLine("DP2")
     End Sub
 
-    Private Sub DmuLogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuLogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuLogButton.Click
         RS232.WriteLine("DP3")
     End Sub
 
-    Private Sub DmuTempButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuTempButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuTempButton.Click
         RS232.WriteLine("DP4")
     End Sub
 
-    Private Sub DmuRotButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuRotButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuRotButton.Click
         RS232.WriteLine("DP5")
     End Sub
 
-    Private Sub DmuMemButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuMemButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuMemButton.Click
         RS232.WriteLine("DP6")
 
     End Sub
 
-    Private Sub F1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F1Button.Click
         RS232.WriteLine("FK1")
 
     End Sub
 
 
-    Private Sub F2Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F2Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F2Button.Click
         RS232.WriteLine("FK2")
     End Sub
 
-    Private Sub F3Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F3Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F3Button.Click
         RS232.WriteLine("FK3")
     End Sub
 
-    Private Sub F4Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F4Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F4Button.Click
         RS232.WriteLine("FK4")
     End Sub
 
-    Private Sub F5Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F5Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F5Button.Click
         RS232.WriteLine("FK5")
     End Sub
 
-    Private Sub F6Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F6Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F6Button.Click
         RS232.WriteLine("FK6")
     End Sub
 
-    Private Sub F7Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub F7Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F7Button.Click
         RS232.WriteLine("FK7")
     End Sub
 
 
-    Private Sub DmuColorButton0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuColorButton0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuColorButton0.Click
         RS232.WriteLine("EX0070")
     End Sub
 
 
-    Private Sub DmuColorButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuColorButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuColorButton1.Click
         RS232.WriteLine("EX0071")
     End Sub
 
-    Private Sub DmuColorButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuColorButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuColorButton2.Click
         RS232.WriteLine("EX0072")
     End Sub
 
-    Private Sub DmuColorButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuColorButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuColorButton3.Click
         RS232.WriteLine("EX0073")
     End Sub
 
-    Private Sub DmuColorButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DmuColorButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmuColorButton4.Click
         RS232.WriteLine("EX0074")
     End Sub
 
 
-    Private Sub QmbMarkerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QmbMarkerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QmbMarkerButton.Click
 
         ' The button's BackColor is the only record of the marker state. "EX0141" turns the marker
         ' on and "EX0140" turns it off.

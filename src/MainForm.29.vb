@@ -760,6 +760,11 @@ Partial Public Class MainForm
         Timer4.Enabled = Me.Enabled
     End Sub
 
+    Private Sub ClockTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
+        AnalogClock1.Time = Now
+        GmtLabel.Text = "GMT " & Now.ToUniversalTime.ToString("HH:mm:ss")
+    End Sub
+
 #End Region
 
 End Class

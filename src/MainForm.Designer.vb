@@ -7374,6 +7374,7 @@ Partial Class MainForm
         'FmKnob
         '
         Me.FmKnob.Location = New System.Drawing.Point(6, 19)
+        Me.FmKnob.Maximum = 9
         Me.FmKnob.Name = "FmKnob"
         Me.FmKnob.Size = New System.Drawing.Size(90, 90)
         '
