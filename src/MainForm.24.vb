@@ -437,11 +437,11 @@ Partial Public Class MainForm
     End Sub
 
     Sub FmFreq(ByVal Frq As String)
-        ' During a scan FmLabel2 shows the scanned receive frequency in red, and the TX field is
+        ' During a scan FmLabel1 shows the scanned receive frequency in red, and the TX field is
         ' blanked. RunWorkerCompleted restores the normal colour.
-        FmLabel1.Text = "TX : --.--- Mhz"
-        FmLabel2.Text = Frq
-        FmLabel2.ForeColor = Color.Red
+        FmLabel1.Text = Frq
+        FmLabel1.ForeColor = Color.Red
+        FmLabel2.Text = "TX : --.--- Mhz"
     End Sub
 
     Private Sub StopScanFmButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopScanFmButton.Click
@@ -497,7 +497,7 @@ Partial Public Class MainForm
         FmDevGroupBox.Enabled = True
         FmChGroupBox.Enabled = True
         StartScanFmButton.Enabled = True
-        FmLabel2.ForeColor = Color.Lavender
+        FmLabel1.ForeColor = Color.Lavender
 
 
     End Sub

@@ -312,13 +312,13 @@ Partial Public Class MainForm
         ' "83000" it is "FA01830000".
         RS232.WriteLine("FA" & Band & BandStartScan & "0")
         RS232.WriteLine("FS1")
-        If MinPwrButton.BackColor = Color.LightBlue Then
+        If MinPwrButton.BackColor = Color.LimeGreen Then
             RS232.WriteLine("PC001")
         End If
-        If HalfPwrButton.BackColor = Color.LightBlue Then
+        If HalfPwrButton.BackColor = Color.LimeGreen Then
             RS232.WriteLine("PC127")
         End If
-        If FullPwrButton.BackColor = Color.LightBlue Then
+        If FullPwrButton.BackColor = Color.LimeGreen Then
             RS232.WriteLine("PC255")
         End If
         ' Mode, frequency and power are all sent before this 2 s pause and TX1, and the first

@@ -99,7 +99,7 @@ Partial Public Class MainForm
         RS232.WriteLine("MD1")
         RxData = RS232.ReadLine
         ' Takes the fourth character of the reply, e.g. "MD12;" gives "2".
-        RxMode1 = Val(Mid(RxData, 4, 1))
+        RxMode1 = Mid(RxData, 4, 1)
         'Store Vfo A Mode
         RS232.WriteLine("MD0" & RxMode1)
 

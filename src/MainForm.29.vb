@@ -298,7 +298,7 @@ Partial Public Class MainForm
 
         ' Remove the un-zoom item.
         For Each owner_item As ToolStripMenuItem In menuStrip.Items
-            If DirectCast(owner_item.Tag, String) = "un-zoom" Then
+            If DirectCast(owner_item.Tag, String) = "unzoom" Then
                 menuStrip.Items.Remove(owner_item)
                 Exit For
             End If
@@ -514,19 +514,20 @@ Partial Public Class MainForm
         ' Example: radio at 120 and trackbar at 50 gives temp 70 and sends RD0070; trackbar at 200
         ' gives -80 and sends RU0080.
         temp = (Val(ClarTemp)) - ClarTrackBar.Value
-        ' A difference of zero takes the Else branch and sends RU0000. A magnitude of 1000 or more
-        ' matches no padding rule and sends the initial "0000".
+        ' A difference of zero takes the Else branch and sends RU0000.
         If temp > 0 Then
             temp = Math.Abs(temp)
             If (temp) < 10 Then clarstring = "000" + CStr(temp)
             If temp >= 10 And temp < 100 Then clarstring = "00" + CStr(temp)
             If temp >= 100 And temp < 1000 Then clarstring = "0" + CStr(temp)
+            If temp >= 1000 Then clarstring = CStr(temp)
             RS232.WriteLine("RD" + clarstring)
         Else
             temp = Math.Abs(temp)
             If (temp) < 10 Then clarstring = "000" + CStr(temp)
             If temp >= 10 And temp < 100 Then clarstring = "00" + CStr(temp)
             If temp >= 100 And temp < 1000 Then clarstring = "0" + CStr(temp)
+            If temp >= 1000 Then clarstring = CStr(temp)
             RS232.WriteLine("RU" + clarstring)
         End If
 

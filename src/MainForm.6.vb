@@ -401,7 +401,7 @@ Partial Public Class MainForm
 
         SixtyChannel(2).Frequency = "5167.5 kHz"
         SixtyChannel(2).Description = "Alaska [Emergency]"
-        SixtyChannel(2).CatFreq = "05167000"
+        SixtyChannel(2).CatFreq = "05167500"
 
         SixtyChannel(3).Frequency = "5194.5 kHz"
         SixtyChannel(3).Description = "Germany [DRA5 Beacon]"

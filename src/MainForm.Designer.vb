@@ -8378,7 +8378,7 @@ Partial Class MainForm
         '
         'HalfPwrButton
         '
-        Me.HalfPwrButton.BackColor = System.Drawing.Color.LightBlue
+        Me.HalfPwrButton.BackColor = System.Drawing.Color.LimeGreen
         Me.HalfPwrButton.Location = New System.Drawing.Point(6, 48)
         Me.HalfPwrButton.Name = "HalfPwrButton"
         Me.HalfPwrButton.Size = New System.Drawing.Size(60, 23)
