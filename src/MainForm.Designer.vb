@@ -7912,7 +7912,7 @@ Partial Class MainForm
         Me.FmButton9.Location = New System.Drawing.Point(74, 19)
         Me.FmButton9.Name = "FmButton9"
         Me.FmButton9.Size = New System.Drawing.Size(60, 23)
-        Me.FmButton9.Text = "29.600"
+        Me.FmButton9.Text = "29.650"
         Me.FmButton9.UseVisualStyleBackColor = False
         '
         'FmButton2
@@ -7930,7 +7930,7 @@ Partial Class MainForm
         Me.FmButton8.Location = New System.Drawing.Point(74, 48)
         Me.FmButton8.Name = "FmButton8"
         Me.FmButton8.Size = New System.Drawing.Size(60, 23)
-        Me.FmButton8.Text = "29.590"
+        Me.FmButton8.Text = "29.640"
         Me.FmButton8.UseVisualStyleBackColor = False
         '
         'FmButton3
@@ -7948,7 +7948,7 @@ Partial Class MainForm
         Me.FmButton7.Location = New System.Drawing.Point(74, 77)
         Me.FmButton7.Name = "FmButton7"
         Me.FmButton7.Size = New System.Drawing.Size(60, 23)
-        Me.FmButton7.Text = "29.580"
+        Me.FmButton7.Text = "29.630"
         Me.FmButton7.UseVisualStyleBackColor = False
         '
         'FmButton4
@@ -7966,7 +7966,7 @@ Partial Class MainForm
         Me.FmButton6.Location = New System.Drawing.Point(74, 106)
         Me.FmButton6.Name = "FmButton6"
         Me.FmButton6.Size = New System.Drawing.Size(60, 23)
-        Me.FmButton6.Text = "29.570"
+        Me.FmButton6.Text = "29.620"
         Me.FmButton6.UseVisualStyleBackColor = False
         '
         'FmButton5
@@ -7975,7 +7975,7 @@ Partial Class MainForm
         Me.FmButton5.Location = New System.Drawing.Point(6, 135)
         Me.FmButton5.Name = "FmButton5"
         Me.FmButton5.Size = New System.Drawing.Size(60, 23)
-        Me.FmButton5.Text = "29.560"
+        Me.FmButton5.Text = "29.610"
         Me.FmButton5.UseVisualStyleBackColor = False
         '
         'TabPage12
@@ -8985,6 +8985,8 @@ Partial Class MainForm
         'MemoryChannelKnob
         '
         Me.MemoryChannelKnob.Location = New System.Drawing.Point(74, 48)
+        Me.MemoryChannelKnob.Maximum = 99
+        Me.MemoryChannelKnob.Minimum = 1
         Me.MemoryChannelKnob.Name = "MemoryChannelKnob"
         Me.MemoryChannelKnob.Size = New System.Drawing.Size(80, 80)
         '
