@@ -1,0 +1,202 @@
+' Tabs 8 to 13 (menu browser, meters, band scope, 10 m FM, SWR sweep, VFO and memory), the DMU
+' panel and the clock, used through the window against the rig stand-in.
+Public Class ToolTabsTests
+
+    ' Connects and opens the tab (0-based), whose entry runs its own reads.
+    Private Shared Function OnTab(tab As Integer) As RigSession
+        Dim s As New RigSession("2000")
+        s.Form.TabControl1.SelectedIndex = tab
+        Return s
+    End Function
+
+    ' Calls a private handler as its control's event does.
+    Private Shared Sub Fire(form As AlsaRia.MainForm, handler As String)
+        GetType(AlsaRia.MainForm).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {form, EventArgs.Empty})
+    End Sub
+
+    ' Lets the window run its timers, its workers' Invoke calls and their completion until done.
+    Private Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim limit = DateTime.Now.AddSeconds(30)
+        While Not done() AndAlso DateTime.Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(done())
+    End Sub
+
+    <Fact>
+    Public Sub MenuBrowserShowsTheMenuItemReadFromTheRig()
+        Using s = OnTab(7)
+            s.Rig.Menus("083") = "4"
+            s.Form.MenuSelect.Value = 83
+            Assert.StartsWith("83 : ", s.Form.RichTextBox1.Text)
+            Assert.Equal("4", s.Form.RichTextBox6.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Timer3TickMovesTheSMeterBarAndGauge()
+        Using s = OnTab(8)
+            Fire(s.Form, "StartSmeterGraphRadioButton_Click")
+            WaitFor(Function() s.Form.SunitsProgressBar.Value > 0)
+            Assert.Equal(s.Rig.SignalLevel(s.Rig.FreqA), s.Form.SunitsProgressBar.Value)
+            Assert.Equal(s.Form.SunitsProgressBar.Value, CInt(s.Form.Sgauge.Value))
+            Assert.Equal("S9+30", s.Form.SunitsValLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BandScopeSweepPlotsTheRigsSignalsAtTheirFrequencies()
+        Using s = OnTab(9)
+            s.Form.BandButton1.PerformClick()
+            s.Form.BandScopeStartButton.PerformClick()
+            WaitFor(Function() s.Form.BandScopeStartButton.Enabled)
+            Dim points = s.Form.BandGraphControl.GraphPane.CurveList(0).Points
+            ' Between the pass markers: one point per 250 Hz step from 1.830 to 1.850 MHz.
+            Dim sweep = Enumerable.Range(2, points.Count - 4).Select(Function(i) points(i)).ToList()
+            Assert.Equal(81, sweep.Count)
+            Assert.All(sweep, Sub(p) Assert.Equal(s.Rig.SignalLevel(1000000 + CLng(p.X) * 10), CInt(p.Y)))
+            Assert.Equal(84650, sweep.OrderByDescending(Function(p) p.Y).First().X)
+            Assert.Equal(1850000L, s.Rig.FreqA)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FmScanHoldsOnABusyChannelForTheChosenTime()
+        Using s = OnTab(10)
+            s.Form.FmDelayButton1.PerformClick()
+            s.Form.StartScanFmButton.PerformClick()
+            WaitFor(Function() s.Form.ScanProgressBar.Value > 0)
+            Dim held = Stopwatch.StartNew()
+            s.Form.StopScanFmButton.PerformClick()
+            WaitFor(Function() s.Form.StartScanFmButton.Enabled)
+            Assert.InRange(held.Elapsed.TotalSeconds, 4, 8)
+            Assert.Equal(5, s.Form.ScanProgressBar.Maximum)
+            Assert.Equal(29600000L, s.Rig.FreqA)
+            Assert.Equal("RX : 29.600 Mhz", s.Form.FmLabel1.Text)
+            Assert.Equal("TX : --.--- Mhz", s.Form.FmLabel2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FmKnobTunesAChannelAndToneTurnsTheEncoderOn()
+        Using s = OnTab(10)
+            s.Form.FmKnob.Value = 5
+            s.Form.ToneButton1.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal(29610000L, s.Rig.FreqA)
+            Assert.Equal("RX : 29.610 Mhz", s.Form.FmLabel1.Text)
+            Assert.Equal("2", s.Rig.Controls("CT0"))
+            Assert.True(s.Form.ToneEncRadioButton.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SwrSweepPlotsADipWhereTheAntennaResonatesAtTheChosenPower()
+        Using s = OnTab(11)
+            s.Form.SwrBandButton1.PerformClick()
+            s.Form.MinPwrButton.PerformClick()
+            s.Ask("MD0")
+            s.Rig.Controls("PC") = "100"
+            s.Form.BackgroundWorker2.RunWorkerAsync()
+            WaitFor(Function() Not s.Form.BackgroundWorker2.IsBusy)
+            Dim swr = s.Form.SwrGraphControl.GraphPane.CurveList("TraceA").Points
+            Dim sweep = Enumerable.Range(0, swr.Count).Select(Function(i) swr(i)).ToList()
+            Assert.Equal({830.0, 835, 840, 845, 850}, sweep.Select(Function(p) p.X))
+            Assert.Equal(840, sweep.OrderBy(Function(p) p.Y).First().X)
+            Assert.Equal("001", s.Rig.Controls("PC"))
+            Assert.Equal("0", s.Rig.TxState)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SwrGraphMenuDropsUnzoom()
+        Using form As New AlsaRia.MainForm()
+            form.Show()
+            Dim menu = form.SwrGraphControl.ContextMenuStrip
+            menu.Show(form, New Point(10, 10))
+            Dim tags = menu.Items.Cast(Of ToolStripItem)().Select(Function(i) CStr(i.Tag)).ToList()
+            menu.Close()
+            Assert.Contains("copy", tags)
+            Assert.DoesNotContain("unzoom", tags)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemoryChannelWrittenThenReadBack()
+        Using s = OnTab(12)
+            s.Rig.FreqA = 21074000
+            s.Rig.ModeA = "C"
+            s.Form.MemoryChannel.Value = 20
+            s.Form.MemoryWriteButton.PerformClick()
+            s.Form.MemoryChannel.Value = 1
+            s.Form.MemoryChannelKnob.Value = 20
+            Assert.StartsWith("21074000", s.Rig.Memories(20))
+            Assert.Equal("21.074.00", s.Form.MemFreqLabel.Text)
+            Assert.Equal("Pkt-U", s.Form.MemModeLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClarifierMovesByMoreThan1000HzBothWays()
+        Using s As New RigSession("2000")
+            For Each hz In {1500, -250}
+                s.Form.ClarTrackBar.Value = hz
+                Fire(s.Form, "ClarTrackBar_Scroll")
+                s.Ask("MD0")
+                Assert.Equal(hz, s.Rig.ClarOffset)
+                Assert.Equal(hz & " Hz", s.Form.ClarOffsetLabel.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CopyBToAKeepsPktU()
+        Using s = OnTab(9)
+            s.Rig.ModeB = "C"
+            s.Form.ScanVofBButton.PerformClick()
+            s.Form.BandButton5.PerformClick()
+            s.Form.CopyBtoAButton.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal("C", s.Rig.ModeA)
+            Assert.Equal(14000000L, s.Rig.FreqA)
+            Assert.Equal("14", s.Form.BandSelLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SixtyMeterChannel2TunesWhatItShows()
+        Using s As New RigSession("950")
+            s.Form.SixtyOnOffCheckBox.Checked = True
+            s.Form.SixtyNumericUpDown.Value = 2
+            s.Ask("MD0")
+            Assert.Equal("5167.5 kHz", s.Form.SixtyFreqTextBox.Text)
+            Assert.Equal(5167500L, s.Rig.FreqA)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DmuKeysSendTheirCommands()
+        Using s = OnTab(7)
+            s.Form.F3Button.PerformClick()
+            s.Form.DmuSpectButton.PerformClick()
+            s.Form.QmbMarkerButton.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal("3", s.Rig.Controls("FK"))
+            Assert.Equal("2", s.Rig.Controls("DP"))
+            Assert.Equal("1", s.Rig.Menus("014"))
+            Assert.Equal(Color.LightBlue, s.Form.QmbMarkerButton.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClockTickShowsGmt()
+        Using form As New AlsaRia.MainForm()
+            form.Show()
+            WaitFor(Function() form.GmtLabel.Text <> "GMT")
+            Dim shown = TimeSpan.Parse(form.GmtLabel.Text.Substring(4))
+            Assert.InRange((DateTime.UtcNow.TimeOfDay - shown).TotalSeconds, 0, 3)
+        End Using
+    End Sub
+
+End Class
