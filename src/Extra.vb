@@ -23,3 +23,17 @@ Public Structure SixtyChan
     Dim Description As String
     Dim CatFreq As String
 End Structure
+
+''' <summary>
+''' An on/off button: AutoCheck is off and its Click handler flips Checked itself, as on .NET.
+''' Mono's RadioButton flips Checked before raising Click even with AutoCheck off, so the handler
+''' would turn it straight back; flipping it once first leaves the handler the state it expects.
+''' </summary>
+Public Class ToggleRadioButton
+    Inherits System.Windows.Forms.RadioButton
+
+    Protected Overrides Sub OnClick(ByVal e As System.EventArgs)
+        If Not AutoCheck AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then Checked = Not Checked
+        MyBase.OnClick(e)
+    End Sub
+End Class
