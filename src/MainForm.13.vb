@@ -576,9 +576,9 @@ Partial Public Class MainForm
             ' When the blanker is switched on, the command chosen depends on the current width
             ' button state.
             If NbWidthRadioButton.Checked = False Then
-                RS232.WriteLine("NB01")
-            Else
                 RS232.WriteLine("NB02")
+            Else
+                RS232.WriteLine("NB01")
             End If
         End If
     End Sub

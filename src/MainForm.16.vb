@@ -625,6 +625,7 @@ Dim tmp As String = RS232.ReadLine()
 
         Dim tmp As String = RS232.ReadLine()
 
+        MyPassBand = VB.Val(VB.Mid(tmp, 6, 1))
         ' The string is compared against Integer cases, so each comparison converts it to a
         ' number. A non-numeric character can therefore throw rather than fall through. Only the
         ' matching button is coloured, and the other passband buttons keep their current colours.
