@@ -151,6 +151,15 @@ Partial Public Class MainForm
         RS232.WriteLine("PC" & RetBand)
     End Sub
 
+    Private Sub RfGainTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RfGainTrackBar.Scroll
+        ' Three digits after "RG0", as ReadCurrentRtxRfGain reads them: 7 sends "RG0007".
+        RS232.WriteLine("RG0" & Format(RfGainTrackBar.Value, "000"))
+    End Sub
+
+    Private Sub BeepLevelTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeepLevelTrackBar.Scroll
+        RS232.WriteLine(CatBeepLvl & Format(BeepLevelTrackBar.Value, "000"))
+    End Sub
+
     Private Sub DnfRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DnfRadioButton.Click
         If DnfRadioButton.Checked = True Then
             DnfRadioButton.Checked = False
@@ -392,6 +401,27 @@ Partial Public Class MainForm
         End If
         ' Polling resumes only while the form itself is enabled.
         Timer1.Enabled = Me.Enabled
+    End Sub
+
+    Private Sub BandUpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BandUpButton.Click
+        ' VFO-A one band up; Timer1 then shows the new frequency and sets the tuning range.
+        RS232.WriteLine("BU0")
+    End Sub
+
+    Private Sub BandDownButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BandDownButton.Click
+        RS232.WriteLine("BD0")
+    End Sub
+
+    Private Sub TuneTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TuneTrackBar.Scroll
+        ' The fine slider holds the last two digits of the coarse one, as Timer1_Tick sets them.
+        FineTuneTrackBar.Value = TuneTrackBar.Value Mod 100
+        FineTuneTrackBar_Scroll(sender, e)
+    End Sub
+
+    Private Sub FineTuneTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineTuneTrackBar.Scroll
+        ' The inverse of Timer1_Tick: the megahertz shown, then the coarse slider's kHz and the
+        ' fine slider's 10 Hz steps. At "14.070.00" a coarse 7012 sends "FA14070120".
+        RS232.WriteLine("FA" & Mid(FrequencyText.Text, 1, 2) & Format(TuneTrackBar.Value \ 100, "000") & Format(FineTuneTrackBar.Value, "00") & "0")
     End Sub
 
     Private Sub FreqDispRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqDispRadioButton.Click

@@ -353,6 +353,87 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private Sub LsbButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LsbButton.Click
+        RS232.WriteLine("MD01")
+        AllModeButtonOff()
+        LsbButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub UsbButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsbButton.Click
+        RS232.WriteLine("MD02")
+        AllModeButtonOff()
+        UsbButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub Cw1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cw1Button.Click
+        ' CW normal ("MD03") and reverse ("MD07") also light their N/R pair, as ReadCurrenRtxMode does.
+        RS232.WriteLine("MD03")
+        AllModeButtonOff()
+        Cw1Button.BackColor = Color.LightBlue
+        CwNButton.BackColor = Color.LightBlue
+        CwRButton.BackColor = Color.White
+    End Sub
+
+    Private Sub Cw2Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cw2Button.Click
+        RS232.WriteLine("MD07")
+        AllModeButtonOff()
+        Cw2Button.BackColor = Color.LightBlue
+        CwNButton.BackColor = Color.White
+        CwRButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub CwNButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwNButton.Click
+        Cw1Button_Click(sender, e)
+    End Sub
+
+    Private Sub CwRButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwRButton.Click
+        Cw2Button_Click(sender, e)
+    End Sub
+
+    Private Sub FmButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmButton.Click
+        FmNorButton_Click(sender, e)
+    End Sub
+
+    Private Sub AmButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmButton.Click
+        RS232.WriteLine("MD05")
+        AllModeButtonOff()
+        AmButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub RttylButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttylButton.Click
+        RS232.WriteLine("MD06")
+        AllModeButtonOff()
+        RttylButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub PktlButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PktlButton.Click
+        RS232.WriteLine("MD08")
+        AllModeButtonOff()
+        PktlButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub RttyuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RttyuButton.Click
+        RS232.WriteLine("MD09")
+        AllModeButtonOff()
+        RttyuButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub PktfButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PktfButton.Click
+        RS232.WriteLine("MD0A")
+        AllModeButtonOff()
+        PktfButton.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub FmnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmnButton.Click
+        FmNarButton_Click_1(sender, e)
+    End Sub
+
+    Private Sub PktuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PktuButton.Click
+        RS232.WriteLine("MD0C")
+        AllModeButtonOff()
+        PktuButton.BackColor = Color.LightBlue
+    End Sub
+
     Private Sub StartScanFmButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartScanFmButton.Click
 
         ' Hiding the ControlBox keeps the form from being closed while the scan worker is using

@@ -606,6 +606,22 @@ Partial Public Class MainForm
     Private Sub DvMem5Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DvMem5Button.Click
         RS232.WriteLine("PB05")
     End Sub
+    ' Voice record: LM01 to LM05 record memory 1 to 5.
+    Private Sub LMButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LMButton1.Click
+        RS232.WriteLine("LM01")
+    End Sub
+    Private Sub LMButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LMButton2.Click
+        RS232.WriteLine("LM02")
+    End Sub
+    Private Sub LMButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LMButton3.Click
+        RS232.WriteLine("LM03")
+    End Sub
+    Private Sub LMButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LMButton4.Click
+        RS232.WriteLine("LM04")
+    End Sub
+    Private Sub LMButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LMButton5.Click
+        RS232.WriteLine("LM05")
+    End Sub
 
     ' MicGainCursor 'Gain Microfoon mee regelen
     Private Sub MicGainCursor_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicGainCursor.Scroll
