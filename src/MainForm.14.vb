@@ -174,6 +174,15 @@ Partial Public Class MainForm
         PlotMyBandwidth()
     End Sub
 
+    Private Sub WidthShiftRestoreButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WidthShiftRestoreButton.Click
+        ' Back to width 16, as ContourResetButton sets it ((31 - 16) * 48 on this slider), and no
+        ' shift; the slider handlers send both and keep the IF sliders and labels in step.
+        BwWidthTrackBar.Value = 720
+        BwWidthTrackBar_Scroll(BwWidthTrackBar, e)
+        BwShiftTrackBar.Value = 0
+        BwShiftTrackBar_Scroll(BwShiftTrackBar, e)
+    End Sub
+
     ''' <summary>
     ''' Draws the pass band as a trapezoid around 1000 Hz moved by the shift, half as wide as 1500
     ''' less the width slider.

@@ -188,4 +188,48 @@ Partial Public Class MainForm
 
     End Sub
 
+    ''' <summary>
+    ''' Stores contour frequency, gain and width, AF gain and the lit custom width button (0 for
+    ''' none) as preset Setting, in the comma list ProcessContourLoad reads, and saves it as
+    ''' My.Settings Contour1 to Contour4.
+    ''' </summary>
+    Public Sub ProcessContourStore(ByVal Setting As Integer)
+        Dim CustomWidth As Integer = Array.FindIndex({CustomWidthButton1, CustomWidthButton2, CustomWidthButton3, CustomWidthButton4, CustomWidthButton5, CustomWidthButton6, CustomWidthButton7, CustomWidthButton8, CustomWidthButton9}, Function(b) b.BackColor = Color.LightBlue) + 1
+        ContourPreset(Setting) = TrackBarContourFreq.Value & "," & TrackBarContourGain.Value & "," & TrackBarContourQ.Value & "," & AfTrackBar2.Value & "," & CustomWidth
+        My.Settings("Contour" & Setting) = ContourPreset(Setting)
+        My.Settings.Save()
+    End Sub
+
+    Private Sub RxStoreAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxStoreAButton.Click
+        ProcessContourStore(1)
+    End Sub
+
+    Private Sub RxLoadAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxLoadAButton.Click
+        ProcessContourLoad(1)
+    End Sub
+
+    Private Sub RxStoreBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxStoreBButton.Click
+        ProcessContourStore(2)
+    End Sub
+
+    Private Sub RxLoadBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxLoadBButton.Click
+        ProcessContourLoad(2)
+    End Sub
+
+    Private Sub RxStoreCButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxStoreCButton.Click
+        ProcessContourStore(3)
+    End Sub
+
+    Private Sub RxLoadCButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxLoadCButton.Click
+        ProcessContourLoad(3)
+    End Sub
+
+    Private Sub RxStoreDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxStoreDButton.Click
+        ProcessContourStore(4)
+    End Sub
+
+    Private Sub RxLoadDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RxLoadDButton.Click
+        ProcessContourLoad(4)
+    End Sub
+
 End Class

@@ -171,6 +171,7 @@ Partial Public Class MainForm
                 RfTrackBar.Minimum = 5
                 WidthTrackBar.Maximum = 20
                 WidthTrackBar.Value = 13  ' width 2.7 for SSB
+                BwWidthTrackBar.Minimum = 528 ' (31 - 20) * 48: width 20 at its wide end
 
 
                 NotchTrackBar.Maximum = 300
