@@ -516,6 +516,46 @@ Partial Public Class MainForm
         RS232.WriteLine("SD" & CwBreakTimeValue)
     End Sub
 
+    Private Sub WeighthTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles WeighthTrackBar.Scroll
+        'Send CW weight to RTX, then read it back for the label
+        RS232.WriteLine(CatCwWeight & WeighthTrackBar.Value)
+        ReadCurrentRtxCwWeight()
+    End Sub
+
+    Private Sub CarrierWaveShapeTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles CarrierWaveShapeTrackBar.Scroll
+        'Send carrier wave shape to RTX (FT 2000 only: the FT 950 disables the track bar at connect)
+        RS232.WriteLine("EX059" & CarrierWaveShapeTrackBar.Value)
+        ReadCurrentRtxCarrierWaveShape()
+    End Sub
+
+    Private Sub QskTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles QskTrackBar.Scroll
+        'Send QSK time to RTX
+        RS232.WriteLine(CatQskTime & QskTrackBar.Value)
+        ReadCurrentRtxQskTime()
+    End Sub
+
+    Private Sub CwBeaconSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwBeaconSec.ValueChanged
+        ' The connect readers fill the box while the tabs are hidden; nothing is sent back then.
+        If TabControl1.Visible Then RS232.WriteLine("EX017" & Format(CwBeaconSec.Value, "000"))
+    End Sub
+
+    Private Sub CwNumUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwNumUpDown.ValueChanged
+        If TabControl1.Visible Then RS232.WriteLine(CatContestNum & Format(CwNumUpDown.Value, "0000"))
+    End Sub
+
+    Private Sub CwAutoRefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwAutoRefreshButton.Click
+        ' The rig counts the contest number on by itself as it sends it; this shows its count.
+        ReadCurrentRtxContestNumber()
+    End Sub
+
+    Private Sub CwSpotCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSpotCheckBox.CheckedChanged
+        If CwSpotCheckBox.Checked Then
+            RS232.WriteLine("CS1")
+        Else
+            RS232.WriteLine("CS0")
+        End If
+    End Sub
+
     Private Sub CwPlayButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwPlayButton1.Click
         RS232.WriteLine("KY6")
     End Sub

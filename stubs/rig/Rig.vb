@@ -110,7 +110,7 @@ Namespace RigStandIn
                 "AG0=080 RG0=255 PC=100 MG=050 PL=050 BI=0 BC0=0 NR0=0 NB0=0 RL0=05 NL0=010 BP00=000 " &
                 "BP01=100 GT0=4 SH0=13 IS0=+0000 NA0=0 PA0=0 RA0=0 RF0=0 VX=0 VG=050 VD=0500 AN0=1 DS=0 " &
                 "LK=0 AC=000 ML0=000 ML1=050 CO00=00 CO01=10 OS0=0 SQ0=010 CN0=08 CT0=0 KP=06 KS=020 " &
-                "SD=0300 KR=1 FS=0 FR=0 MS=2 AI=0 PR=0 TS=0 DP=0 FK=1"
+                "SD=0300 KR=1 CS=0 FS=0 FR=0 MS=2 AI=0 PR=0 TS=0 DP=0 FK=1"
             For Each item In initial.Split(" "c)
                 Dim parts = item.Split("="c)
                 Controls(parts(0)) = parts(1)
