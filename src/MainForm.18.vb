@@ -670,6 +670,50 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' The CW DSP and BFO buttons set their menu, then read it back, so the buttons light as the
+    ''' rig has it.
+    ''' </summary>
+    Private Sub CwSoftButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSoftButton.Click
+        RS232.WriteLine("EX0930")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwSharpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSharpButton.Click
+        RS232.WriteLine("EX0931")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwSteepButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSteepButton.Click
+        RS232.WriteLine("EX0940")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwMediumButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwMediumButton.Click
+        RS232.WriteLine("EX0941")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwGentleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwGentleButton.Click
+        RS232.WriteLine("EX0942")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwUsbBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwUsbBfoButton.Click
+        RS232.WriteLine("EX0570")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
+    Private Sub CwLsbBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwLsbBfoButton.Click
+        RS232.WriteLine("EX0571")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
+    Private Sub CwAutoBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwAutoBfoButton.Click
+        RS232.WriteLine("EX0572")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
     Private Sub BankAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankAButton.Click
         ' CwBankInUse must be set before StoreCwMemoryBank, because that routine reads the row to
         ' show from it.

@@ -1,4 +1,4 @@
-' The CW tab against the rig stand-in: keyer settings, contest number.
+' The CW tab against the rig stand-in: keyer settings, DSP and BFO, contest number.
 Public Class CwTabTests
 
     ''' <summary>Moves a slider and raises its Scroll event, as a user's scroll does.</summary>
@@ -26,6 +26,23 @@ Public Class CwTabTests
             Assert.Equal("25 ms", f.QskLabel.Text)
             Assert.Equal("030", s.Rig.Menus("017"))
             Assert.Equal("1", s.Rig.Controls("CS"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DspAndBfoButtonsSetTheRigAndLightOnlyThemselves()
+        Using s As New RigSession("950")
+            Dim f = s.Form
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.CwSharpButton.PerformClick()
+            f.CwGentleButton.PerformClick()
+            f.CwAutoBfoButton.PerformClick()
+            Assert.Equal("1", s.Rig.Menus("093"))
+            Assert.Equal("2", s.Rig.Menus("094"))
+            Assert.Equal("2", s.Rig.Menus("057"))
+            Assert.Equal({Color.White, Color.LightBlue}, {f.CwSoftButton.BackColor, f.CwSharpButton.BackColor})
+            Assert.Equal({Color.White, Color.White, Color.LightBlue}, {f.CwSteepButton.BackColor, f.CwMediumButton.BackColor, f.CwGentleButton.BackColor})
+            Assert.Equal({Color.White, Color.White, Color.LightBlue}, {f.CwUsbBfoButton.BackColor, f.CwLsbBfoButton.BackColor, f.CwAutoBfoButton.BackColor})
         End Using
     End Sub
 
