@@ -718,8 +718,8 @@ Partial Public Class MainForm
         ' CwBankInUse must be set before StoreCwMemoryBank, because that routine reads the row to
         ' show from it.
         CwBankInUse = 1
-        ' Besides showing the bank, this clears the highlight on CwRtxBankButton, which only the
-        ' store-all handler sets.
+        ' Besides showing the bank, this clears the highlight on CwRtxBankButton, which marks the
+        ' rig's own messages.
         StoreCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.LightBlue
@@ -772,6 +772,45 @@ Partial Public Class MainForm
         BankDButton.BackColor = System.Drawing.Color.White
         BankEButton.BackColor = System.Drawing.Color.LightBlue
     End Sub
+
+    Private Sub CwRtxBankButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwRtxBankButton.Click
+        ' Row 0 is the rig's own bank: it is read again from the rig, which also lights this button.
+        CwBankInUse = 0
+        ReadCurrentRtxCwMessages()
+    End Sub
+
+    Private Sub StoreAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreAButton.Click
+        My.Settings.Cw01 = KeepCwMemoryBank(1)
+    End Sub
+
+    Private Sub StoreBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreBButton.Click
+        My.Settings.Cw02 = KeepCwMemoryBank(2)
+    End Sub
+
+    Private Sub StoreCButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreCButton.Click
+        My.Settings.Cw03 = KeepCwMemoryBank(3)
+    End Sub
+
+    Private Sub StoreDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreDButton.Click
+        My.Settings.Cw04 = KeepCwMemoryBank(4)
+    End Sub
+
+    Private Sub StoreEButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreEButton.Click
+        My.Settings.Cw05 = KeepCwMemoryBank(5)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the five message boxes into row Bank of CwMemoryBank and returns them joined by "~",
+    ''' the form ReadStoredCwMemoryBank splits from My.Settings Cw01 to Cw05.
+    ''' </summary>
+    Function KeepCwMemoryBank(ByVal Bank As Byte) As String
+        CwMemoryBank(Bank, 1) = CwMessage1.Text
+        CwMemoryBank(Bank, 2) = CwMessage2.Text
+        CwMemoryBank(Bank, 3) = CwMessage3.Text
+        CwMemoryBank(Bank, 4) = CwMessage4.Text
+        CwMemoryBank(Bank, 5) = CwMessage5.Text
+        Return CwMessage1.Text & "~" & CwMessage2.Text & "~" & CwMessage3.Text & "~" & CwMessage4.Text & "~" & CwMessage5.Text
+    End Function
 
     ''' <summary>
     ''' Copies row CwBankInUse of CwMemoryBank into the five message boxes, so CwBankInUse must be 1

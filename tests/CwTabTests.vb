@@ -1,4 +1,4 @@
-' The CW tab against the rig stand-in: keyer settings, DSP and BFO, contest number.
+' The CW tab against the rig stand-in: keyer settings, DSP and BFO, message banks, contest number.
 Public Class CwTabTests
 
     ''' <summary>Moves a slider and raises its Scroll event, as a user's scroll does.</summary>
@@ -6,6 +6,10 @@ Public Class CwTabTests
         bar.Value = value
         GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
     End Sub
+
+    Private Shared Function Messages(form As AlsaRia.MainForm) As String()
+        Return {form.CwMessage1.Text, form.CwMessage2.Text, form.CwMessage3.Text, form.CwMessage4.Text, form.CwMessage5.Text}
+    End Function
 
     <Fact>
     Public Sub KeyerSettingsReachTheRigAndTheirLabels()
@@ -43,6 +47,35 @@ Public Class CwTabTests
             Assert.Equal({Color.White, Color.LightBlue}, {f.CwSoftButton.BackColor, f.CwSharpButton.BackColor})
             Assert.Equal({Color.White, Color.White, Color.LightBlue}, {f.CwSteepButton.BackColor, f.CwMediumButton.BackColor, f.CwGentleButton.BackColor})
             Assert.Equal({Color.White, Color.White, Color.LightBlue}, {f.CwUsbBfoButton.BackColor, f.CwLsbBfoButton.BackColor, f.CwAutoBfoButton.BackColor})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StoredBankComesBackAfterARestartAndTheRigBankAfterIt()
+        Using s As New RigSession("2000")
+            Dim f = s.Form
+            Dim texts = {"CQ TEST", "5NN", "", "QRZ?", "73"}
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.CwMessage1.Text = texts(0) : f.CwMessage2.Text = texts(1) : f.CwMessage3.Text = texts(2)
+            f.CwMessage4.Text = texts(3) : f.CwMessage5.Text = texts(4)
+            f.StoreBButton.PerformClick()
+            ' Quit as the exit buttons do (save the settings), then start again from them.
+            AlsaRia.My.MySettings.Default.Save()
+            f.RS232.Close()
+            AlsaRia.My.MySettings.Default.Reload()
+            Using g As New AlsaRia.MainForm()
+                g.Show()
+                g.ListBox1.SelectedItem = RigSession.Port
+                g.ButtonConnect.PerformClick()
+                g.TabControl1.SelectedTab = g.TabPage4
+                g.BankBButton.PerformClick()
+                Assert.Equal(texts, Messages(g))
+                g.CwRtxBankButton.PerformClick()
+                Assert.Equal(s.Rig.CwMemories.Skip(1).Take(5).ToArray(), Messages(g))
+                Assert.Equal(Color.LightBlue, g.CwRtxBankButton.BackColor)
+                Assert.Equal(Color.White, g.BankBButton.BackColor)
+                g.RS232.Close()
+            End Using
         End Using
     End Sub
 
