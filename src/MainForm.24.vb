@@ -86,6 +86,20 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private Sub ProsignButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProsignButton.Click
+        Dim ProsignText As String = ""
+
+        ProsignText &= "AR: .-.-." & ControlChars.Tab & "End of message" & ControlChars.CrLf
+        ProsignText &= "AS: .-..." & ControlChars.Tab & "Wait" & ControlChars.CrLf
+        ProsignText &= "BT: -...-" & ControlChars.Tab & "Break, new paragraph" & ControlChars.CrLf
+        ProsignText &= "KN: -.--." & ControlChars.Tab & "Over, only the called station" & ControlChars.CrLf
+        ProsignText &= "SK: ...-.-" & ControlChars.Tab & "End of contact" & ControlChars.CrLf
+        ProsignText &= "SN: ...-." & ControlChars.Tab & "Understood" & ControlChars.CrLf
+        ProsignText &= "HH: ........" & ControlChars.Tab & "Error" & ControlChars.CrLf
+
+        MsgBox(ProsignText, , "Prosigns")
+    End Sub
+
 
     Private Sub FmRptButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmRptButton11.Click
 
