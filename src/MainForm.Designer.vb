@@ -4367,7 +4367,7 @@ Partial Class MainForm
         'QskLabel
         '
         Me.QskLabel.AutoSize = True
-        Me.QskLabel.Location = New System.Drawing.Point(170, 55)
+        Me.QskLabel.Location = New System.Drawing.Point(38, 142)
         Me.QskLabel.Name = "QskLabel"
         Me.QskLabel.Text = "0"
         '
@@ -4375,7 +4375,7 @@ Partial Class MainForm
         '
         Me.CarrierWaveShapeTrackBar.Maximum = 3
         Me.CarrierWaveShapeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 40)
         Me.CarrierWaveShapeTrackBar.Name = "CarrierWaveShapeTrackBar"
         Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -4390,14 +4390,14 @@ Partial Class MainForm
         '
         Me.QskTrackBar.Maximum = 3
         Me.QskTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QskTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.QskTrackBar.Location = New System.Drawing.Point(6, 91)
         Me.QskTrackBar.Name = "QskTrackBar"
         Me.QskTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CarrierWaveLabel
         '
         Me.CarrierWaveLabel.AutoSize = True
-        Me.CarrierWaveLabel.Location = New System.Drawing.Point(38, 142)
+        Me.CarrierWaveLabel.Location = New System.Drawing.Point(170, 55)
         Me.CarrierWaveLabel.Name = "CarrierWaveLabel"
         Me.CarrierWaveLabel.Text = "0"
         '
