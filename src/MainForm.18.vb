@@ -516,6 +516,46 @@ Partial Public Class MainForm
         RS232.WriteLine("SD" & CwBreakTimeValue)
     End Sub
 
+    Private Sub WeighthTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles WeighthTrackBar.Scroll
+        'Send CW weight to RTX, then read it back for the label
+        RS232.WriteLine(CatCwWeight & WeighthTrackBar.Value)
+        ReadCurrentRtxCwWeight()
+    End Sub
+
+    Private Sub CarrierWaveShapeTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles CarrierWaveShapeTrackBar.Scroll
+        'Send carrier wave shape to RTX (FT 2000 only: the FT 950 disables the track bar at connect)
+        RS232.WriteLine("EX059" & CarrierWaveShapeTrackBar.Value)
+        ReadCurrentRtxCarrierWaveShape()
+    End Sub
+
+    Private Sub QskTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles QskTrackBar.Scroll
+        'Send QSK time to RTX
+        RS232.WriteLine(CatQskTime & QskTrackBar.Value)
+        ReadCurrentRtxQskTime()
+    End Sub
+
+    Private Sub CwBeaconSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwBeaconSec.ValueChanged
+        ' The connect readers fill the box while the tabs are hidden; nothing is sent back then.
+        If TabControl1.Visible Then RS232.WriteLine("EX017" & Format(CwBeaconSec.Value, "000"))
+    End Sub
+
+    Private Sub CwNumUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwNumUpDown.ValueChanged
+        If TabControl1.Visible Then RS232.WriteLine(CatContestNum & Format(CwNumUpDown.Value, "0000"))
+    End Sub
+
+    Private Sub CwAutoRefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwAutoRefreshButton.Click
+        ' The rig counts the contest number on by itself as it sends it; this shows its count.
+        ReadCurrentRtxContestNumber()
+    End Sub
+
+    Private Sub CwSpotCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSpotCheckBox.CheckedChanged
+        If CwSpotCheckBox.Checked Then
+            RS232.WriteLine("CS1")
+        Else
+            RS232.WriteLine("CS0")
+        End If
+    End Sub
+
     Private Sub CwPlayButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwPlayButton1.Click
         RS232.WriteLine("KY6")
     End Sub
@@ -630,12 +670,56 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' The CW DSP and BFO buttons set their menu, then read it back, so the buttons light as the
+    ''' rig has it.
+    ''' </summary>
+    Private Sub CwSoftButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSoftButton.Click
+        RS232.WriteLine("EX0930")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwSharpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSharpButton.Click
+        RS232.WriteLine("EX0931")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwSteepButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwSteepButton.Click
+        RS232.WriteLine("EX0940")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwMediumButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwMediumButton.Click
+        RS232.WriteLine("EX0941")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwGentleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwGentleButton.Click
+        RS232.WriteLine("EX0942")
+        ReadCurrentRtxCwDsp()
+    End Sub
+
+    Private Sub CwUsbBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwUsbBfoButton.Click
+        RS232.WriteLine("EX0570")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
+    Private Sub CwLsbBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwLsbBfoButton.Click
+        RS232.WriteLine("EX0571")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
+    Private Sub CwAutoBfoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwAutoBfoButton.Click
+        RS232.WriteLine("EX0572")
+        ReadCurrentRtxCwBfo()
+    End Sub
+
     Private Sub BankAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankAButton.Click
         ' CwBankInUse must be set before StoreCwMemoryBank, because that routine reads the row to
         ' show from it.
         CwBankInUse = 1
-        ' Besides showing the bank, this clears the highlight on CwRtxBankButton, which only the
-        ' store-all handler sets.
+        ' Besides showing the bank, this clears the highlight on CwRtxBankButton, which marks the
+        ' rig's own messages.
         StoreCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.LightBlue
@@ -688,6 +772,45 @@ Partial Public Class MainForm
         BankDButton.BackColor = System.Drawing.Color.White
         BankEButton.BackColor = System.Drawing.Color.LightBlue
     End Sub
+
+    Private Sub CwRtxBankButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CwRtxBankButton.Click
+        ' Row 0 is the rig's own bank: it is read again from the rig, which also lights this button.
+        CwBankInUse = 0
+        ReadCurrentRtxCwMessages()
+    End Sub
+
+    Private Sub StoreAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreAButton.Click
+        My.Settings.Cw01 = KeepCwMemoryBank(1)
+    End Sub
+
+    Private Sub StoreBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreBButton.Click
+        My.Settings.Cw02 = KeepCwMemoryBank(2)
+    End Sub
+
+    Private Sub StoreCButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreCButton.Click
+        My.Settings.Cw03 = KeepCwMemoryBank(3)
+    End Sub
+
+    Private Sub StoreDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreDButton.Click
+        My.Settings.Cw04 = KeepCwMemoryBank(4)
+    End Sub
+
+    Private Sub StoreEButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreEButton.Click
+        My.Settings.Cw05 = KeepCwMemoryBank(5)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the five message boxes into row Bank of CwMemoryBank and returns them joined by "~",
+    ''' the form ReadStoredCwMemoryBank splits from My.Settings Cw01 to Cw05.
+    ''' </summary>
+    Function KeepCwMemoryBank(ByVal Bank As Byte) As String
+        CwMemoryBank(Bank, 1) = CwMessage1.Text
+        CwMemoryBank(Bank, 2) = CwMessage2.Text
+        CwMemoryBank(Bank, 3) = CwMessage3.Text
+        CwMemoryBank(Bank, 4) = CwMessage4.Text
+        CwMemoryBank(Bank, 5) = CwMessage5.Text
+        Return CwMessage1.Text & "~" & CwMessage2.Text & "~" & CwMessage3.Text & "~" & CwMessage4.Text & "~" & CwMessage5.Text
+    End Function
 
     ''' <summary>
     ''' Copies row CwBankInUse of CwMemoryBank into the five message boxes, so CwBankInUse must be 1
