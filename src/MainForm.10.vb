@@ -92,7 +92,7 @@ Partial Public Class MainForm
         Next
         MemStr &= MemoryName(CurrentMemNum)
 
-        ' A number outside 1 to 20 builds the string but stores nothing, and Save still runs.
+        ' A number outside 1 to 40 builds the string but stores nothing, and Save still runs.
         Select Case CurrentMemNum
             Case 1
                 My.Settings.Mem01 = MemStr
@@ -134,6 +134,8 @@ Partial Public Class MainForm
                 My.Settings.Mem19 = MemStr
             Case 20
                 My.Settings.Mem20 = MemStr
+            Case 21 To 40
+                My.Settings("Mem" & CurrentMemNum) = MemStr
         End Select
 
         ' Persists at once, so each single-slot save writes the settings file.

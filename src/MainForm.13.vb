@@ -486,6 +486,15 @@ Partial Public Class MainForm
 
             Next M
 
+            ' The loop ends on the processor constants: the mic view takes its own back.
+            If SwitchToEqualizerButton.BackColor = Color.LightBlue Then
+                If CurrentRtx = "FT 2000" Then
+                    Call SetCatConstantEquFt2000()
+                Else
+                    Call SetCatConstantEquFt950()
+                End If
+            End If
+
             objWriter.Write("#")
             objWriter.Write(vbCrLf)
             objWriter.Write("############################################################")

@@ -496,19 +496,19 @@ Partial Public Class MainForm
             MessageFile = openFileDialog.FileName
             Dim Ope As New IO.StreamReader(MessageFile)
             Messagefichier(0) = Ope.ReadLine
-            ' The prefix "#AlsaRia 30 SET : " is 17 characters long, and only a header written by
+            ' The prefix "#AlsaRia 30 SET : " is 18 characters long, and only a header written by
             ' DownloadButton_Click matches it. A memory file ("MEM") is rejected here.
-            If Mid(Messagefichier(0), 1, 17) = "#AlsaRia 30 SET : " Then
+            If Mid(Messagefichier(0), 1, 18) = "#AlsaRia 30 SET : " Then
 
                 For i = 1 To fin
                     MenuProgressBar.Value = i
                     Messagefichier(i) = Ope.ReadLine
                 Next
                 Ope.Close()
-                ' This keeps everything after the 17-character prefix, for example "FT 2000
-                ' setting of ..." for the prompt. A header of exactly 17 characters gives an empty
+                ' This keeps everything after the 18-character prefix, for example "FT 2000
+                ' setting of ..." for the prompt. A header of exactly 18 characters gives an empty
                 ' string.
-                Messagefichier(0) = Mid(Messagefichier(0), 18, Len(Messagefichier(0)) - 17)
+                Messagefichier(0) = Mid(Messagefichier(0), 19, Len(Messagefichier(0)) - 18)
 
                 If MsgBox("Send " & Messagefichier(0) & " to RTX ?", MsgBoxStyle.YesNo, "UPLOAD to RTX") = MsgBoxResult.Yes Then
 
@@ -615,23 +615,21 @@ Partial Public Class MainForm
             MessageFile = openFileDialog.FileName
             Dim Ope As New IO.StreamReader(MessageFile)
             Messagefichier(0) = Ope.ReadLine
-            ' The header must start with the 17-character "#AlsaRia 30 MEM : " prefix written by
+            ' The header must start with the 18-character "#AlsaRia 30 MEM : " prefix written by
             ' MemReadButton_Click.
-            If Mid(Messagefichier(0), 1, 17) = "#AlsaRia 30 MEM : " Then
+            If Mid(Messagefichier(0), 1, 18) = "#AlsaRia 30 MEM : " Then
 
                 For i = 1 To 99
                     MemProgressBar.Value = i
                     Messagefichier(i) = Ope.ReadLine
                 Next
                 Ope.Close()
-                Messagefichier(0) = Mid(Messagefichier(0), 18, Len(Messagefichier(0)) - 17)
+                Messagefichier(0) = Mid(Messagefichier(0), 19, Len(Messagefichier(0)) - 18)
 
                 If MsgBox("Send " & Messagefichier(0) & " to RTX ?", MsgBoxStyle.YesNo, "UPLOAD to RTX") = MsgBoxResult.Yes Then
 
                     For i = 1 To 99
                         MemProgressBar.Value = i
-                        ' Every line, including "?" lines, is also written by the WriteLine after
-                        ' this If block.
                         If Messagefichier(i) <> "?" Then
                             ' The Mid statement overwrites characters in place without changing
                             ' the length. "MR" becomes "MW", and character 22 (counting from 1) is
@@ -640,8 +638,6 @@ Partial Public Class MainForm
                             Mid(Messagefichier(i), 22, 1) = "0"
                             RS232.WriteLine(Messagefichier(i))
                         End If
-
-                        RS232.WriteLine(Messagefichier(i))
                         Thread.Sleep(10)
                     Next
 

@@ -415,11 +415,11 @@ Partial Public Class MainForm
 
         'eq preset code to write file
 
-        MyStreamWriter.Write("#AlsaRia 30,FreqL,FreqM,FreqH,GainL,GainM,GainH,BandL,BandM,BandH,PrFreqL,PrFreqM,PrFreqH,PrGainL,PrGainM,PrGainH,PrBandL,PrBandM,PrBandH,MicLvl,ProcLvl,TxPassbnd,Description")
+        MyStreamWriter.Write("#AlsaRia 40,FreqL,FreqM,FreqH,GainL,GainM,GainH,BandL,BandM,BandH,PrFreqL,PrFreqM,PrFreqH,PrGainL,PrGainM,PrGainH,PrBandL,PrBandM,PrBandH,MicLvl,ProcLvl,TxPassbnd,Description")
         MyStreamWriter.Write(vbCrLf)
 
-        ' Exports memories 1 to 20; index 0 is not written.
-        For FileNum = 1 To 20
+        ' Exports memories 1 to 40; index 0 is not written.
+        For FileNum = 1 To 40
 
             For EqIndex = 0 To 9
                 MyStreamWriter.Write(Memory(FileNum, EqIndex))

@@ -35,9 +35,9 @@ Partial Public Class MainForm
 
         End Select
 
-        ' Voices are listed only while the speech panel is visible. With no voices installed,
+        ' Voices are listed unless the speech panel was hidden above. With no voices installed,
         ' index 0 does not exist and the SelectedIndex assignment throws.
-        If SpeechGroupBox.Visible = True Then
+        If Not (Myos.Version.Major = 5 And Myos.Version.Minor = 0) Then
             For Each SpeechItem In vox.GetVoices()
                 VoxOptions.Items.Add(SpeechItem.GetDescription)
             Next SpeechItem

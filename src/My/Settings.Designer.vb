@@ -366,7 +366,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 21")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 21")>  _
         Public Property Mem21() As String
             Get
                 Return CType(Me("Mem21"),String)
@@ -378,7 +378,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 22")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 22")>  _
         Public Property Mem22() As String
             Get
                 Return CType(Me("Mem22"),String)
@@ -390,7 +390,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 23")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 23")>  _
         Public Property Mem23() As String
             Get
                 Return CType(Me("Mem23"),String)
@@ -402,7 +402,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 24")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 24")>  _
         Public Property Mem24() As String
             Get
                 Return CType(Me("Mem24"),String)
@@ -414,7 +414,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 25")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 25")>  _
         Public Property Mem25() As String
             Get
                 Return CType(Me("Mem25"),String)
@@ -426,7 +426,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 26")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 26")>  _
         Public Property Mem26() As String
             Get
                 Return CType(Me("Mem26"),String)
@@ -438,7 +438,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 27")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 27")>  _
         Public Property Mem27() As String
             Get
                 Return CType(Me("Mem27"),String)
@@ -450,7 +450,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 28")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 28")>  _
         Public Property Mem28() As String
             Get
                 Return CType(Me("Mem28"),String)
@@ -462,7 +462,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 29")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 29")>  _
         Public Property Mem29() As String
             Get
                 Return CType(Me("Mem29"),String)
@@ -474,7 +474,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 30")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 30")>  _
         Public Property Mem30() As String
             Get
                 Return CType(Me("Mem30"),String)
@@ -486,7 +486,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 31")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 31")>  _
         Public Property Mem31() As String
             Get
                 Return CType(Me("Mem31"),String)
@@ -498,7 +498,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 32")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 32")>  _
         Public Property Mem32() As String
             Get
                 Return CType(Me("Mem32"),String)
@@ -510,7 +510,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 33")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 33")>  _
         Public Property Mem33() As String
             Get
                 Return CType(Me("Mem33"),String)
@@ -522,7 +522,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 34")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 34")>  _
         Public Property Mem34() As String
             Get
                 Return CType(Me("Mem34"),String)
@@ -534,7 +534,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 35")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 35")>  _
         Public Property Mem35() As String
             Get
                 Return CType(Me("Mem35"),String)
@@ -546,7 +546,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 36")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 36")>  _
         Public Property Mem36() As String
             Get
                 Return CType(Me("Mem36"),String)
@@ -558,7 +558,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 37")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 37")>  _
         Public Property Mem37() As String
             Get
                 Return CType(Me("Mem37"),String)
@@ -570,7 +570,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 38")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 38")>  _
         Public Property Mem38() As String
             Get
                 Return CType(Me("Mem38"),String)
@@ -582,7 +582,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 39")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 39")>  _
         Public Property Mem39() As String
             Get
                 Return CType(Me("Mem39"),String)
@@ -594,7 +594,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,0,0,0,0,0,0,5,5,5,63,63,0,free 40")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1,0,0,0,0,0,0,5,5,5,63,63,0,0,0,0,0,0,0,5,5,5,free 40")>  _
         Public Property Mem40() As String
             Get
                 Return CType(Me("Mem40"),String)
