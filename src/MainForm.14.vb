@@ -654,6 +654,45 @@ Partial Public Class MainForm
 
 #End Region
 
+#Region "Snapshot"
+
+    ' Rows 160 to 232 of FT2KMenu are the front-panel commands: each read's reply is the set
+    ' command that restores it, kept in My.Settings as one string of commands ending in ";".
+    Private Sub SaveSnapButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveSnapButton.Click
+        Dim i As Byte
+        My.Settings.Snapshot = ""
+        For i = 160 To 232
+            SnapshotProgressBar.Value = i
+            RS232.WriteLine(FT2KMenu(i).CatCmd)
+            My.Settings.Snapshot &= RS232.ReadLine & ";"
+        Next
+        My.Settings.Save()
+        SnapshotProgressBar.Value = 0
+    End Sub
+
+    Private Sub LoadSnapButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadSnapButton.Click
+        Dim i As Byte, Snap() As String
+        Snap = Split(My.Settings.Snapshot, ";")
+        For i = 1 To UBound(Snap)
+            SnapshotProgressBar.Value = 159 + i
+            RS232.WriteLine(Snap(i - 1))
+            Thread.Sleep(10)
+        Next
+        SnapshotProgressBar.Value = 0
+    End Sub
+
+    Private Sub LostButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LostButton.Click
+        Dim i As Byte
+        For i = 160 To 232
+            LostProgressBar.Value = i
+            RS232.WriteLine(FT2KMenu(i).FactoryPreset)
+            Thread.Sleep(10)
+        Next
+        LostProgressBar.Value = 0
+    End Sub
+
+#End Region
+
 #Region "Monitor"
 
     Private Sub MonitorRadioButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonitorRadioButton2.Click

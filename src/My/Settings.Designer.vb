@@ -726,6 +726,18 @@ Namespace My
                 Me("Contour4") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Snapshot() As String
+            Get
+                Return CType(Me("Snapshot"),String)
+            End Get
+            Set
+                Me("Snapshot") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -110,7 +110,8 @@ Namespace RigStandIn
                 "AG0=080 RG0=255 PC=100 MG=050 PL=050 BI=0 BC0=0 NR0=0 NB0=0 RL0=05 NL0=010 BP00=000 " &
                 "BP01=100 GT0=4 SH0=13 IS0=+0000 NA0=0 PA0=0 RA0=0 RF0=0 VX=0 VG=050 VD=0500 AN0=1 DS=0 " &
                 "LK=0 AC=000 ML0=000 ML1=050 CO00=00 CO01=10 OS0=0 SQ0=010 CN0=08 CT0=0 KP=06 KS=020 " &
-                "SD=0300 KR=1 FS=0 FR=0 MS=2 AI=0 PR=0 TS=0 DP=0 FK=1"
+                "SD=0300 KR=1 FS=0 FR=0 MS=2 AI=0 PR=0 TS=0 DP=0 FK=1 " &
+                "AG1=000 RG1=255 NB1=0 NL1=000 NA1=0 OS1=0 SQ1=000 CN1=00 CT1=0 GT1=4 CS=0 MX=0 SF=7"
             For Each item In initial.Split(" "c)
                 Dim parts = item.Split("="c)
                 Controls(parts(0)) = parts(1)
@@ -158,6 +159,9 @@ Namespace RigStandIn
                 Case "TX" : Return "TX" & TxState & ";"
                 Case "FT" : Return "FT" & If(TxOnB, "1", "0") & ";"
                 Case "PS" : Return "PS1;"
+                Case "MC" : Return "MC" & Channel.ToString("000") & ";"
+                Case "RT" : Return "RT" & B(RxClar) & ";"
+                Case "XT" : Return "XT" & B(TxClar) & ";"
                 Case "IF" : Return "IF" & Channel.ToString("000") & MemoryBody(FreqA, ClarOffset, B(RxClar), B(TxClar), ModeA, CStr(VmState)) & ";"
                 Case "BY" : Return "BY" & B(Busy(RxFreqA())) & B(Busy(FreqB)) & ";"
                 Case "SM0" : Return "SM0" & D3(If(Transmitting, 0, SignalLevel(RxFreqA()))) & ";"
