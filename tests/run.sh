@@ -7,6 +7,7 @@ mkdir -p "$root/build"
 gcc -shared -fPIC -o "$root/build/ptyioctl.so" "$root/stubs/ptyioctl.c" -ldl
 dotnet build "$root/tests/AlsaRia.Tests.vbproj" -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all
+# The settings live in a new folder each run, so every run starts from their defaults.
+export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all XDG_DATA_HOME="$(mktemp -d)"
 cd "$root/tests/bin/Debug/net48"
 timeout 1800 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@"
