@@ -571,19 +571,19 @@ Partial Public Class MainForm
             MessageFile = openFileDialog.FileName
             Dim Ope As New IO.StreamReader(MessageFile)
             Messagefichier(0) = Ope.ReadLine
-            ' The prefix "#AlsaRia 30 SET : " is 17 characters long, and only a header written by
+            ' The prefix "#AlsaRia 30 SET : " is 18 characters long, and only a header written by
             ' DownloadButton_Click matches it. A memory file ("MEM") is rejected here.
-            If Mid(Messagefichier(0), 1, 17) = "#AlsaRia 30 SET : " Then
+            If Mid(Messagefichier(0), 1, 18) = "#AlsaRia 30 SET : " Then
 
                 For i = 1 To fin
                     MenuProgressBar.Value = i
                     Messagefichier(i) = Ope.ReadLine
                 Next
                 Ope.Close()
-                ' This keeps everything after the 17-character prefix, for example "FT 2000
-                ' setting of ..." for the prompt. A header of exactly 17 characters gives an empty
+                ' This keeps everything after the 18-character prefix, for example "FT 2000
+                ' setting of ..." for the prompt. A header of exactly 18 characters gives an empty
                 ' string.
-                Messagefichier(0) = Mid(Messagefichier(0), 18, Len(Messagefichier(0)) - 17)
+                Messagefichier(0) = Mid(Messagefichier(0), 19, Len(Messagefichier(0)) - 18)
 
                 If MsgBox("Send " & Messagefichier(0) & " to RTX ?", MsgBoxStyle.YesNo, "UPLOAD to RTX") = MsgBoxResult.Yes Then
 
@@ -690,23 +690,21 @@ Partial Public Class MainForm
             MessageFile = openFileDialog.FileName
             Dim Ope As New IO.StreamReader(MessageFile)
             Messagefichier(0) = Ope.ReadLine
-            ' The header must start with the 17-character "#AlsaRia 30 MEM : " prefix written by
+            ' The header must start with the 18-character "#AlsaRia 30 MEM : " prefix written by
             ' MemReadButton_Click.
-            If Mid(Messagefichier(0), 1, 17) = "#AlsaRia 30 MEM : " Then
+            If Mid(Messagefichier(0), 1, 18) = "#AlsaRia 30 MEM : " Then
 
                 For i = 1 To 99
                     MemProgressBar.Value = i
                     Messagefichier(i) = Ope.ReadLine
                 Next
                 Ope.Close()
-                Messagefichier(0) = Mid(Messagefichier(0), 18, Len(Messagefichier(0)) - 17)
+                Messagefichier(0) = Mid(Messagefichier(0), 19, Len(Messagefichier(0)) - 18)
 
                 If MsgBox("Send " & Messagefichier(0) & " to RTX ?", MsgBoxStyle.YesNo, "UPLOAD to RTX") = MsgBoxResult.Yes Then
 
                     For i = 1 To 99
                         MemProgressBar.Value = i
-                        ' Every line, including "?" lines, is also written by the WriteLine after
-                        ' this If block.
                         If Messagefichier(i) <> "?" Then
                             ' The Mid statement overwrites characters in place without changing
                             ' the length. "MR" becomes "MW", and character 22 (counting from 1) is
@@ -715,8 +713,6 @@ Partial Public Class MainForm
                             Mid(Messagefichier(i), 22, 1) = "0"
                             RS232.WriteLine(Messagefichier(i))
                         End If
-
-                        RS232.WriteLine(Messagefichier(i))
                         Thread.Sleep(10)
                     Next
 
@@ -729,6 +725,45 @@ Partial Public Class MainForm
             RS232.WriteLine("VM")
             MemProgressBar.Value = 0
         End If
+    End Sub
+
+#End Region
+
+#Region "Snapshot"
+
+    ' Rows 160 to 232 of FT2KMenu are the front-panel commands: each read's reply is the set
+    ' command that restores it, kept in My.Settings as one string of commands ending in ";".
+    Private Sub SaveSnapButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveSnapButton.Click
+        Dim i As Byte
+        My.Settings.Snapshot = ""
+        For i = 160 To 232
+            SnapshotProgressBar.Value = i
+            RS232.WriteLine(FT2KMenu(i).CatCmd)
+            My.Settings.Snapshot &= RS232.ReadLine & ";"
+        Next
+        My.Settings.Save()
+        SnapshotProgressBar.Value = 0
+    End Sub
+
+    Private Sub LoadSnapButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadSnapButton.Click
+        Dim i As Byte, Snap() As String
+        Snap = Split(My.Settings.Snapshot, ";")
+        For i = 1 To UBound(Snap)
+            SnapshotProgressBar.Value = 159 + i
+            RS232.WriteLine(Snap(i - 1))
+            Thread.Sleep(10)
+        Next
+        SnapshotProgressBar.Value = 0
+    End Sub
+
+    Private Sub LostButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LostButton.Click
+        Dim i As Byte
+        For i = 160 To 232
+            LostProgressBar.Value = i
+            RS232.WriteLine(FT2KMenu(i).FactoryPreset)
+            Thread.Sleep(10)
+        Next
+        LostProgressBar.Value = 0
     End Sub
 
 #End Region
