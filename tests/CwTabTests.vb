@@ -1,12 +1,6 @@
 ' The CW tab against the rig stand-in: keyer settings, DSP and BFO, message banks, contest number.
 Public Class CwTabTests
 
-    ''' <summary>Moves a slider and raises its Scroll event, as a user's scroll does.</summary>
-    Private Shared Sub Scroll(bar As TrackBar, value As Integer)
-        bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Messages(form As AlsaRia.MainForm) As String()
         Return {form.CwMessage1.Text, form.CwMessage2.Text, form.CwMessage3.Text, form.CwMessage4.Text, form.CwMessage5.Text}
     End Function
@@ -16,9 +10,9 @@ Public Class CwTabTests
         Using s As New RigSession("2000")
             Dim f = s.Form
             f.TabControl1.SelectedTab = f.TabPage4
-            Scroll(f.WeighthTrackBar, 35)
-            Scroll(f.CarrierWaveShapeTrackBar, 0)
-            Scroll(f.QskTrackBar, 2)
+            RigSession.UserScroll(f.WeighthTrackBar, 35)
+            RigSession.UserScroll(f.CarrierWaveShapeTrackBar, 0)
+            RigSession.UserScroll(f.QskTrackBar, 2)
             f.CwBeaconSec.Value = 30
             f.CwSpotCheckBox.Checked = True
             s.Ask("MD0")

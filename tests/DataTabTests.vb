@@ -1,12 +1,6 @@
 ' Settings, data and RTTY tabs against the rig stand-in: each job through the form's own handlers.
 Public Class DataTabTests
 
-    ''' <summary>Sets the slider and raises its Scroll event, as a user's scroll does.</summary>
-    Private Shared Sub ScrollTo(bar As TrackBar, value As Integer)
-        bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub VoxSourceButtonsSetMicOrData()
         Using s As New RigSession("2000")
@@ -25,7 +19,7 @@ Public Class DataTabTests
     <Fact>
     Public Sub DataLevelSliderSetsTheLevel()
         Using s As New RigSession("2000")
-            ScrollTo(s.Form.DataLevelOutTrackBar, 7)
+            RigSession.UserScroll(s.Form.DataLevelOutTrackBar, 7)
             s.Ask("MD0")
             Assert.Equal("007", s.Rig.Menus("067"))
             Assert.Equal("7", s.Form.DataOutLabel.Text)
@@ -80,7 +74,7 @@ Public Class DataTabTests
             s.Rig.Menus("053") = "077"
             s.Form.ButtonConnect.PerformClick()
             Assert.Equal(77, s.Form.DataVoxGainTrackBar.Value)
-            ScrollTo(s.Form.DataVoxDelayTrackBar, 45)
+            RigSession.UserScroll(s.Form.DataVoxDelayTrackBar, 45)
             s.Ask("MD0")
             Assert.Equal("0450", s.Rig.Menus("052"))
             Assert.Equal("050", s.Rig.Menus("051"))
@@ -91,7 +85,7 @@ Public Class DataTabTests
     <Fact>
     Public Sub PktCarrierAtZeroSendsFourDigits()
         Using s As New RigSession("2000")
-            ScrollTo(s.Form.DataCarrierPointFrequencyTrackBar, 0)
+            RigSession.UserScroll(s.Form.DataCarrierPointFrequencyTrackBar, 0)
             s.Ask("MD0")
             Assert.Equal("+0000", s.Rig.Menus("071"))
             Assert.Equal("+0000 Hz", s.Form.DataCarrierLabel.Text)

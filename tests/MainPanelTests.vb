@@ -2,26 +2,11 @@
 ' beep, voice memories, IF width/shift on BwGraph and the contour presets.
 Public Class MainPanelTests
 
-    ''' <summary>Moves a slider as a user does: its value, then its Scroll event.</summary>
-    Private Shared Sub UserScroll(bar As TrackBar, value As Integer)
-        bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim limit = DateTime.Now.AddSeconds(5)
-        While Not condition() AndAlso DateTime.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Assert.True(condition())
-    End Sub
-
     ''' <summary>Tab 3 with the live display on, after its first tick.</summary>
     Private Shared Sub ShowMainPanel(s As RigSession)
         s.Form.TabControl1.SelectedIndex = 2
         s.Form.FreqDispRadioButton.PerformClick()
-        WaitFor(Function() s.Form.FrequencyText.Text <> "")
+        RigSession.WaitFor(Function() s.Form.FrequencyText.Text <> "")
     End Sub
 
     <Fact>
@@ -42,7 +27,7 @@ Public Class MainPanelTests
         Using s As New RigSession("2000")
             ShowMainPanel(s)
             s.Form.BandUpButton.PerformClick()
-            WaitFor(Function() s.Form.FrequencyText.Text = "18.130.00")
+            RigSession.WaitFor(Function() s.Form.FrequencyText.Text = "18.130.00")
             Assert.Equal(18130000L, s.Rig.FreqA)
             Assert.Equal(6800, s.Form.TuneTrackBar.Minimum)
         End Using
@@ -52,20 +37,20 @@ Public Class MainPanelTests
     Public Sub TuneSlidersTuneVfoAWithinTheShownBand()
         Using s As New RigSession("2000")
             ShowMainPanel(s)
-            UserScroll(s.Form.TuneTrackBar, 7012)
+            RigSession.UserScroll(s.Form.TuneTrackBar, 7012)
             Assert.Equal("FA14070120", s.Ask("FA"))
             Assert.Equal(12, s.Form.FineTuneTrackBar.Value)
-            UserScroll(s.Form.FineTuneTrackBar, 50)
+            RigSession.UserScroll(s.Form.FineTuneTrackBar, 50)
             Assert.Equal("FA14070500", s.Ask("FA"))
-            WaitFor(Function() s.Form.FrequencyText.Text = "14.070.50")
+            RigSession.WaitFor(Function() s.Form.FrequencyText.Text = "14.070.50")
         End Using
     End Sub
 
     <Fact>
     Public Sub RfGainAndBeepLevelReachTheRig()
         Using s As New RigSession("950")
-            UserScroll(s.Form.RfGainTrackBar, 128)
-            UserScroll(s.Form.BeepLevelTrackBar, 7)
+            RigSession.UserScroll(s.Form.RfGainTrackBar, 128)
+            RigSession.UserScroll(s.Form.BeepLevelTrackBar, 7)
             Assert.Equal("RG0128", s.Ask("RG0"))
             Assert.Equal("EX025007", s.Ask("EX025"))
         End Using
@@ -88,8 +73,8 @@ Public Class MainPanelTests
     Public Sub WidthShiftSlidersAndRestore()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedIndex = 1
-            UserScroll(s.Form.BwWidthTrackBar, 1000)
-            UserScroll(s.Form.BwShiftTrackBar, -250)
+            RigSession.UserScroll(s.Form.BwWidthTrackBar, 1000)
+            RigSession.UserScroll(s.Form.BwShiftTrackBar, -250)
             Assert.Equal("SH011", s.Ask("SH0"))
             Assert.Equal("IS0-0250", s.Ask("IS0"))
             Assert.Equal("-250 Hz", s.Form.ShiftLabel.Text)
@@ -107,9 +92,9 @@ Public Class MainPanelTests
     Public Sub ContourPresetStoredThenLoaded()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedIndex = 1
-            UserScroll(s.Form.TrackBarContourFreq, 12)
-            UserScroll(s.Form.TrackBarContourGain, -5)
-            UserScroll(s.Form.TrackBarContourQ, 4)
+            RigSession.UserScroll(s.Form.TrackBarContourFreq, 12)
+            RigSession.UserScroll(s.Form.TrackBarContourGain, -5)
+            RigSession.UserScroll(s.Form.TrackBarContourQ, 4)
             s.Form.CustomWidthButton1.PerformClick()
             s.Form.RxStoreBButton.PerformClick()
             Assert.Equal("12,-5,4,80,1", AlsaRia.My.MySettings.Default.Contour2)
@@ -148,7 +133,7 @@ Public Class MainPanelTests
     <Fact>
     Public Sub Ft950WidthSliderStopsAtItsWidestWidth()
         Using s As New RigSession("950")
-            UserScroll(s.Form.BwWidthTrackBar, s.Form.BwWidthTrackBar.Minimum)
+            RigSession.UserScroll(s.Form.BwWidthTrackBar, s.Form.BwWidthTrackBar.Minimum)
             Assert.Equal(20, s.Form.WidthTrackBar.Value)
             Assert.Equal("SH020", s.Ask("SH0"))
         End Using

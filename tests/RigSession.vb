@@ -37,6 +37,23 @@ Public Class RigSession
         Return Form.RS232.ReadLine()
     End Function
 
+    ''' <summary>Moves a slider as a user does: its value, then its Scroll event.</summary>
+    Public Shared Sub UserScroll(bar As TrackBar, value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the window run its timers, its workers' Invoke calls and their completion
+    ''' until done.</summary>
+    Public Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim limit = DateTime.Now.AddSeconds(30)
+        While Not done() AndAlso DateTime.Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(done())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Timer1.Stop()
         Form.Timer2.Stop()

@@ -14,16 +14,6 @@ Public Class ToolTabsTests
         GetType(AlsaRia.MainForm).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {form, EventArgs.Empty})
     End Sub
 
-    ' Lets the window run its timers, its workers' Invoke calls and their completion until done.
-    Private Shared Sub WaitFor(done As Func(Of Boolean))
-        Dim limit = DateTime.Now.AddSeconds(30)
-        While Not done() AndAlso DateTime.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(done())
-    End Sub
-
     <Fact>
     Public Sub MenuBrowserShowsTheMenuItemReadFromTheRig()
         Using s = OnTab(7)
@@ -38,7 +28,7 @@ Public Class ToolTabsTests
     Public Sub Timer3TickMovesTheSMeterBarAndGauge()
         Using s = OnTab(8)
             Fire(s.Form, "StartSmeterGraphRadioButton_Click")
-            WaitFor(Function() s.Form.SunitsProgressBar.Value > 0)
+            RigSession.WaitFor(Function() s.Form.SunitsProgressBar.Value > 0)
             Assert.Equal(s.Rig.SignalLevel(s.Rig.FreqA), s.Form.SunitsProgressBar.Value)
             Assert.Equal(s.Form.SunitsProgressBar.Value, CInt(s.Form.Sgauge.Value))
             Assert.Equal("S9+30", s.Form.SunitsValLabel.Text)
@@ -50,7 +40,7 @@ Public Class ToolTabsTests
         Using s = OnTab(9)
             s.Form.BandButton1.PerformClick()
             s.Form.BandScopeStartButton.PerformClick()
-            WaitFor(Function() s.Form.BandScopeStartButton.Enabled)
+            RigSession.WaitFor(Function() s.Form.BandScopeStartButton.Enabled)
             Dim points = s.Form.BandGraphControl.GraphPane.CurveList(0).Points
             ' Between the pass markers: one point per 250 Hz step from 1.830 to 1.850 MHz.
             Dim sweep = Enumerable.Range(2, points.Count - 4).Select(Function(i) points(i)).ToList()
@@ -66,10 +56,10 @@ Public Class ToolTabsTests
         Using s = OnTab(10)
             s.Form.FmDelayButton1.PerformClick()
             s.Form.StartScanFmButton.PerformClick()
-            WaitFor(Function() s.Form.ScanProgressBar.Value > 0)
+            RigSession.WaitFor(Function() s.Form.ScanProgressBar.Value > 0)
             Dim held = Stopwatch.StartNew()
             s.Form.StopScanFmButton.PerformClick()
-            WaitFor(Function() s.Form.StartScanFmButton.Enabled)
+            RigSession.WaitFor(Function() s.Form.StartScanFmButton.Enabled)
             Assert.InRange(held.Elapsed.TotalSeconds, 4, 8)
             Assert.Equal(5, s.Form.ScanProgressBar.Maximum)
             Assert.Equal(29600000L, s.Rig.FreqA)
@@ -99,7 +89,7 @@ Public Class ToolTabsTests
             s.Ask("MD0")
             s.Rig.Controls("PC") = "100"
             s.Form.BackgroundWorker2.RunWorkerAsync()
-            WaitFor(Function() Not s.Form.BackgroundWorker2.IsBusy)
+            RigSession.WaitFor(Function() Not s.Form.BackgroundWorker2.IsBusy)
             Dim swr = s.Form.SwrGraphControl.GraphPane.CurveList("TraceA").Points
             Dim sweep = Enumerable.Range(0, swr.Count).Select(Function(i) swr(i)).ToList()
             Assert.Equal({830.0, 835, 840, 845, 850}, sweep.Select(Function(p) p.X))
@@ -193,7 +183,7 @@ Public Class ToolTabsTests
     Public Sub ClockTickShowsGmt()
         Using form As New AlsaRia.MainForm()
             form.Show()
-            WaitFor(Function() form.GmtLabel.Text <> "GMT")
+            RigSession.WaitFor(Function() form.GmtLabel.Text <> "GMT")
             Dim shown = TimeSpan.Parse(form.GmtLabel.Text.Substring(4))
             Assert.InRange((DateTime.UtcNow.TimeOfDay - shown).TotalSeconds, 0, 3)
         End Using
