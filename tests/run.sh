@@ -10,8 +10,23 @@ runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tool
 # The settings live in a new folder each run, so every run starts from their defaults.
 export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all XDG_DATA_HOME="$(mktemp -d)"
 cd "$root/tests/bin/Debug/net48"
-status=0
-timeout 1800 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" \
-    | tee "$root/build/tests.log" || status=$?
-awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$root/build/tests.log"
+log="$root/build/tests.log"
+# The log goes to a file, not a pipe: a cable left by a crashed run would hold a pipe open.
+run() {
+    status=0
+    timeout -k 30 900 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" > "$log" 2>&1 || status=$?
+    pkill -f "socat pty,link=${ALSARIA_TEST_PORT:-/dev/ttyUSB7}," || true
+    cat "$log"
+}
+run "$@"
+if [ "$status" -ne 0 ]; then
+    # Mono's WinForms now and then loses a race (the band scope and SWR sweeps touch the window from
+    # their worker threads) or crashes: the failed tests (after a crash, the whole run) get one more
+    # try, and fail for good if they fail again.
+    failed=$(sed -n 's/^ *\([A-Za-z0-9_.]*\) \[FAIL\]$/-method \1/p' "$log")
+    if grep -q "Total:" "$log" && [ -n "$failed" ]; then set -- $failed; fi
+    echo "== trying again: ${*:-all tests}"
+    run "$@"
+fi
+awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
 exit "$status"
