@@ -18,15 +18,24 @@ run() {
     pkill -f "socat pty,link=${ALSARIA_TEST_PORT:-/dev/ttyUSB7}," || true
     cat "$log"
 }
-run "$@"
-if [ "$status" -ne 0 ]; then
-    # Mono's WinForms now and then loses a race (the band scope and SWR sweeps touch the window from
-    # their worker threads) or crashes: the failed tests (after a crash, the whole run) get one more
-    # try, and fail for good if they fail again.
-    failed=$(sed -n 's/^ *\([A-Za-z0-9_.]*\) \[FAIL\]$/-method \1/p' "$log")
-    if grep -q "Total:" "$log" && [ -n "$failed" ]; then set -- $failed; fi
-    echo "== trying again: ${*:-all tests}"
+# The sweep tests run in a process of their own: left after the other classes, their workers
+# lost the window's messages.
+suite() {
     run "$@"
+    if [ "$status" -ne 0 ]; then
+        # Mono's WinForms now and then loses a race (the band scope and SWR sweeps touch the window
+        # from their worker threads) or crashes: the failed tests (after a crash, the whole run) get
+        # one more try, and fail for good if they fail again.
+        failed=$(sed -n 's/^ *\([A-Za-z0-9_.]*\) \[FAIL\]$/-method \1/p' "$log")
+        if grep -q "Total:" "$log" && [ -n "$failed" ]; then set -- $failed; fi
+        echo "== trying again: ${*:-all tests}"
+        run "$@"
+    fi
+    awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
+    return "$status"
+}
+if [ "$#" -gt 0 ]; then
+    suite "$@"
+else
+    suite -noclass AlsaRia.Tests.ToolTabsTests && suite -class AlsaRia.Tests.ToolTabsTests
 fi
-awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
-exit "$status"
