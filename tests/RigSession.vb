@@ -22,9 +22,6 @@ Public Class RigSession
         Rig = New RigStandIn.Rig(model)
         Dim serve As New Threading.Thread(Sub() Rig.Serve(rigEnd)) With {.IsBackground = True}
         serve.Start()
-        ' The runner's own context would take the workers' completions and Invoke calls away from
-        ' the window's thread; WaitFor pumps the window's messages.
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         AlsaRia.My.MySettings.Default.Reset()
         AlsaRia.My.MySettings.Default.Rtx_preset = If(model = "950", "FT 950", "FT 2000")
         Form = New AlsaRia.MainForm()
