@@ -3,7 +3,7 @@
 # a device, not rebuilt, that only answers CAT. Builds what it needs (the program, the preload
 # libraries, the rig), starts the virtual cable with the rig (stubs/cable.sh), runs the program
 # with LD_PRELOAD (ptyioctl.so: SerialPort.Open on a pty; mailexec.so: mailto: to the mail
-# stand-in), MONO_IOMAP=all and stubs/mail first on PATH, and stops cable and rig when the
+# stand-in), MONO_IOMAP=all, the sound-card stand-in and stubs/mail first on PATH, and stops cable and rig when the
 # program exits. In the program pick the port /dev/ttyUSB9 (or $ALSARIA_PORT).
 #
 #   stubs/start.sh [950|2000] [program arguments...]
@@ -39,7 +39,9 @@ for _ in $(seq 300); do
 done
 [ -e "$ready" ] || { echo "start: the cable is not ready after 30 s" >&2; exit 1; }
 
+# The file dialogs refuse a desktop folder that does not exist: without one they open the build folder.
+[ -d "$HOME/Desktop" ] || export XDG_DESKTOP_DIR="${XDG_DESKTOP_DIR:-$build}"
 status=0
 xvfb-run -a -s "-screen 0 1600x1200x24" env LD_PRELOAD="$build/ptyioctl.so $build/mailexec.so" MONO_IOMAP=all \
-    PATH="$here/mail:$PATH" mono "$app" "$@" || status=$?
+    ALSA_CONFIG_PATH="$here/sound/asound.conf" PATH="$here/mail:$PATH" mono "$app" "$@" || status=$?
 exit "$status"

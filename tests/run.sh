@@ -7,8 +7,11 @@ mkdir -p "$root/build"
 gcc -shared -fPIC -o "$root/build/ptyioctl.so" "$root/stubs/ptyioctl.c" -ldl
 dotnet build "$root/tests/AlsaRia.Tests.vbproj" -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-# The settings live in a new folder each run, so every run starts from their defaults.
-export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all XDG_DATA_HOME="$(mktemp -d)"
+# The settings live in a new folder each run, so every run starts from their defaults; it is the
+# file dialogs' desktop too (they refuse a desktop that does not exist).
+data="$(mktemp -d)"
+export PATH="$root/stubs/mail:$PATH" MONO_IOMAP=all XDG_DATA_HOME="$data" XDG_DESKTOP_DIR="$data" \
+    ALSA_CONFIG_PATH="$root/stubs/sound/asound.conf"
 cd "$root/tests/bin/Debug/net48"
 log="$root/build/tests.log"
 # The log goes to a file, not a pipe: a cable left by a crashed run would hold a pipe open.
