@@ -17,28 +17,32 @@ log="$root/build/tests.log"
 # The log goes to a file, not a pipe: a cable left by a crashed run would hold a pipe open.
 run() {
     status=0
-    timeout -k 30 900 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" > "$log" 2>&1 || status=$?
+    timeout -k 30 300 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" > "$log" 2>&1 || status=$?
     pkill -f "socat pty,link=${ALSARIA_TEST_PORT:-/dev/ttyUSB7}," || true
     cat "$log"
+    awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
 }
-# The sweep tests run in a process of their own: left after the other classes, their workers
-# lost the window's messages.
+# Mono 6.8 now and then crashes in its garbage collector during a run, or its WinForms loses a
+# race (the band scope and SWR sweeps touch the window from their worker threads): the failed
+# tests (after a crash, the whole run) get up to two more tries, and fail for good if they fail
+# every time.
 suite() {
-    run "$@"
-    if [ "$status" -ne 0 ]; then
-        # Mono's WinForms now and then loses a race (the band scope and SWR sweeps touch the window
-        # from their worker threads) or crashes: the failed tests (after a crash, the whole run) get
-        # one more try, and fail for good if they fail again.
+    for try in 1 2 3; do
+        run "$@"
+        [ "$status" -eq 0 ] && return 0
         failed=$(sed -n 's/^ *\([A-Za-z0-9_.]*\) \[FAIL\]$/-method \1/p' "$log")
         if grep -q "Total:" "$log" && [ -n "$failed" ]; then set -- $failed; fi
-        echo "== trying again: ${*:-all tests}"
-        run "$@"
-    fi
-    awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
+        [ "$try" -lt 3 ] && echo "== trying again: $*"
+    done
     return "$status"
 }
 if [ "$#" -gt 0 ]; then
     suite "$@"
 else
-    suite -noclass AlsaRia.Tests.ToolTabsTests && suite -class AlsaRia.Tests.ToolTabsTests
+    # Each test class in a process of its own, so that a crash costs only that class's tests.
+    result=0
+    for class in "$root"/tests/*Tests.vb; do
+        suite -class "AlsaRia.Tests.$(basename "$class" .vb)" || result=1
+    done
+    exit "$result"
 fi
