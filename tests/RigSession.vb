@@ -64,6 +64,10 @@ Public Class RigSession
         If Not Cable.HasExited Then Cable.Kill()
         Cable.WaitForExit()
         Directory.Delete(Folder, True)
+        ' The window's fonts are finalized now, while this thread waits: libgdiplus frees fonts
+        ' from the finalizer thread unsafely against a thread that is making fonts.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
 End Class

@@ -22,10 +22,10 @@ run() {
     cat "$log"
     awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
 }
-# Mono 6.8 now and then crashes in its garbage collector during a run, or its WinForms loses a
-# race (the band scope and SWR sweeps touch the window from their worker threads): the failed
-# tests (after a crash, the whole run) get up to two more tries, and fail for good if they fail
-# every time.
+# Mono 6.8 now and then crashes during a run (libgdiplus is not safe against fonts freed on the
+# finalizer thread; RigSession makes that rare), or its WinForms loses a race (the band scope and
+# SWR sweeps touch the window from their worker threads): the failed tests (after a crash, the
+# whole run) get up to two more tries, and fail for good if they fail every time.
 suite() {
     for try in 1 2 3; do
         run "$@"
