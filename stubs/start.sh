@@ -3,8 +3,8 @@
 # a device, not rebuilt, that only answers CAT. Builds what it needs (the program, the preload
 # libraries, the rig), starts the virtual cable with the rig (stubs/cable.sh), runs the program
 # with LD_PRELOAD (ptyioctl.so: SerialPort.Open on a pty; mailexec.so: mailto: to the mail
-# stand-in), MONO_IOMAP=all, the sound-card stand-in and stubs/mail first on PATH, and stops cable and rig when the
-# program exits. In the program pick the port /dev/ttyUSB9 (or $ALSARIA_PORT).
+# stand-in), MONO_IOMAP=all, the sound-card stand-in and stubs/mail first on PATH, and stops
+# cable and rig when the program exits. In the program pick the port /dev/ttyUSB9 (or $ALSARIA_PORT).
 #
 #   stubs/start.sh [950|2000] [program arguments...]
 #   environment: ALSARIA_PORT (/dev/ttyUSB9), ALSARIA_OUTBOX (mail folder, default ./outbox),

@@ -24,8 +24,6 @@ Public Class UtilityTests
                                      Dim name = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                                      If name IsNot Nothing Then name.Text = a : a = If(a = "", "Cancel", "Save Open")
                                      Dim buttons = d.Controls.OfType(Of Button)()
-                                     ' A timer does not tick inside its own tick: a new one answers what this click opens.
-                                     Clicker.Stop() : Clicker = Nothing : Answer()
                                      Call If(buttons.FirstOrDefault(Function(b) a.Split(" "c).Contains(b.Text)), buttons.First()).PerformClick()
                                  End Sub
         Clicker.Start()
