@@ -1420,7 +1420,7 @@ Partial Class MainForm
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(1180, 720)
+        Me.TabControl1.Size = New System.Drawing.Size(1280, 960)
         Me.TabControl1.Visible = False
         '
         'TabPage1
@@ -9595,7 +9595,7 @@ Partial Class MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1180, 720)
+        Me.ClientSize = New System.Drawing.Size(1280, 960)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.PowerButton)
         Me.Controls.Add(Me.ChangeRtxButton)
