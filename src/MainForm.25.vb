@@ -604,6 +604,8 @@ Partial Public Class MainForm
         ' oldest points as it goes.
         Dim Cell As GraphPane, PointList As New RollingPointPairList(((BandHigerLimit - BandLowerLimit) / BandSpeed) + 6)
         Dim My50Point As LineItem, LineLevel As LineObj, Line0Level As LineObj, Line255Level As LineObj
+        ' The graph belongs to the UI thread: the points go to it through Invoke, as in the FM scan.
+        Dim PointDelegate As AddGraphPointOnForm = AddressOf AddGraphPoint
         Cell = BandGraphControl.GraphPane
         BandGraphControl.GraphPane.CurveList.Clear()
 
@@ -674,8 +676,8 @@ Partial Public Class MainForm
         Do
 
             ' A jump from 255 to 0 just before the first offset marks the start of each pass.
-            PointList.Add(BandLowerLimit - 1, 255)
-            PointList.Add(BandLowerLimit, 0)
+            Invoke(PointDelegate, New Object() {BandGraphControl, PointList, BandLowerLimit - 1, 255})
+            Invoke(PointDelegate, New Object() {BandGraphControl, PointList, BandLowerLimit, 0})
 
             Freq = ""
 
@@ -706,23 +708,29 @@ Partial Public Class MainForm
                 ' three-character "SMn" echo, so "SM0127" gives 127.
                 FreqLevel = RS232.ReadLine
                 P = Val(Mid(FreqLevel, 4, 3))
-                PointList.Add(FreqDeg, P)
-
                 ' Redraws after every step so the curve grows live.
-                BandGraphControl.AxisChange()
-                BandGraphControl.Invalidate()
+                Invoke(PointDelegate, New Object() {BandGraphControl, PointList, FreqDeg, P})
 
             Next FreqDeg
 
             ' Drops the curve to 0 at the top edge, then back to the lower edge, closing the pass
             ' along the baseline.
-            PointList.Add(BandHigerLimit, 0)
-            PointList.Add(BandLowerLimit, 0)
+            Invoke(PointDelegate, New Object() {BandGraphControl, PointList, BandHigerLimit, 0})
+            Invoke(PointDelegate, New Object() {BandGraphControl, PointList, BandLowerLimit, 0})
 
         Loop While LoopButton.BackColor <> Color.White
 
-        BandGraphControl.AxisChange()
+        Invoke(New MethodInvoker(AddressOf BandGraphControl.AxisChange))
 
+    End Sub
+
+    ''' <summary>
+    ''' Runs on the UI thread for the band scope and SWR workers: adds one point and redraws.
+    ''' </summary>
+    Sub AddGraphPoint(ByVal Graph As ZedGraphControl, ByVal List As IPointListEdit, ByVal X As Double, ByVal Y As Double)
+        List.Add(X, Y)
+        Graph.AxisChange()
+        Graph.Invalidate()
     End Sub
 
     Private Function BandGraphControl_MouseMoveEvent(ByVal sender As ZedGraph.ZedGraphControl, ByVal e As System.Windows.Forms.MouseEventArgs) As Boolean Handles BandGraphControl.MouseMoveEvent

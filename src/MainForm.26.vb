@@ -331,6 +331,8 @@ Partial Public Class MainForm
         Dim k As Integer
         Dim A As String
         Dim power As Byte
+        ' The graph belongs to the UI thread: the points go to it through Invoke, as in the FM scan.
+        Dim PointDelegate As AddGraphPointOnForm = AddressOf AddGraphPoint
 
         For k = ScanStartFreq To ScanStopFreq Step Val(EncoderStep) / 10  ' SCAN STEP IN KHz
 
@@ -345,17 +347,15 @@ Partial Public Class MainForm
             ' Characters 4 to 6 of the reply become the reading. power is a Byte, so the value
             ' must be 0 to 255; anything larger throws on this assignment.
             power = Val(Mid(A, 4, 3))
-            pointPairListA.Add(k, power)
+            Invoke(PointDelegate, New Object() {SwrGraphControl, pointPairListA, k, power})
             RS232.WriteLine(TraceBcat)
             A = RS232.ReadLine()
             power = Val(Mid(A, 4, 3))
-            pointPairListB.Add(k, power)
-            SwrGraphControl.AxisChange()
-            SwrGraphControl.Invalidate()
+            Invoke(PointDelegate, New Object() {SwrGraphControl, pointPairListB, k, power})
             RS232.WriteLine("EU0" & EncoderStep)
             Thread.Sleep(20)
         Next
-        SwrGraphControl.AxisChange()
+        Invoke(New MethodInvoker(AddressOf SwrGraphControl.AxisChange))
         RS232.WriteLine("TX0")
         Thread.Sleep(100)
         ' The saved replies are written back exactly as they were read, so the radio must accept

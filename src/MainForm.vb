@@ -259,6 +259,7 @@ Partial Public Class MainForm
     Private Cycle As Byte
     Delegate Sub SetProgBarOnForm(ByVal Pos As Byte, ByVal MaxScale As Byte)
     Delegate Sub SetFmFreqOnForm(ByVal Frq As String)
+    Delegate Sub AddGraphPointOnForm(ByVal Graph As ZedGraphControl, ByVal List As IPointListEdit, ByVal X As Double, ByVal Y As Double)
     Private FmStartFrequencyKHz As Integer
     ''' <summary>
     ''' Counting up from 0 in a Byte, the 256th increment throws OverflowException; it does not wrap
