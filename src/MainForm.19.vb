@@ -31,8 +31,9 @@ Partial Public Class MainForm
         SingleSettingArray = InputString.Split(delimiter)
 
         ' Val gives 0 for a field that isn't numeric. TrackBar.Value throws
-        ' ArgumentOutOfRangeException if the result is outside the bar's Minimum..Maximum.
-        TrackBarContourFreq.Value = Val(SingleSettingArray(0))
+        ' ArgumentOutOfRangeException if the result is outside the bar's Minimum..Maximum. The
+        ' presets are shared by both models: a frequency above the FT 950's 30 is taken at 30.
+        TrackBarContourFreq.Value = Math.Min(Val(SingleSettingArray(0)), TrackBarContourFreq.Maximum)
         DisplayContourFreq.Text = TrackBarContourFreq.Value * 100
 
         ContourFreq = TrackBarContourFreq.Value 'global variable carries current contour Freq setting
@@ -95,8 +96,9 @@ Partial Public Class MainForm
         CustomWidthButton8.BackColor = Color.White
         CustomWidthButton9.BackColor = Color.White
 
-        'changes Width Custom button to BLUE if it is a custom setting
-        Select Case SingleSettingArray(4)
+        'changes Width Custom button to BLUE if it is a custom setting; the FT 950 hides these
+        'buttons, and its width slider stops at 20, so there the custom width is left out
+        Select Case If(CurrentRtx = "FT 950", "0", SingleSettingArray(4))
             Case 0
             Case 1
                 CustomWidthButton1.BackColor = Color.LightBlue

@@ -112,6 +112,17 @@ Public Class MainPanelTests
     End Sub
 
     <Fact>
+    Public Sub Ft950LoadsTheDefaultPresetWithinItsSliders()
+        Using s As New RigSession("950")
+            s.Form.TabControl1.SelectedIndex = 1
+            s.Form.RxLoadBButton.PerformClick()
+            Assert.Equal(30, s.Form.TrackBarContourFreq.Value)
+            Assert.Equal("CO0130", s.Ask("CO01"))
+            Assert.Equal("SH013", s.Ask("SH0"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EqualizerSendAfterConnectKeepsTheRigsTxPassBand()
         Using s As New RigSession("2000")
             s.Form.SEND_Button.PerformClick()
