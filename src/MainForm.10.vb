@@ -325,6 +325,8 @@ Partial Public Class MainForm
         ' range.
         MicGainCursor.Value = Memory(UpDown1.Value, 10)
         ProcLevelCursor.Value = Memory(UpDown1.Value, 11)
+        MicGainCursor2.Value = MicGainCursor.Value
+        ProcLevelCursor2.Value = ProcLevelCursor.Value
         ' A stored value outside 0-255 overflows the Byte.
         MyPassBand = Memory(UpDown1.Value, 12)
 

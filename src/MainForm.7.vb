@@ -309,6 +309,8 @@ Partial Public Class MainForm
         ' Mic gain, processor level and passband are applied in both modes.
         Me.MicGainCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 10)
         Me.ProcLevelCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 11)
+        Me.MicGainCursor2.Value = Me.MicGainCursor.Value
+        Me.ProcLevelCursor2.Value = Me.ProcLevelCursor.Value
         Me.MyPassBand = Memory(Convert.ToInt32(UpDown1.Value), 12)            ' !!!
 
         Me.MemoryNameTextBox.Text = MemoryName(Convert.ToInt32(UpDown1.Value))   ' Set name
@@ -362,6 +364,8 @@ Partial Public Class MainForm
 
             Me.MicGainCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 10)
             Me.ProcLevelCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 11)
+            Me.MicGainCursor2.Value = Me.MicGainCursor.Value
+            Me.ProcLevelCursor2.Value = Me.ProcLevelCursor.Value
             Me.MyPassBand = Memory(Convert.ToInt32(UpDown1.Value), 12)            ' !!!
 
             Me.MemoryNameTextBox.Text = MemoryName(Convert.ToInt32(UpDown1.Value))   ' Set name
@@ -550,6 +554,8 @@ Partial Public Class MainForm
 
                 Me.MicGainCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 10)
                 Me.ProcLevelCursor.Value = Memory(Convert.ToInt32(UpDown1.Value), 11)
+                Me.MicGainCursor2.Value = Me.MicGainCursor.Value
+                Me.ProcLevelCursor2.Value = Me.ProcLevelCursor.Value
                 Me.MyPassBand = Memory(Convert.ToInt32(UpDown1.Value), 12)            ' !!!
 
                 Me.MemoryNameTextBox.Text = MemoryName(Convert.ToInt32(UpDown1.Value))   ' Set name
@@ -740,6 +746,8 @@ Partial Public Class MainForm
     Private Sub ProcLevelCursor_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProcLevelCursor.Scroll
         Dim value As String
         value = ProcLevelCursor.Value
+        ' Keeps the second processor level cursor in step with this one.
+        ProcLevelCursor2.Value = value
         ' Same three-digit padding as the mic gain, for the PL command.
         If Val(value) < 10 Then value = "00" & value
         If Val(value) >= 10 And Val(value) < 100 Then value = "0" & value
