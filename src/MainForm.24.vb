@@ -342,6 +342,8 @@ Partial Public Class MainForm
         PktfButton.BackColor = Color.White
         FmnButton.BackColor = Color.White
         PktuButton.BackColor = Color.White
+        CwNButton.BackColor = Color.White
+        CwRButton.BackColor = Color.White
     End Sub
 
     Private Sub FmNorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FmNorButton.Click
