@@ -114,7 +114,7 @@ Partial Public Class MainForm
             objWriter.Write("-@-")
             objWriter.Write(vbCrLf)
 
-            For M = 1 To 20
+            For M = 1 To 40
 
                 ' Declared inside the loop, so each memory starts with a fresh array and no entry
                 ' from the previous memory can leak into its line. Index 0 is never written to the
@@ -123,7 +123,7 @@ Partial Public Class MainForm
 
                 ' Each definition is a "100" name line, a "101" command line and a "102"
                 ' description line, closed by "-@-". Memory rows and MemoryName must be filled for
-                ' indexes 1 to 20.
+                ' indexes 1 to 40.
                 objWriter.Write("100 " & MemoryName(M))
                 objWriter.Write(vbCrLf)
                 objWriter.Write("101 ")
@@ -446,8 +446,9 @@ Partial Public Class MainForm
                             End If
                             HrdSetting(20) = "PL" & H
                         Case 21
-                            ' The stored value is appended unpadded.
-                            HrdSetting(21) = CatPassBnd & Memory(M, 12)
+                            ' The stored value is appended unpadded; EX064 takes 5 as 0, as SendToRtx
+                            ' sends it.
+                            HrdSetting(21) = CatPassBnd & If(CatPassBnd = "EX064" And Memory(M, 12) = 5, 0, Memory(M, 12))
 
                     End Select
                 Next R

@@ -493,14 +493,6 @@ Partial Public Class MainForm
 
         Dim saveFileDialog1 As New SaveFileDialog()
 
-        ' Must run before the file is written, because it sets the CatConGain and CatConBndw
-        ' prefixes used for each preset line.
-        If CurrentRtx = "FT 2000" Then
-            SetCatConstantEquFt2000()
-        Else
-            SetCatConstantEquFt950()
-        End If
-
         FilePath = System.Environment.GetEnvironmentVariable("APPDATA") + "\Simon Brown, HB9DRV\Ham Radio Deluxe\"
         FileName = System.Environment.GetEnvironmentVariable("USERNAME") + " " + CurrentRtx + " Contour HRD Cat Defs"
 

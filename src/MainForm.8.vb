@@ -467,6 +467,7 @@ Partial Public Class MainForm
         Button_0003000.BackColor = Color.White
 
         MyPassBand = 0
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
     End Sub
 
@@ -481,6 +482,7 @@ Partial Public Class MainForm
         Button_0003000.BackColor = Color.White
 
         MyPassBand = 1
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
     End Sub
 
@@ -494,6 +496,7 @@ Partial Public Class MainForm
         Button_0003000.BackColor = Color.White
 
         MyPassBand = 2
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
     End Sub
 
@@ -507,6 +510,7 @@ Partial Public Class MainForm
         Button_0003000.BackColor = Color.White
 
         MyPassBand = 3
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
 
     End Sub
@@ -521,6 +525,7 @@ Partial Public Class MainForm
         Button_0003000.BackColor = Color.White
 
         MyPassBand = 4
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
 
     End Sub
@@ -536,6 +541,7 @@ Partial Public Class MainForm
         Button_4002600.BackColor = Color.White
 
         MyPassBand = 5
+        Memory(0, 12) = MyPassBand
         PlotMyGraph()
     End Sub
 

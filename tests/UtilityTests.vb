@@ -100,6 +100,20 @@ Public Class UtilityTests
     End Sub
 
     <Fact>
+    Public Sub PresetKeepsThePassBandChosenWithItsButton()
+        Using s As New RigSession("950")
+            s.Form.Button_0503000.PerformClick()
+            s.Form.UpDown1.Value = 5
+            s.Form.SaveButton.PerformClick()
+            s.Form.Button_3002700.PerformClick()
+            s.Form.UpDown1.Value = 5
+            s.Form.LoadButton.PerformClick()
+            Assert.Equal("EX0640", s.Ask("EX064"))
+            Assert.Equal(Color.LightBlue, s.Form.Button_0503000.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExportThenImportGivesTheSamePresets()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedTab = s.Form.TabPage5
@@ -146,6 +160,18 @@ Public Class UtilityTests
             Assert.Equal("-10", s.Rig.Menus("124"))
             Assert.Equal("+00", s.Rig.Menus("133"))
             Assert.Equal("-10", s.Form.DisplayLowGain.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CatDefinitionExportWritesAll40PresetsWithThePassBandTheRigTakes()
+        Using s As New RigSession("950")
+            s.Form.TabControl1.SelectedTab = s.Form.TabPage5
+            s.Form.MemoryName(40) = "Preset 40"
+            s.Form.Memory(40, 12) = 5
+            Answer(Temp("cat.txt"))
+            s.Form.HrdButton.PerformClick()
+            Assert.Contains("#-- DSP TX --,EX0640" & vbCrLf & "102 Preset 40 from AlsaRia memory 40", File.ReadAllText(Temp("cat.txt")))
         End Using
     End Sub
 
