@@ -2902,7 +2902,6 @@ Partial Class MainForm
         '
         'SmeterBar
         '
-        Me.SmeterBar.Enabled = False
         Me.SmeterBar.Maximum = 255
         Me.SmeterBar.Location = New System.Drawing.Point(186, 136)
         Me.SmeterBar.Name = "SmeterBar"
