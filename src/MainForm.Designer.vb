@@ -2599,7 +2599,7 @@ Partial Class MainForm
         Me.GroupBox4.Controls.Add(Me.DvMem3Button)
         Me.GroupBox4.Controls.Add(Me.DvMem4Button)
         Me.GroupBox4.Controls.Add(Me.DvMem5Button)
-        Me.GroupBox4.Location = New System.Drawing.Point(364, 19)
+        Me.GroupBox4.Location = New System.Drawing.Point(785, 633)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox4.Text = "Voice memories"
@@ -2643,7 +2643,7 @@ Partial Class MainForm
         'RoofGroupBox
         '
         Me.RoofGroupBox.Controls.Add(Me.RoofButton)
-        Me.RoofGroupBox.Location = New System.Drawing.Point(542, 19)
+        Me.RoofGroupBox.Location = New System.Drawing.Point(364, 19)
         Me.RoofGroupBox.Name = "RoofGroupBox"
         Me.RoofGroupBox.Size = New System.Drawing.Size(170, 52)
         Me.RoofGroupBox.Text = "Roofing"
@@ -2676,7 +2676,7 @@ Partial Class MainForm
         Me.VfoDisplayGroup.Controls.Add(Me.FrequencyText)
         Me.VfoDisplayGroup.Controls.Add(Me.FreqDispRadioButton)
         Me.VfoDisplayGroup.Controls.Add(Me.BandGroupBox)
-        Me.VfoDisplayGroup.Location = New System.Drawing.Point(542, 77)
+        Me.VfoDisplayGroup.Location = New System.Drawing.Point(542, 19)
         Me.VfoDisplayGroup.Name = "VfoDisplayGroup"
         Me.VfoDisplayGroup.Size = New System.Drawing.Size(440, 461)
         Me.VfoDisplayGroup.Text = "VFO display"
@@ -2831,28 +2831,28 @@ Partial Class MainForm
         'SwrLabel
         '
         Me.SwrLabel.AutoSize = True
-        Me.SwrLabel.Location = New System.Drawing.Point(354, 19)
+        Me.SwrLabel.Location = New System.Drawing.Point(350, 48)
         Me.SwrLabel.Name = "SwrLabel"
         Me.SwrLabel.Text = "SWR"
         '
         'PoLabel
         '
         Me.PoLabel.AutoSize = True
-        Me.PoLabel.Location = New System.Drawing.Point(386, 19)
+        Me.PoLabel.Location = New System.Drawing.Point(350, 70)
         Me.PoLabel.Name = "PoLabel"
         Me.PoLabel.Text = "PO"
         '
         'AlcLabel
         '
         Me.AlcLabel.AutoSize = True
-        Me.AlcLabel.Location = New System.Drawing.Point(354, 40)
+        Me.AlcLabel.Location = New System.Drawing.Point(350, 92)
         Me.AlcLabel.Name = "AlcLabel"
         Me.AlcLabel.Text = "ALC"
         '
         'CompLabel
         '
         Me.CompLabel.AutoSize = True
-        Me.CompLabel.Location = New System.Drawing.Point(386, 40)
+        Me.CompLabel.Location = New System.Drawing.Point(350, 114)
         Me.CompLabel.Name = "CompLabel"
         Me.CompLabel.Text = "COMP"
         '
@@ -2887,7 +2887,7 @@ Partial Class MainForm
         'FastButton
         '
         Me.FastButton.BackColor = System.Drawing.Color.White
-        Me.FastButton.Location = New System.Drawing.Point(354, 61)
+        Me.FastButton.Location = New System.Drawing.Point(354, 19)
         Me.FastButton.Name = "FastButton"
         Me.FastButton.Size = New System.Drawing.Size(60, 23)
         Me.FastButton.Text = "Fast"
@@ -2987,7 +2987,7 @@ Partial Class MainForm
         Me.RFgroup.Controls.Add(Me.RfGainTrackBar)
         Me.RFgroup.Location = New System.Drawing.Point(6, 99)
         Me.RFgroup.Name = "RFgroup"
-        Me.RFgroup.Size = New System.Drawing.Size(250, 276)
+        Me.RFgroup.Size = New System.Drawing.Size(250, 290)
         Me.RFgroup.Text = "RF / Mic"
         '
         'Label1
@@ -3000,7 +3000,7 @@ Partial Class MainForm
         'RfLabel
         '
         Me.RfLabel.AutoSize = True
-        Me.RfLabel.Location = New System.Drawing.Point(170, 55)
+        Me.RfLabel.Location = New System.Drawing.Point(170, 42)
         Me.RfLabel.Name = "RfLabel"
         Me.RfLabel.Text = "0"
         '
@@ -3010,7 +3010,7 @@ Partial Class MainForm
         Me.RfTrackBar.Minimum = 5
         Me.RfTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.RfTrackBar.Value = 5
-        Me.RfTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.RfTrackBar.Location = New System.Drawing.Point(6, 36)
         Me.RfTrackBar.Name = "RfTrackBar"
         Me.RfTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3018,7 +3018,7 @@ Partial Class MainForm
         '
         Me.ProcLevelCursor.Maximum = 100
         Me.ProcLevelCursor.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.ProcLevelCursor.Location = New System.Drawing.Point(6, 91)
+        Me.ProcLevelCursor.Location = New System.Drawing.Point(6, 106)
         Me.ProcLevelCursor.Name = "ProcLevelCursor"
         Me.ProcLevelCursor.Size = New System.Drawing.Size(160, 45)
         '
@@ -3027,7 +3027,7 @@ Partial Class MainForm
         Me.ProcessorLevelRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.ProcessorLevelRadioButton.AutoCheck = False
         Me.ProcessorLevelRadioButton.BackColor = System.Drawing.Color.White
-        Me.ProcessorLevelRadioButton.Location = New System.Drawing.Point(174, 91)
+        Me.ProcessorLevelRadioButton.Location = New System.Drawing.Point(174, 108)
         Me.ProcessorLevelRadioButton.Name = "ProcessorLevelRadioButton"
         Me.ProcessorLevelRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.ProcessorLevelRadioButton.Text = "PROC"
@@ -3038,7 +3038,7 @@ Partial Class MainForm
         Me.MicGainRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.MicGainRadioButton.AutoCheck = False
         Me.MicGainRadioButton.BackColor = System.Drawing.Color.White
-        Me.MicGainRadioButton.Location = New System.Drawing.Point(174, 120)
+        Me.MicGainRadioButton.Location = New System.Drawing.Point(174, 178)
         Me.MicGainRadioButton.Name = "MicGainRadioButton"
         Me.MicGainRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.MicGainRadioButton.Text = "MIC"
@@ -3048,21 +3048,21 @@ Partial Class MainForm
         '
         Me.MicGainCursor.Maximum = 255
         Me.MicGainCursor.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.MicGainCursor.Location = New System.Drawing.Point(6, 149)
+        Me.MicGainCursor.Location = New System.Drawing.Point(6, 176)
         Me.MicGainCursor.Name = "MicGainCursor"
         Me.MicGainCursor.Size = New System.Drawing.Size(160, 45)
         '
         'MicGainLabel
         '
         Me.MicGainLabel.AutoSize = True
-        Me.MicGainLabel.Location = New System.Drawing.Point(170, 164)
+        Me.MicGainLabel.Location = New System.Drawing.Point(6, 159)
         Me.MicGainLabel.Name = "MicGainLabel"
         Me.MicGainLabel.Text = "Mic gain"
         '
         'ProcLvlLabel
         '
         Me.ProcLvlLabel.AutoSize = True
-        Me.ProcLvlLabel.Location = New System.Drawing.Point(6, 200)
+        Me.ProcLvlLabel.Location = New System.Drawing.Point(6, 89)
         Me.ProcLvlLabel.Name = "ProcLvlLabel"
         Me.ProcLvlLabel.Text = "Proc level"
         '
@@ -3075,9 +3075,9 @@ Partial Class MainForm
         Me.SSBrxDsp.Controls.Add(Me.GentleButton)
         Me.SSBrxDsp.Controls.Add(Me.MediumButton)
         Me.SSBrxDsp.Controls.Add(Me.SteepButton)
-        Me.SSBrxDsp.Location = New System.Drawing.Point(264, 106)
+        Me.SSBrxDsp.Location = New System.Drawing.Point(264, 77)
         Me.SSBrxDsp.Name = "SSBrxDsp"
-        Me.SSBrxDsp.Size = New System.Drawing.Size(170, 110)
+        Me.SSBrxDsp.Size = New System.Drawing.Size(200, 115)
         Me.SSBrxDsp.Text = "SSB RX DSP"
         '
         'Label4
@@ -3090,14 +3090,14 @@ Partial Class MainForm
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(52, 19)
+        Me.Label3.Location = New System.Drawing.Point(6, 64)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "Slope"
         '
         'SharpButton
         '
         Me.SharpButton.BackColor = System.Drawing.Color.White
-        Me.SharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.SharpButton.Location = New System.Drawing.Point(74, 36)
         Me.SharpButton.Name = "SharpButton"
         Me.SharpButton.Size = New System.Drawing.Size(60, 23)
         Me.SharpButton.Text = "Sharp"
@@ -3106,7 +3106,7 @@ Partial Class MainForm
         'SoftButton
         '
         Me.SoftButton.BackColor = System.Drawing.Color.White
-        Me.SoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.SoftButton.Location = New System.Drawing.Point(6, 36)
         Me.SoftButton.Name = "SoftButton"
         Me.SoftButton.Size = New System.Drawing.Size(60, 23)
         Me.SoftButton.Text = "Soft"
@@ -3115,7 +3115,7 @@ Partial Class MainForm
         'GentleButton
         '
         Me.GentleButton.BackColor = System.Drawing.Color.White
-        Me.GentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.GentleButton.Location = New System.Drawing.Point(6, 81)
         Me.GentleButton.Name = "GentleButton"
         Me.GentleButton.Size = New System.Drawing.Size(60, 23)
         Me.GentleButton.Text = "Gentle"
@@ -3125,7 +3125,7 @@ Partial Class MainForm
         '
         Me.RfGainTrackBar.Maximum = 255
         Me.RfGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.RfGainTrackBar.Location = New System.Drawing.Point(6, 221)
+        Me.RfGainTrackBar.Location = New System.Drawing.Point(6, 236)
         Me.RfGainTrackBar.Name = "RfGainTrackBar"
         Me.RfGainTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3136,22 +3136,22 @@ Partial Class MainForm
         Me.DimGroupBox.Controls.Add(Me.DimDispTrackBar)
         Me.DimGroupBox.Controls.Add(Me.DimMeterTrackBar)
         Me.DimGroupBox.Controls.Add(Me.DimButton)
-        Me.DimGroupBox.Location = New System.Drawing.Point(264, 222)
+        Me.DimGroupBox.Location = New System.Drawing.Point(264, 198)
         Me.DimGroupBox.Name = "DimGroupBox"
-        Me.DimGroupBox.Size = New System.Drawing.Size(175, 175)
+        Me.DimGroupBox.Size = New System.Drawing.Size(175, 185)
         Me.DimGroupBox.Text = "Dimmer"
         '
         'DimLabel2
         '
         Me.DimLabel2.AutoSize = True
-        Me.DimLabel2.Location = New System.Drawing.Point(6, 19)
+        Me.DimLabel2.Location = New System.Drawing.Point(6, 89)
         Me.DimLabel2.Name = "DimLabel2"
         Me.DimLabel2.Text = "Meter"
         '
         'DimLabel1
         '
         Me.DimLabel1.AutoSize = True
-        Me.DimLabel1.Location = New System.Drawing.Point(52, 19)
+        Me.DimLabel1.Location = New System.Drawing.Point(6, 19)
         Me.DimLabel1.Name = "DimLabel1"
         Me.DimLabel1.Text = "Display"
         '
@@ -3159,7 +3159,7 @@ Partial Class MainForm
         '
         Me.DimDispTrackBar.Maximum = 15
         Me.DimDispTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DimDispTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DimDispTrackBar.Location = New System.Drawing.Point(6, 36)
         Me.DimDispTrackBar.Name = "DimDispTrackBar"
         Me.DimDispTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3167,14 +3167,14 @@ Partial Class MainForm
         '
         Me.DimMeterTrackBar.Maximum = 15
         Me.DimMeterTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DimMeterTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DimMeterTrackBar.Location = New System.Drawing.Point(6, 106)
         Me.DimMeterTrackBar.Name = "DimMeterTrackBar"
         Me.DimMeterTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'DimButton
         '
         Me.DimButton.BackColor = System.Drawing.Color.White
-        Me.DimButton.Location = New System.Drawing.Point(6, 142)
+        Me.DimButton.Location = New System.Drawing.Point(6, 156)
         Me.DimButton.Name = "DimButton"
         Me.DimButton.Size = New System.Drawing.Size(60, 23)
         Me.DimButton.Text = "DIM"
@@ -3186,7 +3186,7 @@ Partial Class MainForm
         Me.AntGroupBox.Controls.Add(Me.AtuButton)
         Me.AntGroupBox.Controls.Add(Me.Antenna2Button)
         Me.AntGroupBox.Controls.Add(Me.Antenna1Button)
-        Me.AntGroupBox.Location = New System.Drawing.Point(6, 381)
+        Me.AntGroupBox.Location = New System.Drawing.Point(6, 395)
         Me.AntGroupBox.Name = "AntGroupBox"
         Me.AntGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.AntGroupBox.Text = "Antenna"
@@ -3233,9 +3233,9 @@ Partial Class MainForm
         Me.TXGroup2.Controls.Add(Me.VoxButton)
         Me.TXGroup2.Controls.Add(Me.MoxRadioButton2)
         Me.TXGroup2.Controls.Add(Me.MonitorRadioButton2)
-        Me.TXGroup2.Location = New System.Drawing.Point(184, 403)
+        Me.TXGroup2.Location = New System.Drawing.Point(184, 395)
         Me.TXGroup2.Name = "TXGroup2"
-        Me.TXGroup2.Size = New System.Drawing.Size(172, 132)
+        Me.TXGroup2.Size = New System.Drawing.Size(240, 100)
         Me.TXGroup2.Text = "TX"
         '
         'MonitorTrackBar
@@ -3272,7 +3272,7 @@ Partial Class MainForm
         Me.MonitorRadioButton2.Appearance = System.Windows.Forms.Appearance.Button
         Me.MonitorRadioButton2.AutoCheck = False
         Me.MonitorRadioButton2.BackColor = System.Drawing.Color.White
-        Me.MonitorRadioButton2.Location = New System.Drawing.Point(6, 99)
+        Me.MonitorRadioButton2.Location = New System.Drawing.Point(172, 21)
         Me.MonitorRadioButton2.Name = "MonitorRadioButton2"
         Me.MonitorRadioButton2.Size = New System.Drawing.Size(60, 23)
         Me.MonitorRadioButton2.Text = "MONI"
@@ -3291,9 +3291,9 @@ Partial Class MainForm
         Me.DspGroup.Controls.Add(Me.DnrRadioButton)
         Me.DspGroup.Controls.Add(Me.DnrTrackBar)
         Me.DspGroup.Controls.Add(Me.DnfRadioButton)
-        Me.DspGroup.Location = New System.Drawing.Point(6, 541)
+        Me.DspGroup.Location = New System.Drawing.Point(6, 503)
         Me.DspGroup.Name = "DspGroup"
-        Me.DspGroup.Size = New System.Drawing.Size(263, 256)
+        Me.DspGroup.Size = New System.Drawing.Size(306, 222)
         Me.DspGroup.Text = "DSP"
         '
         'AfRadioButton
@@ -3301,7 +3301,7 @@ Partial Class MainForm
         Me.AfRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.AfRadioButton.AutoCheck = False
         Me.AfRadioButton.BackColor = System.Drawing.Color.White
-        Me.AfRadioButton.Location = New System.Drawing.Point(6, 19)
+        Me.AfRadioButton.Location = New System.Drawing.Point(172, 21)
         Me.AfRadioButton.Name = "AfRadioButton"
         Me.AfRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.AfRadioButton.Text = "AF"
@@ -3312,7 +3312,7 @@ Partial Class MainForm
         Me.NbWidthRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.NbWidthRadioButton.AutoCheck = False
         Me.NbWidthRadioButton.BackColor = System.Drawing.Color.White
-        Me.NbWidthRadioButton.Location = New System.Drawing.Point(74, 19)
+        Me.NbWidthRadioButton.Location = New System.Drawing.Point(238, 71)
         Me.NbWidthRadioButton.Name = "NbWidthRadioButton"
         Me.NbWidthRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.NbWidthRadioButton.Text = "WIDE"
@@ -3323,7 +3323,7 @@ Partial Class MainForm
         Me.NbRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.NbRadioButton.AutoCheck = False
         Me.NbRadioButton.BackColor = System.Drawing.Color.White
-        Me.NbRadioButton.Location = New System.Drawing.Point(142, 19)
+        Me.NbRadioButton.Location = New System.Drawing.Point(172, 71)
         Me.NbRadioButton.Name = "NbRadioButton"
         Me.NbRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.NbRadioButton.Text = "NB"
@@ -3333,7 +3333,7 @@ Partial Class MainForm
         '
         Me.NbTrackBar.Maximum = 100
         Me.NbTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.NbTrackBar.Location = New System.Drawing.Point(6, 48)
+        Me.NbTrackBar.Location = New System.Drawing.Point(6, 69)
         Me.NbTrackBar.Name = "NbTrackBar"
         Me.NbTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3342,7 +3342,7 @@ Partial Class MainForm
         Me.NotchWidthRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.NotchWidthRadioButton.AutoCheck = False
         Me.NotchWidthRadioButton.BackColor = System.Drawing.Color.White
-        Me.NotchWidthRadioButton.Location = New System.Drawing.Point(174, 48)
+        Me.NotchWidthRadioButton.Location = New System.Drawing.Point(238, 121)
         Me.NotchWidthRadioButton.Name = "NotchWidthRadioButton"
         Me.NotchWidthRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.NotchWidthRadioButton.Text = "WIDE"
@@ -3352,7 +3352,7 @@ Partial Class MainForm
         '
         Me.AfTrackBar.Maximum = 255
         Me.AfTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.AfTrackBar.Location = New System.Drawing.Point(6, 99)
+        Me.AfTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.AfTrackBar.Name = "AfTrackBar"
         Me.AfTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3363,7 +3363,7 @@ Partial Class MainForm
         Me.NotchTrackBar.Minimum = 1
         Me.NotchTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.NotchTrackBar.Value = 1
-        Me.NotchTrackBar.Location = New System.Drawing.Point(6, 150)
+        Me.NotchTrackBar.Location = New System.Drawing.Point(6, 119)
         Me.NotchTrackBar.Name = "NotchTrackBar"
         Me.NotchTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3372,7 +3372,7 @@ Partial Class MainForm
         Me.NotchRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.NotchRadioButton.AutoCheck = False
         Me.NotchRadioButton.BackColor = System.Drawing.Color.White
-        Me.NotchRadioButton.Location = New System.Drawing.Point(174, 77)
+        Me.NotchRadioButton.Location = New System.Drawing.Point(172, 121)
         Me.NotchRadioButton.Name = "NotchRadioButton"
         Me.NotchRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.NotchRadioButton.Text = "NOTCH"
@@ -3383,7 +3383,7 @@ Partial Class MainForm
         Me.DnrRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.DnrRadioButton.AutoCheck = False
         Me.DnrRadioButton.BackColor = System.Drawing.Color.White
-        Me.DnrRadioButton.Location = New System.Drawing.Point(174, 106)
+        Me.DnrRadioButton.Location = New System.Drawing.Point(172, 171)
         Me.DnrRadioButton.Name = "DnrRadioButton"
         Me.DnrRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.DnrRadioButton.Text = "DNR"
@@ -3396,7 +3396,7 @@ Partial Class MainForm
         Me.DnrTrackBar.Minimum = 1
         Me.DnrTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.DnrTrackBar.Value = 1
-        Me.DnrTrackBar.Location = New System.Drawing.Point(6, 201)
+        Me.DnrTrackBar.Location = New System.Drawing.Point(6, 169)
         Me.DnrTrackBar.Name = "DnrTrackBar"
         Me.DnrTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3405,7 +3405,7 @@ Partial Class MainForm
         Me.DnfRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.DnfRadioButton.AutoCheck = False
         Me.DnfRadioButton.BackColor = System.Drawing.Color.White
-        Me.DnfRadioButton.Location = New System.Drawing.Point(174, 135)
+        Me.DnfRadioButton.Location = New System.Drawing.Point(238, 171)
         Me.DnfRadioButton.Name = "DnfRadioButton"
         Me.DnfRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.DnfRadioButton.Text = "DNF"
@@ -3424,9 +3424,9 @@ Partial Class MainForm
         Me.AgcGroupBox.Controls.Add(Me.AgcLabel1)
         Me.AgcGroupBox.Controls.Add(Me.AgcDelayTrackBar)
         Me.AgcGroupBox.Controls.Add(Me.AgcPeakTrackBar)
-        Me.AgcGroupBox.Location = New System.Drawing.Point(276, 541)
+        Me.AgcGroupBox.Location = New System.Drawing.Point(318, 503)
         Me.AgcGroupBox.Name = "AgcGroupBox"
-        Me.AgcGroupBox.Size = New System.Drawing.Size(203, 254)
+        Me.AgcGroupBox.Size = New System.Drawing.Size(203, 240)
         Me.AgcGroupBox.Text = "AGC"
         '
         'OffAgcButton
@@ -3479,28 +3479,28 @@ Partial Class MainForm
         'AgcPeakLabel
         '
         Me.AgcPeakLabel.AutoSize = True
-        Me.AgcPeakLabel.Location = New System.Drawing.Point(170, 121)
+        Me.AgcPeakLabel.Location = New System.Drawing.Point(170, 131)
         Me.AgcPeakLabel.Name = "AgcPeakLabel"
         Me.AgcPeakLabel.Text = "0"
         '
         'AgcLabel2
         '
         Me.AgcLabel2.AutoSize = True
-        Me.AgcLabel2.Location = New System.Drawing.Point(6, 157)
+        Me.AgcLabel2.Location = New System.Drawing.Point(6, 108)
         Me.AgcLabel2.Name = "AgcLabel2"
         Me.AgcLabel2.Text = "Hold"
         '
         'AgcDelayLabel
         '
         Me.AgcDelayLabel.AutoSize = True
-        Me.AgcDelayLabel.Location = New System.Drawing.Point(170, 193)
+        Me.AgcDelayLabel.Location = New System.Drawing.Point(170, 196)
         Me.AgcDelayLabel.Name = "AgcDelayLabel"
         Me.AgcDelayLabel.Text = "0"
         '
         'AgcLabel1
         '
         Me.AgcLabel1.AutoSize = True
-        Me.AgcLabel1.Location = New System.Drawing.Point(6, 229)
+        Me.AgcLabel1.Location = New System.Drawing.Point(6, 173)
         Me.AgcLabel1.Name = "AgcLabel1"
         Me.AgcLabel1.Text = "Delay"
         '
@@ -3512,7 +3512,7 @@ Partial Class MainForm
         Me.AgcDelayTrackBar.SmallChange = 20
         Me.AgcDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.AgcDelayTrackBar.Value = 20
-        Me.AgcDelayTrackBar.Location = New System.Drawing.Point(6, 178)
+        Me.AgcDelayTrackBar.Location = New System.Drawing.Point(6, 190)
         Me.AgcDelayTrackBar.Name = "AgcDelayTrackBar"
         Me.AgcDelayTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3522,7 +3522,7 @@ Partial Class MainForm
         Me.AgcPeakTrackBar.Maximum = 2000
         Me.AgcPeakTrackBar.SmallChange = 20
         Me.AgcPeakTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.AgcPeakTrackBar.Location = New System.Drawing.Point(6, 106)
+        Me.AgcPeakTrackBar.Location = New System.Drawing.Point(6, 125)
         Me.AgcPeakTrackBar.Name = "AgcPeakTrackBar"
         Me.AgcPeakTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3538,23 +3538,23 @@ Partial Class MainForm
         Me.VoicePlaybackGroup.Controls.Add(Me.BKINRadioButton)
         Me.VoicePlaybackGroup.Controls.Add(Me.TrackBar15)
         Me.VoicePlaybackGroup.Controls.Add(Me.DvMem1Button)
-        Me.VoicePlaybackGroup.Location = New System.Drawing.Point(486, 544)
+        Me.VoicePlaybackGroup.Location = New System.Drawing.Point(529, 503)
         Me.VoicePlaybackGroup.Name = "VoicePlaybackGroup"
-        Me.VoicePlaybackGroup.Size = New System.Drawing.Size(199, 256)
+        Me.VoicePlaybackGroup.Size = New System.Drawing.Size(250, 180)
         Me.VoicePlaybackGroup.Text = "Voice playback"
         '
         'VoiceDelay
         '
         Me.VoiceDelay.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.VoiceDelay.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.VoiceDelay.Location = New System.Drawing.Point(6, 19)
+        Me.VoiceDelay.Location = New System.Drawing.Point(100, 48)
         Me.VoiceDelay.Name = "VoiceDelay"
         Me.VoiceDelay.Size = New System.Drawing.Size(70, 20)
         '
         'AbortRepeatButton
         '
         Me.AbortRepeatButton.BackColor = System.Drawing.Color.White
-        Me.AbortRepeatButton.Location = New System.Drawing.Point(84, 19)
+        Me.AbortRepeatButton.Location = New System.Drawing.Point(150, 19)
         Me.AbortRepeatButton.Name = "AbortRepeatButton"
         Me.AbortRepeatButton.Size = New System.Drawing.Size(93, 23)
         Me.AbortRepeatButton.Text = "Stop repeat"
@@ -3566,7 +3566,7 @@ Partial Class MainForm
         Me.TxPlyRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.TxPlyRadioButton.AutoCheck = False
         Me.TxPlyRadioButton.BackColor = System.Drawing.Color.White
-        Me.TxPlyRadioButton.Location = New System.Drawing.Point(6, 45)
+        Me.TxPlyRadioButton.Location = New System.Drawing.Point(6, 98)
         Me.TxPlyRadioButton.Name = "TxPlyRadioButton"
         Me.TxPlyRadioButton.Size = New System.Drawing.Size(65, 23)
         Me.TxPlyRadioButton.Text = "TX play"
@@ -3575,14 +3575,14 @@ Partial Class MainForm
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(6, 74)
+        Me.Label2.Location = New System.Drawing.Point(6, 50)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Repeat every (s)"
         '
         'VoiceProgressBar
         '
         Me.VoiceProgressBar.Maximum = 255
-        Me.VoiceProgressBar.Location = New System.Drawing.Point(6, 95)
+        Me.VoiceProgressBar.Location = New System.Drawing.Point(6, 74)
         Me.VoiceProgressBar.Name = "VoiceProgressBar"
         Me.VoiceProgressBar.Size = New System.Drawing.Size(160, 16)
         '
@@ -3590,7 +3590,7 @@ Partial Class MainForm
         '
         Me.VoiceSelector.Maximum = New Decimal(New Integer() {5, 0, 0, 0})
         Me.VoiceSelector.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.VoiceSelector.Location = New System.Drawing.Point(6, 117)
+        Me.VoiceSelector.Location = New System.Drawing.Point(6, 19)
         Me.VoiceSelector.Name = "VoiceSelector"
         Me.VoiceSelector.Size = New System.Drawing.Size(70, 20)
         '
@@ -3599,7 +3599,7 @@ Partial Class MainForm
         Me.RptRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.RptRadioButton.AutoCheck = False
         Me.RptRadioButton.BackColor = System.Drawing.Color.White
-        Me.RptRadioButton.Location = New System.Drawing.Point(84, 117)
+        Me.RptRadioButton.Location = New System.Drawing.Point(84, 19)
         Me.RptRadioButton.Name = "RptRadioButton"
         Me.RptRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.RptRadioButton.Text = "Repeat"
@@ -3610,7 +3610,7 @@ Partial Class MainForm
         Me.BKINRadioButton.Appearance = System.Windows.Forms.Appearance.Button
         Me.BKINRadioButton.AutoCheck = False
         Me.BKINRadioButton.BackColor = System.Drawing.Color.White
-        Me.BKINRadioButton.Location = New System.Drawing.Point(6, 143)
+        Me.BKINRadioButton.Location = New System.Drawing.Point(6, 149)
         Me.BKINRadioButton.Name = "BKINRadioButton"
         Me.BKINRadioButton.Size = New System.Drawing.Size(60, 23)
         Me.BKINRadioButton.Text = "BK-IN"
@@ -3620,14 +3620,14 @@ Partial Class MainForm
         '
         Me.TrackBar15.Maximum = 100
         Me.TrackBar15.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBar15.Location = New System.Drawing.Point(6, 172)
+        Me.TrackBar15.Location = New System.Drawing.Point(76, 96)
         Me.TrackBar15.Name = "TrackBar15"
         Me.TrackBar15.Size = New System.Drawing.Size(160, 45)
         '
         'DvMem1Button
         '
         Me.DvMem1Button.BackColor = System.Drawing.Color.White
-        Me.DvMem1Button.Location = New System.Drawing.Point(6, 223)
+        Me.DvMem1Button.Location = New System.Drawing.Point(184, 149)
         Me.DvMem1Button.Name = "DvMem1Button"
         Me.DvMem1Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem1Button.Text = "DVS 1"
@@ -3636,7 +3636,7 @@ Partial Class MainForm
         'MediumButton
         '
         Me.MediumButton.BackColor = System.Drawing.Color.White
-        Me.MediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.MediumButton.Location = New System.Drawing.Point(70, 81)
         Me.MediumButton.Name = "MediumButton"
         Me.MediumButton.Size = New System.Drawing.Size(60, 23)
         Me.MediumButton.Text = "Medium"
@@ -3645,7 +3645,7 @@ Partial Class MainForm
         'SteepButton
         '
         Me.SteepButton.BackColor = System.Drawing.Color.White
-        Me.SteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.SteepButton.Location = New System.Drawing.Point(134, 81)
         Me.SteepButton.Name = "SteepButton"
         Me.SteepButton.Size = New System.Drawing.Size(60, 23)
         Me.SteepButton.Text = "Steep"
@@ -3657,7 +3657,7 @@ Partial Class MainForm
         Me.AttGroupBox.Controls.Add(Me.Amp1Button)
         Me.AttGroupBox.Controls.Add(Me.Amp2Button)
         Me.AttGroupBox.Controls.Add(Me.IpoButton)
-        Me.AttGroupBox.Location = New System.Drawing.Point(692, 544)
+        Me.AttGroupBox.Location = New System.Drawing.Point(990, 19)
         Me.AttGroupBox.Name = "AttGroupBox"
         Me.AttGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.AttGroupBox.Text = "Front end"
@@ -3704,7 +3704,7 @@ Partial Class MainForm
         Me.VrfGroupBox.Controls.Add(Me.VrfSubButton)
         Me.VrfGroupBox.Controls.Add(Me.VrfAddButton)
         Me.VrfGroupBox.Controls.Add(Me.VrfRadioButton)
-        Me.VrfGroupBox.Location = New System.Drawing.Point(870, 544)
+        Me.VrfGroupBox.Location = New System.Drawing.Point(990, 106)
         Me.VrfGroupBox.Name = "VrfGroupBox"
         Me.VrfGroupBox.Size = New System.Drawing.Size(172, 103)
         Me.VrfGroupBox.Text = "VRF"
@@ -3757,9 +3757,9 @@ Partial Class MainForm
         Me.IFGroup.Controls.Add(Me.ShiftLabel)
         Me.IFGroup.Controls.Add(Me.ShiftTrackBar)
         Me.IFGroup.Controls.Add(Me.WidthTrackBar)
-        Me.IFGroup.Location = New System.Drawing.Point(692, 653)
+        Me.IFGroup.Location = New System.Drawing.Point(990, 215)
         Me.IFGroup.Name = "IFGroup"
-        Me.IFGroup.Size = New System.Drawing.Size(200, 154)
+        Me.IFGroup.Size = New System.Drawing.Size(240, 185)
         Me.IFGroup.Text = "IF"
         '
         'IfModeButton
@@ -3776,28 +3776,28 @@ Partial Class MainForm
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(74, 19)
+        Me.Label6.Location = New System.Drawing.Point(6, 48)
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "Width"
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(120, 19)
+        Me.Label5.Location = New System.Drawing.Point(6, 113)
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "Shift"
         '
         'WidthLabel
         '
         Me.WidthLabel.AutoSize = True
-        Me.WidthLabel.Location = New System.Drawing.Point(170, 63)
+        Me.WidthLabel.Location = New System.Drawing.Point(170, 71)
         Me.WidthLabel.Name = "WidthLabel"
         Me.WidthLabel.Text = "0"
         '
         'ShiftLabel
         '
         Me.ShiftLabel.AutoSize = True
-        Me.ShiftLabel.Location = New System.Drawing.Point(170, 114)
+        Me.ShiftLabel.Location = New System.Drawing.Point(170, 136)
         Me.ShiftLabel.Name = "ShiftLabel"
         Me.ShiftLabel.Text = "0"
         '
@@ -3806,7 +3806,7 @@ Partial Class MainForm
         Me.ShiftTrackBar.Maximum = 1000
         Me.ShiftTrackBar.Minimum = -1000
         Me.ShiftTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.ShiftTrackBar.Location = New System.Drawing.Point(6, 99)
+        Me.ShiftTrackBar.Location = New System.Drawing.Point(6, 130)
         Me.ShiftTrackBar.Name = "ShiftTrackBar"
         Me.ShiftTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -3814,7 +3814,7 @@ Partial Class MainForm
         '
         Me.WidthTrackBar.Maximum = 31
         Me.WidthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.WidthTrackBar.Location = New System.Drawing.Point(6, 48)
+        Me.WidthTrackBar.Location = New System.Drawing.Point(6, 65)
         Me.WidthTrackBar.Name = "WidthTrackBar"
         Me.WidthTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -9273,7 +9273,7 @@ Partial Class MainForm
         Me.DvRecGroupBox.Controls.Add(Me.LMButton4)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton3)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton2)
-        Me.DvRecGroupBox.Location = New System.Drawing.Point(900, 653)
+        Me.DvRecGroupBox.Location = New System.Drawing.Point(963, 633)
         Me.DvRecGroupBox.Name = "DvRecGroupBox"
         Me.DvRecGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.DvRecGroupBox.Text = "Voice record"
