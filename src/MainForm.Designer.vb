@@ -2601,7 +2601,7 @@ Partial Class MainForm
         Me.GroupBox4.Controls.Add(Me.DvMem5Button)
         Me.GroupBox4.Location = New System.Drawing.Point(785, 633)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(170, 81)
+        Me.GroupBox4.Size = New System.Drawing.Size(280, 52)
         Me.GroupBox4.Text = "Voice memories"
         '
         'DvMem2Button
@@ -2625,7 +2625,7 @@ Partial Class MainForm
         'DvMem4Button
         '
         Me.DvMem4Button.BackColor = System.Drawing.Color.White
-        Me.DvMem4Button.Location = New System.Drawing.Point(6, 48)
+        Me.DvMem4Button.Location = New System.Drawing.Point(142, 19)
         Me.DvMem4Button.Name = "DvMem4Button"
         Me.DvMem4Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem4Button.Text = "DVS 4"
@@ -2634,7 +2634,7 @@ Partial Class MainForm
         'DvMem5Button
         '
         Me.DvMem5Button.BackColor = System.Drawing.Color.White
-        Me.DvMem5Button.Location = New System.Drawing.Point(74, 48)
+        Me.DvMem5Button.Location = New System.Drawing.Point(210, 19)
         Me.DvMem5Button.Name = "DvMem5Button"
         Me.DvMem5Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem5Button.Text = "DVS 5"
@@ -9273,9 +9273,9 @@ Partial Class MainForm
         Me.DvRecGroupBox.Controls.Add(Me.LMButton4)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton3)
         Me.DvRecGroupBox.Controls.Add(Me.LMButton2)
-        Me.DvRecGroupBox.Location = New System.Drawing.Point(963, 633)
+        Me.DvRecGroupBox.Location = New System.Drawing.Point(785, 691)
         Me.DvRecGroupBox.Name = "DvRecGroupBox"
-        Me.DvRecGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.DvRecGroupBox.Size = New System.Drawing.Size(348, 52)
         Me.DvRecGroupBox.Text = "Voice record"
         '
         'LMButton1
@@ -9290,7 +9290,7 @@ Partial Class MainForm
         'LMButton5
         '
         Me.LMButton5.BackColor = System.Drawing.Color.White
-        Me.LMButton5.Location = New System.Drawing.Point(74, 19)
+        Me.LMButton5.Location = New System.Drawing.Point(278, 19)
         Me.LMButton5.Name = "LMButton5"
         Me.LMButton5.Size = New System.Drawing.Size(60, 23)
         Me.LMButton5.Text = "REC 5"
@@ -9299,7 +9299,7 @@ Partial Class MainForm
         'LMButton4
         '
         Me.LMButton4.BackColor = System.Drawing.Color.White
-        Me.LMButton4.Location = New System.Drawing.Point(6, 48)
+        Me.LMButton4.Location = New System.Drawing.Point(210, 19)
         Me.LMButton4.Name = "LMButton4"
         Me.LMButton4.Size = New System.Drawing.Size(60, 23)
         Me.LMButton4.Text = "REC 4"
@@ -9308,7 +9308,7 @@ Partial Class MainForm
         'LMButton3
         '
         Me.LMButton3.BackColor = System.Drawing.Color.White
-        Me.LMButton3.Location = New System.Drawing.Point(74, 48)
+        Me.LMButton3.Location = New System.Drawing.Point(142, 19)
         Me.LMButton3.Name = "LMButton3"
         Me.LMButton3.Size = New System.Drawing.Size(60, 23)
         Me.LMButton3.Text = "REC 3"
@@ -9317,7 +9317,7 @@ Partial Class MainForm
         'LMButton2
         '
         Me.LMButton2.BackColor = System.Drawing.Color.White
-        Me.LMButton2.Location = New System.Drawing.Point(6, 77)
+        Me.LMButton2.Location = New System.Drawing.Point(74, 19)
         Me.LMButton2.Name = "LMButton2"
         Me.LMButton2.Size = New System.Drawing.Size(60, 23)
         Me.LMButton2.Text = "REC 2"
