@@ -5453,13 +5453,13 @@ Partial Class MainForm
         Me.VoxGroupBox.Controls.Add(Me.VoxOnButton)
         Me.VoxGroupBox.Location = New System.Drawing.Point(718, 106)
         Me.VoxGroupBox.Name = "VoxGroupBox"
-        Me.VoxGroupBox.Size = New System.Drawing.Size(233, 255)
+        Me.VoxGroupBox.Size = New System.Drawing.Size(233, 278)
         Me.VoxGroupBox.Text = "VOX"
         '
         'VoxOffButton
         '
         Me.VoxOffButton.BackColor = System.Drawing.Color.White
-        Me.VoxOffButton.Location = New System.Drawing.Point(6, 19)
+        Me.VoxOffButton.Location = New System.Drawing.Point(74, 19)
         Me.VoxOffButton.Name = "VoxOffButton"
         Me.VoxOffButton.Size = New System.Drawing.Size(65, 23)
         Me.VoxOffButton.Text = "VOX OFF"
@@ -5468,49 +5468,49 @@ Partial Class MainForm
         'VoxDelayLabel
         '
         Me.VoxDelayLabel.AutoSize = True
-        Me.VoxDelayLabel.Location = New System.Drawing.Point(170, 63)
+        Me.VoxDelayLabel.Location = New System.Drawing.Point(170, 73)
         Me.VoxDelayLabel.Name = "VoxDelayLabel"
         Me.VoxDelayLabel.Text = "0"
         '
         'VoxAntiLabel
         '
         Me.VoxAntiLabel.AutoSize = True
-        Me.VoxAntiLabel.Location = New System.Drawing.Point(170, 114)
+        Me.VoxAntiLabel.Location = New System.Drawing.Point(170, 138)
         Me.VoxAntiLabel.Name = "VoxAntiLabel"
         Me.VoxAntiLabel.Text = "0"
         '
         'VoxGainLabel
         '
         Me.VoxGainLabel.AutoSize = True
-        Me.VoxGainLabel.Location = New System.Drawing.Point(170, 165)
+        Me.VoxGainLabel.Location = New System.Drawing.Point(170, 203)
         Me.VoxGainLabel.Name = "VoxGainLabel"
         Me.VoxGainLabel.Text = "0"
         '
         'Label35
         '
         Me.Label35.AutoSize = True
-        Me.Label35.Location = New System.Drawing.Point(6, 201)
+        Me.Label35.Location = New System.Drawing.Point(6, 50)
         Me.Label35.Name = "Label35"
         Me.Label35.Text = "Delay"
         '
         'Label34
         '
         Me.Label34.AutoSize = True
-        Me.Label34.Location = New System.Drawing.Point(52, 201)
+        Me.Label34.Location = New System.Drawing.Point(6, 115)
         Me.Label34.Name = "Label34"
         Me.Label34.Text = "Anti trip"
         '
         'Label33
         '
         Me.Label33.AutoSize = True
-        Me.Label33.Location = New System.Drawing.Point(126, 201)
+        Me.Label33.Location = New System.Drawing.Point(6, 180)
         Me.Label33.Name = "Label33"
         Me.Label33.Text = "Gain"
         '
         'VoxDataButton2
         '
         Me.VoxDataButton2.BackColor = System.Drawing.Color.White
-        Me.VoxDataButton2.Location = New System.Drawing.Point(6, 222)
+        Me.VoxDataButton2.Location = New System.Drawing.Point(6, 245)
         Me.VoxDataButton2.Name = "VoxDataButton2"
         Me.VoxDataButton2.Size = New System.Drawing.Size(60, 23)
         Me.VoxDataButton2.Text = "Data"
@@ -5519,7 +5519,7 @@ Partial Class MainForm
         'VoxMicButton2
         '
         Me.VoxMicButton2.BackColor = System.Drawing.Color.White
-        Me.VoxMicButton2.Location = New System.Drawing.Point(74, 222)
+        Me.VoxMicButton2.Location = New System.Drawing.Point(74, 245)
         Me.VoxMicButton2.Name = "VoxMicButton2"
         Me.VoxMicButton2.Size = New System.Drawing.Size(60, 23)
         Me.VoxMicButton2.Text = "Mic"
@@ -5531,7 +5531,7 @@ Partial Class MainForm
         Me.VoxDelayTrackBar.Minimum = 1
         Me.VoxDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.VoxDelayTrackBar.Value = 1
-        Me.VoxDelayTrackBar.Location = New System.Drawing.Point(6, 48)
+        Me.VoxDelayTrackBar.Location = New System.Drawing.Point(6, 67)
         Me.VoxDelayTrackBar.Name = "VoxDelayTrackBar"
         Me.VoxDelayTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5539,7 +5539,7 @@ Partial Class MainForm
         '
         Me.VoxAntiTrackBar.Maximum = 100
         Me.VoxAntiTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.VoxAntiTrackBar.Location = New System.Drawing.Point(6, 99)
+        Me.VoxAntiTrackBar.Location = New System.Drawing.Point(6, 132)
         Me.VoxAntiTrackBar.Name = "VoxAntiTrackBar"
         Me.VoxAntiTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -5547,14 +5547,14 @@ Partial Class MainForm
         '
         Me.VoxGainTrackBar.Maximum = 255
         Me.VoxGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.VoxGainTrackBar.Location = New System.Drawing.Point(6, 150)
+        Me.VoxGainTrackBar.Location = New System.Drawing.Point(6, 197)
         Me.VoxGainTrackBar.Name = "VoxGainTrackBar"
         Me.VoxGainTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'VoxOnButton
         '
         Me.VoxOnButton.BackColor = System.Drawing.Color.White
-        Me.VoxOnButton.Location = New System.Drawing.Point(142, 222)
+        Me.VoxOnButton.Location = New System.Drawing.Point(6, 19)
         Me.VoxOnButton.Name = "VoxOnButton"
         Me.VoxOnButton.Size = New System.Drawing.Size(60, 23)
         Me.VoxOnButton.Text = "VOX ON"
