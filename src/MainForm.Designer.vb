@@ -6337,168 +6337,168 @@ Partial Class MainForm
         'VdValLabel
         '
         Me.VdValLabel.AutoSize = True
-        Me.VdValLabel.Location = New System.Drawing.Point(199, 19)
+        Me.VdValLabel.Location = New System.Drawing.Point(956, 41)
         Me.VdValLabel.Name = "VdValLabel"
         Me.VdValLabel.Text = "0"
         '
         'VdLbl
         '
         Me.VdLbl.AutoSize = True
-        Me.VdLbl.Location = New System.Drawing.Point(6, 19)
+        Me.VdLbl.Location = New System.Drawing.Point(756, 41)
         Me.VdLbl.Name = "VdLbl"
         Me.VdLbl.Text = "VDD"
         '
         'VdProgressBar
         '
         Me.VdProgressBar.Maximum = 255
-        Me.VdProgressBar.Location = New System.Drawing.Point(35, 19)
+        Me.VdProgressBar.Location = New System.Drawing.Point(792, 41)
         Me.VdProgressBar.Name = "VdProgressBar"
         Me.VdProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'SubLbl
         '
         Me.SubLbl.AutoSize = True
-        Me.SubLbl.Location = New System.Drawing.Point(230, 19)
+        Me.SubLbl.Location = New System.Drawing.Point(256, 19)
         Me.SubLbl.Name = "SubLbl"
         Me.SubLbl.Text = "Sub"
         '
         'MainLbl
         '
         Me.MainLbl.AutoSize = True
-        Me.MainLbl.Location = New System.Drawing.Point(262, 19)
+        Me.MainLbl.Location = New System.Drawing.Point(6, 19)
         Me.MainLbl.Name = "MainLbl"
         Me.MainLbl.Text = "Main"
         '
         'SwrLbl
         '
         Me.SwrLbl.AutoSize = True
-        Me.SwrLbl.Location = New System.Drawing.Point(302, 19)
+        Me.SwrLbl.Location = New System.Drawing.Point(6, 41)
         Me.SwrLbl.Name = "SwrLbl"
         Me.SwrLbl.Text = "SWR"
         '
         'IdLbl
         '
         Me.IdLbl.AutoSize = True
-        Me.IdLbl.Location = New System.Drawing.Point(526, 19)
+        Me.IdLbl.Location = New System.Drawing.Point(506, 41)
         Me.IdLbl.Name = "IdLbl"
         Me.IdLbl.Text = "ID"
         '
         'PwrLbl
         '
         Me.PwrLbl.AutoSize = True
-        Me.PwrLbl.Location = New System.Drawing.Point(750, 19)
+        Me.PwrLbl.Location = New System.Drawing.Point(506, 19)
         Me.PwrLbl.Name = "PwrLbl"
         Me.PwrLbl.Text = "PO"
         '
         'AlcLbl
         '
         Me.AlcLbl.AutoSize = True
-        Me.AlcLbl.Location = New System.Drawing.Point(6, 41)
+        Me.AlcLbl.Location = New System.Drawing.Point(756, 19)
         Me.AlcLbl.Name = "AlcLbl"
         Me.AlcLbl.Text = "ALC"
         '
         'CmpLbl
         '
         Me.CmpLbl.AutoSize = True
-        Me.CmpLbl.Location = New System.Drawing.Point(974, 19)
+        Me.CmpLbl.Location = New System.Drawing.Point(256, 41)
         Me.CmpLbl.Name = "CmpLbl"
         Me.CmpLbl.Text = "COMP"
         '
         'SsubValLabel
         '
         Me.SsubValLabel.AutoSize = True
-        Me.SsubValLabel.Location = New System.Drawing.Point(394, 41)
+        Me.SsubValLabel.Location = New System.Drawing.Point(456, 19)
         Me.SsubValLabel.Name = "SsubValLabel"
         Me.SsubValLabel.Text = "0"
         '
         'SsubProgressBar
         '
         Me.SsubProgressBar.Maximum = 255
-        Me.SsubProgressBar.Location = New System.Drawing.Point(230, 41)
+        Me.SsubProgressBar.Location = New System.Drawing.Point(292, 19)
         Me.SsubProgressBar.Name = "SsubProgressBar"
         Me.SsubProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'IdValLabel
         '
         Me.IdValLabel.AutoSize = True
-        Me.IdValLabel.Location = New System.Drawing.Point(718, 19)
+        Me.IdValLabel.Location = New System.Drawing.Point(706, 41)
         Me.IdValLabel.Name = "IdValLabel"
         Me.IdValLabel.Text = "0"
         '
         'SunitsValLabel
         '
         Me.SunitsValLabel.AutoSize = True
-        Me.SunitsValLabel.Location = New System.Drawing.Point(590, 41)
+        Me.SunitsValLabel.Location = New System.Drawing.Point(206, 19)
         Me.SunitsValLabel.Name = "SunitsValLabel"
         Me.SunitsValLabel.Text = "S0"
         '
         'SwrValLabel
         '
         Me.SwrValLabel.AutoSize = True
-        Me.SwrValLabel.Location = New System.Drawing.Point(495, 19)
+        Me.SwrValLabel.Location = New System.Drawing.Point(206, 41)
         Me.SwrValLabel.Name = "SwrValLabel"
         Me.SwrValLabel.Text = "0"
         '
         'CompValLabel
         '
         Me.CompValLabel.AutoSize = True
-        Me.CompValLabel.Location = New System.Drawing.Point(786, 41)
+        Me.CompValLabel.Location = New System.Drawing.Point(456, 41)
         Me.CompValLabel.Name = "CompValLabel"
         Me.CompValLabel.Text = "0"
         '
         'AlcValLabel
         '
         Me.AlcValLabel.AutoSize = True
-        Me.AlcValLabel.Location = New System.Drawing.Point(199, 41)
+        Me.AlcValLabel.Location = New System.Drawing.Point(956, 19)
         Me.AlcValLabel.Name = "AlcValLabel"
         Me.AlcValLabel.Text = "0"
         '
         'PwrValLabel
         '
         Me.PwrValLabel.AutoSize = True
-        Me.PwrValLabel.Location = New System.Drawing.Point(942, 19)
+        Me.PwrValLabel.Location = New System.Drawing.Point(706, 19)
         Me.PwrValLabel.Name = "PwrValLabel"
         Me.PwrValLabel.Text = "0"
         '
         'IdProgressBar
         '
         Me.IdProgressBar.Maximum = 255
-        Me.IdProgressBar.Location = New System.Drawing.Point(554, 19)
+        Me.IdProgressBar.Location = New System.Drawing.Point(542, 41)
         Me.IdProgressBar.Name = "IdProgressBar"
         Me.IdProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'SwrProgressBar
         '
         Me.SwrProgressBar.Maximum = 255
-        Me.SwrProgressBar.Location = New System.Drawing.Point(331, 19)
+        Me.SwrProgressBar.Location = New System.Drawing.Point(42, 41)
         Me.SwrProgressBar.Name = "SwrProgressBar"
         Me.SwrProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'SunitsProgressBar
         '
         Me.SunitsProgressBar.Maximum = 255
-        Me.SunitsProgressBar.Location = New System.Drawing.Point(426, 41)
+        Me.SunitsProgressBar.Location = New System.Drawing.Point(42, 19)
         Me.SunitsProgressBar.Name = "SunitsProgressBar"
         Me.SunitsProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'PwrProgressBar
         '
         Me.PwrProgressBar.Maximum = 255
-        Me.PwrProgressBar.Location = New System.Drawing.Point(778, 19)
+        Me.PwrProgressBar.Location = New System.Drawing.Point(542, 19)
         Me.PwrProgressBar.Name = "PwrProgressBar"
         Me.PwrProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'AlcProgressBar
         '
         Me.AlcProgressBar.Maximum = 255
-        Me.AlcProgressBar.Location = New System.Drawing.Point(35, 41)
+        Me.AlcProgressBar.Location = New System.Drawing.Point(792, 19)
         Me.AlcProgressBar.Name = "AlcProgressBar"
         Me.AlcProgressBar.Size = New System.Drawing.Size(160, 16)
         '
         'CompProgressBar
         '
         Me.CompProgressBar.Maximum = 255
-        Me.CompProgressBar.Location = New System.Drawing.Point(622, 41)
+        Me.CompProgressBar.Location = New System.Drawing.Point(292, 41)
         Me.CompProgressBar.Name = "CompProgressBar"
         Me.CompProgressBar.Size = New System.Drawing.Size(160, 16)
         '
@@ -6508,7 +6508,7 @@ Partial Class MainForm
         Me.MainSignalGroupBox.Controls.Add(Me.MainSubSignalButton)
         Me.MainSignalGroupBox.Controls.Add(Me.StartSmeterGraphRadioButton)
         Me.MainSignalGroupBox.Controls.Add(Me.HoldRadioButton)
-        Me.MainSignalGroupBox.Location = New System.Drawing.Point(974, 40)
+        Me.MainSignalGroupBox.Location = New System.Drawing.Point(802, 63)
         Me.MainSignalGroupBox.Name = "MainSignalGroupBox"
         Me.MainSignalGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.MainSignalGroupBox.Text = "Signal"
@@ -6781,7 +6781,7 @@ Partial Class MainForm
         Me.TimeBaseGroupBox.Controls.Add(Me.TimeBaseFastButton)
         Me.TimeBaseGroupBox.Controls.Add(Me.TimebaseMidButton)
         Me.TimeBaseGroupBox.Controls.Add(Me.TimeBaseSlowButton)
-        Me.TimeBaseGroupBox.Location = New System.Drawing.Point(802, 127)
+        Me.TimeBaseGroupBox.Location = New System.Drawing.Point(802, 150)
         Me.TimeBaseGroupBox.Name = "TimeBaseGroupBox"
         Me.TimeBaseGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.TimeBaseGroupBox.Text = "Time base"
