@@ -4830,7 +4830,7 @@ Partial Class MainForm
         Me.SpeechGroupBox.Controls.Add(Me.SayTestButton)
         Me.SpeechGroupBox.Location = New System.Drawing.Point(500, 19)
         Me.SpeechGroupBox.Name = "SpeechGroupBox"
-        Me.SpeechGroupBox.Size = New System.Drawing.Size(191, 238)
+        Me.SpeechGroupBox.Size = New System.Drawing.Size(191, 248)
         Me.SpeechGroupBox.Text = "Speech"
         '
         'LanguageButton
@@ -4845,7 +4845,7 @@ Partial Class MainForm
         'SayLabel1
         '
         Me.SayLabel1.AutoSize = True
-        Me.SayLabel1.Location = New System.Drawing.Point(78, 19)
+        Me.SayLabel1.Location = New System.Drawing.Point(6, 152)
         Me.SayLabel1.Name = "SayLabel1"
         Me.SayLabel1.Text = "Rate"
         '
@@ -4888,14 +4888,14 @@ Partial Class MainForm
         Me.tbarRateOfSpeech.Maximum = 10
         Me.tbarRateOfSpeech.Minimum = -10
         Me.tbarRateOfSpeech.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.tbarRateOfSpeech.Location = New System.Drawing.Point(6, 154)
+        Me.tbarRateOfSpeech.Location = New System.Drawing.Point(6, 169)
         Me.tbarRateOfSpeech.Name = "tbarRateOfSpeech"
         Me.tbarRateOfSpeech.Size = New System.Drawing.Size(160, 45)
         '
         'SayTestButton
         '
         Me.SayTestButton.BackColor = System.Drawing.Color.White
-        Me.SayTestButton.Location = New System.Drawing.Point(6, 205)
+        Me.SayTestButton.Location = New System.Drawing.Point(6, 216)
         Me.SayTestButton.Name = "SayTestButton"
         Me.SayTestButton.Size = New System.Drawing.Size(72, 23)
         Me.SayTestButton.Text = "Greeting"
