@@ -1555,14 +1555,14 @@ Partial Class MainForm
         'MiGainLabel2
         '
         Me.MiGainLabel2.AutoSize = True
-        Me.MiGainLabel2.Location = New System.Drawing.Point(174, 70)
+        Me.MiGainLabel2.Location = New System.Drawing.Point(170, 110)
         Me.MiGainLabel2.Name = "MiGainLabel2"
         Me.MiGainLabel2.Text = "Mic gain"
         '
         'ProcLevelLabel2
         '
         Me.ProcLevelLabel2.AutoSize = True
-        Me.ProcLevelLabel2.Location = New System.Drawing.Point(170, 34)
+        Me.ProcLevelLabel2.Location = New System.Drawing.Point(170, 30)
         Me.ProcLevelLabel2.Name = "ProcLevelLabel2"
         Me.ProcLevelLabel2.Text = "Proc level"
         '
