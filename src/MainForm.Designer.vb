@@ -7130,7 +7130,7 @@ Partial Class MainForm
         Me.BandButton12.Location = New System.Drawing.Point(6, 19)
         Me.BandButton12.Name = "BandButton12"
         Me.BandButton12.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton12.Text = "GEN"
+        Me.BandButton12.Text = "50"
         Me.BandButton12.UseVisualStyleBackColor = False
         '
         'BandButton11
@@ -7139,7 +7139,7 @@ Partial Class MainForm
         Me.BandButton11.Location = New System.Drawing.Point(74, 19)
         Me.BandButton11.Name = "BandButton11"
         Me.BandButton11.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton11.Text = "50"
+        Me.BandButton11.Text = "29.5"
         Me.BandButton11.UseVisualStyleBackColor = False
         '
         'BandButton10
@@ -7148,7 +7148,7 @@ Partial Class MainForm
         Me.BandButton10.Location = New System.Drawing.Point(6, 48)
         Me.BandButton10.Name = "BandButton10"
         Me.BandButton10.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton10.Text = "28"
+        Me.BandButton10.Text = "29"
         Me.BandButton10.UseVisualStyleBackColor = False
         '
         'BandButton9
@@ -7157,7 +7157,7 @@ Partial Class MainForm
         Me.BandButton9.Location = New System.Drawing.Point(74, 48)
         Me.BandButton9.Name = "BandButton9"
         Me.BandButton9.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton9.Text = "24"
+        Me.BandButton9.Text = "28"
         Me.BandButton9.UseVisualStyleBackColor = False
         '
         'BandButton8
@@ -7166,7 +7166,7 @@ Partial Class MainForm
         Me.BandButton8.Location = New System.Drawing.Point(6, 77)
         Me.BandButton8.Name = "BandButton8"
         Me.BandButton8.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton8.Text = "21"
+        Me.BandButton8.Text = "24"
         Me.BandButton8.UseVisualStyleBackColor = False
         '
         'BandButton7
@@ -7175,7 +7175,7 @@ Partial Class MainForm
         Me.BandButton7.Location = New System.Drawing.Point(74, 77)
         Me.BandButton7.Name = "BandButton7"
         Me.BandButton7.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton7.Text = "18"
+        Me.BandButton7.Text = "21"
         Me.BandButton7.UseVisualStyleBackColor = False
         '
         'BandButton6
@@ -7184,7 +7184,7 @@ Partial Class MainForm
         Me.BandButton6.Location = New System.Drawing.Point(6, 106)
         Me.BandButton6.Name = "BandButton6"
         Me.BandButton6.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton6.Text = "14"
+        Me.BandButton6.Text = "18"
         Me.BandButton6.UseVisualStyleBackColor = False
         '
         'BandButton5
@@ -7193,7 +7193,7 @@ Partial Class MainForm
         Me.BandButton5.Location = New System.Drawing.Point(74, 106)
         Me.BandButton5.Name = "BandButton5"
         Me.BandButton5.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton5.Text = "10"
+        Me.BandButton5.Text = "14"
         Me.BandButton5.UseVisualStyleBackColor = False
         '
         'BandButton4
@@ -7202,7 +7202,7 @@ Partial Class MainForm
         Me.BandButton4.Location = New System.Drawing.Point(6, 135)
         Me.BandButton4.Name = "BandButton4"
         Me.BandButton4.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton4.Text = "7"
+        Me.BandButton4.Text = "10"
         Me.BandButton4.UseVisualStyleBackColor = False
         '
         'BandButton3
@@ -7211,7 +7211,7 @@ Partial Class MainForm
         Me.BandButton3.Location = New System.Drawing.Point(74, 135)
         Me.BandButton3.Name = "BandButton3"
         Me.BandButton3.Size = New System.Drawing.Size(60, 23)
-        Me.BandButton3.Text = "5"
+        Me.BandButton3.Text = "7"
         Me.BandButton3.UseVisualStyleBackColor = False
         '
         'BandButton2
@@ -8245,7 +8245,7 @@ Partial Class MainForm
         Me.SwrBandButton12.Location = New System.Drawing.Point(6, 19)
         Me.SwrBandButton12.Name = "SwrBandButton12"
         Me.SwrBandButton12.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton12.Text = "GEN"
+        Me.SwrBandButton12.Text = "50"
         Me.SwrBandButton12.UseVisualStyleBackColor = False
         '
         'SwrBandButton11
@@ -8254,7 +8254,7 @@ Partial Class MainForm
         Me.SwrBandButton11.Location = New System.Drawing.Point(74, 19)
         Me.SwrBandButton11.Name = "SwrBandButton11"
         Me.SwrBandButton11.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton11.Text = "50"
+        Me.SwrBandButton11.Text = "29.5"
         Me.SwrBandButton11.UseVisualStyleBackColor = False
         '
         'SwrBandButton10
@@ -8263,7 +8263,7 @@ Partial Class MainForm
         Me.SwrBandButton10.Location = New System.Drawing.Point(6, 48)
         Me.SwrBandButton10.Name = "SwrBandButton10"
         Me.SwrBandButton10.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton10.Text = "28"
+        Me.SwrBandButton10.Text = "29"
         Me.SwrBandButton10.UseVisualStyleBackColor = False
         '
         'SwrBandButton9
@@ -8272,7 +8272,7 @@ Partial Class MainForm
         Me.SwrBandButton9.Location = New System.Drawing.Point(74, 48)
         Me.SwrBandButton9.Name = "SwrBandButton9"
         Me.SwrBandButton9.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton9.Text = "24"
+        Me.SwrBandButton9.Text = "28"
         Me.SwrBandButton9.UseVisualStyleBackColor = False
         '
         'SwrBandButton8
@@ -8281,7 +8281,7 @@ Partial Class MainForm
         Me.SwrBandButton8.Location = New System.Drawing.Point(6, 77)
         Me.SwrBandButton8.Name = "SwrBandButton8"
         Me.SwrBandButton8.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton8.Text = "21"
+        Me.SwrBandButton8.Text = "24"
         Me.SwrBandButton8.UseVisualStyleBackColor = False
         '
         'SwrBandButton7
@@ -8290,7 +8290,7 @@ Partial Class MainForm
         Me.SwrBandButton7.Location = New System.Drawing.Point(74, 77)
         Me.SwrBandButton7.Name = "SwrBandButton7"
         Me.SwrBandButton7.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton7.Text = "18"
+        Me.SwrBandButton7.Text = "21"
         Me.SwrBandButton7.UseVisualStyleBackColor = False
         '
         'SwrBandButton6
@@ -8299,7 +8299,7 @@ Partial Class MainForm
         Me.SwrBandButton6.Location = New System.Drawing.Point(6, 106)
         Me.SwrBandButton6.Name = "SwrBandButton6"
         Me.SwrBandButton6.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton6.Text = "14"
+        Me.SwrBandButton6.Text = "18"
         Me.SwrBandButton6.UseVisualStyleBackColor = False
         '
         'SwrBandButton5
@@ -8308,7 +8308,7 @@ Partial Class MainForm
         Me.SwrBandButton5.Location = New System.Drawing.Point(74, 106)
         Me.SwrBandButton5.Name = "SwrBandButton5"
         Me.SwrBandButton5.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton5.Text = "10"
+        Me.SwrBandButton5.Text = "14"
         Me.SwrBandButton5.UseVisualStyleBackColor = False
         '
         'SwrBandButton4
@@ -8317,7 +8317,7 @@ Partial Class MainForm
         Me.SwrBandButton4.Location = New System.Drawing.Point(6, 135)
         Me.SwrBandButton4.Name = "SwrBandButton4"
         Me.SwrBandButton4.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton4.Text = "7"
+        Me.SwrBandButton4.Text = "10"
         Me.SwrBandButton4.UseVisualStyleBackColor = False
         '
         'SwrBandButton3
@@ -8326,7 +8326,7 @@ Partial Class MainForm
         Me.SwrBandButton3.Location = New System.Drawing.Point(74, 135)
         Me.SwrBandButton3.Name = "SwrBandButton3"
         Me.SwrBandButton3.Size = New System.Drawing.Size(60, 23)
-        Me.SwrBandButton3.Text = "5"
+        Me.SwrBandButton3.Text = "7"
         Me.SwrBandButton3.UseVisualStyleBackColor = False
         '
         'SwrBandButton2
