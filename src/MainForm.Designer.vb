@@ -2069,34 +2069,34 @@ Partial Class MainForm
         Me.GroupBox33.Controls.Add(Me.UsbRxCarrierTrackBar)
         Me.GroupBox33.Location = New System.Drawing.Point(6, 19)
         Me.GroupBox33.Name = "GroupBox33"
-        Me.GroupBox33.Size = New System.Drawing.Size(200, 146)
+        Me.GroupBox33.Size = New System.Drawing.Size(200, 124)
         Me.GroupBox33.Text = "RX carrier"
         '
         'Label32
         '
         Me.Label32.AutoSize = True
-        Me.Label32.Location = New System.Drawing.Point(6, 19)
+        Me.Label32.Location = New System.Drawing.Point(6, 25)
         Me.Label32.Name = "Label32"
         Me.Label32.Text = "LSB"
         '
         'Label31
         '
         Me.Label31.AutoSize = True
-        Me.Label31.Location = New System.Drawing.Point(38, 19)
+        Me.Label31.Location = New System.Drawing.Point(6, 76)
         Me.Label31.Name = "Label31"
         Me.Label31.Text = "USB"
         '
         'LsbRxCarrierLabel
         '
         Me.LsbRxCarrierLabel.AutoSize = True
-        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(170, 55)
+        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(156, 25)
         Me.LsbRxCarrierLabel.Name = "LsbRxCarrierLabel"
         Me.LsbRxCarrierLabel.Text = "0"
         '
         'UsbRxCarrierLabel
         '
         Me.UsbRxCarrierLabel.AutoSize = True
-        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(170, 106)
+        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(156, 76)
         Me.UsbRxCarrierLabel.Name = "UsbRxCarrierLabel"
         Me.UsbRxCarrierLabel.Text = "0"
         '
@@ -2105,18 +2105,18 @@ Partial Class MainForm
         Me.LsbRxCarrierTrackBar.Maximum = 20
         Me.LsbRxCarrierTrackBar.Minimum = -20
         Me.LsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.LsbRxCarrierTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.LsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 19)
         Me.LsbRxCarrierTrackBar.Name = "LsbRxCarrierTrackBar"
-        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'UsbRxCarrierTrackBar
         '
         Me.UsbRxCarrierTrackBar.Maximum = 20
         Me.UsbRxCarrierTrackBar.Minimum = -20
         Me.UsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.UsbRxCarrierTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.UsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 70)
         Me.UsbRxCarrierTrackBar.Name = "UsbRxCarrierTrackBar"
-        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'GroupBox31
         '
@@ -2129,13 +2129,13 @@ Partial Class MainForm
         Me.GroupBox31.Controls.Add(Me.BwGraph)
         Me.GroupBox31.Location = New System.Drawing.Point(214, 19)
         Me.GroupBox31.Name = "GroupBox31"
-        Me.GroupBox31.Size = New System.Drawing.Size(440, 394)
+        Me.GroupBox31.Size = New System.Drawing.Size(440, 316)
         Me.GroupBox31.Text = "IF width / shift"
         '
         'Label102
         '
         Me.Label102.AutoSize = True
-        Me.Label102.Location = New System.Drawing.Point(6, 19)
+        Me.Label102.Location = New System.Drawing.Point(6, 25)
         Me.Label102.Name = "Label102"
         Me.Label102.Text = "Width"
         '
@@ -2143,14 +2143,14 @@ Partial Class MainForm
         '
         Me.BwWidthTrackBar.Maximum = 1488
         Me.BwWidthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.BwWidthTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.BwWidthTrackBar.Location = New System.Drawing.Point(40, 19)
         Me.BwWidthTrackBar.Name = "BwWidthTrackBar"
-        Me.BwWidthTrackBar.Size = New System.Drawing.Size(400, 45)
+        Me.BwWidthTrackBar.Size = New System.Drawing.Size(366, 45)
         '
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(6, 91)
+        Me.Label16.Location = New System.Drawing.Point(410, 25)
         Me.Label16.Name = "Label16"
         Me.Label16.Text = "Hz"
         '
@@ -2159,27 +2159,27 @@ Partial Class MainForm
         Me.BwShiftTrackBar.Maximum = 1000
         Me.BwShiftTrackBar.Minimum = -1000
         Me.BwShiftTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.BwShiftTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.BwShiftTrackBar.Location = New System.Drawing.Point(40, 70)
         Me.BwShiftTrackBar.Name = "BwShiftTrackBar"
-        Me.BwShiftTrackBar.Size = New System.Drawing.Size(400, 45)
+        Me.BwShiftTrackBar.Size = New System.Drawing.Size(366, 45)
         '
         'Label101
         '
         Me.Label101.AutoSize = True
-        Me.Label101.Location = New System.Drawing.Point(6, 163)
+        Me.Label101.Location = New System.Drawing.Point(6, 76)
         Me.Label101.Name = "Label101"
         Me.Label101.Text = "Shift"
         '
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(52, 163)
+        Me.Label15.Location = New System.Drawing.Point(410, 76)
         Me.Label15.Name = "Label15"
         Me.Label15.Text = "Hz"
         '
         'BwGraph
         '
-        Me.BwGraph.Location = New System.Drawing.Point(6, 184)
+        Me.BwGraph.Location = New System.Drawing.Point(6, 121)
         Me.BwGraph.Name = "BwGraph"
         Me.BwGraph.Size = New System.Drawing.Size(420, 200)
         '
@@ -2193,7 +2193,7 @@ Partial Class MainForm
         '
         Me.GroupBox14.Controls.Add(Me.WidthShiftRestoreButton)
         Me.GroupBox14.Controls.Add(Me.IfModeButton2)
-        Me.GroupBox14.Location = New System.Drawing.Point(6, 171)
+        Me.GroupBox14.Location = New System.Drawing.Point(6, 149)
         Me.GroupBox14.Name = "GroupBox14"
         Me.GroupBox14.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox14.Text = "IF"
@@ -2229,7 +2229,7 @@ Partial Class MainForm
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton7)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton4)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton1)
-        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(6, 229)
+        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(6, 207)
         Me.CustomRxFilterGroup.Name = "CustomRxFilterGroup"
         Me.CustomRxFilterGroup.Size = New System.Drawing.Size(170, 168)
         Me.CustomRxFilterGroup.Text = "Custom width"
@@ -2237,7 +2237,7 @@ Partial Class MainForm
         'CustomWidthButton9
         '
         Me.CustomWidthButton9.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton9.Location = New System.Drawing.Point(6, 19)
+        Me.CustomWidthButton9.Location = New System.Drawing.Point(6, 135)
         Me.CustomWidthButton9.Name = "CustomWidthButton9"
         Me.CustomWidthButton9.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton9.Text = "W 9"
@@ -2246,7 +2246,7 @@ Partial Class MainForm
         'CustomWidthButton6
         '
         Me.CustomWidthButton6.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton6.Location = New System.Drawing.Point(74, 19)
+        Me.CustomWidthButton6.Location = New System.Drawing.Point(74, 77)
         Me.CustomWidthButton6.Name = "CustomWidthButton6"
         Me.CustomWidthButton6.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton6.Text = "W 6"
@@ -2272,7 +2272,7 @@ Partial Class MainForm
         'CustomWidthButton8
         '
         Me.CustomWidthButton8.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton8.Location = New System.Drawing.Point(74, 48)
+        Me.CustomWidthButton8.Location = New System.Drawing.Point(74, 106)
         Me.CustomWidthButton8.Name = "CustomWidthButton8"
         Me.CustomWidthButton8.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton8.Text = "W 8"
@@ -2290,7 +2290,7 @@ Partial Class MainForm
         'CustomWidthButton2
         '
         Me.CustomWidthButton2.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton2.Location = New System.Drawing.Point(74, 77)
+        Me.CustomWidthButton2.Location = New System.Drawing.Point(74, 19)
         Me.CustomWidthButton2.Name = "CustomWidthButton2"
         Me.CustomWidthButton2.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton2.Text = "W 2"
@@ -2308,7 +2308,7 @@ Partial Class MainForm
         'CustomWidthButton4
         '
         Me.CustomWidthButton4.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton4.Location = New System.Drawing.Point(74, 106)
+        Me.CustomWidthButton4.Location = New System.Drawing.Point(74, 48)
         Me.CustomWidthButton4.Name = "CustomWidthButton4"
         Me.CustomWidthButton4.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton4.Text = "W 4"
@@ -2317,7 +2317,7 @@ Partial Class MainForm
         'CustomWidthButton1
         '
         Me.CustomWidthButton1.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton1.Location = New System.Drawing.Point(6, 135)
+        Me.CustomWidthButton1.Location = New System.Drawing.Point(6, 19)
         Me.CustomWidthButton1.Name = "CustomWidthButton1"
         Me.CustomWidthButton1.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton1.Text = "W 1"
@@ -2394,7 +2394,7 @@ Partial Class MainForm
         'RxLoadDButton
         '
         Me.RxLoadDButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadDButton.Location = New System.Drawing.Point(78, 19)
+        Me.RxLoadDButton.Location = New System.Drawing.Point(78, 106)
         Me.RxLoadDButton.Name = "RxLoadDButton"
         Me.RxLoadDButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadDButton.Text = "Load D"
@@ -2412,7 +2412,7 @@ Partial Class MainForm
         'RxLoadCButton
         '
         Me.RxLoadCButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadCButton.Location = New System.Drawing.Point(78, 48)
+        Me.RxLoadCButton.Location = New System.Drawing.Point(78, 77)
         Me.RxLoadCButton.Name = "RxLoadCButton"
         Me.RxLoadCButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadCButton.Text = "Load C"
@@ -2430,7 +2430,7 @@ Partial Class MainForm
         'RxLoadBButton
         '
         Me.RxLoadBButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadBButton.Location = New System.Drawing.Point(78, 77)
+        Me.RxLoadBButton.Location = New System.Drawing.Point(78, 48)
         Me.RxLoadBButton.Name = "RxLoadBButton"
         Me.RxLoadBButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadBButton.Text = "Load B"
@@ -2448,7 +2448,7 @@ Partial Class MainForm
         'RxLoadAButton
         '
         Me.RxLoadAButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadAButton.Location = New System.Drawing.Point(78, 106)
+        Me.RxLoadAButton.Location = New System.Drawing.Point(78, 19)
         Me.RxLoadAButton.Name = "RxLoadAButton"
         Me.RxLoadAButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadAButton.Text = "Load A"
@@ -2468,42 +2468,42 @@ Partial Class MainForm
         'DisplayContourFreq
         '
         Me.DisplayContourFreq.AutoSize = True
-        Me.DisplayContourFreq.Location = New System.Drawing.Point(241, 208)
+        Me.DisplayContourFreq.Location = New System.Drawing.Point(228, 199)
         Me.DisplayContourFreq.Name = "DisplayContourFreq"
         Me.DisplayContourFreq.Text = "0"
         '
         'LabelFreqContour
         '
         Me.LabelFreqContour.AutoSize = True
-        Me.LabelFreqContour.Location = New System.Drawing.Point(6, 208)
+        Me.LabelFreqContour.Location = New System.Drawing.Point(6, 199)
         Me.LabelFreqContour.Name = "LabelFreqContour"
         Me.LabelFreqContour.Text = "Frequency"
         '
         'DisplayContourGain
         '
         Me.DisplayContourGain.AutoSize = True
-        Me.DisplayContourGain.Location = New System.Drawing.Point(206, 259)
+        Me.DisplayContourGain.Location = New System.Drawing.Point(228, 250)
         Me.DisplayContourGain.Name = "DisplayContourGain"
         Me.DisplayContourGain.Text = "0"
         '
         'LabelGainContour
         '
         Me.LabelGainContour.AutoSize = True
-        Me.LabelGainContour.Location = New System.Drawing.Point(6, 259)
+        Me.LabelGainContour.Location = New System.Drawing.Point(6, 250)
         Me.LabelGainContour.Name = "LabelGainContour"
         Me.LabelGainContour.Text = "Gain"
         '
         'DisplayContourQ
         '
         Me.DisplayContourQ.AutoSize = True
-        Me.DisplayContourQ.Location = New System.Drawing.Point(213, 310)
+        Me.DisplayContourQ.Location = New System.Drawing.Point(228, 301)
         Me.DisplayContourQ.Name = "DisplayContourQ"
         Me.DisplayContourQ.Text = "0"
         '
         'LabelQContour
         '
         Me.LabelQContour.AutoSize = True
-        Me.LabelQContour.Location = New System.Drawing.Point(6, 310)
+        Me.LabelQContour.Location = New System.Drawing.Point(6, 301)
         Me.LabelQContour.Name = "LabelQContour"
         Me.LabelQContour.Text = "Width"
         '
@@ -2513,7 +2513,7 @@ Partial Class MainForm
         Me.TrackBarContourFreq.Minimum = 1
         Me.TrackBarContourFreq.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourFreq.Value = 1
-        Me.TrackBarContourFreq.Location = New System.Drawing.Point(77, 193)
+        Me.TrackBarContourFreq.Location = New System.Drawing.Point(64, 193)
         Me.TrackBarContourFreq.Name = "TrackBarContourFreq"
         Me.TrackBarContourFreq.Size = New System.Drawing.Size(160, 45)
         '
@@ -2522,7 +2522,7 @@ Partial Class MainForm
         Me.TrackBarContourGain.Maximum = 20
         Me.TrackBarContourGain.Minimum = -40
         Me.TrackBarContourGain.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarContourGain.Location = New System.Drawing.Point(42, 244)
+        Me.TrackBarContourGain.Location = New System.Drawing.Point(64, 244)
         Me.TrackBarContourGain.Name = "TrackBarContourGain"
         Me.TrackBarContourGain.Size = New System.Drawing.Size(160, 45)
         '
@@ -2532,7 +2532,7 @@ Partial Class MainForm
         Me.TrackBarContourQ.Minimum = 1
         Me.TrackBarContourQ.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourQ.Value = 1
-        Me.TrackBarContourQ.Location = New System.Drawing.Point(49, 295)
+        Me.TrackBarContourQ.Location = New System.Drawing.Point(64, 295)
         Me.TrackBarContourQ.Name = "TrackBarContourQ"
         Me.TrackBarContourQ.Size = New System.Drawing.Size(160, 45)
         '
