@@ -3906,27 +3906,27 @@ Partial Class MainForm
         Me.CwRxDspGroupBox.Controls.Add(Me.CwSteepButton)
         Me.CwRxDspGroupBox.Location = New System.Drawing.Point(362, 19)
         Me.CwRxDspGroupBox.Name = "CwRxDspGroupBox"
-        Me.CwRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.CwRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.CwRxDspGroupBox.Text = "CW RX DSP"
         '
         'CwSlopeLabel
         '
         Me.CwSlopeLabel.AutoSize = True
-        Me.CwSlopeLabel.Location = New System.Drawing.Point(6, 19)
+        Me.CwSlopeLabel.Location = New System.Drawing.Point(6, 61)
         Me.CwSlopeLabel.Name = "CwSlopeLabel"
         Me.CwSlopeLabel.Text = "Slope"
         '
         'CwShapeLabel
         '
         Me.CwShapeLabel.AutoSize = True
-        Me.CwShapeLabel.Location = New System.Drawing.Point(52, 19)
+        Me.CwShapeLabel.Location = New System.Drawing.Point(6, 19)
         Me.CwShapeLabel.Name = "CwShapeLabel"
         Me.CwShapeLabel.Text = "Shape"
         '
         'CwSharpButton
         '
         Me.CwSharpButton.BackColor = System.Drawing.Color.White
-        Me.CwSharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.CwSharpButton.Location = New System.Drawing.Point(74, 35)
         Me.CwSharpButton.Name = "CwSharpButton"
         Me.CwSharpButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSharpButton.Text = "Sharp"
@@ -3935,7 +3935,7 @@ Partial Class MainForm
         'CwSoftButton
         '
         Me.CwSoftButton.BackColor = System.Drawing.Color.White
-        Me.CwSoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.CwSoftButton.Location = New System.Drawing.Point(6, 35)
         Me.CwSoftButton.Name = "CwSoftButton"
         Me.CwSoftButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSoftButton.Text = "Soft"
@@ -3944,7 +3944,7 @@ Partial Class MainForm
         'CwGentleButton
         '
         Me.CwGentleButton.BackColor = System.Drawing.Color.White
-        Me.CwGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.CwGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.CwGentleButton.Name = "CwGentleButton"
         Me.CwGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.CwGentleButton.Text = "Gentle"
@@ -3953,7 +3953,7 @@ Partial Class MainForm
         'CwMediumButton
         '
         Me.CwMediumButton.BackColor = System.Drawing.Color.White
-        Me.CwMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.CwMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.CwMediumButton.Name = "CwMediumButton"
         Me.CwMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.CwMediumButton.Text = "Medium"
@@ -3962,7 +3962,7 @@ Partial Class MainForm
         'CwSteepButton
         '
         Me.CwSteepButton.BackColor = System.Drawing.Color.White
-        Me.CwSteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.CwSteepButton.Location = New System.Drawing.Point(142, 77)
         Me.CwSteepButton.Name = "CwSteepButton"
         Me.CwSteepButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSteepButton.Text = "Steep"
@@ -3971,7 +3971,7 @@ Partial Class MainForm
         'GroupBox29
         '
         Me.GroupBox29.Controls.Add(Me.MonitorRadioButton3)
-        Me.GroupBox29.Location = New System.Drawing.Point(540, 19)
+        Me.GroupBox29.Location = New System.Drawing.Point(580, 19)
         Me.GroupBox29.Name = "GroupBox29"
         Me.GroupBox29.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox29.Text = "Monitor"
@@ -3995,7 +3995,7 @@ Partial Class MainForm
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton4)
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton3)
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton1)
-        Me.RearJackGroupBox.Location = New System.Drawing.Point(718, 19)
+        Me.RearJackGroupBox.Location = New System.Drawing.Point(758, 19)
         Me.RearJackGroupBox.Name = "RearJackGroupBox"
         Me.RearJackGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.RearJackGroupBox.Text = "Rear jack"
@@ -4012,7 +4012,7 @@ Partial Class MainForm
         'RearJackButton5
         '
         Me.RearJackButton5.BackColor = System.Drawing.Color.White
-        Me.RearJackButton5.Location = New System.Drawing.Point(74, 19)
+        Me.RearJackButton5.Location = New System.Drawing.Point(74, 77)
         Me.RearJackButton5.Name = "RearJackButton5"
         Me.RearJackButton5.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton5.Text = "Jack 5"
@@ -4030,7 +4030,7 @@ Partial Class MainForm
         'RearJackButton4
         '
         Me.RearJackButton4.BackColor = System.Drawing.Color.White
-        Me.RearJackButton4.Location = New System.Drawing.Point(74, 48)
+        Me.RearJackButton4.Location = New System.Drawing.Point(6, 77)
         Me.RearJackButton4.Name = "RearJackButton4"
         Me.RearJackButton4.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton4.Text = "Jack 4"
@@ -4039,7 +4039,7 @@ Partial Class MainForm
         'RearJackButton3
         '
         Me.RearJackButton3.BackColor = System.Drawing.Color.White
-        Me.RearJackButton3.Location = New System.Drawing.Point(6, 77)
+        Me.RearJackButton3.Location = New System.Drawing.Point(74, 48)
         Me.RearJackButton3.Name = "RearJackButton3"
         Me.RearJackButton3.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton3.Text = "Jack 3"
@@ -4048,7 +4048,7 @@ Partial Class MainForm
         'RearJackButton1
         '
         Me.RearJackButton1.BackColor = System.Drawing.Color.White
-        Me.RearJackButton1.Location = New System.Drawing.Point(74, 77)
+        Me.RearJackButton1.Location = New System.Drawing.Point(74, 19)
         Me.RearJackButton1.Name = "RearJackButton1"
         Me.RearJackButton1.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton1.Text = "Jack 1"
@@ -4062,7 +4062,7 @@ Partial Class MainForm
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton4)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton3)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton1)
-        Me.FrontJackGroupBox.Location = New System.Drawing.Point(896, 19)
+        Me.FrontJackGroupBox.Location = New System.Drawing.Point(936, 19)
         Me.FrontJackGroupBox.Name = "FrontJackGroupBox"
         Me.FrontJackGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.FrontJackGroupBox.Text = "Front jack"
@@ -4079,7 +4079,7 @@ Partial Class MainForm
         'FrontJackButton5
         '
         Me.FrontJackButton5.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton5.Location = New System.Drawing.Point(74, 19)
+        Me.FrontJackButton5.Location = New System.Drawing.Point(74, 77)
         Me.FrontJackButton5.Name = "FrontJackButton5"
         Me.FrontJackButton5.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton5.Text = "Jack 5"
@@ -4097,7 +4097,7 @@ Partial Class MainForm
         'FrontJackButton4
         '
         Me.FrontJackButton4.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton4.Location = New System.Drawing.Point(74, 48)
+        Me.FrontJackButton4.Location = New System.Drawing.Point(6, 77)
         Me.FrontJackButton4.Name = "FrontJackButton4"
         Me.FrontJackButton4.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton4.Text = "Jack 4"
@@ -4106,7 +4106,7 @@ Partial Class MainForm
         'FrontJackButton3
         '
         Me.FrontJackButton3.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton3.Location = New System.Drawing.Point(6, 77)
+        Me.FrontJackButton3.Location = New System.Drawing.Point(74, 48)
         Me.FrontJackButton3.Name = "FrontJackButton3"
         Me.FrontJackButton3.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton3.Text = "Jack 3"
@@ -4115,7 +4115,7 @@ Partial Class MainForm
         'FrontJackButton1
         '
         Me.FrontJackButton1.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton1.Location = New System.Drawing.Point(74, 77)
+        Me.FrontJackButton1.Location = New System.Drawing.Point(74, 19)
         Me.FrontJackButton1.Name = "FrontJackButton1"
         Me.FrontJackButton1.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton1.Text = "Jack 1"
@@ -4152,7 +4152,7 @@ Partial Class MainForm
         '
         Me.GroupBox16.Controls.Add(Me.ProsignButton)
         Me.GroupBox16.Controls.Add(Me.CwCodeButton)
-        Me.GroupBox16.Location = New System.Drawing.Point(540, 77)
+        Me.GroupBox16.Location = New System.Drawing.Point(580, 77)
         Me.GroupBox16.Name = "GroupBox16"
         Me.GroupBox16.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox16.Text = "CW code"
@@ -4222,7 +4222,7 @@ Partial Class MainForm
         'BankAButton
         '
         Me.BankAButton.BackColor = System.Drawing.Color.White
-        Me.BankAButton.Location = New System.Drawing.Point(86, 19)
+        Me.BankAButton.Location = New System.Drawing.Point(6, 48)
         Me.BankAButton.Name = "BankAButton"
         Me.BankAButton.Size = New System.Drawing.Size(60, 23)
         Me.BankAButton.Text = "Bank A"
@@ -4231,7 +4231,7 @@ Partial Class MainForm
         'StoreEButton
         '
         Me.StoreEButton.BackColor = System.Drawing.Color.White
-        Me.StoreEButton.Location = New System.Drawing.Point(6, 48)
+        Me.StoreEButton.Location = New System.Drawing.Point(74, 164)
         Me.StoreEButton.Name = "StoreEButton"
         Me.StoreEButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreEButton.Text = "Store E"
@@ -4240,7 +4240,7 @@ Partial Class MainForm
         'BankBButton
         '
         Me.BankBButton.BackColor = System.Drawing.Color.White
-        Me.BankBButton.Location = New System.Drawing.Point(78, 48)
+        Me.BankBButton.Location = New System.Drawing.Point(6, 77)
         Me.BankBButton.Name = "BankBButton"
         Me.BankBButton.Size = New System.Drawing.Size(60, 23)
         Me.BankBButton.Text = "Bank B"
@@ -4249,7 +4249,7 @@ Partial Class MainForm
         'StoreDButton
         '
         Me.StoreDButton.BackColor = System.Drawing.Color.White
-        Me.StoreDButton.Location = New System.Drawing.Point(6, 77)
+        Me.StoreDButton.Location = New System.Drawing.Point(74, 135)
         Me.StoreDButton.Name = "StoreDButton"
         Me.StoreDButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreDButton.Text = "Store D"
@@ -4258,7 +4258,7 @@ Partial Class MainForm
         'BankCButton
         '
         Me.BankCButton.BackColor = System.Drawing.Color.White
-        Me.BankCButton.Location = New System.Drawing.Point(78, 77)
+        Me.BankCButton.Location = New System.Drawing.Point(6, 106)
         Me.BankCButton.Name = "BankCButton"
         Me.BankCButton.Size = New System.Drawing.Size(60, 23)
         Me.BankCButton.Text = "Bank C"
@@ -4267,7 +4267,7 @@ Partial Class MainForm
         'StoreCButton
         '
         Me.StoreCButton.BackColor = System.Drawing.Color.White
-        Me.StoreCButton.Location = New System.Drawing.Point(6, 106)
+        Me.StoreCButton.Location = New System.Drawing.Point(74, 106)
         Me.StoreCButton.Name = "StoreCButton"
         Me.StoreCButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreCButton.Text = "Store C"
@@ -4276,7 +4276,7 @@ Partial Class MainForm
         'BankDButton
         '
         Me.BankDButton.BackColor = System.Drawing.Color.White
-        Me.BankDButton.Location = New System.Drawing.Point(78, 106)
+        Me.BankDButton.Location = New System.Drawing.Point(6, 135)
         Me.BankDButton.Name = "BankDButton"
         Me.BankDButton.Size = New System.Drawing.Size(60, 23)
         Me.BankDButton.Text = "Bank D"
@@ -4285,7 +4285,7 @@ Partial Class MainForm
         'StoreBButton
         '
         Me.StoreBButton.BackColor = System.Drawing.Color.White
-        Me.StoreBButton.Location = New System.Drawing.Point(6, 135)
+        Me.StoreBButton.Location = New System.Drawing.Point(74, 77)
         Me.StoreBButton.Name = "StoreBButton"
         Me.StoreBButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreBButton.Text = "Store B"
@@ -4294,7 +4294,7 @@ Partial Class MainForm
         'BankEButton
         '
         Me.BankEButton.BackColor = System.Drawing.Color.White
-        Me.BankEButton.Location = New System.Drawing.Point(78, 135)
+        Me.BankEButton.Location = New System.Drawing.Point(6, 164)
         Me.BankEButton.Name = "BankEButton"
         Me.BankEButton.Size = New System.Drawing.Size(60, 23)
         Me.BankEButton.Text = "Bank E"
@@ -4303,7 +4303,7 @@ Partial Class MainForm
         'StoreAButton
         '
         Me.StoreAButton.BackColor = System.Drawing.Color.White
-        Me.StoreAButton.Location = New System.Drawing.Point(6, 164)
+        Me.StoreAButton.Location = New System.Drawing.Point(74, 48)
         Me.StoreAButton.Name = "StoreAButton"
         Me.StoreAButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreAButton.Text = "Store A"
@@ -4352,22 +4352,22 @@ Partial Class MainForm
         Me.TimingGroupBox.Controls.Add(Me.QskDelLabel)
         Me.TimingGroupBox.Controls.Add(Me.QskTrackBar)
         Me.TimingGroupBox.Controls.Add(Me.CarrierWaveLabel)
-        Me.TimingGroupBox.Location = New System.Drawing.Point(718, 135)
+        Me.TimingGroupBox.Location = New System.Drawing.Point(758, 135)
         Me.TimingGroupBox.Name = "TimingGroupBox"
-        Me.TimingGroupBox.Size = New System.Drawing.Size(200, 167)
+        Me.TimingGroupBox.Size = New System.Drawing.Size(200, 121)
         Me.TimingGroupBox.Text = "Timing"
         '
         'CarrierLabel
         '
         Me.CarrierLabel.AutoSize = True
-        Me.CarrierLabel.Location = New System.Drawing.Point(6, 19)
+        Me.CarrierLabel.Location = New System.Drawing.Point(6, 25)
         Me.CarrierLabel.Name = "CarrierLabel"
         Me.CarrierLabel.Text = "Carrier shape"
         '
         'QskLabel
         '
         Me.QskLabel.AutoSize = True
-        Me.QskLabel.Location = New System.Drawing.Point(38, 142)
+        Me.QskLabel.Location = New System.Drawing.Point(162, 76)
         Me.QskLabel.Name = "QskLabel"
         Me.QskLabel.Text = "0"
         '
@@ -4375,14 +4375,14 @@ Partial Class MainForm
         '
         Me.CarrierWaveShapeTrackBar.Maximum = 3
         Me.CarrierWaveShapeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(78, 19)
         Me.CarrierWaveShapeTrackBar.Name = "CarrierWaveShapeTrackBar"
-        Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(80, 45)
         '
         'QskDelLabel
         '
         Me.QskDelLabel.AutoSize = True
-        Me.QskDelLabel.Location = New System.Drawing.Point(6, 142)
+        Me.QskDelLabel.Location = New System.Drawing.Point(6, 76)
         Me.QskDelLabel.Name = "QskDelLabel"
         Me.QskDelLabel.Text = "QSK"
         '
@@ -4390,14 +4390,14 @@ Partial Class MainForm
         '
         Me.QskTrackBar.Maximum = 3
         Me.QskTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QskTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.QskTrackBar.Location = New System.Drawing.Point(78, 70)
         Me.QskTrackBar.Name = "QskTrackBar"
-        Me.QskTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.QskTrackBar.Size = New System.Drawing.Size(80, 45)
         '
         'CarrierWaveLabel
         '
         Me.CarrierWaveLabel.AutoSize = True
-        Me.CarrierWaveLabel.Location = New System.Drawing.Point(170, 55)
+        Me.CarrierWaveLabel.Location = New System.Drawing.Point(162, 25)
         Me.CarrierWaveLabel.Name = "CarrierWaveLabel"
         Me.CarrierWaveLabel.Text = "0"
         '
@@ -4406,7 +4406,7 @@ Partial Class MainForm
         Me.KeyerGroupBox.Controls.Add(Me.BkInTypeButton)
         Me.KeyerGroupBox.Controls.Add(Me.KeyerButton)
         Me.KeyerGroupBox.Controls.Add(Me.BreakInButton)
-        Me.KeyerGroupBox.Location = New System.Drawing.Point(926, 135)
+        Me.KeyerGroupBox.Location = New System.Drawing.Point(966, 135)
         Me.KeyerGroupBox.Name = "KeyerGroupBox"
         Me.KeyerGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.KeyerGroupBox.Text = "Keyer"
@@ -4483,20 +4483,20 @@ Partial Class MainForm
         Me.KeyerMemoriesGroupBox.Controls.Add(Me.CwStoreButton3)
         Me.KeyerMemoriesGroupBox.Location = New System.Drawing.Point(184, 248)
         Me.KeyerMemoriesGroupBox.Name = "KeyerMemoriesGroupBox"
-        Me.KeyerMemoriesGroupBox.Size = New System.Drawing.Size(392, 298)
+        Me.KeyerMemoriesGroupBox.Size = New System.Drawing.Size(530, 170)
         Me.KeyerMemoriesGroupBox.Text = "Messages"
         '
         'CwMessage1
         '
         Me.CwMessage1.MaxLength = 50
-        Me.CwMessage1.Location = New System.Drawing.Point(6, 19)
+        Me.CwMessage1.Location = New System.Drawing.Point(6, 21)
         Me.CwMessage1.Name = "CwMessage1"
         Me.CwMessage1.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton1
         '
         Me.CwStoreButton1.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton1.Location = New System.Drawing.Point(6, 45)
+        Me.CwStoreButton1.Location = New System.Drawing.Point(392, 19)
         Me.CwStoreButton1.Name = "CwStoreButton1"
         Me.CwStoreButton1.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton1.Text = "Store 1"
@@ -4505,7 +4505,7 @@ Partial Class MainForm
         'CwPlayButton5
         '
         Me.CwPlayButton5.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton5.Location = New System.Drawing.Point(78, 45)
+        Me.CwPlayButton5.Location = New System.Drawing.Point(463, 135)
         Me.CwPlayButton5.Name = "CwPlayButton5"
         Me.CwPlayButton5.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton5.Text = "Play 5"
@@ -4514,7 +4514,7 @@ Partial Class MainForm
         'CwPlayButton1
         '
         Me.CwPlayButton1.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton1.Location = New System.Drawing.Point(146, 45)
+        Me.CwPlayButton1.Location = New System.Drawing.Point(463, 19)
         Me.CwPlayButton1.Name = "CwPlayButton1"
         Me.CwPlayButton1.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton1.Text = "Play 1"
@@ -4523,7 +4523,7 @@ Partial Class MainForm
         'CwPlayButton4
         '
         Me.CwPlayButton4.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton4.Location = New System.Drawing.Point(214, 45)
+        Me.CwPlayButton4.Location = New System.Drawing.Point(463, 106)
         Me.CwPlayButton4.Name = "CwPlayButton4"
         Me.CwPlayButton4.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton4.Text = "Play 4"
@@ -4532,14 +4532,14 @@ Partial Class MainForm
         'CwMessage2
         '
         Me.CwMessage2.MaxLength = 50
-        Me.CwMessage2.Location = New System.Drawing.Point(6, 74)
+        Me.CwMessage2.Location = New System.Drawing.Point(6, 50)
         Me.CwMessage2.Name = "CwMessage2"
         Me.CwMessage2.Size = New System.Drawing.Size(380, 20)
         '
         'CwPlayButton3
         '
         Me.CwPlayButton3.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton3.Location = New System.Drawing.Point(6, 100)
+        Me.CwPlayButton3.Location = New System.Drawing.Point(463, 77)
         Me.CwPlayButton3.Name = "CwPlayButton3"
         Me.CwPlayButton3.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton3.Text = "Play 3"
@@ -4548,14 +4548,14 @@ Partial Class MainForm
         'CwMessage3
         '
         Me.CwMessage3.MaxLength = 50
-        Me.CwMessage3.Location = New System.Drawing.Point(6, 129)
+        Me.CwMessage3.Location = New System.Drawing.Point(6, 79)
         Me.CwMessage3.Name = "CwMessage3"
         Me.CwMessage3.Size = New System.Drawing.Size(380, 20)
         '
         'CwPlayButton2
         '
         Me.CwPlayButton2.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton2.Location = New System.Drawing.Point(6, 155)
+        Me.CwPlayButton2.Location = New System.Drawing.Point(463, 48)
         Me.CwPlayButton2.Name = "CwPlayButton2"
         Me.CwPlayButton2.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton2.Text = "Play 2"
@@ -4564,14 +4564,14 @@ Partial Class MainForm
         'CwMessage4
         '
         Me.CwMessage4.MaxLength = 50
-        Me.CwMessage4.Location = New System.Drawing.Point(6, 184)
+        Me.CwMessage4.Location = New System.Drawing.Point(6, 108)
         Me.CwMessage4.Name = "CwMessage4"
         Me.CwMessage4.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton5
         '
         Me.CwStoreButton5.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton5.Location = New System.Drawing.Point(6, 210)
+        Me.CwStoreButton5.Location = New System.Drawing.Point(392, 135)
         Me.CwStoreButton5.Name = "CwStoreButton5"
         Me.CwStoreButton5.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton5.Text = "Store 5"
@@ -4580,14 +4580,14 @@ Partial Class MainForm
         'CwMessage5
         '
         Me.CwMessage5.MaxLength = 50
-        Me.CwMessage5.Location = New System.Drawing.Point(6, 239)
+        Me.CwMessage5.Location = New System.Drawing.Point(6, 137)
         Me.CwMessage5.Name = "CwMessage5"
         Me.CwMessage5.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton4
         '
         Me.CwStoreButton4.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton4.Location = New System.Drawing.Point(6, 265)
+        Me.CwStoreButton4.Location = New System.Drawing.Point(392, 106)
         Me.CwStoreButton4.Name = "CwStoreButton4"
         Me.CwStoreButton4.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton4.Text = "Store 4"
@@ -4596,7 +4596,7 @@ Partial Class MainForm
         'CwStoreButton2
         '
         Me.CwStoreButton2.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton2.Location = New System.Drawing.Point(78, 265)
+        Me.CwStoreButton2.Location = New System.Drawing.Point(392, 48)
         Me.CwStoreButton2.Name = "CwStoreButton2"
         Me.CwStoreButton2.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton2.Text = "Store 2"
@@ -4605,7 +4605,7 @@ Partial Class MainForm
         'CwStoreButton3
         '
         Me.CwStoreButton3.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton3.Location = New System.Drawing.Point(150, 265)
+        Me.CwStoreButton3.Location = New System.Drawing.Point(392, 77)
         Me.CwStoreButton3.Name = "CwStoreButton3"
         Me.CwStoreButton3.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton3.Text = "Store 3"
@@ -4625,43 +4625,43 @@ Partial Class MainForm
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwPitchLabel)
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwBreakinTimeTrackBar)
         Me.KeyerSettinGroupBox.Controls.Add(Me.BreakinTimeLabel)
-        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(584, 308)
+        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(722, 262)
         Me.KeyerSettinGroupBox.Name = "KeyerSettinGroupBox"
-        Me.KeyerSettinGroupBox.Size = New System.Drawing.Size(246, 269)
+        Me.KeyerSettinGroupBox.Size = New System.Drawing.Size(300, 225)
         Me.KeyerSettinGroupBox.Text = "Keyer settings"
         '
         'CwLabel3
         '
         Me.CwLabel3.AutoSize = True
-        Me.CwLabel3.Location = New System.Drawing.Point(6, 19)
+        Me.CwLabel3.Location = New System.Drawing.Point(6, 178)
         Me.CwLabel3.Name = "CwLabel3"
         Me.CwLabel3.Text = "Break-in delay"
         '
         'WeightLbl
         '
         Me.WeightLbl.AutoSize = True
-        Me.WeightLbl.Location = New System.Drawing.Point(116, 19)
+        Me.WeightLbl.Location = New System.Drawing.Point(6, 127)
         Me.WeightLbl.Name = "WeightLbl"
         Me.WeightLbl.Text = "Weight"
         '
         'CwLabel2
         '
         Me.CwLabel2.AutoSize = True
-        Me.CwLabel2.Location = New System.Drawing.Point(6, 40)
+        Me.CwLabel2.Location = New System.Drawing.Point(6, 76)
         Me.CwLabel2.Name = "CwLabel2"
         Me.CwLabel2.Text = "Pitch"
         '
         'WeightLabel
         '
         Me.WeightLabel.AutoSize = True
-        Me.WeightLabel.Location = New System.Drawing.Point(166, 19)
+        Me.WeightLabel.Location = New System.Drawing.Point(246, 127)
         Me.WeightLabel.Name = "WeightLabel"
         Me.WeightLabel.Text = "0"
         '
         'CwLabel1
         '
         Me.CwLabel1.AutoSize = True
-        Me.CwLabel1.Location = New System.Drawing.Point(52, 40)
+        Me.CwLabel1.Location = New System.Drawing.Point(6, 25)
         Me.CwLabel1.Name = "CwLabel1"
         Me.CwLabel1.Text = "Speed"
         '
@@ -4671,7 +4671,7 @@ Partial Class MainForm
         Me.WeighthTrackBar.Minimum = 25
         Me.WeighthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.WeighthTrackBar.Value = 25
-        Me.WeighthTrackBar.Location = New System.Drawing.Point(6, 61)
+        Me.WeighthTrackBar.Location = New System.Drawing.Point(82, 121)
         Me.WeighthTrackBar.Name = "WeighthTrackBar"
         Me.WeighthTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -4681,14 +4681,14 @@ Partial Class MainForm
         Me.CwSpeedTrackBar.Minimum = 4
         Me.CwSpeedTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.CwSpeedTrackBar.Value = 4
-        Me.CwSpeedTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.CwSpeedTrackBar.Location = New System.Drawing.Point(82, 19)
         Me.CwSpeedTrackBar.Name = "CwSpeedTrackBar"
         Me.CwSpeedTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CwSpeedLabel
         '
         Me.CwSpeedLabel.AutoSize = True
-        Me.CwSpeedLabel.Location = New System.Drawing.Point(170, 127)
+        Me.CwSpeedLabel.Location = New System.Drawing.Point(246, 25)
         Me.CwSpeedLabel.Name = "CwSpeedLabel"
         Me.CwSpeedLabel.Text = "0"
         '
@@ -4696,14 +4696,14 @@ Partial Class MainForm
         '
         Me.CwPitchTrackBar.Maximum = 15
         Me.CwPitchTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CwPitchTrackBar.Location = New System.Drawing.Point(6, 163)
+        Me.CwPitchTrackBar.Location = New System.Drawing.Point(82, 70)
         Me.CwPitchTrackBar.Name = "CwPitchTrackBar"
         Me.CwPitchTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CwPitchLabel
         '
         Me.CwPitchLabel.AutoSize = True
-        Me.CwPitchLabel.Location = New System.Drawing.Point(170, 178)
+        Me.CwPitchLabel.Location = New System.Drawing.Point(246, 76)
         Me.CwPitchLabel.Name = "CwPitchLabel"
         Me.CwPitchLabel.Text = "0"
         '
@@ -4713,14 +4713,14 @@ Partial Class MainForm
         Me.CwBreakinTimeTrackBar.Minimum = 1
         Me.CwBreakinTimeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.CwBreakinTimeTrackBar.Value = 1
-        Me.CwBreakinTimeTrackBar.Location = New System.Drawing.Point(6, 214)
+        Me.CwBreakinTimeTrackBar.Location = New System.Drawing.Point(82, 172)
         Me.CwBreakinTimeTrackBar.Name = "CwBreakinTimeTrackBar"
         Me.CwBreakinTimeTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'BreakinTimeLabel
         '
         Me.BreakinTimeLabel.AutoSize = True
-        Me.BreakinTimeLabel.Location = New System.Drawing.Point(202, 19)
+        Me.BreakinTimeLabel.Location = New System.Drawing.Point(246, 178)
         Me.BreakinTimeLabel.Name = "BreakinTimeLabel"
         Me.BreakinTimeLabel.Text = "0"
         '
