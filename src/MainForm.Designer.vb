@@ -5587,34 +5587,34 @@ Partial Class MainForm
         Me.OffsetCarrierGroupBox.Controls.Add(Me.DataDisplayOffsetTrackBar)
         Me.OffsetCarrierGroupBox.Location = New System.Drawing.Point(6, 19)
         Me.OffsetCarrierGroupBox.Name = "OffsetCarrierGroupBox"
-        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(200, 146)
+        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(240, 124)
         Me.OffsetCarrierGroupBox.Text = "PKT offset / carrier"
         '
         'Label30
         '
         Me.Label30.AutoSize = True
-        Me.Label30.Location = New System.Drawing.Point(6, 19)
+        Me.Label30.Location = New System.Drawing.Point(6, 76)
         Me.Label30.Name = "Label30"
         Me.Label30.Text = "Carrier"
         '
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(66, 19)
+        Me.Label28.Location = New System.Drawing.Point(6, 25)
         Me.Label28.Name = "Label28"
         Me.Label28.Text = "Offset"
         '
         'DataCarrierLabel
         '
         Me.DataCarrierLabel.AutoSize = True
-        Me.DataCarrierLabel.Location = New System.Drawing.Point(120, 19)
+        Me.DataCarrierLabel.Location = New System.Drawing.Point(184, 76)
         Me.DataCarrierLabel.Name = "DataCarrierLabel"
         Me.DataCarrierLabel.Text = "0"
         '
         'DataOffsetLabel
         '
         Me.DataOffsetLabel.AutoSize = True
-        Me.DataOffsetLabel.Location = New System.Drawing.Point(170, 55)
+        Me.DataOffsetLabel.Location = New System.Drawing.Point(184, 25)
         Me.DataOffsetLabel.Name = "DataOffsetLabel"
         Me.DataOffsetLabel.Text = "0"
         '
@@ -5623,24 +5623,24 @@ Partial Class MainForm
         Me.DataCarrierPointFrequencyTrackBar.Maximum = 300
         Me.DataCarrierPointFrequencyTrackBar.Minimum = -300
         Me.DataCarrierPointFrequencyTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(50, 70)
         Me.DataCarrierPointFrequencyTrackBar.Name = "DataCarrierPointFrequencyTrackBar"
-        Me.DataCarrierPointFrequencyTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataCarrierPointFrequencyTrackBar.Size = New System.Drawing.Size(130, 45)
         '
         'DataDisplayOffsetTrackBar
         '
         Me.DataDisplayOffsetTrackBar.Maximum = 300
         Me.DataDisplayOffsetTrackBar.Minimum = -300
         Me.DataDisplayOffsetTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(50, 19)
         Me.DataDisplayOffsetTrackBar.Name = "DataDisplayOffsetTrackBar"
-        Me.DataDisplayOffsetTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataDisplayOffsetTrackBar.Size = New System.Drawing.Size(130, 45)
         '
         'GroupBox32
         '
         Me.GroupBox32.Controls.Add(Me.VoxDataButton)
         Me.GroupBox32.Controls.Add(Me.VoxMicButton)
-        Me.GroupBox32.Location = New System.Drawing.Point(214, 19)
+        Me.GroupBox32.Location = New System.Drawing.Point(254, 19)
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox32.Text = "VOX source"
@@ -5668,7 +5668,7 @@ Partial Class MainForm
         Me.RttyOutGroupBox.Controls.Add(Me.VfoArttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.VfoBrttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.Label27)
-        Me.RttyOutGroupBox.Location = New System.Drawing.Point(392, 19)
+        Me.RttyOutGroupBox.Location = New System.Drawing.Point(432, 19)
         Me.RttyOutGroupBox.Name = "RttyOutGroupBox"
         Me.RttyOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.RttyOutGroupBox.Text = "RTTY out"
@@ -5677,7 +5677,7 @@ Partial Class MainForm
         'VfoArttyOutButton
         '
         Me.VfoArttyOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoArttyOutButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoArttyOutButton.Location = New System.Drawing.Point(6, 38)
         Me.VfoArttyOutButton.Name = "VfoArttyOutButton"
         Me.VfoArttyOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoArttyOutButton.Text = "VFO A"
@@ -5686,7 +5686,7 @@ Partial Class MainForm
         'VfoBrttyOutButton
         '
         Me.VfoBrttyOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoBrttyOutButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoBrttyOutButton.Location = New System.Drawing.Point(74, 38)
         Me.VfoBrttyOutButton.Name = "VfoBrttyOutButton"
         Me.VfoBrttyOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBrttyOutButton.Text = "VFO B"
@@ -5695,7 +5695,7 @@ Partial Class MainForm
         'Label27
         '
         Me.Label27.AutoSize = True
-        Me.Label27.Location = New System.Drawing.Point(6, 48)
+        Me.Label27.Location = New System.Drawing.Point(6, 19)
         Me.Label27.Name = "Label27"
         Me.Label27.Text = "RTTY out VFO"
         '
@@ -5704,7 +5704,7 @@ Partial Class MainForm
         Me.BfOutGroupBox.Controls.Add(Me.VfoAbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.VfoBbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.Label17)
-        Me.BfOutGroupBox.Location = New System.Drawing.Point(570, 19)
+        Me.BfOutGroupBox.Location = New System.Drawing.Point(610, 19)
         Me.BfOutGroupBox.Name = "BfOutGroupBox"
         Me.BfOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.BfOutGroupBox.Text = "BF out"
@@ -5713,7 +5713,7 @@ Partial Class MainForm
         'VfoAbfOutButton
         '
         Me.VfoAbfOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoAbfOutButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoAbfOutButton.Location = New System.Drawing.Point(6, 38)
         Me.VfoAbfOutButton.Name = "VfoAbfOutButton"
         Me.VfoAbfOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoAbfOutButton.Text = "VFO A"
@@ -5722,7 +5722,7 @@ Partial Class MainForm
         'VfoBbfOutButton
         '
         Me.VfoBbfOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoBbfOutButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoBbfOutButton.Location = New System.Drawing.Point(74, 38)
         Me.VfoBbfOutButton.Name = "VfoBbfOutButton"
         Me.VfoBbfOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBbfOutButton.Text = "VFO B"
@@ -5731,7 +5731,7 @@ Partial Class MainForm
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(6, 48)
+        Me.Label17.Location = New System.Drawing.Point(6, 19)
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "BF out VFO"
         '
@@ -5744,9 +5744,9 @@ Partial Class MainForm
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyGentleButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyMediumButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttySteepButton)
-        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(748, 19)
+        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(788, 19)
         Me.RttyRxDspGroupBox.Name = "RttyRxDspGroupBox"
-        Me.RttyRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.RttyRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.RttyRxDspGroupBox.Text = "RTTY RX DSP"
         '
         'Label24
@@ -5759,14 +5759,14 @@ Partial Class MainForm
         'Label25
         '
         Me.Label25.AutoSize = True
-        Me.Label25.Location = New System.Drawing.Point(52, 19)
+        Me.Label25.Location = New System.Drawing.Point(6, 61)
         Me.Label25.Name = "Label25"
         Me.Label25.Text = "Slope"
         '
         'RttySharpButton
         '
         Me.RttySharpButton.BackColor = System.Drawing.Color.White
-        Me.RttySharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.RttySharpButton.Location = New System.Drawing.Point(74, 35)
         Me.RttySharpButton.Name = "RttySharpButton"
         Me.RttySharpButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySharpButton.Text = "Sharp"
@@ -5775,7 +5775,7 @@ Partial Class MainForm
         'RttySoftButton
         '
         Me.RttySoftButton.BackColor = System.Drawing.Color.White
-        Me.RttySoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.RttySoftButton.Location = New System.Drawing.Point(6, 35)
         Me.RttySoftButton.Name = "RttySoftButton"
         Me.RttySoftButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySoftButton.Text = "Soft"
@@ -5784,7 +5784,7 @@ Partial Class MainForm
         'RttyGentleButton
         '
         Me.RttyGentleButton.BackColor = System.Drawing.Color.White
-        Me.RttyGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.RttyGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.RttyGentleButton.Name = "RttyGentleButton"
         Me.RttyGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.RttyGentleButton.Text = "Gentle"
@@ -5793,7 +5793,7 @@ Partial Class MainForm
         'RttyMediumButton
         '
         Me.RttyMediumButton.BackColor = System.Drawing.Color.White
-        Me.RttyMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.RttyMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.RttyMediumButton.Name = "RttyMediumButton"
         Me.RttyMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.RttyMediumButton.Text = "Medium"
@@ -5802,7 +5802,7 @@ Partial Class MainForm
         'RttySteepButton
         '
         Me.RttySteepButton.BackColor = System.Drawing.Color.White
-        Me.RttySteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.RttySteepButton.Location = New System.Drawing.Point(142, 77)
         Me.RttySteepButton.Name = "RttySteepButton"
         Me.RttySteepButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySteepButton.Text = "Steep"
@@ -5817,9 +5817,9 @@ Partial Class MainForm
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskGentleButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskMediumButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskSteepButton)
-        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(926, 19)
+        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(1004, 19)
         Me.AfskRxDspGroupBox.Name = "AfskRxDspGroupBox"
-        Me.AfskRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.AfskRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.AfskRxDspGroupBox.Text = "AFSK RX DSP"
         '
         'Label22
@@ -5832,14 +5832,14 @@ Partial Class MainForm
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(52, 19)
+        Me.Label23.Location = New System.Drawing.Point(6, 61)
         Me.Label23.Name = "Label23"
         Me.Label23.Text = "Slope"
         '
         'AfskSharpButton
         '
         Me.AfskSharpButton.BackColor = System.Drawing.Color.White
-        Me.AfskSharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.AfskSharpButton.Location = New System.Drawing.Point(74, 35)
         Me.AfskSharpButton.Name = "AfskSharpButton"
         Me.AfskSharpButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSharpButton.Text = "Sharp"
@@ -5848,7 +5848,7 @@ Partial Class MainForm
         'AfskSoftButton
         '
         Me.AfskSoftButton.BackColor = System.Drawing.Color.White
-        Me.AfskSoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.AfskSoftButton.Location = New System.Drawing.Point(6, 35)
         Me.AfskSoftButton.Name = "AfskSoftButton"
         Me.AfskSoftButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSoftButton.Text = "Soft"
@@ -5857,7 +5857,7 @@ Partial Class MainForm
         'AfskGentleButton
         '
         Me.AfskGentleButton.BackColor = System.Drawing.Color.White
-        Me.AfskGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.AfskGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.AfskGentleButton.Name = "AfskGentleButton"
         Me.AfskGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskGentleButton.Text = "Gentle"
@@ -5866,7 +5866,7 @@ Partial Class MainForm
         'AfskMediumButton
         '
         Me.AfskMediumButton.BackColor = System.Drawing.Color.White
-        Me.AfskMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.AfskMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.AfskMediumButton.Name = "AfskMediumButton"
         Me.AfskMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskMediumButton.Text = "Medium"
@@ -5875,7 +5875,7 @@ Partial Class MainForm
         'AfskSteepButton
         '
         Me.AfskSteepButton.BackColor = System.Drawing.Color.White
-        Me.AfskSteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.AfskSteepButton.Location = New System.Drawing.Point(142, 77)
         Me.AfskSteepButton.Name = "AfskSteepButton"
         Me.AfskSteepButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSteepButton.Text = "Steep"
@@ -5890,9 +5890,9 @@ Partial Class MainForm
         Me.GroupBox15.Controls.Add(Me.RttyOutLabel)
         Me.GroupBox15.Controls.Add(Me.Label26)
         Me.GroupBox15.Controls.Add(Me.RttyLevelOutTrackBar)
-        Me.GroupBox15.Location = New System.Drawing.Point(214, 98)
+        Me.GroupBox15.Location = New System.Drawing.Point(254, 98)
         Me.GroupBox15.Name = "GroupBox15"
-        Me.GroupBox15.Size = New System.Drawing.Size(288, 320)
+        Me.GroupBox15.Size = New System.Drawing.Size(216, 316)
         Me.GroupBox15.Text = "RTTY"
         '
         'GroupBox28
@@ -6006,14 +6006,14 @@ Partial Class MainForm
         'RttyOutLabel
         '
         Me.RttyOutLabel.AutoSize = True
-        Me.RttyOutLabel.Location = New System.Drawing.Point(184, 19)
+        Me.RttyOutLabel.Location = New System.Drawing.Point(184, 271)
         Me.RttyOutLabel.Name = "RttyOutLabel"
         Me.RttyOutLabel.Text = "0"
         '
         'Label26
         '
         Me.Label26.AutoSize = True
-        Me.Label26.Location = New System.Drawing.Point(184, 40)
+        Me.Label26.Location = New System.Drawing.Point(6, 271)
         Me.Label26.Name = "Label26"
         Me.Label26.Text = "Out level"
         '
@@ -6021,9 +6021,9 @@ Partial Class MainForm
         '
         Me.RttyLevelOutTrackBar.Maximum = 100
         Me.RttyLevelOutTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.RttyLevelOutTrackBar.Location = New System.Drawing.Point(6, 265)
+        Me.RttyLevelOutTrackBar.Location = New System.Drawing.Point(60, 265)
         Me.RttyLevelOutTrackBar.Name = "RttyLevelOutTrackBar"
-        Me.RttyLevelOutTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.RttyLevelOutTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataVoxGroupBox
         '
@@ -6033,36 +6033,36 @@ Partial Class MainForm
         Me.DataVoxGroupBox.Controls.Add(Me.Label20)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxGainTrackBar)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxDelayTrackBar)
-        Me.DataVoxGroupBox.Location = New System.Drawing.Point(510, 98)
+        Me.DataVoxGroupBox.Location = New System.Drawing.Point(478, 98)
         Me.DataVoxGroupBox.Name = "DataVoxGroupBox"
-        Me.DataVoxGroupBox.Size = New System.Drawing.Size(200, 146)
+        Me.DataVoxGroupBox.Size = New System.Drawing.Size(225, 124)
         Me.DataVoxGroupBox.Text = "Data VOX"
         '
         'DataVoxGainLabel
         '
         Me.DataVoxGainLabel.AutoSize = True
-        Me.DataVoxGainLabel.Location = New System.Drawing.Point(170, 34)
+        Me.DataVoxGainLabel.Location = New System.Drawing.Point(168, 25)
         Me.DataVoxGainLabel.Name = "DataVoxGainLabel"
         Me.DataVoxGainLabel.Text = "0"
         '
         'DataVoxDelayLabel
         '
         Me.DataVoxDelayLabel.AutoSize = True
-        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(170, 85)
+        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(168, 76)
         Me.DataVoxDelayLabel.Name = "DataVoxDelayLabel"
         Me.DataVoxDelayLabel.Text = "0"
         '
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(6, 121)
+        Me.Label21.Location = New System.Drawing.Point(6, 25)
         Me.Label21.Name = "Label21"
         Me.Label21.Text = "Gain"
         '
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(46, 121)
+        Me.Label20.Location = New System.Drawing.Point(6, 76)
         Me.Label20.Name = "Label20"
         Me.Label20.Text = "Delay"
         '
@@ -6070,9 +6070,9 @@ Partial Class MainForm
         '
         Me.DataVoxGainTrackBar.Maximum = 100
         Me.DataVoxGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(6, 19)
+        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(44, 19)
         Me.DataVoxGainTrackBar.Name = "DataVoxGainTrackBar"
-        Me.DataVoxGainTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataVoxGainTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataVoxDelayTrackBar
         '
@@ -6080,9 +6080,9 @@ Partial Class MainForm
         Me.DataVoxDelayTrackBar.Minimum = 3
         Me.DataVoxDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.DataVoxDelayTrackBar.Value = 3
-        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(6, 70)
+        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(44, 70)
         Me.DataVoxDelayTrackBar.Name = "DataVoxDelayTrackBar"
-        Me.DataVoxDelayTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataVoxDelayTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'AfskGroupBox
         '
@@ -6092,36 +6092,36 @@ Partial Class MainForm
         Me.AfskGroupBox.Controls.Add(Me.DataInLabel)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelOutTrackBar)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelInTrackBar)
-        Me.AfskGroupBox.Location = New System.Drawing.Point(718, 135)
+        Me.AfskGroupBox.Location = New System.Drawing.Point(711, 135)
         Me.AfskGroupBox.Name = "AfskGroupBox"
-        Me.AfskGroupBox.Size = New System.Drawing.Size(172, 146)
+        Me.AfskGroupBox.Size = New System.Drawing.Size(185, 124)
         Me.AfskGroupBox.Text = "Data levels"
         '
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(6, 19)
+        Me.Label19.Location = New System.Drawing.Point(6, 25)
         Me.Label19.Name = "Label19"
         Me.Label19.Text = "Out"
         '
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(38, 19)
+        Me.Label18.Location = New System.Drawing.Point(6, 76)
         Me.Label18.Name = "Label18"
         Me.Label18.Text = "In"
         '
         'DataOutLabel
         '
         Me.DataOutLabel.AutoSize = True
-        Me.DataOutLabel.Location = New System.Drawing.Point(70, 19)
+        Me.DataOutLabel.Location = New System.Drawing.Point(158, 25)
         Me.DataOutLabel.Name = "DataOutLabel"
         Me.DataOutLabel.Text = "0"
         '
         'DataInLabel
         '
         Me.DataInLabel.AutoSize = True
-        Me.DataInLabel.Location = New System.Drawing.Point(102, 19)
+        Me.DataInLabel.Location = New System.Drawing.Point(158, 76)
         Me.DataInLabel.Name = "DataInLabel"
         Me.DataInLabel.Text = "0"
         '
@@ -6129,17 +6129,17 @@ Partial Class MainForm
         '
         Me.DataLevelOutTrackBar.Maximum = 100
         Me.DataLevelOutTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataLevelOutTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DataLevelOutTrackBar.Location = New System.Drawing.Point(34, 19)
         Me.DataLevelOutTrackBar.Name = "DataLevelOutTrackBar"
-        Me.DataLevelOutTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataLevelOutTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataLevelInTrackBar
         '
         Me.DataLevelInTrackBar.Maximum = 100
         Me.DataLevelInTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataLevelInTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DataLevelInTrackBar.Location = New System.Drawing.Point(34, 70)
         Me.DataLevelInTrackBar.Name = "DataLevelInTrackBar"
-        Me.DataLevelInTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataLevelInTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'TabPage8
         '
