@@ -6219,10 +6219,10 @@ Partial Class MainForm
         'GroupBox10
         '
         Me.GroupBox10.Controls.Add(Me.RichTextBox1)
-        Me.GroupBox10.Location = New System.Drawing.Point(6, 114)
+        Me.GroupBox10.Location = New System.Drawing.Point(6, 304)
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox10.Text = "Description"
+        Me.GroupBox10.Text = "CAT command"
         '
         'RichTextBox1
         '
@@ -6234,10 +6234,10 @@ Partial Class MainForm
         'GroupBox9
         '
         Me.GroupBox9.Controls.Add(Me.RichTextBox6)
-        Me.GroupBox9.Location = New System.Drawing.Point(446, 114)
+        Me.GroupBox9.Location = New System.Drawing.Point(446, 209)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox9.Text = "Available values"
+        Me.GroupBox9.Text = "Current value"
         '
         'RichTextBox6
         '
@@ -6264,10 +6264,10 @@ Partial Class MainForm
         'GroupBox7
         '
         Me.GroupBox7.Controls.Add(Me.RichTextBox4)
-        Me.GroupBox7.Location = New System.Drawing.Point(446, 209)
+        Me.GroupBox7.Location = New System.Drawing.Point(446, 114)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox7.Text = "Current value"
+        Me.GroupBox7.Text = "Available values"
         '
         'RichTextBox4
         '
@@ -6279,10 +6279,10 @@ Partial Class MainForm
         'GroupBox6
         '
         Me.GroupBox6.Controls.Add(Me.RichTextBox3)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 304)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 114)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox6.Text = "CAT command"
+        Me.GroupBox6.Text = "Description"
         '
         'RichTextBox3
         '
@@ -6294,7 +6294,7 @@ Partial Class MainForm
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(886, 19)
+        Me.Label8.Location = New System.Drawing.Point(6, 2)
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "Rig menu browser"
         '
@@ -9345,7 +9345,7 @@ Partial Class MainForm
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton1)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton2)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton3)
-        Me.DmuColorGroupBox.Location = New System.Drawing.Point(886, 40)
+        Me.DmuColorGroupBox.Location = New System.Drawing.Point(886, 19)
         Me.DmuColorGroupBox.Name = "DmuColorGroupBox"
         Me.DmuColorGroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DmuColorGroupBox.Text = "DMU colours"
@@ -9362,7 +9362,7 @@ Partial Class MainForm
         'DmuColorButton4
         '
         Me.DmuColorButton4.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton4.Location = New System.Drawing.Point(6, 48)
+        Me.DmuColorButton4.Location = New System.Drawing.Point(6, 106)
         Me.DmuColorButton4.Name = "DmuColorButton4"
         Me.DmuColorButton4.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton4.Text = "Colour 4"
@@ -9371,7 +9371,7 @@ Partial Class MainForm
         'DmuColorButton0
         '
         Me.DmuColorButton0.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton0.Location = New System.Drawing.Point(86, 48)
+        Me.DmuColorButton0.Location = New System.Drawing.Point(6, 48)
         Me.DmuColorButton0.Name = "DmuColorButton0"
         Me.DmuColorButton0.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton0.Text = "Colour 0"
@@ -9380,7 +9380,7 @@ Partial Class MainForm
         'DmuColorButton1
         '
         Me.DmuColorButton1.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton1.Location = New System.Drawing.Point(6, 77)
+        Me.DmuColorButton1.Location = New System.Drawing.Point(86, 48)
         Me.DmuColorButton1.Name = "DmuColorButton1"
         Me.DmuColorButton1.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton1.Text = "Colour 1"
@@ -9389,7 +9389,7 @@ Partial Class MainForm
         'DmuColorButton2
         '
         Me.DmuColorButton2.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton2.Location = New System.Drawing.Point(86, 77)
+        Me.DmuColorButton2.Location = New System.Drawing.Point(6, 77)
         Me.DmuColorButton2.Name = "DmuColorButton2"
         Me.DmuColorButton2.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton2.Text = "Colour 2"
@@ -9398,7 +9398,7 @@ Partial Class MainForm
         'DmuColorButton3
         '
         Me.DmuColorButton3.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton3.Location = New System.Drawing.Point(6, 106)
+        Me.DmuColorButton3.Location = New System.Drawing.Point(86, 77)
         Me.DmuColorButton3.Name = "DmuColorButton3"
         Me.DmuColorButton3.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton3.Text = "Colour 3"
@@ -9413,7 +9413,7 @@ Partial Class MainForm
         Me.DMU2GroupBox.Controls.Add(Me.F3Button)
         Me.DMU2GroupBox.Controls.Add(Me.F2Button)
         Me.DMU2GroupBox.Controls.Add(Me.F1Button)
-        Me.DMU2GroupBox.Location = New System.Drawing.Point(886, 185)
+        Me.DMU2GroupBox.Location = New System.Drawing.Point(886, 164)
         Me.DMU2GroupBox.Name = "DMU2GroupBox"
         Me.DMU2GroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DMU2GroupBox.Text = "DMU keys"
@@ -9421,7 +9421,7 @@ Partial Class MainForm
         'F7Button
         '
         Me.F7Button.BackColor = System.Drawing.Color.White
-        Me.F7Button.Location = New System.Drawing.Point(6, 19)
+        Me.F7Button.Location = New System.Drawing.Point(6, 106)
         Me.F7Button.Name = "F7Button"
         Me.F7Button.Size = New System.Drawing.Size(60, 23)
         Me.F7Button.Text = "F7"
@@ -9430,7 +9430,7 @@ Partial Class MainForm
         'F6Button
         '
         Me.F6Button.BackColor = System.Drawing.Color.White
-        Me.F6Button.Location = New System.Drawing.Point(74, 19)
+        Me.F6Button.Location = New System.Drawing.Point(74, 77)
         Me.F6Button.Name = "F6Button"
         Me.F6Button.Size = New System.Drawing.Size(60, 23)
         Me.F6Button.Text = "F6"
@@ -9439,7 +9439,7 @@ Partial Class MainForm
         'F5Button
         '
         Me.F5Button.BackColor = System.Drawing.Color.White
-        Me.F5Button.Location = New System.Drawing.Point(6, 48)
+        Me.F5Button.Location = New System.Drawing.Point(6, 77)
         Me.F5Button.Name = "F5Button"
         Me.F5Button.Size = New System.Drawing.Size(60, 23)
         Me.F5Button.Text = "F5"
@@ -9457,7 +9457,7 @@ Partial Class MainForm
         'F3Button
         '
         Me.F3Button.BackColor = System.Drawing.Color.White
-        Me.F3Button.Location = New System.Drawing.Point(6, 77)
+        Me.F3Button.Location = New System.Drawing.Point(6, 48)
         Me.F3Button.Name = "F3Button"
         Me.F3Button.Size = New System.Drawing.Size(60, 23)
         Me.F3Button.Text = "F3"
@@ -9466,7 +9466,7 @@ Partial Class MainForm
         'F2Button
         '
         Me.F2Button.BackColor = System.Drawing.Color.White
-        Me.F2Button.Location = New System.Drawing.Point(74, 77)
+        Me.F2Button.Location = New System.Drawing.Point(74, 19)
         Me.F2Button.Name = "F2Button"
         Me.F2Button.Size = New System.Drawing.Size(60, 23)
         Me.F2Button.Text = "F2"
@@ -9475,7 +9475,7 @@ Partial Class MainForm
         'F1Button
         '
         Me.F1Button.BackColor = System.Drawing.Color.White
-        Me.F1Button.Location = New System.Drawing.Point(6, 106)
+        Me.F1Button.Location = New System.Drawing.Point(6, 19)
         Me.F1Button.Name = "F1Button"
         Me.F1Button.Size = New System.Drawing.Size(60, 23)
         Me.F1Button.Text = "F1"
