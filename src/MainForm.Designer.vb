@@ -7414,7 +7414,7 @@ Partial Class MainForm
         Me.FmScanGroupBox.Controls.Add(Me.StartScanFmButton)
         Me.FmScanGroupBox.Location = New System.Drawing.Point(362, 19)
         Me.FmScanGroupBox.Name = "FmScanGroupBox"
-        Me.FmScanGroupBox.Size = New System.Drawing.Size(222, 245)
+        Me.FmScanGroupBox.Size = New System.Drawing.Size(222, 216)
         Me.FmScanGroupBox.Text = "Scan"
         '
         'GroupBox20
@@ -7492,7 +7492,7 @@ Partial Class MainForm
         '
         Me.StopScanFmButton.BackColor = System.Drawing.Color.White
         Me.StopScanFmButton.Enabled = False
-        Me.StopScanFmButton.Location = New System.Drawing.Point(6, 161)
+        Me.StopScanFmButton.Location = New System.Drawing.Point(74, 161)
         Me.StopScanFmButton.Name = "StopScanFmButton"
         Me.StopScanFmButton.Size = New System.Drawing.Size(60, 23)
         Me.StopScanFmButton.Text = "Stop"
@@ -7508,7 +7508,7 @@ Partial Class MainForm
         'StartScanFmButton
         '
         Me.StartScanFmButton.BackColor = System.Drawing.Color.White
-        Me.StartScanFmButton.Location = New System.Drawing.Point(6, 212)
+        Me.StartScanFmButton.Location = New System.Drawing.Point(6, 161)
         Me.StartScanFmButton.Name = "StartScanFmButton"
         Me.StartScanFmButton.Size = New System.Drawing.Size(60, 23)
         Me.StartScanFmButton.Text = "Start"
@@ -7654,64 +7654,81 @@ Partial Class MainForm
         'FmLabel6
         '
         Me.FmLabel6.AutoSize = True
-        Me.FmLabel6.Location = New System.Drawing.Point(6, 19)
+        Me.FmLabel6.BackColor = System.Drawing.Color.Black
+        Me.FmLabel6.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel6.Location = New System.Drawing.Point(10, 123)
         Me.FmLabel6.Name = "FmLabel6"
         Me.FmLabel6.Text = "CTCSS : Enc Off - Dec Off"
         '
         'FmLabel8
         '
         Me.FmLabel8.AutoSize = True
-        Me.FmLabel8.Location = New System.Drawing.Point(6, 40)
+        Me.FmLabel8.BackColor = System.Drawing.Color.Black
+        Me.FmLabel8.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel8.Location = New System.Drawing.Point(10, 163)
         Me.FmLabel8.Name = "FmLabel8"
         Me.FmLabel8.Text = "SQL : "
         '
         'FmLabel7
         '
         Me.FmLabel7.AutoSize = True
-        Me.FmLabel7.Location = New System.Drawing.Point(60, 40)
+        Me.FmLabel7.BackColor = System.Drawing.Color.Black
+        Me.FmLabel7.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel7.Location = New System.Drawing.Point(10, 143)
         Me.FmLabel7.Name = "FmLabel7"
         Me.FmLabel7.Text = "DEV : "
         '
         'FmLabel5
         '
         Me.FmLabel5.AutoSize = True
-        Me.FmLabel5.Location = New System.Drawing.Point(114, 40)
+        Me.FmLabel5.BackColor = System.Drawing.Color.Black
+        Me.FmLabel5.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel5.Location = New System.Drawing.Point(10, 103)
         Me.FmLabel5.Name = "FmLabel5"
         Me.FmLabel5.Text = "TONE : "
         '
         'FmLabel4
         '
         Me.FmLabel4.AutoSize = True
-        Me.FmLabel4.Location = New System.Drawing.Point(6, 61)
+        Me.FmLabel4.BackColor = System.Drawing.Color.Black
+        Me.FmLabel4.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel4.Location = New System.Drawing.Point(10, 83)
         Me.FmLabel4.Name = "FmLabel4"
         Me.FmLabel4.Text = "SHIFT : Simplex"
         '
         'FmLabel3
         '
         Me.FmLabel3.AutoSize = True
-        Me.FmLabel3.Location = New System.Drawing.Point(6, 82)
+        Me.FmLabel3.BackColor = System.Drawing.Color.Black
+        Me.FmLabel3.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel3.Location = New System.Drawing.Point(10, 63)
         Me.FmLabel3.Name = "FmLabel3"
         Me.FmLabel3.Text = "OFFSET : 0"
         '
         'FmLabel2
         '
         Me.FmLabel2.AutoSize = True
-        Me.FmLabel2.Location = New System.Drawing.Point(6, 103)
+        Me.FmLabel2.BackColor = System.Drawing.Color.Black
+        Me.FmLabel2.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel2.Location = New System.Drawing.Point(10, 43)
         Me.FmLabel2.Name = "FmLabel2"
         Me.FmLabel2.Text = "TX : 29.600 Mhz"
         '
         'FmLabel1
         '
         Me.FmLabel1.AutoSize = True
-        Me.FmLabel1.Location = New System.Drawing.Point(6, 124)
+        Me.FmLabel1.BackColor = System.Drawing.Color.Black
+        Me.FmLabel1.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel1.Location = New System.Drawing.Point(10, 23)
         Me.FmLabel1.Name = "FmLabel1"
         Me.FmLabel1.Text = "RX : 29.600 Mhz"
         '
         'Panel1
         '
-        Me.Panel1.Location = New System.Drawing.Point(6, 145)
+        Me.Panel1.BackColor = System.Drawing.Color.Black
+        Me.Panel1.Location = New System.Drawing.Point(6, 19)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(170, 40)
+        Me.Panel1.Size = New System.Drawing.Size(179, 168)
         '
         'FmDevGroupBox
         '
@@ -7801,7 +7818,7 @@ Partial Class MainForm
         'ShiftHzLabel
         '
         Me.ShiftHzLabel.AutoSize = True
-        Me.ShiftHzLabel.Location = New System.Drawing.Point(170, 34)
+        Me.ShiftHzLabel.Location = New System.Drawing.Point(130, 25)
         Me.ShiftHzLabel.Name = "ShiftHzLabel"
         Me.ShiftHzLabel.Text = "0"
         '
@@ -7811,7 +7828,7 @@ Partial Class MainForm
         Me.ShiftHzTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.ShiftHzTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.ShiftHzTrackBar.Name = "ShiftHzTrackBar"
-        Me.ShiftHzTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.ShiftHzTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'RevShfCheckBox
         '
@@ -7909,7 +7926,7 @@ Partial Class MainForm
         'FmButton9
         '
         Me.FmButton9.BackColor = System.Drawing.Color.White
-        Me.FmButton9.Location = New System.Drawing.Point(74, 19)
+        Me.FmButton9.Location = New System.Drawing.Point(6, 135)
         Me.FmButton9.Name = "FmButton9"
         Me.FmButton9.Size = New System.Drawing.Size(60, 23)
         Me.FmButton9.Text = "29.650"
@@ -7918,7 +7935,7 @@ Partial Class MainForm
         'FmButton2
         '
         Me.FmButton2.BackColor = System.Drawing.Color.White
-        Me.FmButton2.Location = New System.Drawing.Point(6, 48)
+        Me.FmButton2.Location = New System.Drawing.Point(74, 19)
         Me.FmButton2.Name = "FmButton2"
         Me.FmButton2.Size = New System.Drawing.Size(60, 23)
         Me.FmButton2.Text = "29.530"
@@ -7927,7 +7944,7 @@ Partial Class MainForm
         'FmButton8
         '
         Me.FmButton8.BackColor = System.Drawing.Color.White
-        Me.FmButton8.Location = New System.Drawing.Point(74, 48)
+        Me.FmButton8.Location = New System.Drawing.Point(74, 106)
         Me.FmButton8.Name = "FmButton8"
         Me.FmButton8.Size = New System.Drawing.Size(60, 23)
         Me.FmButton8.Text = "29.640"
@@ -7936,7 +7953,7 @@ Partial Class MainForm
         'FmButton3
         '
         Me.FmButton3.BackColor = System.Drawing.Color.White
-        Me.FmButton3.Location = New System.Drawing.Point(6, 77)
+        Me.FmButton3.Location = New System.Drawing.Point(6, 48)
         Me.FmButton3.Name = "FmButton3"
         Me.FmButton3.Size = New System.Drawing.Size(60, 23)
         Me.FmButton3.Text = "29.540"
@@ -7945,7 +7962,7 @@ Partial Class MainForm
         'FmButton7
         '
         Me.FmButton7.BackColor = System.Drawing.Color.White
-        Me.FmButton7.Location = New System.Drawing.Point(74, 77)
+        Me.FmButton7.Location = New System.Drawing.Point(6, 106)
         Me.FmButton7.Name = "FmButton7"
         Me.FmButton7.Size = New System.Drawing.Size(60, 23)
         Me.FmButton7.Text = "29.630"
@@ -7954,7 +7971,7 @@ Partial Class MainForm
         'FmButton4
         '
         Me.FmButton4.BackColor = System.Drawing.Color.White
-        Me.FmButton4.Location = New System.Drawing.Point(6, 106)
+        Me.FmButton4.Location = New System.Drawing.Point(74, 48)
         Me.FmButton4.Name = "FmButton4"
         Me.FmButton4.Size = New System.Drawing.Size(60, 23)
         Me.FmButton4.Text = "29.550"
@@ -7963,7 +7980,7 @@ Partial Class MainForm
         'FmButton6
         '
         Me.FmButton6.BackColor = System.Drawing.Color.White
-        Me.FmButton6.Location = New System.Drawing.Point(74, 106)
+        Me.FmButton6.Location = New System.Drawing.Point(74, 77)
         Me.FmButton6.Name = "FmButton6"
         Me.FmButton6.Size = New System.Drawing.Size(60, 23)
         Me.FmButton6.Text = "29.620"
@@ -7972,7 +7989,7 @@ Partial Class MainForm
         'FmButton5
         '
         Me.FmButton5.BackColor = System.Drawing.Color.White
-        Me.FmButton5.Location = New System.Drawing.Point(6, 135)
+        Me.FmButton5.Location = New System.Drawing.Point(6, 77)
         Me.FmButton5.Name = "FmButton5"
         Me.FmButton5.Size = New System.Drawing.Size(60, 23)
         Me.FmButton5.Text = "29.610"
