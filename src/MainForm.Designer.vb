@@ -8482,13 +8482,13 @@ Partial Class MainForm
         Me.QuickSplitGroupBox.Controls.Add(Me.QuickSplitButton)
         Me.QuickSplitGroupBox.Location = New System.Drawing.Point(6, 19)
         Me.QuickSplitGroupBox.Name = "QuickSplitGroupBox"
-        Me.QuickSplitGroupBox.Size = New System.Drawing.Size(172, 124)
+        Me.QuickSplitGroupBox.Size = New System.Drawing.Size(172, 102)
         Me.QuickSplitGroupBox.Text = "Quick split"
         '
         'SplitLabel
         '
         Me.SplitLabel.AutoSize = True
-        Me.SplitLabel.Location = New System.Drawing.Point(6, 19)
+        Me.SplitLabel.Location = New System.Drawing.Point(120, 25)
         Me.SplitLabel.Name = "SplitLabel"
         Me.SplitLabel.Text = "0"
         '
@@ -8497,14 +8497,14 @@ Partial Class MainForm
         Me.QuickSplitTrackBar.Maximum = 20
         Me.QuickSplitTrackBar.Minimum = -20
         Me.QuickSplitTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QuickSplitTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.QuickSplitTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.QuickSplitTrackBar.Name = "QuickSplitTrackBar"
-        Me.QuickSplitTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.QuickSplitTrackBar.Size = New System.Drawing.Size(110, 45)
         '
         'QuickSplitButton
         '
         Me.QuickSplitButton.BackColor = System.Drawing.Color.White
-        Me.QuickSplitButton.Location = New System.Drawing.Point(6, 91)
+        Me.QuickSplitButton.Location = New System.Drawing.Point(6, 70)
         Me.QuickSplitButton.Name = "QuickSplitButton"
         Me.QuickSplitButton.Size = New System.Drawing.Size(60, 23)
         Me.QuickSplitButton.Text = "Split"
@@ -8581,7 +8581,7 @@ Partial Class MainForm
         'VfoBTxButton
         '
         Me.VfoBTxButton.BackColor = System.Drawing.Color.White
-        Me.VfoBTxButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoBTxButton.Location = New System.Drawing.Point(74, 19)
         Me.VfoBTxButton.Name = "VfoBTxButton"
         Me.VfoBTxButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBTxButton.Text = "B"
@@ -8590,7 +8590,7 @@ Partial Class MainForm
         'VfoATxButton
         '
         Me.VfoATxButton.BackColor = System.Drawing.Color.White
-        Me.VfoATxButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoATxButton.Location = New System.Drawing.Point(6, 19)
         Me.VfoATxButton.Name = "VfoATxButton"
         Me.VfoATxButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoATxButton.Text = "A"
@@ -8638,9 +8638,9 @@ Partial Class MainForm
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyDescriptionTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyFreqTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyNumericUpDown)
-        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(186, 74)
+        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(6, 264)
         Me.SixtyMeterGroupBox.Name = "SixtyMeterGroupBox"
-        Me.SixtyMeterGroupBox.Size = New System.Drawing.Size(170, 127)
+        Me.SixtyMeterGroupBox.Size = New System.Drawing.Size(342, 127)
         Me.SixtyMeterGroupBox.Text = "60 m channels"
         '
         'SixtyOnOffCheckBox
@@ -8655,7 +8655,7 @@ Partial Class MainForm
         Me.SixtyDescriptionTextBox.Enabled = False
         Me.SixtyDescriptionTextBox.Location = New System.Drawing.Point(6, 45)
         Me.SixtyDescriptionTextBox.Name = "SixtyDescriptionTextBox"
-        Me.SixtyDescriptionTextBox.Size = New System.Drawing.Size(140, 20)
+        Me.SixtyDescriptionTextBox.Size = New System.Drawing.Size(330, 20)
         '
         'SixtyFreqTextBox
         '
@@ -8692,7 +8692,7 @@ Partial Class MainForm
         'BandSelButton10
         '
         Me.BandSelButton10.BackColor = System.Drawing.Color.White
-        Me.BandSelButton10.Location = New System.Drawing.Point(6, 19)
+        Me.BandSelButton10.Location = New System.Drawing.Point(74, 135)
         Me.BandSelButton10.Name = "BandSelButton10"
         Me.BandSelButton10.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton10.Text = "50"
@@ -8701,7 +8701,7 @@ Partial Class MainForm
         'BandSelButton1
         '
         Me.BandSelButton1.BackColor = System.Drawing.Color.White
-        Me.BandSelButton1.Location = New System.Drawing.Point(74, 19)
+        Me.BandSelButton1.Location = New System.Drawing.Point(6, 19)
         Me.BandSelButton1.Name = "BandSelButton1"
         Me.BandSelButton1.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton1.Text = "1.8"
@@ -8710,7 +8710,7 @@ Partial Class MainForm
         'BandSelButton9
         '
         Me.BandSelButton9.BackColor = System.Drawing.Color.White
-        Me.BandSelButton9.Location = New System.Drawing.Point(6, 48)
+        Me.BandSelButton9.Location = New System.Drawing.Point(6, 135)
         Me.BandSelButton9.Name = "BandSelButton9"
         Me.BandSelButton9.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton9.Text = "28"
@@ -8719,7 +8719,7 @@ Partial Class MainForm
         'BandSelButton2
         '
         Me.BandSelButton2.BackColor = System.Drawing.Color.White
-        Me.BandSelButton2.Location = New System.Drawing.Point(74, 48)
+        Me.BandSelButton2.Location = New System.Drawing.Point(74, 19)
         Me.BandSelButton2.Name = "BandSelButton2"
         Me.BandSelButton2.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton2.Text = "3.5"
@@ -8728,7 +8728,7 @@ Partial Class MainForm
         'BandSelButton8
         '
         Me.BandSelButton8.BackColor = System.Drawing.Color.White
-        Me.BandSelButton8.Location = New System.Drawing.Point(6, 77)
+        Me.BandSelButton8.Location = New System.Drawing.Point(74, 106)
         Me.BandSelButton8.Name = "BandSelButton8"
         Me.BandSelButton8.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton8.Text = "24"
@@ -8737,7 +8737,7 @@ Partial Class MainForm
         'BandSelButton3
         '
         Me.BandSelButton3.BackColor = System.Drawing.Color.White
-        Me.BandSelButton3.Location = New System.Drawing.Point(74, 77)
+        Me.BandSelButton3.Location = New System.Drawing.Point(6, 48)
         Me.BandSelButton3.Name = "BandSelButton3"
         Me.BandSelButton3.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton3.Text = "7"
@@ -8755,7 +8755,7 @@ Partial Class MainForm
         'BandSelButton4
         '
         Me.BandSelButton4.BackColor = System.Drawing.Color.White
-        Me.BandSelButton4.Location = New System.Drawing.Point(74, 106)
+        Me.BandSelButton4.Location = New System.Drawing.Point(74, 48)
         Me.BandSelButton4.Name = "BandSelButton4"
         Me.BandSelButton4.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton4.Text = "10"
@@ -8764,7 +8764,7 @@ Partial Class MainForm
         'BandSelButton6
         '
         Me.BandSelButton6.BackColor = System.Drawing.Color.White
-        Me.BandSelButton6.Location = New System.Drawing.Point(6, 135)
+        Me.BandSelButton6.Location = New System.Drawing.Point(74, 77)
         Me.BandSelButton6.Name = "BandSelButton6"
         Me.BandSelButton6.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton6.Text = "18"
@@ -8773,7 +8773,7 @@ Partial Class MainForm
         'BandSelButton5
         '
         Me.BandSelButton5.BackColor = System.Drawing.Color.White
-        Me.BandSelButton5.Location = New System.Drawing.Point(74, 135)
+        Me.BandSelButton5.Location = New System.Drawing.Point(6, 77)
         Me.BandSelButton5.Name = "BandSelButton5"
         Me.BandSelButton5.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton5.Text = "14"
@@ -8798,13 +8798,13 @@ Partial Class MainForm
         Me.DialKeypadGroupBox.Controls.Add(Me.DialButton1)
         Me.DialKeypadGroupBox.Location = New System.Drawing.Point(542, 77)
         Me.DialKeypadGroupBox.Name = "DialKeypadGroupBox"
-        Me.DialKeypadGroupBox.Size = New System.Drawing.Size(193, 255)
+        Me.DialKeypadGroupBox.Size = New System.Drawing.Size(282, 138)
         Me.DialKeypadGroupBox.Text = "Keypad"
         '
         'DialButtonB
         '
         Me.DialButtonB.BackColor = System.Drawing.Color.White
-        Me.DialButtonB.Location = New System.Drawing.Point(6, 19)
+        Me.DialButtonB.Location = New System.Drawing.Point(214, 48)
         Me.DialButtonB.Name = "DialButtonB"
         Me.DialButtonB.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonB.Text = "B"
@@ -8813,7 +8813,7 @@ Partial Class MainForm
         'DialButtonA
         '
         Me.DialButtonA.BackColor = System.Drawing.Color.LightBlue
-        Me.DialButtonA.Location = New System.Drawing.Point(74, 19)
+        Me.DialButtonA.Location = New System.Drawing.Point(214, 19)
         Me.DialButtonA.Name = "DialButtonA"
         Me.DialButtonA.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonA.Text = "A"
@@ -8822,7 +8822,7 @@ Partial Class MainForm
         'DialButtonBkspc
         '
         Me.DialButtonBkspc.BackColor = System.Drawing.Color.White
-        Me.DialButtonBkspc.Location = New System.Drawing.Point(6, 48)
+        Me.DialButtonBkspc.Location = New System.Drawing.Point(214, 77)
         Me.DialButtonBkspc.Name = "DialButtonBkspc"
         Me.DialButtonBkspc.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonBkspc.Text = "Bksp"
@@ -8831,7 +8831,7 @@ Partial Class MainForm
         'DialButton0
         '
         Me.DialButton0.BackColor = System.Drawing.Color.White
-        Me.DialButton0.Location = New System.Drawing.Point(74, 48)
+        Me.DialButton0.Location = New System.Drawing.Point(74, 106)
         Me.DialButton0.Name = "DialButton0"
         Me.DialButton0.Size = New System.Drawing.Size(60, 23)
         Me.DialButton0.Text = "0"
@@ -8840,7 +8840,7 @@ Partial Class MainForm
         'DialButtonEnt
         '
         Me.DialButtonEnt.BackColor = System.Drawing.Color.White
-        Me.DialButtonEnt.Location = New System.Drawing.Point(6, 77)
+        Me.DialButtonEnt.Location = New System.Drawing.Point(142, 106)
         Me.DialButtonEnt.Name = "DialButtonEnt"
         Me.DialButtonEnt.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonEnt.Text = "Ent"
@@ -8849,7 +8849,7 @@ Partial Class MainForm
         'DialButtonClr
         '
         Me.DialButtonClr.BackColor = System.Drawing.Color.White
-        Me.DialButtonClr.Location = New System.Drawing.Point(74, 77)
+        Me.DialButtonClr.Location = New System.Drawing.Point(6, 106)
         Me.DialButtonClr.Name = "DialButtonClr"
         Me.DialButtonClr.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonClr.Text = "Clr"
@@ -8858,7 +8858,7 @@ Partial Class MainForm
         'DialButton8
         '
         Me.DialButton8.BackColor = System.Drawing.Color.White
-        Me.DialButton8.Location = New System.Drawing.Point(6, 106)
+        Me.DialButton8.Location = New System.Drawing.Point(74, 19)
         Me.DialButton8.Name = "DialButton8"
         Me.DialButton8.Size = New System.Drawing.Size(60, 23)
         Me.DialButton8.Text = "8"
@@ -8867,7 +8867,7 @@ Partial Class MainForm
         'DialButton9
         '
         Me.DialButton9.BackColor = System.Drawing.Color.White
-        Me.DialButton9.Location = New System.Drawing.Point(74, 106)
+        Me.DialButton9.Location = New System.Drawing.Point(142, 19)
         Me.DialButton9.Name = "DialButton9"
         Me.DialButton9.Size = New System.Drawing.Size(60, 23)
         Me.DialButton9.Text = "9"
@@ -8876,7 +8876,7 @@ Partial Class MainForm
         'DialButton7
         '
         Me.DialButton7.BackColor = System.Drawing.Color.White
-        Me.DialButton7.Location = New System.Drawing.Point(6, 135)
+        Me.DialButton7.Location = New System.Drawing.Point(6, 19)
         Me.DialButton7.Name = "DialButton7"
         Me.DialButton7.Size = New System.Drawing.Size(60, 23)
         Me.DialButton7.Text = "7"
@@ -8885,7 +8885,7 @@ Partial Class MainForm
         'DialButton5
         '
         Me.DialButton5.BackColor = System.Drawing.Color.White
-        Me.DialButton5.Location = New System.Drawing.Point(74, 135)
+        Me.DialButton5.Location = New System.Drawing.Point(74, 48)
         Me.DialButton5.Name = "DialButton5"
         Me.DialButton5.Size = New System.Drawing.Size(60, 23)
         Me.DialButton5.Text = "5"
@@ -8894,7 +8894,7 @@ Partial Class MainForm
         'DialButton6
         '
         Me.DialButton6.BackColor = System.Drawing.Color.White
-        Me.DialButton6.Location = New System.Drawing.Point(6, 164)
+        Me.DialButton6.Location = New System.Drawing.Point(142, 48)
         Me.DialButton6.Name = "DialButton6"
         Me.DialButton6.Size = New System.Drawing.Size(60, 23)
         Me.DialButton6.Text = "6"
@@ -8903,7 +8903,7 @@ Partial Class MainForm
         'DialButton4
         '
         Me.DialButton4.BackColor = System.Drawing.Color.White
-        Me.DialButton4.Location = New System.Drawing.Point(74, 164)
+        Me.DialButton4.Location = New System.Drawing.Point(6, 48)
         Me.DialButton4.Name = "DialButton4"
         Me.DialButton4.Size = New System.Drawing.Size(60, 23)
         Me.DialButton4.Text = "4"
@@ -8912,7 +8912,7 @@ Partial Class MainForm
         'DialButton2
         '
         Me.DialButton2.BackColor = System.Drawing.Color.White
-        Me.DialButton2.Location = New System.Drawing.Point(6, 193)
+        Me.DialButton2.Location = New System.Drawing.Point(74, 77)
         Me.DialButton2.Name = "DialButton2"
         Me.DialButton2.Size = New System.Drawing.Size(60, 23)
         Me.DialButton2.Text = "2"
@@ -8921,7 +8921,7 @@ Partial Class MainForm
         'DialButton3
         '
         Me.DialButton3.BackColor = System.Drawing.Color.White
-        Me.DialButton3.Location = New System.Drawing.Point(74, 193)
+        Me.DialButton3.Location = New System.Drawing.Point(142, 77)
         Me.DialButton3.Name = "DialButton3"
         Me.DialButton3.Size = New System.Drawing.Size(60, 23)
         Me.DialButton3.Text = "3"
@@ -8930,7 +8930,7 @@ Partial Class MainForm
         'DialButton1
         '
         Me.DialButton1.BackColor = System.Drawing.Color.White
-        Me.DialButton1.Location = New System.Drawing.Point(6, 222)
+        Me.DialButton1.Location = New System.Drawing.Point(6, 77)
         Me.DialButton1.Name = "DialButton1"
         Me.DialButton1.Size = New System.Drawing.Size(60, 23)
         Me.DialButton1.Text = "1"
@@ -8966,7 +8966,7 @@ Partial Class MainForm
         'VfoAtoMemoryButton
         '
         Me.VfoAtoMemoryButton.BackColor = System.Drawing.Color.White
-        Me.VfoAtoMemoryButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoAtoMemoryButton.Location = New System.Drawing.Point(6, 106)
         Me.VfoAtoMemoryButton.Name = "VfoAtoMemoryButton"
         Me.VfoAtoMemoryButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoAtoMemoryButton.Text = "A > M"
@@ -8975,7 +8975,7 @@ Partial Class MainForm
         'MemoryToVfoAButton
         '
         Me.MemoryToVfoAButton.BackColor = System.Drawing.Color.White
-        Me.MemoryToVfoAButton.Location = New System.Drawing.Point(74, 19)
+        Me.MemoryToVfoAButton.Location = New System.Drawing.Point(74, 106)
         Me.MemoryToVfoAButton.Name = "MemoryToVfoAButton"
         Me.MemoryToVfoAButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryToVfoAButton.Text = "M > A"
@@ -8984,7 +8984,7 @@ Partial Class MainForm
         'MemoryDownButton
         '
         Me.MemoryDownButton.BackColor = System.Drawing.Color.White
-        Me.MemoryDownButton.Location = New System.Drawing.Point(142, 19)
+        Me.MemoryDownButton.Location = New System.Drawing.Point(6, 19)
         Me.MemoryDownButton.Name = "MemoryDownButton"
         Me.MemoryDownButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryDownButton.Text = "CH -"
@@ -8993,7 +8993,7 @@ Partial Class MainForm
         'MemoryUpButton
         '
         Me.MemoryUpButton.BackColor = System.Drawing.Color.White
-        Me.MemoryUpButton.Location = New System.Drawing.Point(6, 48)
+        Me.MemoryUpButton.Location = New System.Drawing.Point(74, 19)
         Me.MemoryUpButton.Name = "MemoryUpButton"
         Me.MemoryUpButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryUpButton.Text = "CH +"
@@ -9001,7 +9001,7 @@ Partial Class MainForm
         '
         'MemoryChannelKnob
         '
-        Me.MemoryChannelKnob.Location = New System.Drawing.Point(74, 48)
+        Me.MemoryChannelKnob.Location = New System.Drawing.Point(150, 19)
         Me.MemoryChannelKnob.Maximum = 99
         Me.MemoryChannelKnob.Minimum = 1
         Me.MemoryChannelKnob.Name = "MemoryChannelKnob"
@@ -9011,14 +9011,14 @@ Partial Class MainForm
         '
         Me.MemoryChannel.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         Me.MemoryChannel.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.MemoryChannel.Location = New System.Drawing.Point(6, 134)
+        Me.MemoryChannel.Location = New System.Drawing.Point(6, 50)
         Me.MemoryChannel.Name = "MemoryChannel"
         Me.MemoryChannel.Size = New System.Drawing.Size(70, 20)
         '
         'MemoryWriteButton
         '
         Me.MemoryWriteButton.BackColor = System.Drawing.Color.White
-        Me.MemoryWriteButton.Location = New System.Drawing.Point(84, 134)
+        Me.MemoryWriteButton.Location = New System.Drawing.Point(74, 77)
         Me.MemoryWriteButton.Name = "MemoryWriteButton"
         Me.MemoryWriteButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryWriteButton.Text = "Write"
@@ -9027,7 +9027,7 @@ Partial Class MainForm
         'QRutton
         '
         Me.QRutton.BackColor = System.Drawing.Color.White
-        Me.QRutton.Location = New System.Drawing.Point(6, 160)
+        Me.QRutton.Location = New System.Drawing.Point(6, 193)
         Me.QRutton.Name = "QRutton"
         Me.QRutton.Size = New System.Drawing.Size(60, 23)
         Me.QRutton.Text = "QMR"
@@ -9036,7 +9036,7 @@ Partial Class MainForm
         'QIbutton
         '
         Me.QIbutton.BackColor = System.Drawing.Color.White
-        Me.QIbutton.Location = New System.Drawing.Point(74, 163)
+        Me.QIbutton.Location = New System.Drawing.Point(74, 193)
         Me.QIbutton.Name = "QIbutton"
         Me.QIbutton.Size = New System.Drawing.Size(60, 23)
         Me.QIbutton.Text = "QMB"
@@ -9058,19 +9058,19 @@ Partial Class MainForm
         Me.ClarTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.ClarTrackBar.Location = New System.Drawing.Point(6, 48)
         Me.ClarTrackBar.Name = "ClarTrackBar"
-        Me.ClarTrackBar.Size = New System.Drawing.Size(260, 45)
+        Me.ClarTrackBar.Size = New System.Drawing.Size(190, 45)
         '
         'ClarOffsetLabel
         '
         Me.ClarOffsetLabel.AutoSize = True
-        Me.ClarOffsetLabel.Location = New System.Drawing.Point(6, 99)
+        Me.ClarOffsetLabel.Location = New System.Drawing.Point(200, 54)
         Me.ClarOffsetLabel.Name = "ClarOffsetLabel"
         Me.ClarOffsetLabel.Text = "0"
         '
         'RxClarButton
         '
         Me.RxClarButton.BackColor = System.Drawing.Color.White
-        Me.RxClarButton.Location = New System.Drawing.Point(38, 99)
+        Me.RxClarButton.Location = New System.Drawing.Point(74, 19)
         Me.RxClarButton.Name = "RxClarButton"
         Me.RxClarButton.Size = New System.Drawing.Size(65, 23)
         Me.RxClarButton.Text = "RX clar"
@@ -9079,7 +9079,7 @@ Partial Class MainForm
         'TxClarButton
         '
         Me.TxClarButton.BackColor = System.Drawing.Color.White
-        Me.TxClarButton.Location = New System.Drawing.Point(110, 99)
+        Me.TxClarButton.Location = New System.Drawing.Point(145, 19)
         Me.TxClarButton.Name = "TxClarButton"
         Me.TxClarButton.Size = New System.Drawing.Size(65, 23)
         Me.TxClarButton.Text = "TX clar"
@@ -9103,9 +9103,9 @@ Partial Class MainForm
         Me.GroupBox36.Controls.Add(Me.VMbutton2)
         Me.GroupBox36.Controls.Add(Me.MemCopyToBButton)
         Me.GroupBox36.Controls.Add(Me.MemCopyToAButton)
-        Me.GroupBox36.Location = New System.Drawing.Point(742, 130)
+        Me.GroupBox36.Location = New System.Drawing.Point(832, 130)
         Me.GroupBox36.Name = "GroupBox36"
-        Me.GroupBox36.Size = New System.Drawing.Size(216, 254)
+        Me.GroupBox36.Size = New System.Drawing.Size(236, 226)
         Me.GroupBox36.Text = "Memory"
         '
         'GroupBox35
@@ -9113,7 +9113,7 @@ Partial Class MainForm
         Me.GroupBox35.Controls.Add(Me.VfoAtoVfoBbutton)
         Me.GroupBox35.Controls.Add(Me.SwapVfoButton)
         Me.GroupBox35.Controls.Add(Me.VfoBtoVfoAbutton)
-        Me.GroupBox35.Location = New System.Drawing.Point(966, 130)
+        Me.GroupBox35.Location = New System.Drawing.Point(1076, 130)
         Me.GroupBox35.Name = "GroupBox35"
         Me.GroupBox35.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox35.Text = "VFO copy"
@@ -9127,15 +9127,15 @@ Partial Class MainForm
         Me.GroupBox37.Controls.Add(Me.TxClarButton)
         Me.GroupBox37.Controls.Add(Me.ClarDecButton)
         Me.GroupBox37.Controls.Add(Me.ClarIncButton)
-        Me.GroupBox37.Location = New System.Drawing.Point(6, 207)
+        Me.GroupBox37.Location = New System.Drawing.Point(6, 127)
         Me.GroupBox37.Name = "GroupBox37"
-        Me.GroupBox37.Size = New System.Drawing.Size(272, 161)
+        Me.GroupBox37.Size = New System.Drawing.Size(272, 131)
         Me.GroupBox37.Text = "Clarifier"
         '
         'ClarDecButton
         '
         Me.ClarDecButton.BackColor = System.Drawing.Color.White
-        Me.ClarDecButton.Location = New System.Drawing.Point(182, 99)
+        Me.ClarDecButton.Location = New System.Drawing.Point(6, 99)
         Me.ClarDecButton.Name = "ClarDecButton"
         Me.ClarDecButton.Size = New System.Drawing.Size(60, 23)
         Me.ClarDecButton.Text = "-"
@@ -9144,7 +9144,7 @@ Partial Class MainForm
         'ClarIncButton
         '
         Me.ClarIncButton.BackColor = System.Drawing.Color.White
-        Me.ClarIncButton.Location = New System.Drawing.Point(6, 128)
+        Me.ClarIncButton.Location = New System.Drawing.Point(74, 99)
         Me.ClarIncButton.Name = "ClarIncButton"
         Me.ClarIncButton.Size = New System.Drawing.Size(60, 23)
         Me.ClarIncButton.Text = "+"
@@ -9161,21 +9161,21 @@ Partial Class MainForm
         'MemFreqLabel
         '
         Me.MemFreqLabel.AutoSize = True
-        Me.MemFreqLabel.Location = New System.Drawing.Point(162, 48)
+        Me.MemFreqLabel.Location = New System.Drawing.Point(150, 103)
         Me.MemFreqLabel.Name = "MemFreqLabel"
         Me.MemFreqLabel.Text = ""
         '
         'MemModeLabel
         '
         Me.MemModeLabel.AutoSize = True
-        Me.MemModeLabel.Location = New System.Drawing.Point(162, 69)
+        Me.MemModeLabel.Location = New System.Drawing.Point(200, 103)
         Me.MemModeLabel.Name = "MemModeLabel"
         Me.MemModeLabel.Text = ""
         '
         'MemoryReadButton
         '
         Me.MemoryReadButton.BackColor = System.Drawing.Color.White
-        Me.MemoryReadButton.Location = New System.Drawing.Point(142, 163)
+        Me.MemoryReadButton.Location = New System.Drawing.Point(6, 77)
         Me.MemoryReadButton.Name = "MemoryReadButton"
         Me.MemoryReadButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryReadButton.Text = "Read"
@@ -9184,7 +9184,7 @@ Partial Class MainForm
         'VMbutton1
         '
         Me.VMbutton1.BackColor = System.Drawing.Color.White
-        Me.VMbutton1.Location = New System.Drawing.Point(6, 189)
+        Me.VMbutton1.Location = New System.Drawing.Point(6, 164)
         Me.VMbutton1.Name = "VMbutton1"
         Me.VMbutton1.Size = New System.Drawing.Size(60, 23)
         Me.VMbutton1.Text = "V/M"
@@ -9193,7 +9193,7 @@ Partial Class MainForm
         'VMbutton2
         '
         Me.VMbutton2.BackColor = System.Drawing.Color.White
-        Me.VMbutton2.Location = New System.Drawing.Point(74, 192)
+        Me.VMbutton2.Location = New System.Drawing.Point(74, 164)
         Me.VMbutton2.Name = "VMbutton2"
         Me.VMbutton2.Size = New System.Drawing.Size(60, 23)
         Me.VMbutton2.Text = "MEM"
@@ -9202,7 +9202,7 @@ Partial Class MainForm
         'MemCopyToBButton
         '
         Me.MemCopyToBButton.BackColor = System.Drawing.Color.White
-        Me.MemCopyToBButton.Location = New System.Drawing.Point(142, 192)
+        Me.MemCopyToBButton.Location = New System.Drawing.Point(6, 135)
         Me.MemCopyToBButton.Name = "MemCopyToBButton"
         Me.MemCopyToBButton.Size = New System.Drawing.Size(60, 23)
         Me.MemCopyToBButton.Text = "M > B"
@@ -9211,7 +9211,7 @@ Partial Class MainForm
         'MemCopyToAButton
         '
         Me.MemCopyToAButton.BackColor = System.Drawing.Color.White
-        Me.MemCopyToAButton.Location = New System.Drawing.Point(6, 221)
+        Me.MemCopyToAButton.Location = New System.Drawing.Point(74, 135)
         Me.MemCopyToAButton.Name = "MemCopyToAButton"
         Me.MemCopyToAButton.Size = New System.Drawing.Size(100, 23)
         Me.MemCopyToAButton.Text = "M > A (read)"
@@ -9221,7 +9221,7 @@ Partial Class MainForm
         '
         Me.MainSubVfoGroupBox.Controls.Add(Me.MainVfoDisplay)
         Me.MainSubVfoGroupBox.Controls.Add(Me.SubVfoDisplay)
-        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(286, 338)
+        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(364, 251)
         Me.MainSubVfoGroupBox.Name = "MainSubVfoGroupBox"
         Me.MainSubVfoGroupBox.Size = New System.Drawing.Size(272, 115)
         Me.MainSubVfoGroupBox.Text = "Main / sub VFO"
