@@ -2255,7 +2255,7 @@ Partial Class MainForm
         'NotImplementedLabel
         '
         Me.NotImplementedLabel.AutoSize = True
-        Me.NotImplementedLabel.Location = New System.Drawing.Point(662, 245)
+        Me.NotImplementedLabel.Location = New System.Drawing.Point(6, 213)
         Me.NotImplementedLabel.Name = "NotImplementedLabel"
         Me.NotImplementedLabel.Text = "Not available on this rig"
         Me.NotImplementedLabel.Visible = False
