@@ -2069,34 +2069,34 @@ Partial Class MainForm
         Me.GroupBox33.Controls.Add(Me.UsbRxCarrierTrackBar)
         Me.GroupBox33.Location = New System.Drawing.Point(6, 19)
         Me.GroupBox33.Name = "GroupBox33"
-        Me.GroupBox33.Size = New System.Drawing.Size(200, 146)
+        Me.GroupBox33.Size = New System.Drawing.Size(200, 124)
         Me.GroupBox33.Text = "RX carrier"
         '
         'Label32
         '
         Me.Label32.AutoSize = True
-        Me.Label32.Location = New System.Drawing.Point(6, 19)
+        Me.Label32.Location = New System.Drawing.Point(6, 25)
         Me.Label32.Name = "Label32"
         Me.Label32.Text = "LSB"
         '
         'Label31
         '
         Me.Label31.AutoSize = True
-        Me.Label31.Location = New System.Drawing.Point(38, 19)
+        Me.Label31.Location = New System.Drawing.Point(6, 76)
         Me.Label31.Name = "Label31"
         Me.Label31.Text = "USB"
         '
         'LsbRxCarrierLabel
         '
         Me.LsbRxCarrierLabel.AutoSize = True
-        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(170, 55)
+        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(156, 25)
         Me.LsbRxCarrierLabel.Name = "LsbRxCarrierLabel"
         Me.LsbRxCarrierLabel.Text = "0"
         '
         'UsbRxCarrierLabel
         '
         Me.UsbRxCarrierLabel.AutoSize = True
-        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(170, 106)
+        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(156, 76)
         Me.UsbRxCarrierLabel.Name = "UsbRxCarrierLabel"
         Me.UsbRxCarrierLabel.Text = "0"
         '
@@ -2105,18 +2105,18 @@ Partial Class MainForm
         Me.LsbRxCarrierTrackBar.Maximum = 20
         Me.LsbRxCarrierTrackBar.Minimum = -20
         Me.LsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.LsbRxCarrierTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.LsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 19)
         Me.LsbRxCarrierTrackBar.Name = "LsbRxCarrierTrackBar"
-        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'UsbRxCarrierTrackBar
         '
         Me.UsbRxCarrierTrackBar.Maximum = 20
         Me.UsbRxCarrierTrackBar.Minimum = -20
         Me.UsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.UsbRxCarrierTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.UsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 70)
         Me.UsbRxCarrierTrackBar.Name = "UsbRxCarrierTrackBar"
-        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'GroupBox31
         '
@@ -2129,13 +2129,13 @@ Partial Class MainForm
         Me.GroupBox31.Controls.Add(Me.BwGraph)
         Me.GroupBox31.Location = New System.Drawing.Point(214, 19)
         Me.GroupBox31.Name = "GroupBox31"
-        Me.GroupBox31.Size = New System.Drawing.Size(440, 394)
+        Me.GroupBox31.Size = New System.Drawing.Size(440, 316)
         Me.GroupBox31.Text = "IF width / shift"
         '
         'Label102
         '
         Me.Label102.AutoSize = True
-        Me.Label102.Location = New System.Drawing.Point(6, 19)
+        Me.Label102.Location = New System.Drawing.Point(6, 25)
         Me.Label102.Name = "Label102"
         Me.Label102.Text = "Width"
         '
@@ -2143,14 +2143,14 @@ Partial Class MainForm
         '
         Me.BwWidthTrackBar.Maximum = 1488
         Me.BwWidthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.BwWidthTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.BwWidthTrackBar.Location = New System.Drawing.Point(40, 19)
         Me.BwWidthTrackBar.Name = "BwWidthTrackBar"
-        Me.BwWidthTrackBar.Size = New System.Drawing.Size(400, 45)
+        Me.BwWidthTrackBar.Size = New System.Drawing.Size(366, 45)
         '
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(6, 91)
+        Me.Label16.Location = New System.Drawing.Point(410, 25)
         Me.Label16.Name = "Label16"
         Me.Label16.Text = "Hz"
         '
@@ -2159,27 +2159,27 @@ Partial Class MainForm
         Me.BwShiftTrackBar.Maximum = 1000
         Me.BwShiftTrackBar.Minimum = -1000
         Me.BwShiftTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.BwShiftTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.BwShiftTrackBar.Location = New System.Drawing.Point(40, 70)
         Me.BwShiftTrackBar.Name = "BwShiftTrackBar"
-        Me.BwShiftTrackBar.Size = New System.Drawing.Size(400, 45)
+        Me.BwShiftTrackBar.Size = New System.Drawing.Size(366, 45)
         '
         'Label101
         '
         Me.Label101.AutoSize = True
-        Me.Label101.Location = New System.Drawing.Point(6, 163)
+        Me.Label101.Location = New System.Drawing.Point(6, 76)
         Me.Label101.Name = "Label101"
         Me.Label101.Text = "Shift"
         '
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(52, 163)
+        Me.Label15.Location = New System.Drawing.Point(410, 76)
         Me.Label15.Name = "Label15"
         Me.Label15.Text = "Hz"
         '
         'BwGraph
         '
-        Me.BwGraph.Location = New System.Drawing.Point(6, 184)
+        Me.BwGraph.Location = New System.Drawing.Point(6, 121)
         Me.BwGraph.Name = "BwGraph"
         Me.BwGraph.Size = New System.Drawing.Size(420, 200)
         '
@@ -2193,7 +2193,7 @@ Partial Class MainForm
         '
         Me.GroupBox14.Controls.Add(Me.WidthShiftRestoreButton)
         Me.GroupBox14.Controls.Add(Me.IfModeButton2)
-        Me.GroupBox14.Location = New System.Drawing.Point(6, 171)
+        Me.GroupBox14.Location = New System.Drawing.Point(6, 149)
         Me.GroupBox14.Name = "GroupBox14"
         Me.GroupBox14.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox14.Text = "IF"
@@ -2229,7 +2229,7 @@ Partial Class MainForm
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton7)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton4)
         Me.CustomRxFilterGroup.Controls.Add(Me.CustomWidthButton1)
-        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(6, 229)
+        Me.CustomRxFilterGroup.Location = New System.Drawing.Point(6, 207)
         Me.CustomRxFilterGroup.Name = "CustomRxFilterGroup"
         Me.CustomRxFilterGroup.Size = New System.Drawing.Size(170, 168)
         Me.CustomRxFilterGroup.Text = "Custom width"
@@ -2237,7 +2237,7 @@ Partial Class MainForm
         'CustomWidthButton9
         '
         Me.CustomWidthButton9.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton9.Location = New System.Drawing.Point(6, 19)
+        Me.CustomWidthButton9.Location = New System.Drawing.Point(6, 135)
         Me.CustomWidthButton9.Name = "CustomWidthButton9"
         Me.CustomWidthButton9.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton9.Text = "W 9"
@@ -2246,7 +2246,7 @@ Partial Class MainForm
         'CustomWidthButton6
         '
         Me.CustomWidthButton6.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton6.Location = New System.Drawing.Point(74, 19)
+        Me.CustomWidthButton6.Location = New System.Drawing.Point(74, 77)
         Me.CustomWidthButton6.Name = "CustomWidthButton6"
         Me.CustomWidthButton6.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton6.Text = "W 6"
@@ -2255,7 +2255,7 @@ Partial Class MainForm
         'NotImplementedLabel
         '
         Me.NotImplementedLabel.AutoSize = True
-        Me.NotImplementedLabel.Location = New System.Drawing.Point(662, 245)
+        Me.NotImplementedLabel.Location = New System.Drawing.Point(6, 213)
         Me.NotImplementedLabel.Name = "NotImplementedLabel"
         Me.NotImplementedLabel.Text = "Not available on this rig"
         Me.NotImplementedLabel.Visible = False
@@ -2272,7 +2272,7 @@ Partial Class MainForm
         'CustomWidthButton8
         '
         Me.CustomWidthButton8.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton8.Location = New System.Drawing.Point(74, 48)
+        Me.CustomWidthButton8.Location = New System.Drawing.Point(74, 106)
         Me.CustomWidthButton8.Name = "CustomWidthButton8"
         Me.CustomWidthButton8.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton8.Text = "W 8"
@@ -2290,7 +2290,7 @@ Partial Class MainForm
         'CustomWidthButton2
         '
         Me.CustomWidthButton2.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton2.Location = New System.Drawing.Point(74, 77)
+        Me.CustomWidthButton2.Location = New System.Drawing.Point(74, 19)
         Me.CustomWidthButton2.Name = "CustomWidthButton2"
         Me.CustomWidthButton2.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton2.Text = "W 2"
@@ -2308,7 +2308,7 @@ Partial Class MainForm
         'CustomWidthButton4
         '
         Me.CustomWidthButton4.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton4.Location = New System.Drawing.Point(74, 106)
+        Me.CustomWidthButton4.Location = New System.Drawing.Point(74, 48)
         Me.CustomWidthButton4.Name = "CustomWidthButton4"
         Me.CustomWidthButton4.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton4.Text = "W 4"
@@ -2317,7 +2317,7 @@ Partial Class MainForm
         'CustomWidthButton1
         '
         Me.CustomWidthButton1.BackColor = System.Drawing.Color.White
-        Me.CustomWidthButton1.Location = New System.Drawing.Point(6, 135)
+        Me.CustomWidthButton1.Location = New System.Drawing.Point(6, 19)
         Me.CustomWidthButton1.Name = "CustomWidthButton1"
         Me.CustomWidthButton1.Size = New System.Drawing.Size(60, 23)
         Me.CustomWidthButton1.Text = "W 1"
@@ -2394,7 +2394,7 @@ Partial Class MainForm
         'RxLoadDButton
         '
         Me.RxLoadDButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadDButton.Location = New System.Drawing.Point(78, 19)
+        Me.RxLoadDButton.Location = New System.Drawing.Point(78, 106)
         Me.RxLoadDButton.Name = "RxLoadDButton"
         Me.RxLoadDButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadDButton.Text = "Load D"
@@ -2412,7 +2412,7 @@ Partial Class MainForm
         'RxLoadCButton
         '
         Me.RxLoadCButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadCButton.Location = New System.Drawing.Point(78, 48)
+        Me.RxLoadCButton.Location = New System.Drawing.Point(78, 77)
         Me.RxLoadCButton.Name = "RxLoadCButton"
         Me.RxLoadCButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadCButton.Text = "Load C"
@@ -2430,7 +2430,7 @@ Partial Class MainForm
         'RxLoadBButton
         '
         Me.RxLoadBButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadBButton.Location = New System.Drawing.Point(78, 77)
+        Me.RxLoadBButton.Location = New System.Drawing.Point(78, 48)
         Me.RxLoadBButton.Name = "RxLoadBButton"
         Me.RxLoadBButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadBButton.Text = "Load B"
@@ -2448,7 +2448,7 @@ Partial Class MainForm
         'RxLoadAButton
         '
         Me.RxLoadAButton.BackColor = System.Drawing.Color.White
-        Me.RxLoadAButton.Location = New System.Drawing.Point(78, 106)
+        Me.RxLoadAButton.Location = New System.Drawing.Point(78, 19)
         Me.RxLoadAButton.Name = "RxLoadAButton"
         Me.RxLoadAButton.Size = New System.Drawing.Size(60, 23)
         Me.RxLoadAButton.Text = "Load A"
@@ -2468,42 +2468,42 @@ Partial Class MainForm
         'DisplayContourFreq
         '
         Me.DisplayContourFreq.AutoSize = True
-        Me.DisplayContourFreq.Location = New System.Drawing.Point(241, 208)
+        Me.DisplayContourFreq.Location = New System.Drawing.Point(228, 199)
         Me.DisplayContourFreq.Name = "DisplayContourFreq"
         Me.DisplayContourFreq.Text = "0"
         '
         'LabelFreqContour
         '
         Me.LabelFreqContour.AutoSize = True
-        Me.LabelFreqContour.Location = New System.Drawing.Point(6, 208)
+        Me.LabelFreqContour.Location = New System.Drawing.Point(6, 199)
         Me.LabelFreqContour.Name = "LabelFreqContour"
         Me.LabelFreqContour.Text = "Frequency"
         '
         'DisplayContourGain
         '
         Me.DisplayContourGain.AutoSize = True
-        Me.DisplayContourGain.Location = New System.Drawing.Point(206, 259)
+        Me.DisplayContourGain.Location = New System.Drawing.Point(228, 250)
         Me.DisplayContourGain.Name = "DisplayContourGain"
         Me.DisplayContourGain.Text = "0"
         '
         'LabelGainContour
         '
         Me.LabelGainContour.AutoSize = True
-        Me.LabelGainContour.Location = New System.Drawing.Point(6, 259)
+        Me.LabelGainContour.Location = New System.Drawing.Point(6, 250)
         Me.LabelGainContour.Name = "LabelGainContour"
         Me.LabelGainContour.Text = "Gain"
         '
         'DisplayContourQ
         '
         Me.DisplayContourQ.AutoSize = True
-        Me.DisplayContourQ.Location = New System.Drawing.Point(213, 310)
+        Me.DisplayContourQ.Location = New System.Drawing.Point(228, 301)
         Me.DisplayContourQ.Name = "DisplayContourQ"
         Me.DisplayContourQ.Text = "0"
         '
         'LabelQContour
         '
         Me.LabelQContour.AutoSize = True
-        Me.LabelQContour.Location = New System.Drawing.Point(6, 310)
+        Me.LabelQContour.Location = New System.Drawing.Point(6, 301)
         Me.LabelQContour.Name = "LabelQContour"
         Me.LabelQContour.Text = "Width"
         '
@@ -2513,7 +2513,7 @@ Partial Class MainForm
         Me.TrackBarContourFreq.Minimum = 1
         Me.TrackBarContourFreq.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourFreq.Value = 1
-        Me.TrackBarContourFreq.Location = New System.Drawing.Point(77, 193)
+        Me.TrackBarContourFreq.Location = New System.Drawing.Point(64, 193)
         Me.TrackBarContourFreq.Name = "TrackBarContourFreq"
         Me.TrackBarContourFreq.Size = New System.Drawing.Size(160, 45)
         '
@@ -2522,7 +2522,7 @@ Partial Class MainForm
         Me.TrackBarContourGain.Maximum = 20
         Me.TrackBarContourGain.Minimum = -40
         Me.TrackBarContourGain.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.TrackBarContourGain.Location = New System.Drawing.Point(42, 244)
+        Me.TrackBarContourGain.Location = New System.Drawing.Point(64, 244)
         Me.TrackBarContourGain.Name = "TrackBarContourGain"
         Me.TrackBarContourGain.Size = New System.Drawing.Size(160, 45)
         '
@@ -2532,7 +2532,7 @@ Partial Class MainForm
         Me.TrackBarContourQ.Minimum = 1
         Me.TrackBarContourQ.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBarContourQ.Value = 1
-        Me.TrackBarContourQ.Location = New System.Drawing.Point(49, 295)
+        Me.TrackBarContourQ.Location = New System.Drawing.Point(64, 295)
         Me.TrackBarContourQ.Name = "TrackBarContourQ"
         Me.TrackBarContourQ.Size = New System.Drawing.Size(160, 45)
         '
@@ -3905,27 +3905,27 @@ Partial Class MainForm
         Me.CwRxDspGroupBox.Controls.Add(Me.CwSteepButton)
         Me.CwRxDspGroupBox.Location = New System.Drawing.Point(362, 19)
         Me.CwRxDspGroupBox.Name = "CwRxDspGroupBox"
-        Me.CwRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.CwRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.CwRxDspGroupBox.Text = "CW RX DSP"
         '
         'CwSlopeLabel
         '
         Me.CwSlopeLabel.AutoSize = True
-        Me.CwSlopeLabel.Location = New System.Drawing.Point(6, 19)
+        Me.CwSlopeLabel.Location = New System.Drawing.Point(6, 61)
         Me.CwSlopeLabel.Name = "CwSlopeLabel"
         Me.CwSlopeLabel.Text = "Slope"
         '
         'CwShapeLabel
         '
         Me.CwShapeLabel.AutoSize = True
-        Me.CwShapeLabel.Location = New System.Drawing.Point(52, 19)
+        Me.CwShapeLabel.Location = New System.Drawing.Point(6, 19)
         Me.CwShapeLabel.Name = "CwShapeLabel"
         Me.CwShapeLabel.Text = "Shape"
         '
         'CwSharpButton
         '
         Me.CwSharpButton.BackColor = System.Drawing.Color.White
-        Me.CwSharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.CwSharpButton.Location = New System.Drawing.Point(74, 35)
         Me.CwSharpButton.Name = "CwSharpButton"
         Me.CwSharpButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSharpButton.Text = "Sharp"
@@ -3934,7 +3934,7 @@ Partial Class MainForm
         'CwSoftButton
         '
         Me.CwSoftButton.BackColor = System.Drawing.Color.White
-        Me.CwSoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.CwSoftButton.Location = New System.Drawing.Point(6, 35)
         Me.CwSoftButton.Name = "CwSoftButton"
         Me.CwSoftButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSoftButton.Text = "Soft"
@@ -3943,7 +3943,7 @@ Partial Class MainForm
         'CwGentleButton
         '
         Me.CwGentleButton.BackColor = System.Drawing.Color.White
-        Me.CwGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.CwGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.CwGentleButton.Name = "CwGentleButton"
         Me.CwGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.CwGentleButton.Text = "Gentle"
@@ -3952,7 +3952,7 @@ Partial Class MainForm
         'CwMediumButton
         '
         Me.CwMediumButton.BackColor = System.Drawing.Color.White
-        Me.CwMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.CwMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.CwMediumButton.Name = "CwMediumButton"
         Me.CwMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.CwMediumButton.Text = "Medium"
@@ -3961,7 +3961,7 @@ Partial Class MainForm
         'CwSteepButton
         '
         Me.CwSteepButton.BackColor = System.Drawing.Color.White
-        Me.CwSteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.CwSteepButton.Location = New System.Drawing.Point(142, 77)
         Me.CwSteepButton.Name = "CwSteepButton"
         Me.CwSteepButton.Size = New System.Drawing.Size(60, 23)
         Me.CwSteepButton.Text = "Steep"
@@ -3970,7 +3970,7 @@ Partial Class MainForm
         'GroupBox29
         '
         Me.GroupBox29.Controls.Add(Me.MonitorRadioButton3)
-        Me.GroupBox29.Location = New System.Drawing.Point(540, 19)
+        Me.GroupBox29.Location = New System.Drawing.Point(580, 19)
         Me.GroupBox29.Name = "GroupBox29"
         Me.GroupBox29.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox29.Text = "Monitor"
@@ -3994,7 +3994,7 @@ Partial Class MainForm
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton4)
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton3)
         Me.RearJackGroupBox.Controls.Add(Me.RearJackButton1)
-        Me.RearJackGroupBox.Location = New System.Drawing.Point(718, 19)
+        Me.RearJackGroupBox.Location = New System.Drawing.Point(758, 19)
         Me.RearJackGroupBox.Name = "RearJackGroupBox"
         Me.RearJackGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.RearJackGroupBox.Text = "Rear jack"
@@ -4011,7 +4011,7 @@ Partial Class MainForm
         'RearJackButton5
         '
         Me.RearJackButton5.BackColor = System.Drawing.Color.White
-        Me.RearJackButton5.Location = New System.Drawing.Point(74, 19)
+        Me.RearJackButton5.Location = New System.Drawing.Point(74, 77)
         Me.RearJackButton5.Name = "RearJackButton5"
         Me.RearJackButton5.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton5.Text = "Jack 5"
@@ -4029,7 +4029,7 @@ Partial Class MainForm
         'RearJackButton4
         '
         Me.RearJackButton4.BackColor = System.Drawing.Color.White
-        Me.RearJackButton4.Location = New System.Drawing.Point(74, 48)
+        Me.RearJackButton4.Location = New System.Drawing.Point(6, 77)
         Me.RearJackButton4.Name = "RearJackButton4"
         Me.RearJackButton4.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton4.Text = "Jack 4"
@@ -4038,7 +4038,7 @@ Partial Class MainForm
         'RearJackButton3
         '
         Me.RearJackButton3.BackColor = System.Drawing.Color.White
-        Me.RearJackButton3.Location = New System.Drawing.Point(6, 77)
+        Me.RearJackButton3.Location = New System.Drawing.Point(74, 48)
         Me.RearJackButton3.Name = "RearJackButton3"
         Me.RearJackButton3.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton3.Text = "Jack 3"
@@ -4047,7 +4047,7 @@ Partial Class MainForm
         'RearJackButton1
         '
         Me.RearJackButton1.BackColor = System.Drawing.Color.White
-        Me.RearJackButton1.Location = New System.Drawing.Point(74, 77)
+        Me.RearJackButton1.Location = New System.Drawing.Point(74, 19)
         Me.RearJackButton1.Name = "RearJackButton1"
         Me.RearJackButton1.Size = New System.Drawing.Size(60, 23)
         Me.RearJackButton1.Text = "Jack 1"
@@ -4061,7 +4061,7 @@ Partial Class MainForm
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton4)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton3)
         Me.FrontJackGroupBox.Controls.Add(Me.FrontJackButton1)
-        Me.FrontJackGroupBox.Location = New System.Drawing.Point(896, 19)
+        Me.FrontJackGroupBox.Location = New System.Drawing.Point(936, 19)
         Me.FrontJackGroupBox.Name = "FrontJackGroupBox"
         Me.FrontJackGroupBox.Size = New System.Drawing.Size(170, 110)
         Me.FrontJackGroupBox.Text = "Front jack"
@@ -4078,7 +4078,7 @@ Partial Class MainForm
         'FrontJackButton5
         '
         Me.FrontJackButton5.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton5.Location = New System.Drawing.Point(74, 19)
+        Me.FrontJackButton5.Location = New System.Drawing.Point(74, 77)
         Me.FrontJackButton5.Name = "FrontJackButton5"
         Me.FrontJackButton5.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton5.Text = "Jack 5"
@@ -4096,7 +4096,7 @@ Partial Class MainForm
         'FrontJackButton4
         '
         Me.FrontJackButton4.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton4.Location = New System.Drawing.Point(74, 48)
+        Me.FrontJackButton4.Location = New System.Drawing.Point(6, 77)
         Me.FrontJackButton4.Name = "FrontJackButton4"
         Me.FrontJackButton4.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton4.Text = "Jack 4"
@@ -4105,7 +4105,7 @@ Partial Class MainForm
         'FrontJackButton3
         '
         Me.FrontJackButton3.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton3.Location = New System.Drawing.Point(6, 77)
+        Me.FrontJackButton3.Location = New System.Drawing.Point(74, 48)
         Me.FrontJackButton3.Name = "FrontJackButton3"
         Me.FrontJackButton3.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton3.Text = "Jack 3"
@@ -4114,7 +4114,7 @@ Partial Class MainForm
         'FrontJackButton1
         '
         Me.FrontJackButton1.BackColor = System.Drawing.Color.White
-        Me.FrontJackButton1.Location = New System.Drawing.Point(74, 77)
+        Me.FrontJackButton1.Location = New System.Drawing.Point(74, 19)
         Me.FrontJackButton1.Name = "FrontJackButton1"
         Me.FrontJackButton1.Size = New System.Drawing.Size(60, 23)
         Me.FrontJackButton1.Text = "Jack 1"
@@ -4151,7 +4151,7 @@ Partial Class MainForm
         '
         Me.GroupBox16.Controls.Add(Me.ProsignButton)
         Me.GroupBox16.Controls.Add(Me.CwCodeButton)
-        Me.GroupBox16.Location = New System.Drawing.Point(540, 77)
+        Me.GroupBox16.Location = New System.Drawing.Point(580, 77)
         Me.GroupBox16.Name = "GroupBox16"
         Me.GroupBox16.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox16.Text = "CW code"
@@ -4221,7 +4221,7 @@ Partial Class MainForm
         'BankAButton
         '
         Me.BankAButton.BackColor = System.Drawing.Color.White
-        Me.BankAButton.Location = New System.Drawing.Point(86, 19)
+        Me.BankAButton.Location = New System.Drawing.Point(6, 48)
         Me.BankAButton.Name = "BankAButton"
         Me.BankAButton.Size = New System.Drawing.Size(60, 23)
         Me.BankAButton.Text = "Bank A"
@@ -4230,7 +4230,7 @@ Partial Class MainForm
         'StoreEButton
         '
         Me.StoreEButton.BackColor = System.Drawing.Color.White
-        Me.StoreEButton.Location = New System.Drawing.Point(6, 48)
+        Me.StoreEButton.Location = New System.Drawing.Point(74, 164)
         Me.StoreEButton.Name = "StoreEButton"
         Me.StoreEButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreEButton.Text = "Store E"
@@ -4239,7 +4239,7 @@ Partial Class MainForm
         'BankBButton
         '
         Me.BankBButton.BackColor = System.Drawing.Color.White
-        Me.BankBButton.Location = New System.Drawing.Point(78, 48)
+        Me.BankBButton.Location = New System.Drawing.Point(6, 77)
         Me.BankBButton.Name = "BankBButton"
         Me.BankBButton.Size = New System.Drawing.Size(60, 23)
         Me.BankBButton.Text = "Bank B"
@@ -4248,7 +4248,7 @@ Partial Class MainForm
         'StoreDButton
         '
         Me.StoreDButton.BackColor = System.Drawing.Color.White
-        Me.StoreDButton.Location = New System.Drawing.Point(6, 77)
+        Me.StoreDButton.Location = New System.Drawing.Point(74, 135)
         Me.StoreDButton.Name = "StoreDButton"
         Me.StoreDButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreDButton.Text = "Store D"
@@ -4257,7 +4257,7 @@ Partial Class MainForm
         'BankCButton
         '
         Me.BankCButton.BackColor = System.Drawing.Color.White
-        Me.BankCButton.Location = New System.Drawing.Point(78, 77)
+        Me.BankCButton.Location = New System.Drawing.Point(6, 106)
         Me.BankCButton.Name = "BankCButton"
         Me.BankCButton.Size = New System.Drawing.Size(60, 23)
         Me.BankCButton.Text = "Bank C"
@@ -4266,7 +4266,7 @@ Partial Class MainForm
         'StoreCButton
         '
         Me.StoreCButton.BackColor = System.Drawing.Color.White
-        Me.StoreCButton.Location = New System.Drawing.Point(6, 106)
+        Me.StoreCButton.Location = New System.Drawing.Point(74, 106)
         Me.StoreCButton.Name = "StoreCButton"
         Me.StoreCButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreCButton.Text = "Store C"
@@ -4275,7 +4275,7 @@ Partial Class MainForm
         'BankDButton
         '
         Me.BankDButton.BackColor = System.Drawing.Color.White
-        Me.BankDButton.Location = New System.Drawing.Point(78, 106)
+        Me.BankDButton.Location = New System.Drawing.Point(6, 135)
         Me.BankDButton.Name = "BankDButton"
         Me.BankDButton.Size = New System.Drawing.Size(60, 23)
         Me.BankDButton.Text = "Bank D"
@@ -4284,7 +4284,7 @@ Partial Class MainForm
         'StoreBButton
         '
         Me.StoreBButton.BackColor = System.Drawing.Color.White
-        Me.StoreBButton.Location = New System.Drawing.Point(6, 135)
+        Me.StoreBButton.Location = New System.Drawing.Point(74, 77)
         Me.StoreBButton.Name = "StoreBButton"
         Me.StoreBButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreBButton.Text = "Store B"
@@ -4293,7 +4293,7 @@ Partial Class MainForm
         'BankEButton
         '
         Me.BankEButton.BackColor = System.Drawing.Color.White
-        Me.BankEButton.Location = New System.Drawing.Point(78, 135)
+        Me.BankEButton.Location = New System.Drawing.Point(6, 164)
         Me.BankEButton.Name = "BankEButton"
         Me.BankEButton.Size = New System.Drawing.Size(60, 23)
         Me.BankEButton.Text = "Bank E"
@@ -4302,7 +4302,7 @@ Partial Class MainForm
         'StoreAButton
         '
         Me.StoreAButton.BackColor = System.Drawing.Color.White
-        Me.StoreAButton.Location = New System.Drawing.Point(6, 164)
+        Me.StoreAButton.Location = New System.Drawing.Point(74, 48)
         Me.StoreAButton.Name = "StoreAButton"
         Me.StoreAButton.Size = New System.Drawing.Size(65, 23)
         Me.StoreAButton.Text = "Store A"
@@ -4351,22 +4351,22 @@ Partial Class MainForm
         Me.TimingGroupBox.Controls.Add(Me.QskDelLabel)
         Me.TimingGroupBox.Controls.Add(Me.QskTrackBar)
         Me.TimingGroupBox.Controls.Add(Me.CarrierWaveLabel)
-        Me.TimingGroupBox.Location = New System.Drawing.Point(718, 135)
+        Me.TimingGroupBox.Location = New System.Drawing.Point(758, 135)
         Me.TimingGroupBox.Name = "TimingGroupBox"
-        Me.TimingGroupBox.Size = New System.Drawing.Size(200, 167)
+        Me.TimingGroupBox.Size = New System.Drawing.Size(200, 121)
         Me.TimingGroupBox.Text = "Timing"
         '
         'CarrierLabel
         '
         Me.CarrierLabel.AutoSize = True
-        Me.CarrierLabel.Location = New System.Drawing.Point(6, 19)
+        Me.CarrierLabel.Location = New System.Drawing.Point(6, 25)
         Me.CarrierLabel.Name = "CarrierLabel"
         Me.CarrierLabel.Text = "Carrier shape"
         '
         'QskLabel
         '
         Me.QskLabel.AutoSize = True
-        Me.QskLabel.Location = New System.Drawing.Point(38, 142)
+        Me.QskLabel.Location = New System.Drawing.Point(162, 76)
         Me.QskLabel.Name = "QskLabel"
         Me.QskLabel.Text = "0"
         '
@@ -4374,14 +4374,14 @@ Partial Class MainForm
         '
         Me.CarrierWaveShapeTrackBar.Maximum = 3
         Me.CarrierWaveShapeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.CarrierWaveShapeTrackBar.Location = New System.Drawing.Point(78, 19)
         Me.CarrierWaveShapeTrackBar.Name = "CarrierWaveShapeTrackBar"
-        Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.CarrierWaveShapeTrackBar.Size = New System.Drawing.Size(80, 45)
         '
         'QskDelLabel
         '
         Me.QskDelLabel.AutoSize = True
-        Me.QskDelLabel.Location = New System.Drawing.Point(6, 142)
+        Me.QskDelLabel.Location = New System.Drawing.Point(6, 76)
         Me.QskDelLabel.Name = "QskDelLabel"
         Me.QskDelLabel.Text = "QSK"
         '
@@ -4389,14 +4389,14 @@ Partial Class MainForm
         '
         Me.QskTrackBar.Maximum = 3
         Me.QskTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QskTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.QskTrackBar.Location = New System.Drawing.Point(78, 70)
         Me.QskTrackBar.Name = "QskTrackBar"
-        Me.QskTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.QskTrackBar.Size = New System.Drawing.Size(80, 45)
         '
         'CarrierWaveLabel
         '
         Me.CarrierWaveLabel.AutoSize = True
-        Me.CarrierWaveLabel.Location = New System.Drawing.Point(170, 55)
+        Me.CarrierWaveLabel.Location = New System.Drawing.Point(162, 25)
         Me.CarrierWaveLabel.Name = "CarrierWaveLabel"
         Me.CarrierWaveLabel.Text = "0"
         '
@@ -4405,7 +4405,7 @@ Partial Class MainForm
         Me.KeyerGroupBox.Controls.Add(Me.BkInTypeButton)
         Me.KeyerGroupBox.Controls.Add(Me.KeyerButton)
         Me.KeyerGroupBox.Controls.Add(Me.BreakInButton)
-        Me.KeyerGroupBox.Location = New System.Drawing.Point(926, 135)
+        Me.KeyerGroupBox.Location = New System.Drawing.Point(966, 135)
         Me.KeyerGroupBox.Name = "KeyerGroupBox"
         Me.KeyerGroupBox.Size = New System.Drawing.Size(170, 81)
         Me.KeyerGroupBox.Text = "Keyer"
@@ -4482,20 +4482,20 @@ Partial Class MainForm
         Me.KeyerMemoriesGroupBox.Controls.Add(Me.CwStoreButton3)
         Me.KeyerMemoriesGroupBox.Location = New System.Drawing.Point(184, 248)
         Me.KeyerMemoriesGroupBox.Name = "KeyerMemoriesGroupBox"
-        Me.KeyerMemoriesGroupBox.Size = New System.Drawing.Size(392, 298)
+        Me.KeyerMemoriesGroupBox.Size = New System.Drawing.Size(530, 170)
         Me.KeyerMemoriesGroupBox.Text = "Messages"
         '
         'CwMessage1
         '
         Me.CwMessage1.MaxLength = 50
-        Me.CwMessage1.Location = New System.Drawing.Point(6, 19)
+        Me.CwMessage1.Location = New System.Drawing.Point(6, 21)
         Me.CwMessage1.Name = "CwMessage1"
         Me.CwMessage1.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton1
         '
         Me.CwStoreButton1.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton1.Location = New System.Drawing.Point(6, 45)
+        Me.CwStoreButton1.Location = New System.Drawing.Point(392, 19)
         Me.CwStoreButton1.Name = "CwStoreButton1"
         Me.CwStoreButton1.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton1.Text = "Store 1"
@@ -4504,7 +4504,7 @@ Partial Class MainForm
         'CwPlayButton5
         '
         Me.CwPlayButton5.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton5.Location = New System.Drawing.Point(78, 45)
+        Me.CwPlayButton5.Location = New System.Drawing.Point(463, 135)
         Me.CwPlayButton5.Name = "CwPlayButton5"
         Me.CwPlayButton5.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton5.Text = "Play 5"
@@ -4513,7 +4513,7 @@ Partial Class MainForm
         'CwPlayButton1
         '
         Me.CwPlayButton1.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton1.Location = New System.Drawing.Point(146, 45)
+        Me.CwPlayButton1.Location = New System.Drawing.Point(463, 19)
         Me.CwPlayButton1.Name = "CwPlayButton1"
         Me.CwPlayButton1.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton1.Text = "Play 1"
@@ -4522,7 +4522,7 @@ Partial Class MainForm
         'CwPlayButton4
         '
         Me.CwPlayButton4.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton4.Location = New System.Drawing.Point(214, 45)
+        Me.CwPlayButton4.Location = New System.Drawing.Point(463, 106)
         Me.CwPlayButton4.Name = "CwPlayButton4"
         Me.CwPlayButton4.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton4.Text = "Play 4"
@@ -4531,14 +4531,14 @@ Partial Class MainForm
         'CwMessage2
         '
         Me.CwMessage2.MaxLength = 50
-        Me.CwMessage2.Location = New System.Drawing.Point(6, 74)
+        Me.CwMessage2.Location = New System.Drawing.Point(6, 50)
         Me.CwMessage2.Name = "CwMessage2"
         Me.CwMessage2.Size = New System.Drawing.Size(380, 20)
         '
         'CwPlayButton3
         '
         Me.CwPlayButton3.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton3.Location = New System.Drawing.Point(6, 100)
+        Me.CwPlayButton3.Location = New System.Drawing.Point(463, 77)
         Me.CwPlayButton3.Name = "CwPlayButton3"
         Me.CwPlayButton3.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton3.Text = "Play 3"
@@ -4547,14 +4547,14 @@ Partial Class MainForm
         'CwMessage3
         '
         Me.CwMessage3.MaxLength = 50
-        Me.CwMessage3.Location = New System.Drawing.Point(6, 129)
+        Me.CwMessage3.Location = New System.Drawing.Point(6, 79)
         Me.CwMessage3.Name = "CwMessage3"
         Me.CwMessage3.Size = New System.Drawing.Size(380, 20)
         '
         'CwPlayButton2
         '
         Me.CwPlayButton2.BackColor = System.Drawing.Color.White
-        Me.CwPlayButton2.Location = New System.Drawing.Point(6, 155)
+        Me.CwPlayButton2.Location = New System.Drawing.Point(463, 48)
         Me.CwPlayButton2.Name = "CwPlayButton2"
         Me.CwPlayButton2.Size = New System.Drawing.Size(60, 23)
         Me.CwPlayButton2.Text = "Play 2"
@@ -4563,14 +4563,14 @@ Partial Class MainForm
         'CwMessage4
         '
         Me.CwMessage4.MaxLength = 50
-        Me.CwMessage4.Location = New System.Drawing.Point(6, 184)
+        Me.CwMessage4.Location = New System.Drawing.Point(6, 108)
         Me.CwMessage4.Name = "CwMessage4"
         Me.CwMessage4.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton5
         '
         Me.CwStoreButton5.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton5.Location = New System.Drawing.Point(6, 210)
+        Me.CwStoreButton5.Location = New System.Drawing.Point(392, 135)
         Me.CwStoreButton5.Name = "CwStoreButton5"
         Me.CwStoreButton5.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton5.Text = "Store 5"
@@ -4579,14 +4579,14 @@ Partial Class MainForm
         'CwMessage5
         '
         Me.CwMessage5.MaxLength = 50
-        Me.CwMessage5.Location = New System.Drawing.Point(6, 239)
+        Me.CwMessage5.Location = New System.Drawing.Point(6, 137)
         Me.CwMessage5.Name = "CwMessage5"
         Me.CwMessage5.Size = New System.Drawing.Size(380, 20)
         '
         'CwStoreButton4
         '
         Me.CwStoreButton4.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton4.Location = New System.Drawing.Point(6, 265)
+        Me.CwStoreButton4.Location = New System.Drawing.Point(392, 106)
         Me.CwStoreButton4.Name = "CwStoreButton4"
         Me.CwStoreButton4.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton4.Text = "Store 4"
@@ -4595,7 +4595,7 @@ Partial Class MainForm
         'CwStoreButton2
         '
         Me.CwStoreButton2.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton2.Location = New System.Drawing.Point(78, 265)
+        Me.CwStoreButton2.Location = New System.Drawing.Point(392, 48)
         Me.CwStoreButton2.Name = "CwStoreButton2"
         Me.CwStoreButton2.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton2.Text = "Store 2"
@@ -4604,7 +4604,7 @@ Partial Class MainForm
         'CwStoreButton3
         '
         Me.CwStoreButton3.BackColor = System.Drawing.Color.White
-        Me.CwStoreButton3.Location = New System.Drawing.Point(150, 265)
+        Me.CwStoreButton3.Location = New System.Drawing.Point(392, 77)
         Me.CwStoreButton3.Name = "CwStoreButton3"
         Me.CwStoreButton3.Size = New System.Drawing.Size(65, 23)
         Me.CwStoreButton3.Text = "Store 3"
@@ -4624,43 +4624,43 @@ Partial Class MainForm
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwPitchLabel)
         Me.KeyerSettinGroupBox.Controls.Add(Me.CwBreakinTimeTrackBar)
         Me.KeyerSettinGroupBox.Controls.Add(Me.BreakinTimeLabel)
-        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(584, 308)
+        Me.KeyerSettinGroupBox.Location = New System.Drawing.Point(722, 262)
         Me.KeyerSettinGroupBox.Name = "KeyerSettinGroupBox"
-        Me.KeyerSettinGroupBox.Size = New System.Drawing.Size(246, 269)
+        Me.KeyerSettinGroupBox.Size = New System.Drawing.Size(300, 225)
         Me.KeyerSettinGroupBox.Text = "Keyer settings"
         '
         'CwLabel3
         '
         Me.CwLabel3.AutoSize = True
-        Me.CwLabel3.Location = New System.Drawing.Point(6, 19)
+        Me.CwLabel3.Location = New System.Drawing.Point(6, 178)
         Me.CwLabel3.Name = "CwLabel3"
         Me.CwLabel3.Text = "Break-in delay"
         '
         'WeightLbl
         '
         Me.WeightLbl.AutoSize = True
-        Me.WeightLbl.Location = New System.Drawing.Point(116, 19)
+        Me.WeightLbl.Location = New System.Drawing.Point(6, 127)
         Me.WeightLbl.Name = "WeightLbl"
         Me.WeightLbl.Text = "Weight"
         '
         'CwLabel2
         '
         Me.CwLabel2.AutoSize = True
-        Me.CwLabel2.Location = New System.Drawing.Point(6, 40)
+        Me.CwLabel2.Location = New System.Drawing.Point(6, 76)
         Me.CwLabel2.Name = "CwLabel2"
         Me.CwLabel2.Text = "Pitch"
         '
         'WeightLabel
         '
         Me.WeightLabel.AutoSize = True
-        Me.WeightLabel.Location = New System.Drawing.Point(166, 19)
+        Me.WeightLabel.Location = New System.Drawing.Point(246, 127)
         Me.WeightLabel.Name = "WeightLabel"
         Me.WeightLabel.Text = "0"
         '
         'CwLabel1
         '
         Me.CwLabel1.AutoSize = True
-        Me.CwLabel1.Location = New System.Drawing.Point(52, 40)
+        Me.CwLabel1.Location = New System.Drawing.Point(6, 25)
         Me.CwLabel1.Name = "CwLabel1"
         Me.CwLabel1.Text = "Speed"
         '
@@ -4670,7 +4670,7 @@ Partial Class MainForm
         Me.WeighthTrackBar.Minimum = 25
         Me.WeighthTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.WeighthTrackBar.Value = 25
-        Me.WeighthTrackBar.Location = New System.Drawing.Point(6, 61)
+        Me.WeighthTrackBar.Location = New System.Drawing.Point(82, 121)
         Me.WeighthTrackBar.Name = "WeighthTrackBar"
         Me.WeighthTrackBar.Size = New System.Drawing.Size(160, 45)
         '
@@ -4680,14 +4680,14 @@ Partial Class MainForm
         Me.CwSpeedTrackBar.Minimum = 4
         Me.CwSpeedTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.CwSpeedTrackBar.Value = 4
-        Me.CwSpeedTrackBar.Location = New System.Drawing.Point(6, 112)
+        Me.CwSpeedTrackBar.Location = New System.Drawing.Point(82, 19)
         Me.CwSpeedTrackBar.Name = "CwSpeedTrackBar"
         Me.CwSpeedTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CwSpeedLabel
         '
         Me.CwSpeedLabel.AutoSize = True
-        Me.CwSpeedLabel.Location = New System.Drawing.Point(170, 127)
+        Me.CwSpeedLabel.Location = New System.Drawing.Point(246, 25)
         Me.CwSpeedLabel.Name = "CwSpeedLabel"
         Me.CwSpeedLabel.Text = "0"
         '
@@ -4695,14 +4695,14 @@ Partial Class MainForm
         '
         Me.CwPitchTrackBar.Maximum = 15
         Me.CwPitchTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.CwPitchTrackBar.Location = New System.Drawing.Point(6, 163)
+        Me.CwPitchTrackBar.Location = New System.Drawing.Point(82, 70)
         Me.CwPitchTrackBar.Name = "CwPitchTrackBar"
         Me.CwPitchTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'CwPitchLabel
         '
         Me.CwPitchLabel.AutoSize = True
-        Me.CwPitchLabel.Location = New System.Drawing.Point(170, 178)
+        Me.CwPitchLabel.Location = New System.Drawing.Point(246, 76)
         Me.CwPitchLabel.Name = "CwPitchLabel"
         Me.CwPitchLabel.Text = "0"
         '
@@ -4712,14 +4712,14 @@ Partial Class MainForm
         Me.CwBreakinTimeTrackBar.Minimum = 1
         Me.CwBreakinTimeTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.CwBreakinTimeTrackBar.Value = 1
-        Me.CwBreakinTimeTrackBar.Location = New System.Drawing.Point(6, 214)
+        Me.CwBreakinTimeTrackBar.Location = New System.Drawing.Point(82, 172)
         Me.CwBreakinTimeTrackBar.Name = "CwBreakinTimeTrackBar"
         Me.CwBreakinTimeTrackBar.Size = New System.Drawing.Size(160, 45)
         '
         'BreakinTimeLabel
         '
         Me.BreakinTimeLabel.AutoSize = True
-        Me.BreakinTimeLabel.Location = New System.Drawing.Point(202, 19)
+        Me.BreakinTimeLabel.Location = New System.Drawing.Point(246, 178)
         Me.BreakinTimeLabel.Name = "BreakinTimeLabel"
         Me.BreakinTimeLabel.Text = "0"
         '
@@ -5586,34 +5586,34 @@ Partial Class MainForm
         Me.OffsetCarrierGroupBox.Controls.Add(Me.DataDisplayOffsetTrackBar)
         Me.OffsetCarrierGroupBox.Location = New System.Drawing.Point(6, 19)
         Me.OffsetCarrierGroupBox.Name = "OffsetCarrierGroupBox"
-        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(200, 146)
+        Me.OffsetCarrierGroupBox.Size = New System.Drawing.Size(240, 124)
         Me.OffsetCarrierGroupBox.Text = "PKT offset / carrier"
         '
         'Label30
         '
         Me.Label30.AutoSize = True
-        Me.Label30.Location = New System.Drawing.Point(6, 19)
+        Me.Label30.Location = New System.Drawing.Point(6, 76)
         Me.Label30.Name = "Label30"
         Me.Label30.Text = "Carrier"
         '
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(66, 19)
+        Me.Label28.Location = New System.Drawing.Point(6, 25)
         Me.Label28.Name = "Label28"
         Me.Label28.Text = "Offset"
         '
         'DataCarrierLabel
         '
         Me.DataCarrierLabel.AutoSize = True
-        Me.DataCarrierLabel.Location = New System.Drawing.Point(120, 19)
+        Me.DataCarrierLabel.Location = New System.Drawing.Point(184, 76)
         Me.DataCarrierLabel.Name = "DataCarrierLabel"
         Me.DataCarrierLabel.Text = "0"
         '
         'DataOffsetLabel
         '
         Me.DataOffsetLabel.AutoSize = True
-        Me.DataOffsetLabel.Location = New System.Drawing.Point(170, 55)
+        Me.DataOffsetLabel.Location = New System.Drawing.Point(184, 25)
         Me.DataOffsetLabel.Name = "DataOffsetLabel"
         Me.DataOffsetLabel.Text = "0"
         '
@@ -5622,24 +5622,24 @@ Partial Class MainForm
         Me.DataCarrierPointFrequencyTrackBar.Maximum = 300
         Me.DataCarrierPointFrequencyTrackBar.Minimum = -300
         Me.DataCarrierPointFrequencyTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DataCarrierPointFrequencyTrackBar.Location = New System.Drawing.Point(50, 70)
         Me.DataCarrierPointFrequencyTrackBar.Name = "DataCarrierPointFrequencyTrackBar"
-        Me.DataCarrierPointFrequencyTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataCarrierPointFrequencyTrackBar.Size = New System.Drawing.Size(130, 45)
         '
         'DataDisplayOffsetTrackBar
         '
         Me.DataDisplayOffsetTrackBar.Maximum = 300
         Me.DataDisplayOffsetTrackBar.Minimum = -300
         Me.DataDisplayOffsetTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DataDisplayOffsetTrackBar.Location = New System.Drawing.Point(50, 19)
         Me.DataDisplayOffsetTrackBar.Name = "DataDisplayOffsetTrackBar"
-        Me.DataDisplayOffsetTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataDisplayOffsetTrackBar.Size = New System.Drawing.Size(130, 45)
         '
         'GroupBox32
         '
         Me.GroupBox32.Controls.Add(Me.VoxDataButton)
         Me.GroupBox32.Controls.Add(Me.VoxMicButton)
-        Me.GroupBox32.Location = New System.Drawing.Point(214, 19)
+        Me.GroupBox32.Location = New System.Drawing.Point(254, 19)
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(170, 52)
         Me.GroupBox32.Text = "VOX source"
@@ -5667,7 +5667,7 @@ Partial Class MainForm
         Me.RttyOutGroupBox.Controls.Add(Me.VfoArttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.VfoBrttyOutButton)
         Me.RttyOutGroupBox.Controls.Add(Me.Label27)
-        Me.RttyOutGroupBox.Location = New System.Drawing.Point(392, 19)
+        Me.RttyOutGroupBox.Location = New System.Drawing.Point(432, 19)
         Me.RttyOutGroupBox.Name = "RttyOutGroupBox"
         Me.RttyOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.RttyOutGroupBox.Text = "RTTY out"
@@ -5676,7 +5676,7 @@ Partial Class MainForm
         'VfoArttyOutButton
         '
         Me.VfoArttyOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoArttyOutButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoArttyOutButton.Location = New System.Drawing.Point(6, 38)
         Me.VfoArttyOutButton.Name = "VfoArttyOutButton"
         Me.VfoArttyOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoArttyOutButton.Text = "VFO A"
@@ -5685,7 +5685,7 @@ Partial Class MainForm
         'VfoBrttyOutButton
         '
         Me.VfoBrttyOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoBrttyOutButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoBrttyOutButton.Location = New System.Drawing.Point(74, 38)
         Me.VfoBrttyOutButton.Name = "VfoBrttyOutButton"
         Me.VfoBrttyOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBrttyOutButton.Text = "VFO B"
@@ -5694,7 +5694,7 @@ Partial Class MainForm
         'Label27
         '
         Me.Label27.AutoSize = True
-        Me.Label27.Location = New System.Drawing.Point(6, 48)
+        Me.Label27.Location = New System.Drawing.Point(6, 19)
         Me.Label27.Name = "Label27"
         Me.Label27.Text = "RTTY out VFO"
         '
@@ -5703,7 +5703,7 @@ Partial Class MainForm
         Me.BfOutGroupBox.Controls.Add(Me.VfoAbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.VfoBbfOutButton)
         Me.BfOutGroupBox.Controls.Add(Me.Label17)
-        Me.BfOutGroupBox.Location = New System.Drawing.Point(570, 19)
+        Me.BfOutGroupBox.Location = New System.Drawing.Point(610, 19)
         Me.BfOutGroupBox.Name = "BfOutGroupBox"
         Me.BfOutGroupBox.Size = New System.Drawing.Size(170, 73)
         Me.BfOutGroupBox.Text = "BF out"
@@ -5712,7 +5712,7 @@ Partial Class MainForm
         'VfoAbfOutButton
         '
         Me.VfoAbfOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoAbfOutButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoAbfOutButton.Location = New System.Drawing.Point(6, 38)
         Me.VfoAbfOutButton.Name = "VfoAbfOutButton"
         Me.VfoAbfOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoAbfOutButton.Text = "VFO A"
@@ -5721,7 +5721,7 @@ Partial Class MainForm
         'VfoBbfOutButton
         '
         Me.VfoBbfOutButton.BackColor = System.Drawing.Color.White
-        Me.VfoBbfOutButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoBbfOutButton.Location = New System.Drawing.Point(74, 38)
         Me.VfoBbfOutButton.Name = "VfoBbfOutButton"
         Me.VfoBbfOutButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBbfOutButton.Text = "VFO B"
@@ -5730,7 +5730,7 @@ Partial Class MainForm
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(6, 48)
+        Me.Label17.Location = New System.Drawing.Point(6, 19)
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "BF out VFO"
         '
@@ -5743,9 +5743,9 @@ Partial Class MainForm
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyGentleButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttyMediumButton)
         Me.RttyRxDspGroupBox.Controls.Add(Me.RttySteepButton)
-        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(748, 19)
+        Me.RttyRxDspGroupBox.Location = New System.Drawing.Point(788, 19)
         Me.RttyRxDspGroupBox.Name = "RttyRxDspGroupBox"
-        Me.RttyRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.RttyRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.RttyRxDspGroupBox.Text = "RTTY RX DSP"
         '
         'Label24
@@ -5758,14 +5758,14 @@ Partial Class MainForm
         'Label25
         '
         Me.Label25.AutoSize = True
-        Me.Label25.Location = New System.Drawing.Point(52, 19)
+        Me.Label25.Location = New System.Drawing.Point(6, 61)
         Me.Label25.Name = "Label25"
         Me.Label25.Text = "Slope"
         '
         'RttySharpButton
         '
         Me.RttySharpButton.BackColor = System.Drawing.Color.White
-        Me.RttySharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.RttySharpButton.Location = New System.Drawing.Point(74, 35)
         Me.RttySharpButton.Name = "RttySharpButton"
         Me.RttySharpButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySharpButton.Text = "Sharp"
@@ -5774,7 +5774,7 @@ Partial Class MainForm
         'RttySoftButton
         '
         Me.RttySoftButton.BackColor = System.Drawing.Color.White
-        Me.RttySoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.RttySoftButton.Location = New System.Drawing.Point(6, 35)
         Me.RttySoftButton.Name = "RttySoftButton"
         Me.RttySoftButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySoftButton.Text = "Soft"
@@ -5783,7 +5783,7 @@ Partial Class MainForm
         'RttyGentleButton
         '
         Me.RttyGentleButton.BackColor = System.Drawing.Color.White
-        Me.RttyGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.RttyGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.RttyGentleButton.Name = "RttyGentleButton"
         Me.RttyGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.RttyGentleButton.Text = "Gentle"
@@ -5792,7 +5792,7 @@ Partial Class MainForm
         'RttyMediumButton
         '
         Me.RttyMediumButton.BackColor = System.Drawing.Color.White
-        Me.RttyMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.RttyMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.RttyMediumButton.Name = "RttyMediumButton"
         Me.RttyMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.RttyMediumButton.Text = "Medium"
@@ -5801,7 +5801,7 @@ Partial Class MainForm
         'RttySteepButton
         '
         Me.RttySteepButton.BackColor = System.Drawing.Color.White
-        Me.RttySteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.RttySteepButton.Location = New System.Drawing.Point(142, 77)
         Me.RttySteepButton.Name = "RttySteepButton"
         Me.RttySteepButton.Size = New System.Drawing.Size(60, 23)
         Me.RttySteepButton.Text = "Steep"
@@ -5816,9 +5816,9 @@ Partial Class MainForm
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskGentleButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskMediumButton)
         Me.AfskRxDspGroupBox.Controls.Add(Me.AfskSteepButton)
-        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(926, 19)
+        Me.AfskRxDspGroupBox.Location = New System.Drawing.Point(1004, 19)
         Me.AfskRxDspGroupBox.Name = "AfskRxDspGroupBox"
-        Me.AfskRxDspGroupBox.Size = New System.Drawing.Size(170, 110)
+        Me.AfskRxDspGroupBox.Size = New System.Drawing.Size(208, 108)
         Me.AfskRxDspGroupBox.Text = "AFSK RX DSP"
         '
         'Label22
@@ -5831,14 +5831,14 @@ Partial Class MainForm
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(52, 19)
+        Me.Label23.Location = New System.Drawing.Point(6, 61)
         Me.Label23.Name = "Label23"
         Me.Label23.Text = "Slope"
         '
         'AfskSharpButton
         '
         Me.AfskSharpButton.BackColor = System.Drawing.Color.White
-        Me.AfskSharpButton.Location = New System.Drawing.Point(98, 19)
+        Me.AfskSharpButton.Location = New System.Drawing.Point(74, 35)
         Me.AfskSharpButton.Name = "AfskSharpButton"
         Me.AfskSharpButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSharpButton.Text = "Sharp"
@@ -5847,7 +5847,7 @@ Partial Class MainForm
         'AfskSoftButton
         '
         Me.AfskSoftButton.BackColor = System.Drawing.Color.White
-        Me.AfskSoftButton.Location = New System.Drawing.Point(6, 40)
+        Me.AfskSoftButton.Location = New System.Drawing.Point(6, 35)
         Me.AfskSoftButton.Name = "AfskSoftButton"
         Me.AfskSoftButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSoftButton.Text = "Soft"
@@ -5856,7 +5856,7 @@ Partial Class MainForm
         'AfskGentleButton
         '
         Me.AfskGentleButton.BackColor = System.Drawing.Color.White
-        Me.AfskGentleButton.Location = New System.Drawing.Point(74, 48)
+        Me.AfskGentleButton.Location = New System.Drawing.Point(6, 77)
         Me.AfskGentleButton.Name = "AfskGentleButton"
         Me.AfskGentleButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskGentleButton.Text = "Gentle"
@@ -5865,7 +5865,7 @@ Partial Class MainForm
         'AfskMediumButton
         '
         Me.AfskMediumButton.BackColor = System.Drawing.Color.White
-        Me.AfskMediumButton.Location = New System.Drawing.Point(6, 69)
+        Me.AfskMediumButton.Location = New System.Drawing.Point(74, 77)
         Me.AfskMediumButton.Name = "AfskMediumButton"
         Me.AfskMediumButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskMediumButton.Text = "Medium"
@@ -5874,7 +5874,7 @@ Partial Class MainForm
         'AfskSteepButton
         '
         Me.AfskSteepButton.BackColor = System.Drawing.Color.White
-        Me.AfskSteepButton.Location = New System.Drawing.Point(74, 77)
+        Me.AfskSteepButton.Location = New System.Drawing.Point(142, 77)
         Me.AfskSteepButton.Name = "AfskSteepButton"
         Me.AfskSteepButton.Size = New System.Drawing.Size(60, 23)
         Me.AfskSteepButton.Text = "Steep"
@@ -5889,9 +5889,9 @@ Partial Class MainForm
         Me.GroupBox15.Controls.Add(Me.RttyOutLabel)
         Me.GroupBox15.Controls.Add(Me.Label26)
         Me.GroupBox15.Controls.Add(Me.RttyLevelOutTrackBar)
-        Me.GroupBox15.Location = New System.Drawing.Point(214, 98)
+        Me.GroupBox15.Location = New System.Drawing.Point(254, 98)
         Me.GroupBox15.Name = "GroupBox15"
-        Me.GroupBox15.Size = New System.Drawing.Size(288, 320)
+        Me.GroupBox15.Size = New System.Drawing.Size(216, 316)
         Me.GroupBox15.Text = "RTTY"
         '
         'GroupBox28
@@ -6005,14 +6005,14 @@ Partial Class MainForm
         'RttyOutLabel
         '
         Me.RttyOutLabel.AutoSize = True
-        Me.RttyOutLabel.Location = New System.Drawing.Point(184, 19)
+        Me.RttyOutLabel.Location = New System.Drawing.Point(184, 271)
         Me.RttyOutLabel.Name = "RttyOutLabel"
         Me.RttyOutLabel.Text = "0"
         '
         'Label26
         '
         Me.Label26.AutoSize = True
-        Me.Label26.Location = New System.Drawing.Point(184, 40)
+        Me.Label26.Location = New System.Drawing.Point(6, 271)
         Me.Label26.Name = "Label26"
         Me.Label26.Text = "Out level"
         '
@@ -6020,9 +6020,9 @@ Partial Class MainForm
         '
         Me.RttyLevelOutTrackBar.Maximum = 100
         Me.RttyLevelOutTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.RttyLevelOutTrackBar.Location = New System.Drawing.Point(6, 265)
+        Me.RttyLevelOutTrackBar.Location = New System.Drawing.Point(60, 265)
         Me.RttyLevelOutTrackBar.Name = "RttyLevelOutTrackBar"
-        Me.RttyLevelOutTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.RttyLevelOutTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataVoxGroupBox
         '
@@ -6032,36 +6032,36 @@ Partial Class MainForm
         Me.DataVoxGroupBox.Controls.Add(Me.Label20)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxGainTrackBar)
         Me.DataVoxGroupBox.Controls.Add(Me.DataVoxDelayTrackBar)
-        Me.DataVoxGroupBox.Location = New System.Drawing.Point(510, 98)
+        Me.DataVoxGroupBox.Location = New System.Drawing.Point(478, 98)
         Me.DataVoxGroupBox.Name = "DataVoxGroupBox"
-        Me.DataVoxGroupBox.Size = New System.Drawing.Size(200, 146)
+        Me.DataVoxGroupBox.Size = New System.Drawing.Size(225, 124)
         Me.DataVoxGroupBox.Text = "Data VOX"
         '
         'DataVoxGainLabel
         '
         Me.DataVoxGainLabel.AutoSize = True
-        Me.DataVoxGainLabel.Location = New System.Drawing.Point(170, 34)
+        Me.DataVoxGainLabel.Location = New System.Drawing.Point(168, 25)
         Me.DataVoxGainLabel.Name = "DataVoxGainLabel"
         Me.DataVoxGainLabel.Text = "0"
         '
         'DataVoxDelayLabel
         '
         Me.DataVoxDelayLabel.AutoSize = True
-        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(170, 85)
+        Me.DataVoxDelayLabel.Location = New System.Drawing.Point(168, 76)
         Me.DataVoxDelayLabel.Name = "DataVoxDelayLabel"
         Me.DataVoxDelayLabel.Text = "0"
         '
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(6, 121)
+        Me.Label21.Location = New System.Drawing.Point(6, 25)
         Me.Label21.Name = "Label21"
         Me.Label21.Text = "Gain"
         '
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(46, 121)
+        Me.Label20.Location = New System.Drawing.Point(6, 76)
         Me.Label20.Name = "Label20"
         Me.Label20.Text = "Delay"
         '
@@ -6069,9 +6069,9 @@ Partial Class MainForm
         '
         Me.DataVoxGainTrackBar.Maximum = 100
         Me.DataVoxGainTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(6, 19)
+        Me.DataVoxGainTrackBar.Location = New System.Drawing.Point(44, 19)
         Me.DataVoxGainTrackBar.Name = "DataVoxGainTrackBar"
-        Me.DataVoxGainTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataVoxGainTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataVoxDelayTrackBar
         '
@@ -6079,9 +6079,9 @@ Partial Class MainForm
         Me.DataVoxDelayTrackBar.Minimum = 3
         Me.DataVoxDelayTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.DataVoxDelayTrackBar.Value = 3
-        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(6, 70)
+        Me.DataVoxDelayTrackBar.Location = New System.Drawing.Point(44, 70)
         Me.DataVoxDelayTrackBar.Name = "DataVoxDelayTrackBar"
-        Me.DataVoxDelayTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataVoxDelayTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'AfskGroupBox
         '
@@ -6091,36 +6091,36 @@ Partial Class MainForm
         Me.AfskGroupBox.Controls.Add(Me.DataInLabel)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelOutTrackBar)
         Me.AfskGroupBox.Controls.Add(Me.DataLevelInTrackBar)
-        Me.AfskGroupBox.Location = New System.Drawing.Point(718, 135)
+        Me.AfskGroupBox.Location = New System.Drawing.Point(711, 135)
         Me.AfskGroupBox.Name = "AfskGroupBox"
-        Me.AfskGroupBox.Size = New System.Drawing.Size(172, 146)
+        Me.AfskGroupBox.Size = New System.Drawing.Size(185, 124)
         Me.AfskGroupBox.Text = "Data levels"
         '
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(6, 19)
+        Me.Label19.Location = New System.Drawing.Point(6, 25)
         Me.Label19.Name = "Label19"
         Me.Label19.Text = "Out"
         '
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(38, 19)
+        Me.Label18.Location = New System.Drawing.Point(6, 76)
         Me.Label18.Name = "Label18"
         Me.Label18.Text = "In"
         '
         'DataOutLabel
         '
         Me.DataOutLabel.AutoSize = True
-        Me.DataOutLabel.Location = New System.Drawing.Point(70, 19)
+        Me.DataOutLabel.Location = New System.Drawing.Point(158, 25)
         Me.DataOutLabel.Name = "DataOutLabel"
         Me.DataOutLabel.Text = "0"
         '
         'DataInLabel
         '
         Me.DataInLabel.AutoSize = True
-        Me.DataInLabel.Location = New System.Drawing.Point(102, 19)
+        Me.DataInLabel.Location = New System.Drawing.Point(158, 76)
         Me.DataInLabel.Name = "DataInLabel"
         Me.DataInLabel.Text = "0"
         '
@@ -6128,17 +6128,17 @@ Partial Class MainForm
         '
         Me.DataLevelOutTrackBar.Maximum = 100
         Me.DataLevelOutTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataLevelOutTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.DataLevelOutTrackBar.Location = New System.Drawing.Point(34, 19)
         Me.DataLevelOutTrackBar.Name = "DataLevelOutTrackBar"
-        Me.DataLevelOutTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataLevelOutTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'DataLevelInTrackBar
         '
         Me.DataLevelInTrackBar.Maximum = 100
         Me.DataLevelInTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.DataLevelInTrackBar.Location = New System.Drawing.Point(6, 91)
+        Me.DataLevelInTrackBar.Location = New System.Drawing.Point(34, 70)
         Me.DataLevelInTrackBar.Name = "DataLevelInTrackBar"
-        Me.DataLevelInTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.DataLevelInTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'TabPage8
         '
@@ -6218,10 +6218,10 @@ Partial Class MainForm
         'GroupBox10
         '
         Me.GroupBox10.Controls.Add(Me.RichTextBox1)
-        Me.GroupBox10.Location = New System.Drawing.Point(6, 114)
+        Me.GroupBox10.Location = New System.Drawing.Point(6, 304)
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox10.Text = "Description"
+        Me.GroupBox10.Text = "CAT command"
         '
         'RichTextBox1
         '
@@ -6233,10 +6233,10 @@ Partial Class MainForm
         'GroupBox9
         '
         Me.GroupBox9.Controls.Add(Me.RichTextBox6)
-        Me.GroupBox9.Location = New System.Drawing.Point(446, 114)
+        Me.GroupBox9.Location = New System.Drawing.Point(446, 209)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox9.Text = "Available values"
+        Me.GroupBox9.Text = "Current value"
         '
         'RichTextBox6
         '
@@ -6263,10 +6263,10 @@ Partial Class MainForm
         'GroupBox7
         '
         Me.GroupBox7.Controls.Add(Me.RichTextBox4)
-        Me.GroupBox7.Location = New System.Drawing.Point(446, 209)
+        Me.GroupBox7.Location = New System.Drawing.Point(446, 114)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox7.Text = "Current value"
+        Me.GroupBox7.Text = "Available values"
         '
         'RichTextBox4
         '
@@ -6278,10 +6278,10 @@ Partial Class MainForm
         'GroupBox6
         '
         Me.GroupBox6.Controls.Add(Me.RichTextBox3)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 304)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 114)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox6.Text = "CAT command"
+        Me.GroupBox6.Text = "Description"
         '
         'RichTextBox3
         '
@@ -6293,7 +6293,7 @@ Partial Class MainForm
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(886, 19)
+        Me.Label8.Location = New System.Drawing.Point(6, 2)
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "Rig menu browser"
         '
@@ -7413,7 +7413,7 @@ Partial Class MainForm
         Me.FmScanGroupBox.Controls.Add(Me.StartScanFmButton)
         Me.FmScanGroupBox.Location = New System.Drawing.Point(362, 19)
         Me.FmScanGroupBox.Name = "FmScanGroupBox"
-        Me.FmScanGroupBox.Size = New System.Drawing.Size(222, 245)
+        Me.FmScanGroupBox.Size = New System.Drawing.Size(222, 216)
         Me.FmScanGroupBox.Text = "Scan"
         '
         'GroupBox20
@@ -7491,7 +7491,7 @@ Partial Class MainForm
         '
         Me.StopScanFmButton.BackColor = System.Drawing.Color.White
         Me.StopScanFmButton.Enabled = False
-        Me.StopScanFmButton.Location = New System.Drawing.Point(6, 161)
+        Me.StopScanFmButton.Location = New System.Drawing.Point(74, 161)
         Me.StopScanFmButton.Name = "StopScanFmButton"
         Me.StopScanFmButton.Size = New System.Drawing.Size(60, 23)
         Me.StopScanFmButton.Text = "Stop"
@@ -7507,7 +7507,7 @@ Partial Class MainForm
         'StartScanFmButton
         '
         Me.StartScanFmButton.BackColor = System.Drawing.Color.White
-        Me.StartScanFmButton.Location = New System.Drawing.Point(6, 212)
+        Me.StartScanFmButton.Location = New System.Drawing.Point(6, 161)
         Me.StartScanFmButton.Name = "StartScanFmButton"
         Me.StartScanFmButton.Size = New System.Drawing.Size(60, 23)
         Me.StartScanFmButton.Text = "Start"
@@ -7653,64 +7653,81 @@ Partial Class MainForm
         'FmLabel6
         '
         Me.FmLabel6.AutoSize = True
-        Me.FmLabel6.Location = New System.Drawing.Point(6, 19)
+        Me.FmLabel6.BackColor = System.Drawing.Color.Black
+        Me.FmLabel6.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel6.Location = New System.Drawing.Point(10, 123)
         Me.FmLabel6.Name = "FmLabel6"
         Me.FmLabel6.Text = "CTCSS : Enc Off - Dec Off"
         '
         'FmLabel8
         '
         Me.FmLabel8.AutoSize = True
-        Me.FmLabel8.Location = New System.Drawing.Point(6, 40)
+        Me.FmLabel8.BackColor = System.Drawing.Color.Black
+        Me.FmLabel8.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel8.Location = New System.Drawing.Point(10, 163)
         Me.FmLabel8.Name = "FmLabel8"
         Me.FmLabel8.Text = "SQL : "
         '
         'FmLabel7
         '
         Me.FmLabel7.AutoSize = True
-        Me.FmLabel7.Location = New System.Drawing.Point(60, 40)
+        Me.FmLabel7.BackColor = System.Drawing.Color.Black
+        Me.FmLabel7.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel7.Location = New System.Drawing.Point(10, 143)
         Me.FmLabel7.Name = "FmLabel7"
         Me.FmLabel7.Text = "DEV : "
         '
         'FmLabel5
         '
         Me.FmLabel5.AutoSize = True
-        Me.FmLabel5.Location = New System.Drawing.Point(114, 40)
+        Me.FmLabel5.BackColor = System.Drawing.Color.Black
+        Me.FmLabel5.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel5.Location = New System.Drawing.Point(10, 103)
         Me.FmLabel5.Name = "FmLabel5"
         Me.FmLabel5.Text = "TONE : "
         '
         'FmLabel4
         '
         Me.FmLabel4.AutoSize = True
-        Me.FmLabel4.Location = New System.Drawing.Point(6, 61)
+        Me.FmLabel4.BackColor = System.Drawing.Color.Black
+        Me.FmLabel4.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel4.Location = New System.Drawing.Point(10, 83)
         Me.FmLabel4.Name = "FmLabel4"
         Me.FmLabel4.Text = "SHIFT : Simplex"
         '
         'FmLabel3
         '
         Me.FmLabel3.AutoSize = True
-        Me.FmLabel3.Location = New System.Drawing.Point(6, 82)
+        Me.FmLabel3.BackColor = System.Drawing.Color.Black
+        Me.FmLabel3.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel3.Location = New System.Drawing.Point(10, 63)
         Me.FmLabel3.Name = "FmLabel3"
         Me.FmLabel3.Text = "OFFSET : 0"
         '
         'FmLabel2
         '
         Me.FmLabel2.AutoSize = True
-        Me.FmLabel2.Location = New System.Drawing.Point(6, 103)
+        Me.FmLabel2.BackColor = System.Drawing.Color.Black
+        Me.FmLabel2.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel2.Location = New System.Drawing.Point(10, 43)
         Me.FmLabel2.Name = "FmLabel2"
         Me.FmLabel2.Text = "TX : 29.600 Mhz"
         '
         'FmLabel1
         '
         Me.FmLabel1.AutoSize = True
-        Me.FmLabel1.Location = New System.Drawing.Point(6, 124)
+        Me.FmLabel1.BackColor = System.Drawing.Color.Black
+        Me.FmLabel1.ForeColor = System.Drawing.Color.Lavender
+        Me.FmLabel1.Location = New System.Drawing.Point(10, 23)
         Me.FmLabel1.Name = "FmLabel1"
         Me.FmLabel1.Text = "RX : 29.600 Mhz"
         '
         'Panel1
         '
-        Me.Panel1.Location = New System.Drawing.Point(6, 145)
+        Me.Panel1.BackColor = System.Drawing.Color.Black
+        Me.Panel1.Location = New System.Drawing.Point(6, 19)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(170, 40)
+        Me.Panel1.Size = New System.Drawing.Size(179, 168)
         '
         'FmDevGroupBox
         '
@@ -7800,7 +7817,7 @@ Partial Class MainForm
         'ShiftHzLabel
         '
         Me.ShiftHzLabel.AutoSize = True
-        Me.ShiftHzLabel.Location = New System.Drawing.Point(170, 34)
+        Me.ShiftHzLabel.Location = New System.Drawing.Point(130, 25)
         Me.ShiftHzLabel.Name = "ShiftHzLabel"
         Me.ShiftHzLabel.Text = "0"
         '
@@ -7810,7 +7827,7 @@ Partial Class MainForm
         Me.ShiftHzTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.ShiftHzTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.ShiftHzTrackBar.Name = "ShiftHzTrackBar"
-        Me.ShiftHzTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.ShiftHzTrackBar.Size = New System.Drawing.Size(120, 45)
         '
         'RevShfCheckBox
         '
@@ -7908,7 +7925,7 @@ Partial Class MainForm
         'FmButton9
         '
         Me.FmButton9.BackColor = System.Drawing.Color.White
-        Me.FmButton9.Location = New System.Drawing.Point(74, 19)
+        Me.FmButton9.Location = New System.Drawing.Point(6, 135)
         Me.FmButton9.Name = "FmButton9"
         Me.FmButton9.Size = New System.Drawing.Size(60, 23)
         Me.FmButton9.Text = "29.650"
@@ -7917,7 +7934,7 @@ Partial Class MainForm
         'FmButton2
         '
         Me.FmButton2.BackColor = System.Drawing.Color.White
-        Me.FmButton2.Location = New System.Drawing.Point(6, 48)
+        Me.FmButton2.Location = New System.Drawing.Point(74, 19)
         Me.FmButton2.Name = "FmButton2"
         Me.FmButton2.Size = New System.Drawing.Size(60, 23)
         Me.FmButton2.Text = "29.530"
@@ -7926,7 +7943,7 @@ Partial Class MainForm
         'FmButton8
         '
         Me.FmButton8.BackColor = System.Drawing.Color.White
-        Me.FmButton8.Location = New System.Drawing.Point(74, 48)
+        Me.FmButton8.Location = New System.Drawing.Point(74, 106)
         Me.FmButton8.Name = "FmButton8"
         Me.FmButton8.Size = New System.Drawing.Size(60, 23)
         Me.FmButton8.Text = "29.640"
@@ -7935,7 +7952,7 @@ Partial Class MainForm
         'FmButton3
         '
         Me.FmButton3.BackColor = System.Drawing.Color.White
-        Me.FmButton3.Location = New System.Drawing.Point(6, 77)
+        Me.FmButton3.Location = New System.Drawing.Point(6, 48)
         Me.FmButton3.Name = "FmButton3"
         Me.FmButton3.Size = New System.Drawing.Size(60, 23)
         Me.FmButton3.Text = "29.540"
@@ -7944,7 +7961,7 @@ Partial Class MainForm
         'FmButton7
         '
         Me.FmButton7.BackColor = System.Drawing.Color.White
-        Me.FmButton7.Location = New System.Drawing.Point(74, 77)
+        Me.FmButton7.Location = New System.Drawing.Point(6, 106)
         Me.FmButton7.Name = "FmButton7"
         Me.FmButton7.Size = New System.Drawing.Size(60, 23)
         Me.FmButton7.Text = "29.630"
@@ -7953,7 +7970,7 @@ Partial Class MainForm
         'FmButton4
         '
         Me.FmButton4.BackColor = System.Drawing.Color.White
-        Me.FmButton4.Location = New System.Drawing.Point(6, 106)
+        Me.FmButton4.Location = New System.Drawing.Point(74, 48)
         Me.FmButton4.Name = "FmButton4"
         Me.FmButton4.Size = New System.Drawing.Size(60, 23)
         Me.FmButton4.Text = "29.550"
@@ -7962,7 +7979,7 @@ Partial Class MainForm
         'FmButton6
         '
         Me.FmButton6.BackColor = System.Drawing.Color.White
-        Me.FmButton6.Location = New System.Drawing.Point(74, 106)
+        Me.FmButton6.Location = New System.Drawing.Point(74, 77)
         Me.FmButton6.Name = "FmButton6"
         Me.FmButton6.Size = New System.Drawing.Size(60, 23)
         Me.FmButton6.Text = "29.620"
@@ -7971,7 +7988,7 @@ Partial Class MainForm
         'FmButton5
         '
         Me.FmButton5.BackColor = System.Drawing.Color.White
-        Me.FmButton5.Location = New System.Drawing.Point(6, 135)
+        Me.FmButton5.Location = New System.Drawing.Point(6, 77)
         Me.FmButton5.Name = "FmButton5"
         Me.FmButton5.Size = New System.Drawing.Size(60, 23)
         Me.FmButton5.Text = "29.610"
@@ -8464,13 +8481,13 @@ Partial Class MainForm
         Me.QuickSplitGroupBox.Controls.Add(Me.QuickSplitButton)
         Me.QuickSplitGroupBox.Location = New System.Drawing.Point(6, 19)
         Me.QuickSplitGroupBox.Name = "QuickSplitGroupBox"
-        Me.QuickSplitGroupBox.Size = New System.Drawing.Size(172, 124)
+        Me.QuickSplitGroupBox.Size = New System.Drawing.Size(172, 102)
         Me.QuickSplitGroupBox.Text = "Quick split"
         '
         'SplitLabel
         '
         Me.SplitLabel.AutoSize = True
-        Me.SplitLabel.Location = New System.Drawing.Point(6, 19)
+        Me.SplitLabel.Location = New System.Drawing.Point(120, 25)
         Me.SplitLabel.Name = "SplitLabel"
         Me.SplitLabel.Text = "0"
         '
@@ -8479,14 +8496,14 @@ Partial Class MainForm
         Me.QuickSplitTrackBar.Maximum = 20
         Me.QuickSplitTrackBar.Minimum = -20
         Me.QuickSplitTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.QuickSplitTrackBar.Location = New System.Drawing.Point(6, 40)
+        Me.QuickSplitTrackBar.Location = New System.Drawing.Point(6, 19)
         Me.QuickSplitTrackBar.Name = "QuickSplitTrackBar"
-        Me.QuickSplitTrackBar.Size = New System.Drawing.Size(160, 45)
+        Me.QuickSplitTrackBar.Size = New System.Drawing.Size(110, 45)
         '
         'QuickSplitButton
         '
         Me.QuickSplitButton.BackColor = System.Drawing.Color.White
-        Me.QuickSplitButton.Location = New System.Drawing.Point(6, 91)
+        Me.QuickSplitButton.Location = New System.Drawing.Point(6, 70)
         Me.QuickSplitButton.Name = "QuickSplitButton"
         Me.QuickSplitButton.Size = New System.Drawing.Size(60, 23)
         Me.QuickSplitButton.Text = "Split"
@@ -8563,7 +8580,7 @@ Partial Class MainForm
         'VfoBTxButton
         '
         Me.VfoBTxButton.BackColor = System.Drawing.Color.White
-        Me.VfoBTxButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoBTxButton.Location = New System.Drawing.Point(74, 19)
         Me.VfoBTxButton.Name = "VfoBTxButton"
         Me.VfoBTxButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoBTxButton.Text = "B"
@@ -8572,7 +8589,7 @@ Partial Class MainForm
         'VfoATxButton
         '
         Me.VfoATxButton.BackColor = System.Drawing.Color.White
-        Me.VfoATxButton.Location = New System.Drawing.Point(74, 19)
+        Me.VfoATxButton.Location = New System.Drawing.Point(6, 19)
         Me.VfoATxButton.Name = "VfoATxButton"
         Me.VfoATxButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoATxButton.Text = "A"
@@ -8620,9 +8637,9 @@ Partial Class MainForm
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyDescriptionTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyFreqTextBox)
         Me.SixtyMeterGroupBox.Controls.Add(Me.SixtyNumericUpDown)
-        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(186, 74)
+        Me.SixtyMeterGroupBox.Location = New System.Drawing.Point(6, 264)
         Me.SixtyMeterGroupBox.Name = "SixtyMeterGroupBox"
-        Me.SixtyMeterGroupBox.Size = New System.Drawing.Size(170, 127)
+        Me.SixtyMeterGroupBox.Size = New System.Drawing.Size(342, 127)
         Me.SixtyMeterGroupBox.Text = "60 m channels"
         '
         'SixtyOnOffCheckBox
@@ -8637,7 +8654,7 @@ Partial Class MainForm
         Me.SixtyDescriptionTextBox.Enabled = False
         Me.SixtyDescriptionTextBox.Location = New System.Drawing.Point(6, 45)
         Me.SixtyDescriptionTextBox.Name = "SixtyDescriptionTextBox"
-        Me.SixtyDescriptionTextBox.Size = New System.Drawing.Size(140, 20)
+        Me.SixtyDescriptionTextBox.Size = New System.Drawing.Size(330, 20)
         '
         'SixtyFreqTextBox
         '
@@ -8674,7 +8691,7 @@ Partial Class MainForm
         'BandSelButton10
         '
         Me.BandSelButton10.BackColor = System.Drawing.Color.White
-        Me.BandSelButton10.Location = New System.Drawing.Point(6, 19)
+        Me.BandSelButton10.Location = New System.Drawing.Point(74, 135)
         Me.BandSelButton10.Name = "BandSelButton10"
         Me.BandSelButton10.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton10.Text = "50"
@@ -8683,7 +8700,7 @@ Partial Class MainForm
         'BandSelButton1
         '
         Me.BandSelButton1.BackColor = System.Drawing.Color.White
-        Me.BandSelButton1.Location = New System.Drawing.Point(74, 19)
+        Me.BandSelButton1.Location = New System.Drawing.Point(6, 19)
         Me.BandSelButton1.Name = "BandSelButton1"
         Me.BandSelButton1.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton1.Text = "1.8"
@@ -8692,7 +8709,7 @@ Partial Class MainForm
         'BandSelButton9
         '
         Me.BandSelButton9.BackColor = System.Drawing.Color.White
-        Me.BandSelButton9.Location = New System.Drawing.Point(6, 48)
+        Me.BandSelButton9.Location = New System.Drawing.Point(6, 135)
         Me.BandSelButton9.Name = "BandSelButton9"
         Me.BandSelButton9.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton9.Text = "28"
@@ -8701,7 +8718,7 @@ Partial Class MainForm
         'BandSelButton2
         '
         Me.BandSelButton2.BackColor = System.Drawing.Color.White
-        Me.BandSelButton2.Location = New System.Drawing.Point(74, 48)
+        Me.BandSelButton2.Location = New System.Drawing.Point(74, 19)
         Me.BandSelButton2.Name = "BandSelButton2"
         Me.BandSelButton2.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton2.Text = "3.5"
@@ -8710,7 +8727,7 @@ Partial Class MainForm
         'BandSelButton8
         '
         Me.BandSelButton8.BackColor = System.Drawing.Color.White
-        Me.BandSelButton8.Location = New System.Drawing.Point(6, 77)
+        Me.BandSelButton8.Location = New System.Drawing.Point(74, 106)
         Me.BandSelButton8.Name = "BandSelButton8"
         Me.BandSelButton8.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton8.Text = "24"
@@ -8719,7 +8736,7 @@ Partial Class MainForm
         'BandSelButton3
         '
         Me.BandSelButton3.BackColor = System.Drawing.Color.White
-        Me.BandSelButton3.Location = New System.Drawing.Point(74, 77)
+        Me.BandSelButton3.Location = New System.Drawing.Point(6, 48)
         Me.BandSelButton3.Name = "BandSelButton3"
         Me.BandSelButton3.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton3.Text = "7"
@@ -8737,7 +8754,7 @@ Partial Class MainForm
         'BandSelButton4
         '
         Me.BandSelButton4.BackColor = System.Drawing.Color.White
-        Me.BandSelButton4.Location = New System.Drawing.Point(74, 106)
+        Me.BandSelButton4.Location = New System.Drawing.Point(74, 48)
         Me.BandSelButton4.Name = "BandSelButton4"
         Me.BandSelButton4.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton4.Text = "10"
@@ -8746,7 +8763,7 @@ Partial Class MainForm
         'BandSelButton6
         '
         Me.BandSelButton6.BackColor = System.Drawing.Color.White
-        Me.BandSelButton6.Location = New System.Drawing.Point(6, 135)
+        Me.BandSelButton6.Location = New System.Drawing.Point(74, 77)
         Me.BandSelButton6.Name = "BandSelButton6"
         Me.BandSelButton6.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton6.Text = "18"
@@ -8755,7 +8772,7 @@ Partial Class MainForm
         'BandSelButton5
         '
         Me.BandSelButton5.BackColor = System.Drawing.Color.White
-        Me.BandSelButton5.Location = New System.Drawing.Point(74, 135)
+        Me.BandSelButton5.Location = New System.Drawing.Point(6, 77)
         Me.BandSelButton5.Name = "BandSelButton5"
         Me.BandSelButton5.Size = New System.Drawing.Size(60, 23)
         Me.BandSelButton5.Text = "14"
@@ -8780,13 +8797,13 @@ Partial Class MainForm
         Me.DialKeypadGroupBox.Controls.Add(Me.DialButton1)
         Me.DialKeypadGroupBox.Location = New System.Drawing.Point(542, 77)
         Me.DialKeypadGroupBox.Name = "DialKeypadGroupBox"
-        Me.DialKeypadGroupBox.Size = New System.Drawing.Size(193, 255)
+        Me.DialKeypadGroupBox.Size = New System.Drawing.Size(282, 138)
         Me.DialKeypadGroupBox.Text = "Keypad"
         '
         'DialButtonB
         '
         Me.DialButtonB.BackColor = System.Drawing.Color.White
-        Me.DialButtonB.Location = New System.Drawing.Point(6, 19)
+        Me.DialButtonB.Location = New System.Drawing.Point(214, 48)
         Me.DialButtonB.Name = "DialButtonB"
         Me.DialButtonB.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonB.Text = "B"
@@ -8795,7 +8812,7 @@ Partial Class MainForm
         'DialButtonA
         '
         Me.DialButtonA.BackColor = System.Drawing.Color.LightBlue
-        Me.DialButtonA.Location = New System.Drawing.Point(74, 19)
+        Me.DialButtonA.Location = New System.Drawing.Point(214, 19)
         Me.DialButtonA.Name = "DialButtonA"
         Me.DialButtonA.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonA.Text = "A"
@@ -8804,7 +8821,7 @@ Partial Class MainForm
         'DialButtonBkspc
         '
         Me.DialButtonBkspc.BackColor = System.Drawing.Color.White
-        Me.DialButtonBkspc.Location = New System.Drawing.Point(6, 48)
+        Me.DialButtonBkspc.Location = New System.Drawing.Point(214, 77)
         Me.DialButtonBkspc.Name = "DialButtonBkspc"
         Me.DialButtonBkspc.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonBkspc.Text = "Bksp"
@@ -8813,7 +8830,7 @@ Partial Class MainForm
         'DialButton0
         '
         Me.DialButton0.BackColor = System.Drawing.Color.White
-        Me.DialButton0.Location = New System.Drawing.Point(74, 48)
+        Me.DialButton0.Location = New System.Drawing.Point(74, 106)
         Me.DialButton0.Name = "DialButton0"
         Me.DialButton0.Size = New System.Drawing.Size(60, 23)
         Me.DialButton0.Text = "0"
@@ -8822,7 +8839,7 @@ Partial Class MainForm
         'DialButtonEnt
         '
         Me.DialButtonEnt.BackColor = System.Drawing.Color.White
-        Me.DialButtonEnt.Location = New System.Drawing.Point(6, 77)
+        Me.DialButtonEnt.Location = New System.Drawing.Point(142, 106)
         Me.DialButtonEnt.Name = "DialButtonEnt"
         Me.DialButtonEnt.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonEnt.Text = "Ent"
@@ -8831,7 +8848,7 @@ Partial Class MainForm
         'DialButtonClr
         '
         Me.DialButtonClr.BackColor = System.Drawing.Color.White
-        Me.DialButtonClr.Location = New System.Drawing.Point(74, 77)
+        Me.DialButtonClr.Location = New System.Drawing.Point(6, 106)
         Me.DialButtonClr.Name = "DialButtonClr"
         Me.DialButtonClr.Size = New System.Drawing.Size(60, 23)
         Me.DialButtonClr.Text = "Clr"
@@ -8840,7 +8857,7 @@ Partial Class MainForm
         'DialButton8
         '
         Me.DialButton8.BackColor = System.Drawing.Color.White
-        Me.DialButton8.Location = New System.Drawing.Point(6, 106)
+        Me.DialButton8.Location = New System.Drawing.Point(74, 19)
         Me.DialButton8.Name = "DialButton8"
         Me.DialButton8.Size = New System.Drawing.Size(60, 23)
         Me.DialButton8.Text = "8"
@@ -8849,7 +8866,7 @@ Partial Class MainForm
         'DialButton9
         '
         Me.DialButton9.BackColor = System.Drawing.Color.White
-        Me.DialButton9.Location = New System.Drawing.Point(74, 106)
+        Me.DialButton9.Location = New System.Drawing.Point(142, 19)
         Me.DialButton9.Name = "DialButton9"
         Me.DialButton9.Size = New System.Drawing.Size(60, 23)
         Me.DialButton9.Text = "9"
@@ -8858,7 +8875,7 @@ Partial Class MainForm
         'DialButton7
         '
         Me.DialButton7.BackColor = System.Drawing.Color.White
-        Me.DialButton7.Location = New System.Drawing.Point(6, 135)
+        Me.DialButton7.Location = New System.Drawing.Point(6, 19)
         Me.DialButton7.Name = "DialButton7"
         Me.DialButton7.Size = New System.Drawing.Size(60, 23)
         Me.DialButton7.Text = "7"
@@ -8867,7 +8884,7 @@ Partial Class MainForm
         'DialButton5
         '
         Me.DialButton5.BackColor = System.Drawing.Color.White
-        Me.DialButton5.Location = New System.Drawing.Point(74, 135)
+        Me.DialButton5.Location = New System.Drawing.Point(74, 48)
         Me.DialButton5.Name = "DialButton5"
         Me.DialButton5.Size = New System.Drawing.Size(60, 23)
         Me.DialButton5.Text = "5"
@@ -8876,7 +8893,7 @@ Partial Class MainForm
         'DialButton6
         '
         Me.DialButton6.BackColor = System.Drawing.Color.White
-        Me.DialButton6.Location = New System.Drawing.Point(6, 164)
+        Me.DialButton6.Location = New System.Drawing.Point(142, 48)
         Me.DialButton6.Name = "DialButton6"
         Me.DialButton6.Size = New System.Drawing.Size(60, 23)
         Me.DialButton6.Text = "6"
@@ -8885,7 +8902,7 @@ Partial Class MainForm
         'DialButton4
         '
         Me.DialButton4.BackColor = System.Drawing.Color.White
-        Me.DialButton4.Location = New System.Drawing.Point(74, 164)
+        Me.DialButton4.Location = New System.Drawing.Point(6, 48)
         Me.DialButton4.Name = "DialButton4"
         Me.DialButton4.Size = New System.Drawing.Size(60, 23)
         Me.DialButton4.Text = "4"
@@ -8894,7 +8911,7 @@ Partial Class MainForm
         'DialButton2
         '
         Me.DialButton2.BackColor = System.Drawing.Color.White
-        Me.DialButton2.Location = New System.Drawing.Point(6, 193)
+        Me.DialButton2.Location = New System.Drawing.Point(74, 77)
         Me.DialButton2.Name = "DialButton2"
         Me.DialButton2.Size = New System.Drawing.Size(60, 23)
         Me.DialButton2.Text = "2"
@@ -8903,7 +8920,7 @@ Partial Class MainForm
         'DialButton3
         '
         Me.DialButton3.BackColor = System.Drawing.Color.White
-        Me.DialButton3.Location = New System.Drawing.Point(74, 193)
+        Me.DialButton3.Location = New System.Drawing.Point(142, 77)
         Me.DialButton3.Name = "DialButton3"
         Me.DialButton3.Size = New System.Drawing.Size(60, 23)
         Me.DialButton3.Text = "3"
@@ -8912,7 +8929,7 @@ Partial Class MainForm
         'DialButton1
         '
         Me.DialButton1.BackColor = System.Drawing.Color.White
-        Me.DialButton1.Location = New System.Drawing.Point(6, 222)
+        Me.DialButton1.Location = New System.Drawing.Point(6, 77)
         Me.DialButton1.Name = "DialButton1"
         Me.DialButton1.Size = New System.Drawing.Size(60, 23)
         Me.DialButton1.Text = "1"
@@ -8948,7 +8965,7 @@ Partial Class MainForm
         'VfoAtoMemoryButton
         '
         Me.VfoAtoMemoryButton.BackColor = System.Drawing.Color.White
-        Me.VfoAtoMemoryButton.Location = New System.Drawing.Point(6, 19)
+        Me.VfoAtoMemoryButton.Location = New System.Drawing.Point(6, 106)
         Me.VfoAtoMemoryButton.Name = "VfoAtoMemoryButton"
         Me.VfoAtoMemoryButton.Size = New System.Drawing.Size(60, 23)
         Me.VfoAtoMemoryButton.Text = "A > M"
@@ -8957,7 +8974,7 @@ Partial Class MainForm
         'MemoryToVfoAButton
         '
         Me.MemoryToVfoAButton.BackColor = System.Drawing.Color.White
-        Me.MemoryToVfoAButton.Location = New System.Drawing.Point(74, 19)
+        Me.MemoryToVfoAButton.Location = New System.Drawing.Point(74, 106)
         Me.MemoryToVfoAButton.Name = "MemoryToVfoAButton"
         Me.MemoryToVfoAButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryToVfoAButton.Text = "M > A"
@@ -8966,7 +8983,7 @@ Partial Class MainForm
         'MemoryDownButton
         '
         Me.MemoryDownButton.BackColor = System.Drawing.Color.White
-        Me.MemoryDownButton.Location = New System.Drawing.Point(142, 19)
+        Me.MemoryDownButton.Location = New System.Drawing.Point(6, 19)
         Me.MemoryDownButton.Name = "MemoryDownButton"
         Me.MemoryDownButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryDownButton.Text = "CH -"
@@ -8975,7 +8992,7 @@ Partial Class MainForm
         'MemoryUpButton
         '
         Me.MemoryUpButton.BackColor = System.Drawing.Color.White
-        Me.MemoryUpButton.Location = New System.Drawing.Point(6, 48)
+        Me.MemoryUpButton.Location = New System.Drawing.Point(74, 19)
         Me.MemoryUpButton.Name = "MemoryUpButton"
         Me.MemoryUpButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryUpButton.Text = "CH +"
@@ -8983,7 +9000,7 @@ Partial Class MainForm
         '
         'MemoryChannelKnob
         '
-        Me.MemoryChannelKnob.Location = New System.Drawing.Point(74, 48)
+        Me.MemoryChannelKnob.Location = New System.Drawing.Point(150, 19)
         Me.MemoryChannelKnob.Maximum = 99
         Me.MemoryChannelKnob.Minimum = 1
         Me.MemoryChannelKnob.Name = "MemoryChannelKnob"
@@ -8993,14 +9010,14 @@ Partial Class MainForm
         '
         Me.MemoryChannel.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         Me.MemoryChannel.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.MemoryChannel.Location = New System.Drawing.Point(6, 134)
+        Me.MemoryChannel.Location = New System.Drawing.Point(6, 50)
         Me.MemoryChannel.Name = "MemoryChannel"
         Me.MemoryChannel.Size = New System.Drawing.Size(70, 20)
         '
         'MemoryWriteButton
         '
         Me.MemoryWriteButton.BackColor = System.Drawing.Color.White
-        Me.MemoryWriteButton.Location = New System.Drawing.Point(84, 134)
+        Me.MemoryWriteButton.Location = New System.Drawing.Point(74, 77)
         Me.MemoryWriteButton.Name = "MemoryWriteButton"
         Me.MemoryWriteButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryWriteButton.Text = "Write"
@@ -9009,7 +9026,7 @@ Partial Class MainForm
         'QRutton
         '
         Me.QRutton.BackColor = System.Drawing.Color.White
-        Me.QRutton.Location = New System.Drawing.Point(6, 160)
+        Me.QRutton.Location = New System.Drawing.Point(6, 193)
         Me.QRutton.Name = "QRutton"
         Me.QRutton.Size = New System.Drawing.Size(60, 23)
         Me.QRutton.Text = "QMR"
@@ -9018,7 +9035,7 @@ Partial Class MainForm
         'QIbutton
         '
         Me.QIbutton.BackColor = System.Drawing.Color.White
-        Me.QIbutton.Location = New System.Drawing.Point(74, 163)
+        Me.QIbutton.Location = New System.Drawing.Point(74, 193)
         Me.QIbutton.Name = "QIbutton"
         Me.QIbutton.Size = New System.Drawing.Size(60, 23)
         Me.QIbutton.Text = "QMB"
@@ -9040,19 +9057,19 @@ Partial Class MainForm
         Me.ClarTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.ClarTrackBar.Location = New System.Drawing.Point(6, 48)
         Me.ClarTrackBar.Name = "ClarTrackBar"
-        Me.ClarTrackBar.Size = New System.Drawing.Size(260, 45)
+        Me.ClarTrackBar.Size = New System.Drawing.Size(190, 45)
         '
         'ClarOffsetLabel
         '
         Me.ClarOffsetLabel.AutoSize = True
-        Me.ClarOffsetLabel.Location = New System.Drawing.Point(6, 99)
+        Me.ClarOffsetLabel.Location = New System.Drawing.Point(200, 54)
         Me.ClarOffsetLabel.Name = "ClarOffsetLabel"
         Me.ClarOffsetLabel.Text = "0"
         '
         'RxClarButton
         '
         Me.RxClarButton.BackColor = System.Drawing.Color.White
-        Me.RxClarButton.Location = New System.Drawing.Point(38, 99)
+        Me.RxClarButton.Location = New System.Drawing.Point(74, 19)
         Me.RxClarButton.Name = "RxClarButton"
         Me.RxClarButton.Size = New System.Drawing.Size(65, 23)
         Me.RxClarButton.Text = "RX clar"
@@ -9061,7 +9078,7 @@ Partial Class MainForm
         'TxClarButton
         '
         Me.TxClarButton.BackColor = System.Drawing.Color.White
-        Me.TxClarButton.Location = New System.Drawing.Point(110, 99)
+        Me.TxClarButton.Location = New System.Drawing.Point(145, 19)
         Me.TxClarButton.Name = "TxClarButton"
         Me.TxClarButton.Size = New System.Drawing.Size(65, 23)
         Me.TxClarButton.Text = "TX clar"
@@ -9085,9 +9102,9 @@ Partial Class MainForm
         Me.GroupBox36.Controls.Add(Me.VMbutton2)
         Me.GroupBox36.Controls.Add(Me.MemCopyToBButton)
         Me.GroupBox36.Controls.Add(Me.MemCopyToAButton)
-        Me.GroupBox36.Location = New System.Drawing.Point(742, 130)
+        Me.GroupBox36.Location = New System.Drawing.Point(832, 130)
         Me.GroupBox36.Name = "GroupBox36"
-        Me.GroupBox36.Size = New System.Drawing.Size(216, 254)
+        Me.GroupBox36.Size = New System.Drawing.Size(236, 226)
         Me.GroupBox36.Text = "Memory"
         '
         'GroupBox35
@@ -9095,7 +9112,7 @@ Partial Class MainForm
         Me.GroupBox35.Controls.Add(Me.VfoAtoVfoBbutton)
         Me.GroupBox35.Controls.Add(Me.SwapVfoButton)
         Me.GroupBox35.Controls.Add(Me.VfoBtoVfoAbutton)
-        Me.GroupBox35.Location = New System.Drawing.Point(966, 130)
+        Me.GroupBox35.Location = New System.Drawing.Point(1076, 130)
         Me.GroupBox35.Name = "GroupBox35"
         Me.GroupBox35.Size = New System.Drawing.Size(170, 81)
         Me.GroupBox35.Text = "VFO copy"
@@ -9109,15 +9126,15 @@ Partial Class MainForm
         Me.GroupBox37.Controls.Add(Me.TxClarButton)
         Me.GroupBox37.Controls.Add(Me.ClarDecButton)
         Me.GroupBox37.Controls.Add(Me.ClarIncButton)
-        Me.GroupBox37.Location = New System.Drawing.Point(6, 207)
+        Me.GroupBox37.Location = New System.Drawing.Point(6, 127)
         Me.GroupBox37.Name = "GroupBox37"
-        Me.GroupBox37.Size = New System.Drawing.Size(272, 161)
+        Me.GroupBox37.Size = New System.Drawing.Size(272, 131)
         Me.GroupBox37.Text = "Clarifier"
         '
         'ClarDecButton
         '
         Me.ClarDecButton.BackColor = System.Drawing.Color.White
-        Me.ClarDecButton.Location = New System.Drawing.Point(182, 99)
+        Me.ClarDecButton.Location = New System.Drawing.Point(6, 99)
         Me.ClarDecButton.Name = "ClarDecButton"
         Me.ClarDecButton.Size = New System.Drawing.Size(60, 23)
         Me.ClarDecButton.Text = "-"
@@ -9126,7 +9143,7 @@ Partial Class MainForm
         'ClarIncButton
         '
         Me.ClarIncButton.BackColor = System.Drawing.Color.White
-        Me.ClarIncButton.Location = New System.Drawing.Point(6, 128)
+        Me.ClarIncButton.Location = New System.Drawing.Point(74, 99)
         Me.ClarIncButton.Name = "ClarIncButton"
         Me.ClarIncButton.Size = New System.Drawing.Size(60, 23)
         Me.ClarIncButton.Text = "+"
@@ -9143,21 +9160,21 @@ Partial Class MainForm
         'MemFreqLabel
         '
         Me.MemFreqLabel.AutoSize = True
-        Me.MemFreqLabel.Location = New System.Drawing.Point(162, 48)
+        Me.MemFreqLabel.Location = New System.Drawing.Point(150, 103)
         Me.MemFreqLabel.Name = "MemFreqLabel"
         Me.MemFreqLabel.Text = ""
         '
         'MemModeLabel
         '
         Me.MemModeLabel.AutoSize = True
-        Me.MemModeLabel.Location = New System.Drawing.Point(162, 69)
+        Me.MemModeLabel.Location = New System.Drawing.Point(200, 103)
         Me.MemModeLabel.Name = "MemModeLabel"
         Me.MemModeLabel.Text = ""
         '
         'MemoryReadButton
         '
         Me.MemoryReadButton.BackColor = System.Drawing.Color.White
-        Me.MemoryReadButton.Location = New System.Drawing.Point(142, 163)
+        Me.MemoryReadButton.Location = New System.Drawing.Point(6, 77)
         Me.MemoryReadButton.Name = "MemoryReadButton"
         Me.MemoryReadButton.Size = New System.Drawing.Size(60, 23)
         Me.MemoryReadButton.Text = "Read"
@@ -9166,7 +9183,7 @@ Partial Class MainForm
         'VMbutton1
         '
         Me.VMbutton1.BackColor = System.Drawing.Color.White
-        Me.VMbutton1.Location = New System.Drawing.Point(6, 189)
+        Me.VMbutton1.Location = New System.Drawing.Point(6, 164)
         Me.VMbutton1.Name = "VMbutton1"
         Me.VMbutton1.Size = New System.Drawing.Size(60, 23)
         Me.VMbutton1.Text = "V/M"
@@ -9175,7 +9192,7 @@ Partial Class MainForm
         'VMbutton2
         '
         Me.VMbutton2.BackColor = System.Drawing.Color.White
-        Me.VMbutton2.Location = New System.Drawing.Point(74, 192)
+        Me.VMbutton2.Location = New System.Drawing.Point(74, 164)
         Me.VMbutton2.Name = "VMbutton2"
         Me.VMbutton2.Size = New System.Drawing.Size(60, 23)
         Me.VMbutton2.Text = "MEM"
@@ -9184,7 +9201,7 @@ Partial Class MainForm
         'MemCopyToBButton
         '
         Me.MemCopyToBButton.BackColor = System.Drawing.Color.White
-        Me.MemCopyToBButton.Location = New System.Drawing.Point(142, 192)
+        Me.MemCopyToBButton.Location = New System.Drawing.Point(6, 135)
         Me.MemCopyToBButton.Name = "MemCopyToBButton"
         Me.MemCopyToBButton.Size = New System.Drawing.Size(60, 23)
         Me.MemCopyToBButton.Text = "M > B"
@@ -9193,7 +9210,7 @@ Partial Class MainForm
         'MemCopyToAButton
         '
         Me.MemCopyToAButton.BackColor = System.Drawing.Color.White
-        Me.MemCopyToAButton.Location = New System.Drawing.Point(6, 221)
+        Me.MemCopyToAButton.Location = New System.Drawing.Point(74, 135)
         Me.MemCopyToAButton.Name = "MemCopyToAButton"
         Me.MemCopyToAButton.Size = New System.Drawing.Size(100, 23)
         Me.MemCopyToAButton.Text = "M > A (read)"
@@ -9203,7 +9220,7 @@ Partial Class MainForm
         '
         Me.MainSubVfoGroupBox.Controls.Add(Me.MainVfoDisplay)
         Me.MainSubVfoGroupBox.Controls.Add(Me.SubVfoDisplay)
-        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(286, 338)
+        Me.MainSubVfoGroupBox.Location = New System.Drawing.Point(364, 251)
         Me.MainSubVfoGroupBox.Name = "MainSubVfoGroupBox"
         Me.MainSubVfoGroupBox.Size = New System.Drawing.Size(272, 115)
         Me.MainSubVfoGroupBox.Text = "Main / sub VFO"
@@ -9344,7 +9361,7 @@ Partial Class MainForm
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton1)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton2)
         Me.DmuColorGroupBox.Controls.Add(Me.DmuColorButton3)
-        Me.DmuColorGroupBox.Location = New System.Drawing.Point(886, 40)
+        Me.DmuColorGroupBox.Location = New System.Drawing.Point(886, 19)
         Me.DmuColorGroupBox.Name = "DmuColorGroupBox"
         Me.DmuColorGroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DmuColorGroupBox.Text = "DMU colours"
@@ -9361,7 +9378,7 @@ Partial Class MainForm
         'DmuColorButton4
         '
         Me.DmuColorButton4.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton4.Location = New System.Drawing.Point(6, 48)
+        Me.DmuColorButton4.Location = New System.Drawing.Point(6, 106)
         Me.DmuColorButton4.Name = "DmuColorButton4"
         Me.DmuColorButton4.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton4.Text = "Colour 4"
@@ -9370,7 +9387,7 @@ Partial Class MainForm
         'DmuColorButton0
         '
         Me.DmuColorButton0.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton0.Location = New System.Drawing.Point(86, 48)
+        Me.DmuColorButton0.Location = New System.Drawing.Point(6, 48)
         Me.DmuColorButton0.Name = "DmuColorButton0"
         Me.DmuColorButton0.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton0.Text = "Colour 0"
@@ -9379,7 +9396,7 @@ Partial Class MainForm
         'DmuColorButton1
         '
         Me.DmuColorButton1.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton1.Location = New System.Drawing.Point(6, 77)
+        Me.DmuColorButton1.Location = New System.Drawing.Point(86, 48)
         Me.DmuColorButton1.Name = "DmuColorButton1"
         Me.DmuColorButton1.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton1.Text = "Colour 1"
@@ -9388,7 +9405,7 @@ Partial Class MainForm
         'DmuColorButton2
         '
         Me.DmuColorButton2.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton2.Location = New System.Drawing.Point(86, 77)
+        Me.DmuColorButton2.Location = New System.Drawing.Point(6, 77)
         Me.DmuColorButton2.Name = "DmuColorButton2"
         Me.DmuColorButton2.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton2.Text = "Colour 2"
@@ -9397,7 +9414,7 @@ Partial Class MainForm
         'DmuColorButton3
         '
         Me.DmuColorButton3.BackColor = System.Drawing.Color.White
-        Me.DmuColorButton3.Location = New System.Drawing.Point(6, 106)
+        Me.DmuColorButton3.Location = New System.Drawing.Point(86, 77)
         Me.DmuColorButton3.Name = "DmuColorButton3"
         Me.DmuColorButton3.Size = New System.Drawing.Size(72, 23)
         Me.DmuColorButton3.Text = "Colour 3"
@@ -9412,7 +9429,7 @@ Partial Class MainForm
         Me.DMU2GroupBox.Controls.Add(Me.F3Button)
         Me.DMU2GroupBox.Controls.Add(Me.F2Button)
         Me.DMU2GroupBox.Controls.Add(Me.F1Button)
-        Me.DMU2GroupBox.Location = New System.Drawing.Point(886, 185)
+        Me.DMU2GroupBox.Location = New System.Drawing.Point(886, 164)
         Me.DMU2GroupBox.Name = "DMU2GroupBox"
         Me.DMU2GroupBox.Size = New System.Drawing.Size(170, 139)
         Me.DMU2GroupBox.Text = "DMU keys"
@@ -9420,7 +9437,7 @@ Partial Class MainForm
         'F7Button
         '
         Me.F7Button.BackColor = System.Drawing.Color.White
-        Me.F7Button.Location = New System.Drawing.Point(6, 19)
+        Me.F7Button.Location = New System.Drawing.Point(6, 106)
         Me.F7Button.Name = "F7Button"
         Me.F7Button.Size = New System.Drawing.Size(60, 23)
         Me.F7Button.Text = "F7"
@@ -9429,7 +9446,7 @@ Partial Class MainForm
         'F6Button
         '
         Me.F6Button.BackColor = System.Drawing.Color.White
-        Me.F6Button.Location = New System.Drawing.Point(74, 19)
+        Me.F6Button.Location = New System.Drawing.Point(74, 77)
         Me.F6Button.Name = "F6Button"
         Me.F6Button.Size = New System.Drawing.Size(60, 23)
         Me.F6Button.Text = "F6"
@@ -9438,7 +9455,7 @@ Partial Class MainForm
         'F5Button
         '
         Me.F5Button.BackColor = System.Drawing.Color.White
-        Me.F5Button.Location = New System.Drawing.Point(6, 48)
+        Me.F5Button.Location = New System.Drawing.Point(6, 77)
         Me.F5Button.Name = "F5Button"
         Me.F5Button.Size = New System.Drawing.Size(60, 23)
         Me.F5Button.Text = "F5"
@@ -9456,7 +9473,7 @@ Partial Class MainForm
         'F3Button
         '
         Me.F3Button.BackColor = System.Drawing.Color.White
-        Me.F3Button.Location = New System.Drawing.Point(6, 77)
+        Me.F3Button.Location = New System.Drawing.Point(6, 48)
         Me.F3Button.Name = "F3Button"
         Me.F3Button.Size = New System.Drawing.Size(60, 23)
         Me.F3Button.Text = "F3"
@@ -9465,7 +9482,7 @@ Partial Class MainForm
         'F2Button
         '
         Me.F2Button.BackColor = System.Drawing.Color.White
-        Me.F2Button.Location = New System.Drawing.Point(74, 77)
+        Me.F2Button.Location = New System.Drawing.Point(74, 19)
         Me.F2Button.Name = "F2Button"
         Me.F2Button.Size = New System.Drawing.Size(60, 23)
         Me.F2Button.Text = "F2"
@@ -9474,7 +9491,7 @@ Partial Class MainForm
         'F1Button
         '
         Me.F1Button.BackColor = System.Drawing.Color.White
-        Me.F1Button.Location = New System.Drawing.Point(6, 106)
+        Me.F1Button.Location = New System.Drawing.Point(6, 19)
         Me.F1Button.Name = "F1Button"
         Me.F1Button.Size = New System.Drawing.Size(60, 23)
         Me.F1Button.Text = "F1"
