@@ -6221,7 +6221,7 @@ Partial Class MainForm
         Me.GroupBox10.Location = New System.Drawing.Point(6, 304)
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(432, 89)
-        Me.GroupBox10.Text = "CAT command"
+        Me.GroupBox10.Text = "Menu group"
         '
         'RichTextBox1
         '
@@ -6598,14 +6598,14 @@ Partial Class MainForm
         'PLabel0
         '
         Me.PLabel0.AutoSize = True
-        Me.PLabel0.Location = New System.Drawing.Point(102, 19)
+        Me.PLabel0.Location = New System.Drawing.Point(38, 40)
         Me.PLabel0.Name = "PLabel0"
         Me.PLabel0.Text = "0"
         '
         'PLabel30
         '
         Me.PLabel30.AutoSize = True
-        Me.PLabel30.Location = New System.Drawing.Point(134, 19)
+        Me.PLabel30.Location = New System.Drawing.Point(102, 19)
         Me.PLabel30.Name = "PLabel30"
         Me.PLabel30.Text = "30"
         '
@@ -6662,7 +6662,7 @@ Partial Class MainForm
         'SLabel1
         '
         Me.SLabel1.AutoSize = True
-        Me.SLabel1.Location = New System.Drawing.Point(134, 19)
+        Me.SLabel1.Location = New System.Drawing.Point(102, 40)
         Me.SLabel1.Name = "SLabel1"
         Me.SLabel1.Text = "S1"
         '
@@ -6676,14 +6676,14 @@ Partial Class MainForm
         'SLabel3
         '
         Me.SLabel3.AutoSize = True
-        Me.SLabel3.Location = New System.Drawing.Point(38, 40)
+        Me.SLabel3.Location = New System.Drawing.Point(70, 40)
         Me.SLabel3.Name = "SLabel3"
         Me.SLabel3.Text = "S3"
         '
         'SLabel5
         '
         Me.SLabel5.AutoSize = True
-        Me.SLabel5.Location = New System.Drawing.Point(70, 40)
+        Me.SLabel5.Location = New System.Drawing.Point(38, 40)
         Me.SLabel5.Name = "SLabel5"
         Me.SLabel5.Text = "S5"
         '
@@ -6879,7 +6879,7 @@ Partial Class MainForm
         'OnFlyLoadButton4
         '
         Me.OnFlyLoadButton4.BackColor = System.Drawing.Color.White
-        Me.OnFlyLoadButton4.Location = New System.Drawing.Point(6, 48)
+        Me.OnFlyLoadButton4.Location = New System.Drawing.Point(74, 77)
         Me.OnFlyLoadButton4.Name = "OnFlyLoadButton4"
         Me.OnFlyLoadButton4.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyLoadButton4.Text = "M 4"
@@ -6888,7 +6888,7 @@ Partial Class MainForm
         'OnFlyLoadButton3
         '
         Me.OnFlyLoadButton3.BackColor = System.Drawing.Color.White
-        Me.OnFlyLoadButton3.Location = New System.Drawing.Point(74, 48)
+        Me.OnFlyLoadButton3.Location = New System.Drawing.Point(6, 77)
         Me.OnFlyLoadButton3.Name = "OnFlyLoadButton3"
         Me.OnFlyLoadButton3.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyLoadButton3.Text = "M 3"
@@ -6897,7 +6897,7 @@ Partial Class MainForm
         'OnFlyLoadButton2
         '
         Me.OnFlyLoadButton2.BackColor = System.Drawing.Color.White
-        Me.OnFlyLoadButton2.Location = New System.Drawing.Point(6, 77)
+        Me.OnFlyLoadButton2.Location = New System.Drawing.Point(74, 48)
         Me.OnFlyLoadButton2.Name = "OnFlyLoadButton2"
         Me.OnFlyLoadButton2.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyLoadButton2.Text = "M 2"
@@ -6906,7 +6906,7 @@ Partial Class MainForm
         'OnFlyLoadButton1
         '
         Me.OnFlyLoadButton1.BackColor = System.Drawing.Color.White
-        Me.OnFlyLoadButton1.Location = New System.Drawing.Point(74, 77)
+        Me.OnFlyLoadButton1.Location = New System.Drawing.Point(6, 48)
         Me.OnFlyLoadButton1.Name = "OnFlyLoadButton1"
         Me.OnFlyLoadButton1.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyLoadButton1.Text = "M 1"
@@ -6915,7 +6915,7 @@ Partial Class MainForm
         'OnFlyStoreButton4
         '
         Me.OnFlyStoreButton4.BackColor = System.Drawing.Color.White
-        Me.OnFlyStoreButton4.Location = New System.Drawing.Point(6, 106)
+        Me.OnFlyStoreButton4.Location = New System.Drawing.Point(74, 156)
         Me.OnFlyStoreButton4.Name = "OnFlyStoreButton4"
         Me.OnFlyStoreButton4.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyStoreButton4.Text = "M 4"
@@ -6924,7 +6924,7 @@ Partial Class MainForm
         'OnFlyStoreButton3
         '
         Me.OnFlyStoreButton3.BackColor = System.Drawing.Color.White
-        Me.OnFlyStoreButton3.Location = New System.Drawing.Point(74, 106)
+        Me.OnFlyStoreButton3.Location = New System.Drawing.Point(6, 156)
         Me.OnFlyStoreButton3.Name = "OnFlyStoreButton3"
         Me.OnFlyStoreButton3.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyStoreButton3.Text = "M 3"
@@ -6933,7 +6933,7 @@ Partial Class MainForm
         'OnFlyStoreButton2
         '
         Me.OnFlyStoreButton2.BackColor = System.Drawing.Color.White
-        Me.OnFlyStoreButton2.Location = New System.Drawing.Point(6, 135)
+        Me.OnFlyStoreButton2.Location = New System.Drawing.Point(74, 127)
         Me.OnFlyStoreButton2.Name = "OnFlyStoreButton2"
         Me.OnFlyStoreButton2.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyStoreButton2.Text = "M 2"
@@ -6942,7 +6942,7 @@ Partial Class MainForm
         'OnFlyStoreButton1
         '
         Me.OnFlyStoreButton1.BackColor = System.Drawing.Color.White
-        Me.OnFlyStoreButton1.Location = New System.Drawing.Point(74, 135)
+        Me.OnFlyStoreButton1.Location = New System.Drawing.Point(6, 127)
         Me.OnFlyStoreButton1.Name = "OnFlyStoreButton1"
         Me.OnFlyStoreButton1.Size = New System.Drawing.Size(60, 23)
         Me.OnFlyStoreButton1.Text = "M 1"
@@ -6951,7 +6951,7 @@ Partial Class MainForm
         'Label12
         '
         Me.Label12.AutoSize = True
-        Me.Label12.Location = New System.Drawing.Point(6, 164)
+        Me.Label12.Location = New System.Drawing.Point(6, 108)
         Me.Label12.Name = "Label12"
         Me.Label12.Text = "Store"
         '
@@ -7010,14 +7010,14 @@ Partial Class MainForm
         'Band2SelLabel
         '
         Me.Band2SelLabel.AutoSize = True
-        Me.Band2SelLabel.Location = New System.Drawing.Point(74, 48)
+        Me.Band2SelLabel.Location = New System.Drawing.Point(74, 140)
         Me.Band2SelLabel.Name = "Band2SelLabel"
         Me.Band2SelLabel.Text = ""
         '
         'LoopButton
         '
         Me.LoopButton.BackColor = System.Drawing.Color.White
-        Me.LoopButton.Location = New System.Drawing.Point(74, 69)
+        Me.LoopButton.Location = New System.Drawing.Point(74, 48)
         Me.LoopButton.Name = "LoopButton"
         Me.LoopButton.Size = New System.Drawing.Size(60, 23)
         Me.LoopButton.Text = "Loop"
@@ -7026,7 +7026,7 @@ Partial Class MainForm
         'AfollowBbutton
         '
         Me.AfollowBbutton.BackColor = System.Drawing.Color.White
-        Me.AfollowBbutton.Location = New System.Drawing.Point(6, 98)
+        Me.AfollowBbutton.Location = New System.Drawing.Point(6, 77)
         Me.AfollowBbutton.Name = "AfollowBbutton"
         Me.AfollowBbutton.Size = New System.Drawing.Size(93, 23)
         Me.AfollowBbutton.Text = "A follows B"
@@ -7035,7 +7035,7 @@ Partial Class MainForm
         'CopyBtoAButton
         '
         Me.CopyBtoAButton.BackColor = System.Drawing.Color.White
-        Me.CopyBtoAButton.Location = New System.Drawing.Point(6, 127)
+        Me.CopyBtoAButton.Location = New System.Drawing.Point(6, 106)
         Me.CopyBtoAButton.Name = "CopyBtoAButton"
         Me.CopyBtoAButton.Size = New System.Drawing.Size(60, 23)
         Me.CopyBtoAButton.Text = "B > A"
@@ -7044,7 +7044,7 @@ Partial Class MainForm
         'CopyAtoBbutton
         '
         Me.CopyAtoBbutton.BackColor = System.Drawing.Color.White
-        Me.CopyAtoBbutton.Location = New System.Drawing.Point(74, 127)
+        Me.CopyAtoBbutton.Location = New System.Drawing.Point(74, 106)
         Me.CopyAtoBbutton.Name = "CopyAtoBbutton"
         Me.CopyAtoBbutton.Size = New System.Drawing.Size(60, 23)
         Me.CopyAtoBbutton.Text = "A > B"
@@ -7053,7 +7053,7 @@ Partial Class MainForm
         'ScanVofBButton
         '
         Me.ScanVofBButton.BackColor = System.Drawing.Color.White
-        Me.ScanVofBButton.Location = New System.Drawing.Point(6, 156)
+        Me.ScanVofBButton.Location = New System.Drawing.Point(6, 135)
         Me.ScanVofBButton.Name = "ScanVofBButton"
         Me.ScanVofBButton.Size = New System.Drawing.Size(60, 23)
         Me.ScanVofBButton.Text = "Scan B"
@@ -7062,14 +7062,14 @@ Partial Class MainForm
         'BandSelLabel
         '
         Me.BandSelLabel.AutoSize = True
-        Me.BandSelLabel.Location = New System.Drawing.Point(74, 156)
+        Me.BandSelLabel.Location = New System.Drawing.Point(74, 169)
         Me.BandSelLabel.Name = "BandSelLabel"
         Me.BandSelLabel.Text = "14"
         '
         'ScanVfoAButton
         '
         Me.ScanVfoAButton.BackColor = System.Drawing.Color.LightBlue
-        Me.ScanVfoAButton.Location = New System.Drawing.Point(74, 177)
+        Me.ScanVfoAButton.Location = New System.Drawing.Point(6, 164)
         Me.ScanVfoAButton.Name = "ScanVfoAButton"
         Me.ScanVfoAButton.Size = New System.Drawing.Size(60, 23)
         Me.ScanVfoAButton.Text = "Scan A"
@@ -7078,7 +7078,7 @@ Partial Class MainForm
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Location = New System.Drawing.Point(6, 185)
+        Me.Label11.Location = New System.Drawing.Point(104, 154)
         Me.Label11.Name = "Label11"
         Me.Label11.Text = "MHz"
         '
@@ -7309,7 +7309,7 @@ Partial Class MainForm
         'BandSpeedButton4
         '
         Me.BandSpeedButton4.BackColor = System.Drawing.Color.White
-        Me.BandSpeedButton4.Location = New System.Drawing.Point(6, 19)
+        Me.BandSpeedButton4.Location = New System.Drawing.Point(78, 48)
         Me.BandSpeedButton4.Name = "BandSpeedButton4"
         Me.BandSpeedButton4.Size = New System.Drawing.Size(65, 23)
         Me.BandSpeedButton4.Text = "Speed 4"
@@ -7318,7 +7318,7 @@ Partial Class MainForm
         'BandSpeedButton1
         '
         Me.BandSpeedButton1.BackColor = System.Drawing.Color.White
-        Me.BandSpeedButton1.Location = New System.Drawing.Point(78, 19)
+        Me.BandSpeedButton1.Location = New System.Drawing.Point(6, 19)
         Me.BandSpeedButton1.Name = "BandSpeedButton1"
         Me.BandSpeedButton1.Size = New System.Drawing.Size(65, 23)
         Me.BandSpeedButton1.Text = "Speed 1"
@@ -7327,7 +7327,7 @@ Partial Class MainForm
         'BandSpeedButton2
         '
         Me.BandSpeedButton2.BackColor = System.Drawing.Color.LightBlue
-        Me.BandSpeedButton2.Location = New System.Drawing.Point(6, 48)
+        Me.BandSpeedButton2.Location = New System.Drawing.Point(78, 19)
         Me.BandSpeedButton2.Name = "BandSpeedButton2"
         Me.BandSpeedButton2.Size = New System.Drawing.Size(65, 23)
         Me.BandSpeedButton2.Text = "Speed 2"
@@ -7336,7 +7336,7 @@ Partial Class MainForm
         'BandSpeedButton3
         '
         Me.BandSpeedButton3.BackColor = System.Drawing.Color.White
-        Me.BandSpeedButton3.Location = New System.Drawing.Point(78, 48)
+        Me.BandSpeedButton3.Location = New System.Drawing.Point(6, 48)
         Me.BandSpeedButton3.Name = "BandSpeedButton3"
         Me.BandSpeedButton3.Size = New System.Drawing.Size(65, 23)
         Me.BandSpeedButton3.Text = "Speed 3"
