@@ -446,9 +446,8 @@ Partial Public Class MainForm
                             End If
                             HrdSetting(20) = "PL" & H
                         Case 21
-                            ' The stored value is appended unpadded; EX064 takes 5 as 0, as SendToRtx
-                            ' sends it.
-                            HrdSetting(21) = CatPassBnd & If(CatPassBnd = "EX064" And Memory(M, 12) = 5, 0, Memory(M, 12))
+                            ' The stored value is appended unpadded, as SendToRtx sends it.
+                            HrdSetting(21) = CatPassBnd & PassBandAsSent(Memory(M, 12))
 
                     End Select
                 Next R

@@ -195,15 +195,19 @@ Partial Public Class MainForm
             RS232.WriteLine("PL" & ProcLevelCkr)
         End If
 
-        ' Pass Band
-        If CatPassBnd = "EX064" And MyPassBand = 5 Then
-            ' With the EX064 prefix, a stored pass band of 5 wraps to 0. The field keeps the reset
-            ' value after the call.
-            MyPassBand = 0
-        End If
+        ' Pass Band. The field keeps the value as sent after the call.
+        MyPassBand = PassBandAsSent(MyPassBand)
         ' The Byte is appended in decimal without padding, so EX064 with 3 sends "EX0643".
         RS232.WriteLine(CatPassBnd & MyPassBand)
 
     End Sub
+
+    ''' <summary>
+    ''' The pass band index as it is sent: with the EX064 prefix, a stored pass band of 5 wraps to 0.
+    ''' </summary>
+    Function PassBandAsSent(ByVal PassBand As Byte) As Byte
+        If CatPassBnd = "EX064" And PassBand = 5 Then Return 0
+        Return PassBand
+    End Function
 
 End Class
