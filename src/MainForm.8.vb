@@ -653,6 +653,9 @@ Partial Public Class MainForm
 
     Sub SetPassBandButtons()
 
+        ' The band shown and drawn is the band that is sent.
+        MyPassBand = PassBandAsSent(MyPassBand)
+
         ' All six buttons are cleared first so that exactly one stays highlighted. An index
         ' outside 0 to 5 leaves none highlighted.
         Button_0503000.BackColor = Color.White

@@ -114,6 +114,17 @@ Public Class UtilityTests
     End Sub
 
     <Fact>
+    Public Sub Ft950PresetWithTheWidestPassBandShowsThePassBandItSends()
+        Using s As New RigSession("950")
+            s.Form.UpDown1.Value = 2
+            s.Form.LoadButton.PerformClick()
+            Assert.Equal("EX0640", s.Ask("EX064"))
+            Assert.Equal(Color.LightBlue, s.Form.Button_0503000.BackColor)
+            Assert.Equal(Color.White, s.Form.Button_0003000.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExportThenImportGivesTheSamePresets()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedTab = s.Form.TabPage5
