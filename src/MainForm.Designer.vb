@@ -1271,21 +1271,21 @@ Partial Class MainForm
         Me.HandShakePanel.Controls.Add(Me.HandshakeOnRadioButton)
         Me.HandShakePanel.Location = New System.Drawing.Point(6, 45)
         Me.HandShakePanel.Name = "HandShakePanel"
-        Me.HandShakePanel.Size = New System.Drawing.Size(170, 60)
+        Me.HandShakePanel.Size = New System.Drawing.Size(288, 60)
         '
         'HandshakeOffRadioButton
         '
         Me.HandshakeOffRadioButton.Checked = True
         Me.HandshakeOffRadioButton.Location = New System.Drawing.Point(6, 4)
         Me.HandshakeOffRadioButton.Name = "HandshakeOffRadioButton"
-        Me.HandshakeOffRadioButton.Size = New System.Drawing.Size(115, 20)
+        Me.HandshakeOffRadioButton.Size = New System.Drawing.Size(270, 20)
         Me.HandshakeOffRadioButton.Text = "Handshake OFF"
         '
         'HandshakeOnRadioButton
         '
         Me.HandshakeOnRadioButton.Location = New System.Drawing.Point(6, 30)
         Me.HandshakeOnRadioButton.Name = "HandshakeOnRadioButton"
-        Me.HandshakeOnRadioButton.Size = New System.Drawing.Size(108, 20)
+        Me.HandshakeOnRadioButton.Size = New System.Drawing.Size(270, 20)
         Me.HandshakeOnRadioButton.Text = "Handshake ON"
         '
         'RtsDtrPanel
@@ -2089,14 +2089,14 @@ Partial Class MainForm
         'LsbRxCarrierLabel
         '
         Me.LsbRxCarrierLabel.AutoSize = True
-        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(156, 25)
+        Me.LsbRxCarrierLabel.Location = New System.Drawing.Point(136, 25)
         Me.LsbRxCarrierLabel.Name = "LsbRxCarrierLabel"
         Me.LsbRxCarrierLabel.Text = "0"
         '
         'UsbRxCarrierLabel
         '
         Me.UsbRxCarrierLabel.AutoSize = True
-        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(156, 76)
+        Me.UsbRxCarrierLabel.Location = New System.Drawing.Point(136, 76)
         Me.UsbRxCarrierLabel.Name = "UsbRxCarrierLabel"
         Me.UsbRxCarrierLabel.Text = "0"
         '
@@ -2107,7 +2107,7 @@ Partial Class MainForm
         Me.LsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.LsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 19)
         Me.LsbRxCarrierTrackBar.Name = "LsbRxCarrierTrackBar"
-        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
+        Me.LsbRxCarrierTrackBar.Size = New System.Drawing.Size(100, 45)
         '
         'UsbRxCarrierTrackBar
         '
@@ -2116,7 +2116,7 @@ Partial Class MainForm
         Me.UsbRxCarrierTrackBar.TickStyle = System.Windows.Forms.TickStyle.None
         Me.UsbRxCarrierTrackBar.Location = New System.Drawing.Point(34, 70)
         Me.UsbRxCarrierTrackBar.Name = "UsbRxCarrierTrackBar"
-        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(120, 45)
+        Me.UsbRxCarrierTrackBar.Size = New System.Drawing.Size(100, 45)
         '
         'GroupBox31
         '
@@ -2595,19 +2595,20 @@ Partial Class MainForm
         '
         'GroupBox4
         '
+        Me.GroupBox4.Controls.Add(Me.DvMem1Button)
         Me.GroupBox4.Controls.Add(Me.DvMem2Button)
         Me.GroupBox4.Controls.Add(Me.DvMem3Button)
         Me.GroupBox4.Controls.Add(Me.DvMem4Button)
         Me.GroupBox4.Controls.Add(Me.DvMem5Button)
         Me.GroupBox4.Location = New System.Drawing.Point(785, 633)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(280, 52)
+        Me.GroupBox4.Size = New System.Drawing.Size(348, 52)
         Me.GroupBox4.Text = "Voice memories"
         '
         'DvMem2Button
         '
         Me.DvMem2Button.BackColor = System.Drawing.Color.White
-        Me.DvMem2Button.Location = New System.Drawing.Point(6, 19)
+        Me.DvMem2Button.Location = New System.Drawing.Point(74, 19)
         Me.DvMem2Button.Name = "DvMem2Button"
         Me.DvMem2Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem2Button.Text = "DVS 2"
@@ -2616,7 +2617,7 @@ Partial Class MainForm
         'DvMem3Button
         '
         Me.DvMem3Button.BackColor = System.Drawing.Color.White
-        Me.DvMem3Button.Location = New System.Drawing.Point(74, 19)
+        Me.DvMem3Button.Location = New System.Drawing.Point(142, 19)
         Me.DvMem3Button.Name = "DvMem3Button"
         Me.DvMem3Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem3Button.Text = "DVS 3"
@@ -2625,7 +2626,7 @@ Partial Class MainForm
         'DvMem4Button
         '
         Me.DvMem4Button.BackColor = System.Drawing.Color.White
-        Me.DvMem4Button.Location = New System.Drawing.Point(142, 19)
+        Me.DvMem4Button.Location = New System.Drawing.Point(210, 19)
         Me.DvMem4Button.Name = "DvMem4Button"
         Me.DvMem4Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem4Button.Text = "DVS 4"
@@ -2634,7 +2635,7 @@ Partial Class MainForm
         'DvMem5Button
         '
         Me.DvMem5Button.BackColor = System.Drawing.Color.White
-        Me.DvMem5Button.Location = New System.Drawing.Point(210, 19)
+        Me.DvMem5Button.Location = New System.Drawing.Point(278, 19)
         Me.DvMem5Button.Name = "DvMem5Button"
         Me.DvMem5Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem5Button.Text = "DVS 5"
@@ -3537,7 +3538,6 @@ Partial Class MainForm
         Me.VoicePlaybackGroup.Controls.Add(Me.RptRadioButton)
         Me.VoicePlaybackGroup.Controls.Add(Me.BKINRadioButton)
         Me.VoicePlaybackGroup.Controls.Add(Me.TrackBar15)
-        Me.VoicePlaybackGroup.Controls.Add(Me.DvMem1Button)
         Me.VoicePlaybackGroup.Location = New System.Drawing.Point(529, 503)
         Me.VoicePlaybackGroup.Name = "VoicePlaybackGroup"
         Me.VoicePlaybackGroup.Size = New System.Drawing.Size(250, 180)
@@ -3627,7 +3627,7 @@ Partial Class MainForm
         'DvMem1Button
         '
         Me.DvMem1Button.BackColor = System.Drawing.Color.White
-        Me.DvMem1Button.Location = New System.Drawing.Point(184, 149)
+        Me.DvMem1Button.Location = New System.Drawing.Point(6, 19)
         Me.DvMem1Button.Name = "DvMem1Button"
         Me.DvMem1Button.Size = New System.Drawing.Size(60, 23)
         Me.DvMem1Button.Text = "DVS 1"
