@@ -19,6 +19,7 @@ run() {
     status=0
     timeout -k 30 300 xvfb-run -a env LD_PRELOAD="$root/build/ptyioctl.so" mono "$runner" AlsaRia.Tests.dll -parallel none "$@" > "$log" 2>&1 || status=$?
     pkill -f "socat pty,link=${ALSARIA_TEST_PORT:-/dev/ttyUSB7}," || true
+    rm -f "${ALSARIA_TEST_PORT:-/dev/ttyUSB7}"
     cat "$log"
     awk -F'[:,]' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$log"
 }
