@@ -258,7 +258,7 @@ Partial Public Class MainForm
         & "Reg: the antenna is selected in accordance with the band stack"
         FT2KMenu(25).AvailableValue = "Band, Reg"
         FT2KMenu(25).FactoryPreset = "Band"
-        FT2KMenu(25).CatCmd = "024"
+        FT2KMenu(25).CatCmd = "025"
         FT2KMenu(25).CatP2Len = 1
 
         FT2KMenu(26).Type = "GENERAL"
@@ -625,7 +625,7 @@ Partial Public Class MainForm
         & "operation when using the internal keyer"
         FT2KMenu(63).AvailableValue = "15, 20, 25, 30 msec"
         FT2KMenu(63).FactoryPreset = "15 msec"
-        FT2KMenu(63).CatCmd = "064"
+        FT2KMenu(63).CatCmd = "063"
         FT2KMenu(63).CatP2Len = 1
 
         FT2KMenu(64).Type = "MODE DATA"
@@ -704,7 +704,7 @@ Partial Public Class MainForm
         & "UR: when this menu is set to Ur you may adjust the microphone gain using the front panel’s [MIC] knob."
         FT2KMenu(72).AvailableValue = "Ur, 0 ~ 100"
         FT2KMenu(72).FactoryPreset = "50"
-        FT2KMenu(72).CatCmd = "72"
+        FT2KMenu(72).CatCmd = "072"
         FT2KMenu(72).CatP2Len = 1
 
         FT2KMenu(73).Type = "MODE FM"
@@ -780,7 +780,7 @@ Partial Public Class MainForm
         FT2KMenu(81).Description = "Selects the Mark tone for RTTY operation"
         FT2KMenu(81).AvailableValue = "1275, 2125 Hz"
         FT2KMenu(81).FactoryPreset = "2125 Hz"
-        FT2KMenu(81).CatCmd = "080"
+        FT2KMenu(81).CatCmd = "081"
         FT2KMenu(81).CatP2Len = 1
 
         FT2KMenu(82).Type = "MODE SSB"
@@ -1173,7 +1173,7 @@ Partial Public Class MainForm
         FT2KMenu(127).Description = "Adjusts the equalizer gain of the mid range of the parametric microphone equalizer."
         FT2KMenu(127).AvailableValue = "–10 ~ +10"
         FT2KMenu(127).FactoryPreset = "+5"
-        FT2KMenu(127).CatCmd = "124"
+        FT2KMenu(127).CatCmd = "127"
         FT2KMenu(127).CatP2Len = 1
 
         FT2KMenu(128).Type = "TX AUDIO"
@@ -1192,7 +1192,7 @@ Partial Public Class MainForm
         & "1500 ~ 3200: center frequencies of 1500 Hz ~ 3200 Hz You may adjust the equalizer gain and Qfactor at this selected audio frequency via menu items 130 and 131"
         FT2KMenu(129).AvailableValue = "OFF/1500 ~ 3200 Hz (100 Hz/step)"
         FT2KMenu(129).FactoryPreset = "OFF"
-        FT2KMenu(129).CatCmd = "123"
+        FT2KMenu(129).CatCmd = "129"
         FT2KMenu(129).CatP2Len = 1
 
 
@@ -1397,7 +1397,7 @@ Partial Public Class MainForm
         FT2KMenu(163).AvailableValue = ""
         FT2KMenu(163).FactoryPreset = "AN010"
         FT2KMenu(163).CatCmd = "AN0"
-        FT2KMenu(163).CatP2Len = 4
+        FT2KMenu(163).CatP2Len = 5
         FT2KMenu(164).Type = "PANEL"
         FT2KMenu(164).MenuItem = "Auto Notch"
         FT2KMenu(164).Description = "BC P1 P2"
@@ -1420,25 +1420,28 @@ Partial Public Class MainForm
         ' command. BP01200 reads BP, P1 = 0, P2 = 1, P3 = 200.
         FT2KMenu(166).FactoryPreset = "BP00000"
         FT2KMenu(166).CatCmd = "BP00"
-        FT2KMenu(166).CatP2Len = 6
+        FT2KMenu(166).CatP2Len = 7
         FT2KMenu(167).Type = "PANEL"
         FT2KMenu(167).MenuItem = "Manual notch lvl"
         FT2KMenu(167).Description = "BP P1 P2 P3 P3 P3"
         FT2KMenu(167).AvailableValue = ""
         FT2KMenu(167).FactoryPreset = "BP01200"
         FT2KMenu(167).CatCmd = "BP01"
+        FT2KMenu(167).CatP2Len = 7
         FT2KMenu(168).Type = "PANEL"
         FT2KMenu(168).MenuItem = "Ctcss tone main"
         FT2KMenu(168).Description = "CN P1 P2 P2"
         FT2KMenu(168).AvailableValue = ""
         FT2KMenu(168).FactoryPreset = "CN000"
         FT2KMenu(168).CatCmd = "CN0"
+        FT2KMenu(168).CatP2Len = 5
         FT2KMenu(169).Type = "PANEL"
         FT2KMenu(169).MenuItem = "Ctcss tone sub"
         FT2KMenu(169).Description = "CN P1 P2 P2"
         FT2KMenu(169).AvailableValue = ""
         FT2KMenu(169).FactoryPreset = "CN100"
         FT2KMenu(169).CatCmd = "CN1"
+        FT2KMenu(169).CatP2Len = 5
         FT2KMenu(170).Type = "PANEL"
         FT2KMenu(170).MenuItem = "Contour on off"
         FT2KMenu(170).Description = "CO P1 P2 P3 P3"
@@ -1534,14 +1537,14 @@ Partial Public Class MainForm
         FT2KMenu(182).AvailableValue = ""
         FT2KMenu(182).FactoryPreset = "GT06"
         FT2KMenu(182).CatCmd = "GT0"
-        FT2KMenu(182).CatP2Len = 3
+        FT2KMenu(182).CatP2Len = 4
         FT2KMenu(183).Type = "PANEL"
         FT2KMenu(183).MenuItem = "AGC function Sub"
         FT2KMenu(183).Description = "GT P1 P2"
         FT2KMenu(183).AvailableValue = ""
         FT2KMenu(183).FactoryPreset = "GT16"
         FT2KMenu(183).CatCmd = "GT1"
-        FT2KMenu(183).CatP2Len = 3
+        FT2KMenu(183).CatP2Len = 4
         FT2KMenu(184).Type = "PANEL"
         FT2KMenu(184).MenuItem = "IF shift"
         FT2KMenu(184).Description = "IS P1 +- P2 P2 P2 P2"
@@ -1644,7 +1647,7 @@ Partial Public Class MainForm
         FT2KMenu(197).AvailableValue = ""
         FT2KMenu(197).FactoryPreset = "MG060"
         FT2KMenu(197).CatCmd = "MG"
-        FT2KMenu(197).CatP2Len = 4
+        FT2KMenu(197).CatP2Len = 5
         FT2KMenu(198).Type = "PANEL"
         FT2KMenu(198).MenuItem = "Monotor on off"
         FT2KMenu(198).Description = "ML P1 P2 P2 P2"
@@ -1798,14 +1801,14 @@ Partial Public Class MainForm
         FT2KMenu(219).AvailableValue = ""
         FT2KMenu(219).FactoryPreset = "RL007"
         FT2KMenu(219).CatCmd = "RL0"
-        FT2KMenu(219).CatP2Len = 6
+        FT2KMenu(219).CatP2Len = 5
         FT2KMenu(220).Type = "PANEL"
         FT2KMenu(220).MenuItem = "Clar on off"
         FT2KMenu(220).Description = "RT P1"
         FT2KMenu(220).AvailableValue = ""
         FT2KMenu(220).FactoryPreset = "RT0"
         FT2KMenu(220).CatCmd = "RT"
-        FT2KMenu(220).CatP2Len = 6
+        FT2KMenu(220).CatP2Len = 3
         FT2KMenu(221).Type = "PANEL"
         FT2KMenu(221).MenuItem = "CW breakin delay"
         FT2KMenu(221).Description = "SD P1 P1 P1 P1"
@@ -1868,7 +1871,7 @@ Partial Public Class MainForm
         FT2KMenu(229).AvailableValue = ""
         FT2KMenu(229).FactoryPreset = "VF000000"
         FT2KMenu(229).CatCmd = "VF0"
-        FT2KMenu(229).CatP2Len = 6
+        FT2KMenu(229).CatP2Len = 8
         FT2KMenu(230).Type = "PANEL"
         FT2KMenu(230).MenuItem = "VOX gain"
         FT2KMenu(230).Description = "VG P1 P1 P1"
@@ -1882,14 +1885,14 @@ Partial Public Class MainForm
         FT2KMenu(231).AvailableValue = ""
         FT2KMenu(231).FactoryPreset = "VX0"
         FT2KMenu(231).CatCmd = "VX"
-        FT2KMenu(231).CatP2Len = 6
+        FT2KMenu(231).CatP2Len = 3
         FT2KMenu(232).Type = "PANEL"
         FT2KMenu(232).MenuItem = "TX clar"
         FT2KMenu(232).Description = "XT P1"
         FT2KMenu(232).AvailableValue = ""
         FT2KMenu(232).FactoryPreset = "XT0"
         FT2KMenu(232).CatCmd = "XT"
-        FT2KMenu(232).CatP2Len = 0
+        FT2KMenu(232).CatP2Len = 3
     End Sub
 
 End Class
