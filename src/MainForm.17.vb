@@ -612,6 +612,10 @@ Partial Public Class MainForm
             MonitorRadioButton.BackColor = Color.White
             MonitorRadioButton2.BackColor = Color.White
             MonitorRadioButton3.BackColor = Color.White
+            MonitorRadioButton.Checked = False
+            MonitorRadioButton2.Checked = False
+            MonitorRadioButton3.Checked = False
+            MonitorTrackBar.Enabled = False
         Else
 
             MonitorRadioButton.BackColor = Color.Red
@@ -850,6 +854,7 @@ Partial Public Class MainForm
         ' This is compared as text, so an empty reply counts as full break-in.
         If Mid(indata, 6, 1) = "0" Then
             BkInTypeButton.Text = "Semi Break in"
+            CwBreakinTimeTrackBar.Enabled = True
         Else
             BkInTypeButton.Text = "Full Break in"
             ' Full break-in disables the delay slider.

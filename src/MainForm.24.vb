@@ -80,7 +80,6 @@ Partial Public Class MainForm
         MorseCodeText &= "4: ....-" & ControlChars.Tab & "5: ....." & ControlChars.Tab & "6 :-...." & ControlChars.CrLf
         MorseCodeText &= "7: --..." & ControlChars.Tab & "8: ---.." & ControlChars.Tab & "9: ----." & ControlChars.CrLf
 
-        MsgBox(Me.FontHeight, CType(15, MsgBoxStyle), vbNullString)
         MsgBox(MorseCodeText, , "CW code table")
 
 
@@ -292,8 +291,9 @@ Partial Public Class MainForm
         Dim Fr, RxFr, TxFr As String
 
         ' Only the preset repeater buttons write an offset other than "OFFSET : 0", so reversing
-        ' is skipped when no repeater offset is shown.
-        If FmLabel3.Text <> "OFFSET : 0" Then
+        ' is skipped when no repeater offset is shown, and also while the TX field holds the
+        ' dashes an FM scan leaves there instead of a frequency.
+        If FmLabel3.Text <> "OFFSET : 0" And IsNumeric(Mid(FmLabel2.Text, 9, 3)) Then
 
 
             ' Both labels must keep the eight-character prefix "RX : 29." / "TX : 29.", since

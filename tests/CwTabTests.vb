@@ -96,4 +96,36 @@ Public Class CwTabTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BreakInDelaySliderFollowsTheRigsBreakInType()
+        Using s As New RigSession("2000", connect:=False)
+            s.Rig.Menus("058") = "1"
+            s.Form.ButtonConnect.PerformClick()
+            Assert.False(s.Form.CwBreakinTimeTrackBar.Enabled)
+            s.Rig.Menus("058") = "0"
+            s.Form.ReadCwSettings()
+            Assert.Equal("Semi Break in", s.Form.BkInTypeButton.Text)
+            Assert.True(s.Form.CwBreakinTimeTrackBar.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CwCodeButtonShowsTheCodeTableAlone()
+        Using s As New RigSession("2000")
+            Dim seen As New List(Of String)
+            Using closer As New Timer With {.Interval = 50}
+                AddHandler closer.Tick, Sub()
+                                            Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                            If d Is Nothing Then Return
+                                            seen.Add(d.Text)
+                                            d.Controls.OfType(Of Button)().First().PerformClick()
+                                        End Sub
+                closer.Start()
+                s.Form.TabControl1.SelectedTab = s.Form.TabPage4
+                s.Form.CwCodeButton.PerformClick()
+            End Using
+            Assert.Equal({"CW code table"}, seen)
+        End Using
+    End Sub
+
 End Class

@@ -69,6 +69,23 @@ Public Class ToolTabsTests
     End Sub
 
     <Fact>
+    Public Sub RepeaterReverseAfterAScanKeepsTheScannedChannel()
+        Using s = OnTab(10)
+            s.Form.StartScanFmButton.PerformClick()
+            RigSession.WaitFor(Function() s.Form.FmLabel2.Text = "TX : --.--- Mhz")
+            s.Form.StopScanFmButton.PerformClick()
+            RigSession.WaitFor(Function() s.Form.StartScanFmButton.Enabled)
+            Dim rx = s.Form.FmLabel1.Text
+            Dim log As New StringWriter()
+            s.Rig.Log = TextWriter.Synchronized(log)
+            s.Form.RptRevButton.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal(rx, s.Form.FmLabel1.Text)
+            Assert.DoesNotContain("> FA29-", log.ToString())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FmKnobTunesAChannelAndToneTurnsTheEncoderOn()
         Using s = OnTab(10)
             s.Form.FmKnob.Value = 5
