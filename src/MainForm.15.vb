@@ -516,7 +516,7 @@ Partial Public Class MainForm
             Case "0" ' VFO-A
                 VfoARxButton.BackColor = Color.LightBlue
                 VfoBRxButton.BackColor = Color.White
-            Case "1" ' VFO-B
+            Case "1" ' neither: the RX buttons send FR1 when both are off
                 VfoARxButton.BackColor = Color.White
                 VfoBRxButton.BackColor = Color.White
             Case "2" ' VFO-A Tx/Rx and VFO-B Monitor

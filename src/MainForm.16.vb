@@ -627,8 +627,14 @@ Dim tmp As String = RS232.ReadLine()
 
         MyPassBand = VB.Val(VB.Mid(tmp, 6, 1))
         ' The string is compared against Integer cases, so each comparison converts it to a
-        ' number. A non-numeric character can therefore throw rather than fall through. Only the
-        ' matching button is coloured, and the other passband buttons keep their current colours.
+        ' number. A non-numeric character can therefore throw rather than fall through. All six
+        ' buttons are cleared first, so only the matching one stays coloured.
+        Button_0503000.BackColor = Color.White
+        Button_1002900.BackColor = Color.White
+        Button_2002800.BackColor = Color.White
+        Button_3002700.BackColor = Color.White
+        Button_4002600.BackColor = Color.White
+        Button_0003000.BackColor = Color.White
         Select Case VB.Mid(tmp, 6, 1)
 
             Case 0

@@ -255,7 +255,7 @@ Partial Public Class MainForm
 		' code raises no Scroll event, so the command is sent here and the bar is then moved to
 		' match it.
 		RS232.WriteLine("EX07401" & "00")
-		ShiftHzLabel.Text = "- 0100 Hz"
+		ShiftHzLabel.Text = "- 0100 KHz"
 		ShiftHzTrackBar.Value = 10
 	End Sub
 	
@@ -268,7 +268,7 @@ Partial Public Class MainForm
 		ShiftHzTrackBar.Enabled = True
 		ShiftHzLabel.Enabled = True
 		RS232.WriteLine("EX07401" & "00")
-		ShiftHzLabel.Text = "+ 0100 Hz"
+		ShiftHzLabel.Text = "+ 0100 KHz"
 		ShiftHzTrackBar.Value = 10
 		
 	End Sub
