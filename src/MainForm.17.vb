@@ -25,7 +25,19 @@ Partial Public Class MainForm
 
         ' Mid is 1-based and Val of an empty or non-numeric string is 0, so a short reply is shown
         ' as AGC off. Modes 4 to 6 light the same buttons and pick the same commands as 1 to 3. An
-        ' unlisted digit leaves CatAgcDelay and CatAgcPeak at their previous values.
+        ' unlisted digit leaves CatAgcDelay and CatAgcPeak at their previous values. The buttons
+        ' are cleared and the AGC controls enabled first, as the AGC buttons' clicks do, so a
+        ' changed mode lights one button and only off disables the controls.
+        OffAgcButton.BackColor = Color.White
+        FastAgcButton.BackColor = Color.White
+        MidAgcButton.BackColor = Color.White
+        SlowAgcButton.BackColor = Color.White
+        AgcDelayTrackBar.Enabled = True
+        AgcPeakTrackBar.Enabled = True
+        AgcLabel1.Enabled = True
+        AgcLabel2.Enabled = True
+        AgcDelayLabel.Enabled = True
+        AgcPeakLabel.Enabled = True
         Select Case Val(Mid(indata, 4, 1))
 
             Case Is = 0
@@ -161,6 +173,7 @@ Partial Public Class MainForm
 
                 DnrRadioButton.Checked = False
                 DnrRadioButton.BackColor = Color.White
+                DnrTrackBar.Enabled = False
 
             Case Else
 
@@ -234,6 +247,7 @@ Partial Public Class MainForm
         If Val(Mid(indata, 7, 1)) = 0 Then
             NotchRadioButton.Checked = False
             NotchRadioButton.BackColor = Color.White
+            NotchTrackBar.Enabled = False
        
         Else
             NotchRadioButton.Checked = True

@@ -142,6 +142,20 @@ Public Class MainPanelTests
     End Sub
 
     <Fact>
+    Public Sub AgcReadAfterTheRigLeavesOffLightsOneButtonAndEnablesTheDelay()
+        Using s As New RigSession("2000", connect:=False)
+            s.Rig.Controls("GT0") = "0"
+            s.Form.ButtonConnect.PerformClick()
+            Assert.False(s.Form.AgcDelayTrackBar.Enabled)
+            s.Rig.Controls("GT0") = "1"
+            s.Form.ReadRtxStatus()
+            Assert.Equal(Color.White, s.Form.OffAgcButton.BackColor)
+            Assert.Equal(Color.LightBlue, s.Form.FastAgcButton.BackColor)
+            Assert.True(s.Form.AgcDelayTrackBar.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Ft950WidthSliderStopsAtItsWidestWidth()
         Using s As New RigSession("950")
             RigSession.UserScroll(s.Form.BwWidthTrackBar, s.Form.BwWidthTrackBar.Minimum)
