@@ -64,15 +64,14 @@ Partial Public Class MainForm
         End Select
 
         ' Splitting an empty string yields a single field, so reading tempStr(1) and beyond then
-        ' throws.
-        tempStr = MemStr.Split(",")
+        ' throws. At most 23 fields are split off, so the name keeps any comma it holds.
+        tempStr = Split(MemStr, ",", 23)
 
         For k = 0 To 21
             Memory(MemNum, k) = tempStr(k)
         Next
 
-        ' The name is the 23rd field, so a comma inside a saved name cuts it at that comma on
-        ' restore.
+        ' The name is the 23rd field, the rest of the string.
         MemoryName(MemNum) = tempStr(22)
 
     End Sub
@@ -197,7 +196,7 @@ Partial Public Class MainForm
         For i = 1 To 40
 
             If tempStr(i) <> "" Then
-                tempStr2 = tempStr(i).Split(",")
+                tempStr2 = Split(tempStr(i), ",", 23)
 
                 For j = 0 To 21
                     Memory(i, j) = tempStr2(j)
@@ -281,6 +280,12 @@ Partial Public Class MainForm
     Private Sub AutoLoadCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoLoadCheckBox.CheckedChanged
         Dim i As Byte
 
+        ' Unchecking the box only changes its colour; checking it loads the selected preset.
+        If AutoLoadCheckBox.Checked = False Then
+            AutoLoadCheckBox.BackColor = Color.White
+            Exit Sub
+        End If
+
         ' Column 0 is not copied into the working row.
         For i = 1 To 21
             Memory(0, i) = Memory(UpDown1.Value, i)
@@ -344,8 +349,6 @@ Partial Public Class MainForm
 
         MemoryNameTextBox.Text = MemoryName(UpDown1.Value)
 
-        ' Runs on both checking and unchecking, so the preset is loaded and sent to the radio
-        ' either way. Only the box colour depends on the state.
         Call SendToRtx()
 
         If AutoLoadCheckBox.Checked = True Then

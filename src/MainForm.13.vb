@@ -732,8 +732,12 @@ Partial Public Class MainForm
             VoiceDelay.Enabled = False
             VoiceSelector.Enabled = False
 
-            ' The Maximum must be set before the timer starts assigning Cycle to Value.
+            ' The Maximum must be set before the timer starts assigning Cycle to Value. The count
+            ' left by a repeat that was stopped or aborted is cleared, so the new one waits for
+            ' the end of the message and counts up to the new delay.
             VoiceProgressBar.Maximum = Convert.ToInt32(VoiceDelay.Value)
+            Cycle = 0
+            FoundEOM = False
 
             Threading.Thread.Sleep(500)
             Timer2.Interval = 1000
@@ -780,9 +784,10 @@ Partial Public Class MainForm
     Private Sub AbortRepeatButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbortRepeatButton.Click
 
         ' The timer is stopped first so that no later tick can send another playback command after
-        ' this one.
+        ' this one. The command stops a message that is still playing; during the pause after its
+        ' end it would start it again, so nothing is sent then.
         Timer2.Enabled = False
-        RS232.WriteLine("PB0" & VoiceSelector.Text)
+        If FoundEOM = False Then RS232.WriteLine("PB0" & VoiceSelector.Text)
 
         RptRadioButton.Checked = False
 

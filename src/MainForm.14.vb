@@ -613,6 +613,7 @@ Partial Public Class MainForm
                     End If
                 End If
             Else
+                Ope.Close()
                 MsgBox("Wrong source setting file")
             End If
 
@@ -718,6 +719,7 @@ Partial Public Class MainForm
 
                 End If
             Else
+                Ope.Close()
                 MsgBox("Wrong source setting file")
             End If
             ' "VM" is sent whenever a file was chosen, whether or not its header matched or the

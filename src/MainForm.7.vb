@@ -470,6 +470,7 @@ Partial Public Class MainForm
                 MyReader.TextFieldType =
                     Microsoft.VisualBasic.FileIO.FieldType.Delimited
                 MyReader.SetDelimiters(",")
+                MyReader.TrimWhiteSpace = False
                 Dim MyCurrentRow() As String
 
                 'Read information from selected File and write to MyMemory-array
@@ -489,8 +490,14 @@ Partial Public Class MainForm
                             Dim MyFieldNumber As Byte
                             MyFieldNumber = 0
 
+                            ' The name is written unquoted as the last field, so a name with
+                            ' commas in it arrives as several fields: they are joined back.
                             For Each MyCurrentField In MyCurrentRow
-                                MyMemory(MyRecordNumber, MyFieldNumber) = MyCurrentField
+                                If MyFieldNumber > 22 Then
+                                    MyMemory(MyRecordNumber, 22) &= "," & MyCurrentField
+                                Else
+                                    MyMemory(MyRecordNumber, MyFieldNumber) = MyCurrentField
+                                End If
                                 MyFieldNumber = MyFieldNumber + 1
                             Next
 

@@ -69,6 +69,56 @@ Public Class MainPanelTests
         End Using
     End Sub
 
+    ''' <summary>One second of voice repeat: a tick of its timer, which is kept stopped.</summary>
+    Private Shared Sub RepeatTick(s As RigSession)
+        s.Form.Timer2.Stop()
+        GetType(AlsaRia.MainForm).GetMethod("Timer2_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.Form, {s.Form.Timer2, EventArgs.Empty})
+        s.Form.Timer2.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub RepeatStartedAgainAfterAnAbortWaitsForTheMessageAndCountsTheNewDelay()
+        Using s As New RigSession("2000")
+            Dim clock = DateTime.UtcNow
+            s.Rig.Clock = Function() clock
+            s.Form.TabControl1.SelectedIndex = 2
+            s.Form.VoiceDelay.Value = 5
+            s.Form.RptRadioButton.PerformClick()
+            Assert.Equal("PB01", s.Ask("PB0"))
+            clock = clock.AddSeconds(10)
+            RepeatTick(s) : RepeatTick(s) : RepeatTick(s)
+            s.Form.AbortRepeatButton.PerformClick()
+            s.Form.VoiceDelay.Value = 2
+            s.Form.RptRadioButton.PerformClick()
+            RepeatTick(s)
+            Assert.Equal(0, s.Form.VoiceProgressBar.Value)
+            clock = clock.AddSeconds(10)
+            RepeatTick(s) : RepeatTick(s)
+            Assert.Equal("PB01", s.Ask("PB0"))
+            Assert.Equal(0, s.Form.VoiceProgressBar.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AbortingRepeatStopsThePlayingMessageAndKeepsThePauseSilent()
+        Using s As New RigSession("2000")
+            Dim clock = DateTime.UtcNow
+            s.Rig.Clock = Function() clock
+            s.Form.TabControl1.SelectedIndex = 2
+            s.Form.VoiceDelay.Value = 5
+            s.Form.RptRadioButton.PerformClick()
+            Assert.Equal("PB01", s.Ask("PB0"))
+            s.Form.AbortRepeatButton.PerformClick()
+            Assert.Equal("PB00", s.Ask("PB0"))
+            s.Form.RptRadioButton.PerformClick()
+            Assert.Equal("PB01", s.Ask("PB0"))
+            clock = clock.AddSeconds(10)
+            RepeatTick(s) : RepeatTick(s)
+            s.Form.AbortRepeatButton.PerformClick()
+            Assert.Equal("PB00", s.Ask("PB0"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub WidthShiftSlidersAndRestore()
         Using s As New RigSession("2000")

@@ -143,6 +143,23 @@ Public Class UtilityTests
     End Sub
 
     <Fact>
+    Public Sub ExportThenImportKeepsANameWithCommas()
+        Using s As New RigSession("2000")
+            s.Form.TabControl1.SelectedTab = s.Form.TabPage5
+            s.Form.MemoryName(7) = "Low, warm, DX"
+            s.Form.Memory(8, 10) = 44
+            Answer(Temp("eq.txt"))
+            s.Form.ExportButton.PerformClick()
+            s.Form.MemoryName(7) = "changed"
+            s.Form.Memory(8, 10) = 0
+            Answer(Temp("eq.txt"))
+            s.Form.ImportButton.PerformClick()
+            Assert.Equal("Low, warm, DX", s.Form.MemoryName(7))
+            Assert.Equal(44, s.Form.Memory(8, 10))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MailedPresetFileImports()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedTab = s.Form.TabPage5
