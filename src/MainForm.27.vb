@@ -70,7 +70,7 @@ Partial Public Class MainForm
         AisoBbutton.BackColor = Color.White
         CopyAtoBbutton.Enabled = False
         CopyBtoAButton.Enabled = False
-        CopyRxAtoRxB()
+        CopyRxBtoRxA()
         BandSelLabel.Text = Band2SelLabel.Text
     End Sub
 
@@ -599,6 +599,7 @@ Partial Public Class MainForm
 
         drawingGraphics = CreateGraphics()
         MyGraphPane.FindNearestObject(screenPoints, drawingGraphics, nearestObject, curveIndex)
+        drawingGraphics.Dispose()
 
         Select Case TypeOf nearestObject Is CurveItem
 
@@ -704,7 +705,7 @@ Partial Public Class MainForm
 
                         If FaderQstart + Delta > 50 Then TrackBarQlow.Value = 50
                         If FaderQstart + Delta < 5 Then TrackBarQlow.Value = 5
-                        If FaderQstart + Delta > 5 And FaderQstart + Delta < 50 Then TrackBarQlow.Value = FaderQstart + Delta
+                        If FaderQstart + Delta >= 5 And FaderQstart + Delta <= 50 Then TrackBarQlow.Value = FaderQstart + Delta
 
                         TrackBarQlow_Scroll(ScrollSender, e)
 
@@ -744,7 +745,7 @@ Partial Public Class MainForm
 
                         If FaderQstart + Delta > 50 Then TrackBarQmid.Value = 50
                         If FaderQstart + Delta < 5 Then TrackBarQmid.Value = 5
-                        If FaderQstart + Delta > 5 And FaderQstart + Delta < 50 Then TrackBarQmid.Value = FaderQstart + Delta
+                        If FaderQstart + Delta >= 5 And FaderQstart + Delta <= 50 Then TrackBarQmid.Value = FaderQstart + Delta
 
                         TrackBarQmid_Scroll(ScrollSender, e)
 
@@ -783,7 +784,7 @@ Partial Public Class MainForm
 
                         If FaderQstart + Delta > 50 Then TrackBarQhigh.Value = 50
                         If FaderQstart + Delta < 5 Then TrackBarQhigh.Value = 5
-                        If FaderQstart + Delta > 5 And FaderQstart + Delta < 50 Then TrackBarQhigh.Value = FaderQstart + Delta
+                        If FaderQstart + Delta >= 5 And FaderQstart + Delta <= 50 Then TrackBarQhigh.Value = FaderQstart + Delta
 
                         TrackBarQhigh_Scroll(ScrollSender, e)
 

@@ -415,7 +415,7 @@ Partial Public Class MainForm
 
             ' Same padding as the FT 2000 branch, but with 10 ms steps. For example, 30 gives
             ' "VD0030" and 500 gives "VD0500".
-            If (Val(txtRealVoxDelay) > 10 And Val(txtRealVoxDelay) < 100) Then
+            If (Val(txtRealVoxDelay) >= 10 And Val(txtRealVoxDelay) < 100) Then
                 txtRealVoxDelay = "00" + txtRealVoxDelay
             End If
             If (Val(txtRealVoxDelay) >= 100 And Val(txtRealVoxDelay) < 1000) Then
@@ -810,74 +810,74 @@ Partial Public Class MainForm
 #Region " Dial Number Input Buttons "
 
     ''' <summary>
-    ''' The keypad holds at most 7 digits. A digit pressed when 7 are already present starts a new
-    ''' entry instead of extending the old one.
+    ''' The keypad holds at most 7 digits. A digit pressed when 7 or more are already present (a
+    ''' padded entry leaves 8) starts a new entry instead of extending the old one.
     ''' </summary>
     Private Sub DialButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton1.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("1")
     End Sub
 
     Private Sub DialButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton2.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("2")
     End Sub
 
     Private Sub DialButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton3.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("3")
     End Sub
 
     Private Sub DialButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton4.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("4")
     End Sub
 
     Private Sub DialButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton5.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("5")
     End Sub
 
     Private Sub DialButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton6.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("6")
     End Sub
 
     Private Sub DialButton7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton7.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("7")
     End Sub
 
     Private Sub DialButton8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton8.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("8")
     End Sub
 
     Private Sub DialButton9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton9.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("9")
     End Sub
 
     Private Sub DialButton0_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DialButton0.Click
-        If (Len(DialFreqMaskedTextBox.Text) = 7) Then
+        If (Len(DialFreqMaskedTextBox.Text) >= 7) Then
             DialFreqMaskedTextBox.Clear()
         End If
         DialFreqMaskedTextBox.AppendText("0")
@@ -921,8 +921,9 @@ Partial Public Class MainForm
                 RS232.WriteLine(FTCat + Tempstr)
             Else
                 ' Seven digits get one zero appended to make eight, so "1420000" is sent as
-                ' "14200000". In this branch the box text is left unchanged.
-                RS232.WriteLine(FTCat + DialFreqMaskedTextBox.Text + "0")
+                ' "14200000"; eight digits, as a padded entry leaves them, go as they stand. In
+                ' this branch the box text is left unchanged.
+                RS232.WriteLine(FTCat + Mid(DialFreqMaskedTextBox.Text + "0", 1, 8))
             End If
 
         End If

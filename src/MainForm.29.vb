@@ -500,7 +500,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Moves the clarifier by the difference between the radio's current offset and the trackbar
-    ''' position, sending that difference as one RU or RD step.
+    ''' position, sending that difference as one RU or RD step, or two when it is over 9999 Hz.
     ''' </summary>
     Private Sub ClarTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClarTrackBar.Scroll
         Dim temp As Integer
@@ -517,6 +517,7 @@ Partial Public Class MainForm
         ' A difference of zero takes the Else branch and sends RU0000.
         If temp > 0 Then
             temp = Math.Abs(temp)
+            If temp > 9999 Then RS232.WriteLine("RD9999") : temp -= 9999
             If (temp) < 10 Then clarstring = "000" + CStr(temp)
             If temp >= 10 And temp < 100 Then clarstring = "00" + CStr(temp)
             If temp >= 100 And temp < 1000 Then clarstring = "0" + CStr(temp)
@@ -524,6 +525,7 @@ Partial Public Class MainForm
             RS232.WriteLine("RD" + clarstring)
         Else
             temp = Math.Abs(temp)
+            If temp > 9999 Then RS232.WriteLine("RU9999") : temp -= 9999
             If (temp) < 10 Then clarstring = "000" + CStr(temp)
             If temp >= 10 And temp < 100 Then clarstring = "00" + CStr(temp)
             If temp >= 100 And temp < 1000 Then clarstring = "0" + CStr(temp)
@@ -567,7 +569,7 @@ Partial Public Class MainForm
 
         RS232.WriteLine("RD0001")                                   'single increment down 
         ' Assigning Value does not raise Scroll, so no second command is sent for this step.
-        ClarTrackBar.Value -= 1                                         'update trackbar
+        ClarTrackBar.Value = Math.Max(ClarTrackBar.Value - 1, ClarTrackBar.Minimum) 'update trackbar
         ClarOffsetLabel.Text = CStr(ClarTrackBar.Value) + " Hz"
 
     End Sub
@@ -575,7 +577,7 @@ Partial Public Class MainForm
     Private Sub ClarIncButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClarIncButton.Click
 
         RS232.WriteLine("RU0001")
-        ClarTrackBar.Value += 1
+        ClarTrackBar.Value = Math.Min(ClarTrackBar.Value + 1, ClarTrackBar.Maximum)
         ClarOffsetLabel.Text = CStr(ClarTrackBar.Value) + " Hz"
     End Sub
 

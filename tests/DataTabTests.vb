@@ -83,10 +83,13 @@ Public Class DataTabTests
     End Sub
 
     <Fact>
-    Public Sub PktCarrierAtZeroSendsFourDigits()
+    Public Sub PktOffsetAndCarrierAtZeroSendFourDigits()
         Using s As New RigSession("2000")
+            RigSession.UserScroll(s.Form.DataDisplayOffsetTrackBar, 0)
             RigSession.UserScroll(s.Form.DataCarrierPointFrequencyTrackBar, 0)
             s.Ask("MD0")
+            Assert.Equal("+0000", s.Rig.Menus("070"))
+            Assert.Equal("+0000 Hz", s.Form.DataOffsetLabel.Text)
             Assert.Equal("+0000", s.Rig.Menus("071"))
             Assert.Equal("+0000 Hz", s.Form.DataCarrierLabel.Text)
         End Using

@@ -130,13 +130,58 @@ Public Class ToolTabsTests
     <Fact>
     Public Sub ClarifierMovesByMoreThan1000HzBothWays()
         Using s As New RigSession("2000")
-            For Each hz In {1500, -250}
+            For Each hz In {1500, -250, 9999, -9999}
                 s.Form.ClarTrackBar.Value = hz
                 Fire(s.Form, "ClarTrackBar_Scroll")
                 s.Ask("MD0")
                 Assert.Equal(hz, s.Rig.ClarOffset)
                 Assert.Equal(hz & " Hz", s.Form.ClarOffsetLabel.Text)
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClarifierStepButtonsStopAtTheSlidersEnds()
+        Using s = OnTab(12)
+            For Each hz In {9999, -9999}
+                s.Form.ClearClarButton.PerformClick()
+                s.Form.ClarTrackBar.Value = hz
+                Fire(s.Form, "ClarTrackBar_Scroll")
+                If hz > 0 Then s.Form.ClarIncButton.PerformClick() Else s.Form.ClarDecButton.PerformClick()
+                s.Ask("MD0")
+                Assert.Equal(hz, s.Rig.ClarOffset)
+                Assert.Equal(hz & " Hz", s.Form.ClarOffsetLabel.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeypadEntryGoesToBothVfosAndANewEntryReplacesIt()
+        Using s = OnTab(12)
+            s.Form.DialButton1.PerformClick()
+            s.Form.DialButton4.PerformClick()
+            s.Form.DialButtonEnt.PerformClick()
+            s.Form.DialButtonB.PerformClick()
+            s.Form.DialButtonEnt.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal(14000000L, s.Rig.FreqA)
+            Assert.Equal(14000000L, s.Rig.FreqB)
+            s.Form.DialButton2.PerformClick()
+            s.Form.DialButton1.PerformClick()
+            s.Form.DialButtonEnt.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal(21000000L, s.Rig.FreqB)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFollowBCopiesVfoBToVfoA()
+        Using s = OnTab(9)
+            s.Form.AfollowBbutton.PerformClick()
+            s.Ask("MD0")
+            Assert.Equal(7120000L, s.Rig.FreqA)
+            Assert.Equal("1", s.Rig.ModeA)
+            Assert.Equal(7120000L, s.Rig.FreqB)
         End Using
     End Sub
 
