@@ -635,20 +635,20 @@ Partial Public Class MainForm
         My9Text.FontSpec.Border.IsVisible = False
         My9Text.FontSpec.IsBold = True
         My9Text.FontSpec.IsItalic = True
-        My9Text.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        My9Text.Location.CoordinateFrame = CoordType.XChartFractionYScale
         My9Text.IsClippedToChartRect = True
         Cell.GraphObjList.Add(My9Text)
 
-        LineLevel = New LineObj(Color.Red, 0, 127, 80, 127)
-        LineLevel.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        LineLevel = New LineObj(Color.Red, 0, 127, 1, 127)
+        LineLevel.Location.CoordinateFrame = CoordType.XChartFractionYScale
         Cell.GraphObjList.Add(LineLevel)
 
-        Line0Level = New LineObj(Color.Red, 0, 0, 80, 0)
-        Line0Level.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        Line0Level = New LineObj(Color.Red, 0, 0, 1, 0)
+        Line0Level.Location.CoordinateFrame = CoordType.XChartFractionYScale
         Cell.GraphObjList.Add(Line0Level)
 
-        Line255Level = New LineObj(Color.Red, 0, 255, 80, 255)
-        Line255Level.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        Line255Level = New LineObj(Color.Red, 0, 255, 1, 255)
+        Line255Level.Location.CoordinateFrame = CoordType.XChartFractionYScale
         Cell.GraphObjList.Add(Line255Level)
 
         With Cell
@@ -671,7 +671,7 @@ Partial Public Class MainForm
 
         End With
 
-        BandGraphControl.AxisChange()
+        Invoke(New MethodInvoker(AddressOf BandGraphControl.AxisChange))
 
         Do
 

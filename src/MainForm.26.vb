@@ -240,7 +240,7 @@ Partial Public Class MainForm
         textS3.FontSpec.Border.IsVisible = False
         textS3.FontSpec.IsBold = True
         textS3.FontSpec.IsItalic = True
-        textS3.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        textS3.Location.CoordinateFrame = CoordType.XChartFractionYScale
         textS3.IsClippedToChartRect = False   ' Align it to always make sure it shows up in the figure
         myPane.GraphObjList.Add(textS3)
 
@@ -252,7 +252,7 @@ Partial Public Class MainForm
         textS2.FontSpec.Border.IsVisible = False
         textS2.FontSpec.IsBold = True
         textS2.FontSpec.IsItalic = True
-        textS2.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        textS2.Location.CoordinateFrame = CoordType.XChartFractionYScale
         textS2.IsClippedToChartRect = False   ' Align it to always make sure it shows up in the figure
         myPane.GraphObjList.Add(textS2)
 
@@ -264,7 +264,7 @@ Partial Public Class MainForm
         textS1.FontSpec.Border.IsVisible = False
         textS1.FontSpec.IsBold = True
         textS1.FontSpec.IsItalic = True
-        textS1.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        textS1.Location.CoordinateFrame = CoordType.XChartFractionYScale
         textS1.IsClippedToChartRect = False  ' Align it to always make sure it shows up in the figure
         myPane.GraphObjList.Add(textS1)
 
@@ -273,7 +273,7 @@ Partial Public Class MainForm
         lower.Line.Style = Drawing2D.DashStyle.Custom
         lower.Line.DashOff = 6
         lower.Line.DashOn = 2
-        lower.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        lower.Location.CoordinateFrame = CoordType.XChartFractionYScale
         lower.IsClippedToChartRect = True
         myPane.GraphObjList.Add(lower)
 
@@ -293,7 +293,7 @@ Partial Public Class MainForm
         myCurve1.Line.SmoothTension = 0.5F
         myCurve1.Line.StepType = StepType.NonStep
 
-        SwrGraphControl.AxisChange()
+        Invoke(New MethodInvoker(AddressOf SwrGraphControl.AxisChange))
         ' State is saved only while GotoButtonPressed is 0. Every band button sets it back to 0,
         ' so the first scan after choosing a band always saves the radio's current settings.
         If GotoButtonPressed = 0 Then

@@ -89,18 +89,18 @@ Partial Public Class MainForm
         mytext.FontSpec.Border.IsVisible = False
         mytext.FontSpec.IsBold = True
         mytext.FontSpec.IsItalic = True
-        mytext.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        mytext.Location.CoordinateFrame = CoordType.XChartFractionYScale
         mytext.IsClippedToChartRect = True
         bgp.GraphObjList.Add(mytext)
         '*************
-        Dim myLine0 As LineObj = New LineObj(Color.Red, 0, 127, 80, 127)
-        myLine0.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        Dim myLine0 As LineObj = New LineObj(Color.Red, 0, 127, 1, 127)
+        myLine0.Location.CoordinateFrame = CoordType.XChartFractionYScale
         bgp.GraphObjList.Add(myLine0)
-        Dim myLine1 As LineObj = New LineObj(Color.Red, 0, 0, 80, 0)
-        myLine1.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        Dim myLine1 As LineObj = New LineObj(Color.Red, 0, 0, 1, 0)
+        myLine1.Location.CoordinateFrame = CoordType.XChartFractionYScale
         bgp.GraphObjList.Add(myLine1)
-        Dim myLine2 As LineObj = New LineObj(Color.Red, 0, 255, 80, 255)
-        myLine2.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
+        Dim myLine2 As LineObj = New LineObj(Color.Red, 0, 255, 1, 255)
+        myLine2.Location.CoordinateFrame = CoordType.XChartFractionYScale
         bgp.GraphObjList.Add(myLine2)
         '*************
 
@@ -313,11 +313,11 @@ Partial Public Class MainForm
 
         ' Yellow reference line at Y = 0 spanning the whole contour X range, from -25 to 65.
         Dim LineA As LineObj = New LineObj(Color.Yellow, ContGp.XAxis.Scale.Min, 0, ContGp.XAxis.Scale.Max, 0)
-        myLine0.Line.Style = System.Drawing.Drawing2D.DashStyle.Custom
-        myLine0.Line.DashOff = 6
-        myLine0.Line.DashOn = 2
-        myLine0.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
-        myLine0.IsClippedToChartRect = True
+        LineA.Line.Style = System.Drawing.Drawing2D.DashStyle.Custom
+        LineA.Line.DashOff = 6
+        LineA.Line.DashOn = 2
+        LineA.Location.CoordinateFrame = CoordType.AxisXYScale
+        LineA.IsClippedToChartRect = True
         ContGp.GraphObjList.Add(LineA)
 
         ContGraph.AxisChange()
@@ -369,11 +369,11 @@ Partial Public Class MainForm
         ' Yellow vertical reference at X = 1000, spanning the full 0 to 100 Y range of the
         ' bandwidth chart.
         Dim LineB As LineObj = New LineObj(Color.Yellow, 1000, BwGp.YAxis.Scale.Min, 1000, BwGp.YAxis.Scale.Max)
-        myLine0.Line.Style = System.Drawing.Drawing2D.DashStyle.Custom
-        myLine0.Line.DashOff = 6
-        myLine0.Line.DashOn = 2
-        myLine0.Location.CoordinateFrame = CoordType.XChartFractionYPaneFraction
-        myLine0.IsClippedToChartRect = True
+        LineB.Line.Style = System.Drawing.Drawing2D.DashStyle.Custom
+        LineB.Line.DashOff = 6
+        LineB.Line.DashOn = 2
+        LineB.Location.CoordinateFrame = CoordType.AxisXYScale
+        LineB.IsClippedToChartRect = True
         BwGp.GraphObjList.Add(LineB)
 
         BwGraph.AxisChange()

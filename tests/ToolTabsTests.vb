@@ -36,6 +36,87 @@ Public Class ToolTabsTests
     End Sub
 
     <Fact>
+    Public Sub MeterGraphStopsWhenTheRigFallsSilent()
+        Using s = OnTab(8)
+            Fire(s.Form, "StartSmeterGraphRadioButton_Click")
+            RigSession.WaitFor(Function() s.Form.SunitsProgressBar.Value > 0)
+            s.Rig.PowerOn = False
+            RigSession.WaitFor(Function() Not s.Form.Timer3.Enabled)
+            Assert.False(s.Form.StartSmeterGraphRadioButton.Checked)
+            s.Rig.PowerOn = True
+            Fire(s.Form, "StartSmeterGraphRadioButton_Click")
+            RigSession.WaitFor(Function() s.Form.SunitsValLabel.Text = "S9+30")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PowerLabelOnThe200WScaleGoesOnFrom100WIn5WSteps()
+        Using s = OnTab(8)
+            GetType(AlsaRia.MainForm).GetField("CurrentRtx", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(s.Form, "FT 2000D")
+            s.Rig.Controls("PC") = "078"
+            s.Rig.TxState = "1"
+            Fire(s.Form, "StartSmeterGraphRadioButton_Click")
+            RigSession.WaitFor(Function() s.Form.PwrProgressBar.Value > 0)
+            Assert.InRange(s.Form.PwrProgressBar.Value, 150, 157)
+            Assert.Equal("105 W", s.Form.PwrValLabel.Text)
+        End Using
+    End Sub
+
+    ' The Y reading at which each line and label of a chart is placed, by the chart's own scale.
+    Private Shared Function Levels(pane As ZedGraph.GraphPane) As IEnumerable(Of Double)
+        pane.XAxis.Scale.SetupScaleData(pane, pane.XAxis)
+        pane.YAxis.Scale.SetupScaleData(pane, pane.YAxis)
+        Return pane.GraphObjList.Select(Function(o) Math.Round(pane.YAxis.Scale.ReverseTransform(o.Location.TransformTopLeft(pane).Y))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub BandScopeLevelsSitAtTheirReadingsInsideTheChart()
+        Using s = OnTab(9)
+            Dim pane = s.Form.BandGraphControl.GraphPane
+            Assert.Equal({127.0, 127, 0, 255}, Levels(pane))
+            s.Form.BandButton1.PerformClick()
+            s.Form.BandScopeStartButton.PerformClick()
+            RigSession.WaitFor(Function() s.Form.BandScopeStartButton.Enabled)
+            Assert.Equal({127.0, 127, 0, 255, 127, 127, 0, 255}, Levels(pane))
+            Assert.All(pane.GraphObjList.OfType(Of ZedGraph.LineObj)(), Sub(l) Assert.InRange(l.Location.TransformBottomRight(pane).X, pane.Chart.Rect.Left, pane.Chart.Rect.Right + 1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SwrSweepLevelsSitAtTheirReadingsInsideTheChart()
+        Using s = OnTab(11)
+            s.Form.SwrBandButton1.PerformClick()
+            s.Form.BackgroundWorker2.RunWorkerAsync()
+            RigSession.WaitFor(Function() Not s.Form.BackgroundWorker2.IsBusy)
+            Assert.Equal({127.0, 75, 40, 127}, Levels(s.Form.SwrGraphControl.GraphPane))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SweepsLayOutTheirChartsOnTheWindowsThread()
+        Using s = OnTab(9)
+            ' The charts format their X labels each time they are laid out.
+            Dim threads As New List(Of Integer)
+            Dim note As ZedGraph.Axis.ScaleFormatHandler = Function(pane, axis, value, index)
+                                                               SyncLock threads
+                                                                   threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                                               End SyncLock
+                                                               Return Nothing
+                                                           End Function
+            AddHandler s.Form.BandGraphControl.GraphPane.XAxis.ScaleFormatEvent, note
+            AddHandler s.Form.SwrGraphControl.GraphPane.XAxis.ScaleFormatEvent, note
+            s.Form.BandButton1.PerformClick()
+            s.Form.BandScopeStartButton.PerformClick()
+            RigSession.WaitFor(Function() s.Form.BandScopeStartButton.Enabled)
+            s.Form.TabControl1.SelectedIndex = 11
+            s.Form.SwrBandButton1.PerformClick()
+            s.Form.BackgroundWorker2.RunWorkerAsync()
+            RigSession.WaitFor(Function() Not s.Form.BackgroundWorker2.IsBusy)
+            Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, threads.Distinct())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BandScopeSweepPlotsTheRigsSignalsAtTheirFrequencies()
         Using s = OnTab(9)
             s.Form.BandButton1.PerformClick()
