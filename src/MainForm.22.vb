@@ -561,9 +561,9 @@ Partial Public Class MainForm
                 If SwrProgressBar.Value < 81 Then
                     SwrProgressBar.EdgeColor = Color.LightGray
                 End If
-                If SwrProgressBar.Value > 81 And SwrProgressBar.Value < 125 Then
+                If SwrProgressBar.Value >= 81 And SwrProgressBar.Value < 125 Then
                     SwrProgressBar.EdgeColor = Color.Yellow
-                ElseIf SwrProgressBar.Value > 125 Then
+                ElseIf SwrProgressBar.Value >= 125 Then
                     SwrProgressBar.EdgeColor = Color.Red
                 End If
             End If
