@@ -76,7 +76,7 @@ Namespace CustomUIControls.Graphing
                     Dim x = Width - 1 - k * step1
                     If x < 0 Then Exit For
                     Dim v = h.Values(h.Values.Count - 1 - k)
-                    pts.Add(New PointF(x, CSng(Height - 1 - (v - lo) / (hi - lo) * (Height - 2))))
+                    pts.Add(New PointF(x, Height - 1 - (v - lo) / (hi - lo) * (Height - 2)))
                 Next
                 Using pen As New Pen(h.Color, Math.Max(h.Thickness, 1))
                     If h.ShowAsBar Then

@@ -93,7 +93,7 @@ Namespace KnobControl
             Using b As New SolidBrush(Color.Gray), pen As New Pen(ForeColor, 2)
                 g.FillEllipse(b, cx - r, cy - r, 2 * r, 2 * r)
                 g.DrawEllipse(pen, cx - r, cy - r, 2 * r, 2 * r)
-                Dim frac = If(_max > _min, (_value - _min) / CDbl(_max - _min), 0)
+                Dim frac = If(_max > _min, (_value - _min) / (_max - _min), 0)
                 Dim a = (135 + 270 * frac) * Math.PI / 180
                 g.DrawLine(pen, CSng(cx + r * 0.3 * Math.Cos(a)), CSng(cy + r * 0.3 * Math.Sin(a)),
                            CSng(cx + r * 0.9 * Math.Cos(a)), CSng(cy + r * 0.9 * Math.Sin(a)))

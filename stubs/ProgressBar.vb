@@ -58,7 +58,7 @@ Namespace ExtendedDotNET.Controls.Progress
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Dim frac = If(_max > _min, (_value - _min) / CDbl(_max - _min), 0)
+            Dim frac = If(_max > _min, (_value - _min) / (_max - _min), 0)
             frac = Math.Max(0, Math.Min(1, frac))
             Using b As New SolidBrush(ForeColor), pen As New Pen(_edge)
                 e.Graphics.FillRectangle(b, 1, 1, CInt((Width - 2) * frac), Height - 2)

@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Virtual serial cable to the transceiver stand-in (FT 950 / FT 2000): a device, not rebuilt.
+# Virtual serial cable to the transceiver stand-in (FT 950 / FT 2000).
 # socat joins two pseudo-terminals: the program end (default /dev/ttyUSB9, listed among the
 # machine's serial ports) and the rig end, in a temporary folder, where stubs/rig's Rig.exe
 # answers CAT. Runs until killed (TERM/INT), then stops socat and the rig.

@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the program (src/) under Xvfb against the transceiver stand-in (FT 950 / FT 2000):
-# a device, not rebuilt, that only answers CAT. Builds what it needs (the program, the preload
+# it only answers CAT. Builds what it needs (the program, the preload
 # libraries, the rig), starts the virtual cable with the rig (stubs/cable.sh), runs the program
 # with LD_PRELOAD (ptyioctl.so: SerialPort.Open on a pty; mailexec.so: mailto: to the mail
 # stand-in), MONO_IOMAP=all, the sound-card stand-in and stubs/mail first on PATH, and stops

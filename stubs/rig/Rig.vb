@@ -1,5 +1,5 @@
 ' Stand-in for the transceiver (FT 950 / FT 2000) at the rig end of the virtual cable.
-' It is a device, not rebuilt: it only answers CAT as the program expects (shared CAT.md).
+' It only answers CAT as the program expects.
 ' Commands arrive without their ";". A read (the bare key) gets key + value + ";", the very
 ' set command that restores the value; a set (anything longer than the bare key) changes the
 ' state and gets no reply; a command it does not know gets "?;".
@@ -41,9 +41,9 @@ Namespace RigStandIn
         Private vrfOn As Boolean, vrfPos As Integer = 50
 
         Private Class Band
-            Public Lo, Hi, Freq As Long, Mode As String, Antenna, HalfWidth As Long
-            Public Sub New(lo As Long, hi As Long, freq As Long, mode As String, antenna As Long, halfWidth As Long)
-                Me.Lo = lo : Me.Hi = hi : Me.Freq = freq : Me.Mode = mode : Me.Antenna = antenna : Me.HalfWidth = halfWidth
+            Public Lo, Hi, Freq As Long, Mode As String, Resonance, HalfWidth As Long
+            Public Sub New(lo As Long, hi As Long, freq As Long, mode As String, resonance As Long, halfWidth As Long)
+                Me.Lo = lo : Me.Hi = hi : Me.Freq = freq : Me.Mode = mode : Me.Resonance = resonance : Me.HalfWidth = halfWidth
             End Sub
         End Class
 
@@ -443,7 +443,7 @@ Namespace RigStandIn
         Public Function SignalLevel(f As Long) As Integer
             Dim level As Double = 14 + (((f \ 100) * 2654435761L) Mod 1000) Mod 9   ' floor with a fixed ripple
             For i = 0 To Signals.GetUpperBound(0)
-                Dim df As Double = (f - Signals(i, 0)) / CDbl(Signals(i, 2))
+                Dim df As Double = (f - Signals(i, 0)) / Signals(i, 2)
                 level = Math.Max(level, Signals(i, 1) * Math.Exp(-0.5 * df * df))
             Next
             level -= 15 * Val(Controls("RA0"))               ' attenuator steps of 6 dB
@@ -458,7 +458,7 @@ Namespace RigStandIn
         Public Function Swr(f As Long) As Double
             Dim i = BandOf(f)
             If i < 0 Then Return 10
-            Dim x As Double = (f - Bands(i).Antenna) / CDbl(Bands(i).HalfWidth)
+            Dim x As Double = (f - Bands(i).Resonance) / Bands(i).HalfWidth
             Return 1.1 + x * x
         End Function
 
@@ -578,8 +578,7 @@ Namespace RigStandIn
                 Return 2
             End If
             Dim rig As New Rig(args(1))
-            Dim output = New StreamWriter(Console.OpenStandardOutput()) With {.AutoFlush = True}
-            rig.Log = output
+            rig.Log = New StreamWriter(Console.OpenStandardOutput()) With {.AutoFlush = True}
             rig.Serve(args(0))
             Return 0
         End Function
