@@ -451,24 +451,24 @@ Partial Public Class MainForm
    ' RTX    Tx Drive Level
 
    Private Sub TrackBar15_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar15.Scroll
-       Dim TempCatHex As String
-           TempCatHex = TrackBar15.Value
+       Dim TempCatLevel As String
+           TempCatLevel = TrackBar15.Value
            ' Pads the level to three digits: 7 is sent as 007, 42 as 042, and 100 or more
            ' unchanged.
-           If Val(TempCatHex) < 10 Then
-               TempCatHex = "00" & TempCatHex
+           If Val(TempCatLevel) < 10 Then
+               TempCatLevel = "00" & TempCatLevel
            End If
            ' This test sees the already padded text. Val ignores leading zeros, so "007" is still
            ' 7 and is not padded again.
-           If Val(TempCatHex) >= 10 And Val(TempCatHex) < 100 Then
-               TempCatHex = "0" & TempCatHex
+           If Val(TempCatLevel) >= 10 And Val(TempCatLevel) < 100 Then
+               TempCatLevel = "0" & TempCatLevel
            End If
            ' When TxPlyRadioButton is checked, the same padded level goes out with the playback
            ' command instead of the transmit command.
            If TxPlyRadioButton.Checked = False Then
-               RS232.WriteLine(CatDvTxLvl & TempCatHex)  ' RTX    Tx Drive Level
+               RS232.WriteLine(CatDvTxLvl & TempCatLevel)  ' RTX    Tx Drive Level
            Else
-               RS232.WriteLine(CatDvPlyLvl & TempCatHex)  ' RTX    Ply Drive Level
+               RS232.WriteLine(CatDvPlyLvl & TempCatLevel)  ' RTX    Ply Drive Level
            End If
    End Sub
 

@@ -141,14 +141,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub RfTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RfTrackBar.Scroll
-        Dim RetBand As String = RfTrackBar.Value
+        Dim RetPower As String = RfTrackBar.Value
         ' This is the percentage of the slider maximum, truncated: 50 of 200 shows "25 %".
         RfLabel.Text = Int(RfTrackBar.Value / RfTrackBar.Maximum * 100) & " %"
 
         ' Power is sent as three digits: 5 becomes "PC005" and 50 becomes "PC050".
-        If Val(RetBand) < 10 Then RetBand = "00" & RetBand
-        If Val(RetBand) >= 10 And Val(RetBand) < 100 Then RetBand = "0" & RetBand
-        RS232.WriteLine("PC" & RetBand)
+        If Val(RetPower) < 10 Then RetPower = "00" & RetPower
+        If Val(RetPower) >= 10 And Val(RetPower) < 100 Then RetPower = "0" & RetPower
+        RS232.WriteLine("PC" & RetPower)
     End Sub
 
     Private Sub RfGainTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RfGainTrackBar.Scroll

@@ -715,12 +715,12 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BankAButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankAButton.Click
-        ' CwBankInUse must be set before StoreCwMemoryBank, because that routine reads the row to
+        ' CwBankInUse must be set before LoadCwMemoryBank, because that routine reads the row to
         ' show from it.
         CwBankInUse = 1
         ' Besides showing the bank, this clears the highlight on CwRtxBankButton, which marks the
         ' rig's own messages.
-        StoreCwMemoryBank()
+        LoadCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.LightBlue
         BankBButton.BackColor = System.Drawing.Color.White
@@ -731,7 +731,7 @@ Partial Public Class MainForm
 
     Private Sub BankBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankBButton.Click
         CwBankInUse = 2
-        StoreCwMemoryBank()
+        LoadCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.White
         BankBButton.BackColor = System.Drawing.Color.LightBlue
@@ -742,7 +742,7 @@ Partial Public Class MainForm
 
     Private Sub BankCButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankCButton.Click
         CwBankInUse = 3
-        StoreCwMemoryBank()
+        LoadCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.White
         BankBButton.BackColor = System.Drawing.Color.White
@@ -753,7 +753,7 @@ Partial Public Class MainForm
 
     Private Sub BankDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankDButton.Click
         CwBankInUse = 4
-        StoreCwMemoryBank()
+        LoadCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.White
         BankBButton.BackColor = System.Drawing.Color.White
@@ -764,7 +764,7 @@ Partial Public Class MainForm
 
     Private Sub BankEButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankEButton.Click
         CwBankInUse = 5
-        StoreCwMemoryBank()
+        LoadCwMemoryBank()
         CwRtxBankButton.BackColor = System.Drawing.Color.White
         BankAButton.BackColor = System.Drawing.Color.White
         BankBButton.BackColor = System.Drawing.Color.White
@@ -817,7 +817,7 @@ Partial Public Class MainForm
     ''' to 5. Each box whose text changes raises TextChanged and lights its store button, so loading
     ''' a bank marks those messages as unsent.
     ''' </summary>
-    Sub StoreCwMemoryBank()
+    Sub LoadCwMemoryBank()
         CwMessage1.Text = CwMemoryBank(CwBankInUse, 1)
         CwMessage2.Text = CwMemoryBank(CwBankInUse, 2)
         CwMessage3.Text = CwMemoryBank(CwBankInUse, 3)

@@ -14,7 +14,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Loads preset number Setting from ContourPreset. The preset is a comma list of contour
-    ''' frequency, gain, Q, AF width and custom width button (0 to 9). Fewer than five fields throws
+    ''' frequency, gain, Q, AF gain and custom width button (0 to 9). Fewer than five fields throws
     ''' IndexOutOfRangeException below.
     ''' </summary>
     Public Sub ProcessContourLoad(ByVal Setting As Object)
@@ -22,7 +22,7 @@ Partial Public Class MainForm
 
         Dim InputString As String = ContourPreset(Setting)
         Dim SingleSettingArray() As String
-        Dim AfWidth As String
+        Dim AfGain As String
 
 
         Dim delimStr As String = ","
@@ -71,19 +71,19 @@ Partial Public Class MainForm
 
         PlotMyContour()
 
-        'AF width is not displayed on the Audio tab but is part of the audio "setting"
+        'AF gain is not displayed on the Audio tab but is part of the audio "setting"
         'so the updates are done here at invisible level.
 
         AfTrackBar2.Value = Val(SingleSettingArray(3))
 
-        AfWidth = AfTrackBar2.Value
-        AfTrackBar.Value = AfWidth
+        AfGain = AfTrackBar2.Value
+        AfTrackBar.Value = AfGain
 
-        ' The AF width is padded to three digits before the "AG0" prefix. 7 gives "AG0007" and 45
+        ' The AF gain is padded to three digits before the "AG0" prefix. 7 gives "AG0007" and 45
         ' gives "AG0045".
-        If Val(AfWidth) < 10 Then AfWidth = "00" & AfWidth
-        If Val(AfWidth) >= 10 And Val(AfWidth) < 100 Then AfWidth = "0" & AfWidth
-        RS232.WriteLine("AG0" & AfWidth)
+        If Val(AfGain) < 10 Then AfGain = "00" & AfGain
+        If Val(AfGain) >= 10 And Val(AfGain) < 100 Then AfGain = "0" & AfGain
+        RS232.WriteLine("AG0" & AfGain)
 
         'reset CustomWidth buttons to White
         CustomWidthButton1.BackColor = Color.White
@@ -171,11 +171,11 @@ Partial Public Class MainForm
         RS232.WriteLine(CatConBndw & "06")
 
         WidthTrackBar.Value = 16
-        Dim AfTrackBarWidth As String
-        AfTrackBarWidth = WidthTrackBar.Value
+        Dim IfWidth As String
+        IfWidth = WidthTrackBar.Value
         ' "SH0" plus the two-digit width 16 gives "SH016".
-        RS232.WriteLine("SH0" & AfTrackBarWidth)
-        WidthLabel.Text = AfTrackBarWidth
+        RS232.WriteLine("SH0" & IfWidth)
+        WidthLabel.Text = IfWidth
 
         'reset CustomWidth buttons to White per the next statements
         CustomWidthButton1.BackColor = Color.White

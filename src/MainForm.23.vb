@@ -219,7 +219,7 @@ Partial Public Class MainForm
 	''' <summary>
 	''' The knob (0 to 9) presses the channel buttons above in frequency order, 29.520 to 29.650.
 	''' </summary>
-	Private Sub FmKnob_ValueChanged(ByVal ValueChangedEventHandler As Object) Handles FmKnob.ValueChanged
+	Private Sub FmKnob_ValueChanged(ByVal sender As Object) Handles FmKnob.ValueChanged
 		Dim Channel() As Button = {FmButton1, FmButton2, FmButton3, FmButton4, FmButton0, FmButton5, FmButton6, FmButton7, FmButton8, FmButton9}
 		Channel(FmKnob.Value).PerformClick()
 	End Sub

@@ -472,7 +472,7 @@ Partial Public Class MainForm
         BackgroundWorker3.RunWorkerAsync()
     End Sub
     Private Sub BackgroundWorker3_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker3.DoWork
-        Dim S As String, Pw As Integer
+        Dim S As String, Busy As Integer
         Dim Dl As Byte
         Dim PbDelegate As SetProgBarOnForm = AddressOf PositionProgBar
         Dim FmDelegate As SetFmFreqOnForm = AddressOf FmFreq
@@ -500,9 +500,9 @@ Partial Public Class MainForm
             S = RS232.ReadLine
             ' The third character of the reply is the busy flag. For example "BY10" gives 1. Val
             ' turns a missing or non-digit character into 0, so a short reply counts as not busy.
-            Pw = CInt(Val(Mid(S, 3, 1)))
+            Busy = CInt(Val(Mid(S, 3, 1)))
 
-            If Pw = 1 Then
+            If Busy = 1 Then
                 ' If no delay button is highlighted, Dl keeps its previous value. While it is
                 ' still 0 the hold loop does not run.
                 If FmDelayButton1.BackColor = Color.LightBlue Then Dl = 5

@@ -602,28 +602,28 @@ Partial Public Class MainForm
         ' The capacity holds one pass. For 1.8 at step 25: (85000 - 83000) / 25 + 6 = 86 slots. A
         ' pass adds 81 levels plus 4 marker points, 85 in all. A following pass overwrites the
         ' oldest points as it goes.
-        Dim Cell As GraphPane, PointList As New RollingPointPairList(((BandHigerLimit - BandLowerLimit) / BandSpeed) + 6)
-        Dim My50Point As LineItem, LineLevel As LineObj, Line0Level As LineObj, Line255Level As LineObj
+        Dim myPane As GraphPane, PointList As New RollingPointPairList(((BandHigerLimit - BandLowerLimit) / BandSpeed) + 6)
+        Dim SignalCurve As LineItem, LineLevel As LineObj, Line0Level As LineObj, Line255Level As LineObj
         ' The graph belongs to the UI thread: the points go to it through Invoke, as in the FM scan.
         Dim PointDelegate As AddGraphPointOnForm = AddressOf AddGraphPoint
-        Cell = BandGraphControl.GraphPane
+        myPane = BandGraphControl.GraphPane
         BandGraphControl.GraphPane.CurveList.Clear()
 
-        Cell.Title.IsVisible = False
+        myPane.Title.IsVisible = False
 
-        Cell.XAxis.Title.IsVisible = False
-        Cell.YAxis.Title.IsVisible = False
-        Cell.YAxis.Scale.IsVisible = False
+        myPane.XAxis.Title.IsVisible = False
+        myPane.YAxis.Title.IsVisible = False
+        myPane.YAxis.Scale.IsVisible = False
         ' A fixed X range stops rescaling as points arrive. It also keeps mouse X in the same
         ' offsets that the sweep and retuning use.
-        Cell.XAxis.Scale.MinAuto = False
-        Cell.XAxis.Scale.MaxAuto = False
+        myPane.XAxis.Scale.MinAuto = False
+        myPane.XAxis.Scale.MaxAuto = False
 
-        Cell.XAxis.Scale.Min = BandLowerLimit
-        Cell.XAxis.Scale.Max = BandHigerLimit
+        myPane.XAxis.Scale.Min = BandLowerLimit
+        myPane.XAxis.Scale.Max = BandHigerLimit
         ' Fixed to 0..255, the range of a Byte level, so successive sweeps share one scale.
-        Cell.YAxis.Scale.Min = 0
-        Cell.YAxis.Scale.Max = 255
+        myPane.YAxis.Scale.Min = 0
+        myPane.YAxis.Scale.Max = 255
 
         ' The label sits at level 127, the middle of the 0..255 scale.
         Dim My9Text As New TextObj("S 9", 0.99, 127, CoordType.AxisXYScale)
@@ -637,36 +637,36 @@ Partial Public Class MainForm
         My9Text.FontSpec.IsItalic = True
         My9Text.Location.CoordinateFrame = CoordType.XChartFractionYScale
         My9Text.IsClippedToChartRect = True
-        Cell.GraphObjList.Add(My9Text)
+        myPane.GraphObjList.Add(My9Text)
 
         LineLevel = New LineObj(Color.Red, 0, 127, 1, 127)
         LineLevel.Location.CoordinateFrame = CoordType.XChartFractionYScale
-        Cell.GraphObjList.Add(LineLevel)
+        myPane.GraphObjList.Add(LineLevel)
 
         Line0Level = New LineObj(Color.Red, 0, 0, 1, 0)
         Line0Level.Location.CoordinateFrame = CoordType.XChartFractionYScale
-        Cell.GraphObjList.Add(Line0Level)
+        myPane.GraphObjList.Add(Line0Level)
 
         Line255Level = New LineObj(Color.Red, 0, 255, 1, 255)
         Line255Level.Location.CoordinateFrame = CoordType.XChartFractionYScale
-        Cell.GraphObjList.Add(Line255Level)
+        myPane.GraphObjList.Add(Line255Level)
 
-        With Cell
-            My50Point = .AddCurve("Signal", PointList, Color.Gold, SymbolType.None)
-            My50Point.Line.Width = 1
-            My50Point.Line.IsAntiAlias = True
+        With myPane
+            SignalCurve = .AddCurve("Signal", PointList, Color.Gold, SymbolType.None)
+            SignalCurve.Line.Width = 1
+            SignalCurve.Line.IsAntiAlias = True
             .Legend.IsVisible = False
-            My50Point.Line.SmoothTension = 0.6F
+            SignalCurve.Line.SmoothTension = 0.6F
             .Legend.IsVisible = False
-            My50Point.Line.StepType = StepType.NonStep
+            SignalCurve.Line.StepType = StepType.NonStep
             .YAxis.MajorGrid.Color = Color.Beige
             .YAxis.MajorGrid.IsVisible = True
             .XAxis.MajorGrid.Color = Color.AntiqueWhite
             .XAxis.MajorGrid.IsVisible = True
 
-            My50Point.Line.Fill = New Fill(Color.Yellow, Color.Green, 90)
+            SignalCurve.Line.Fill = New Fill(Color.Yellow, Color.Green, 90)
 
-            Cell.Chart.Fill = New Fill(Color.FromArgb(255, 100, 100, 100), Color.Black, 90)
+            myPane.Chart.Fill = New Fill(Color.FromArgb(255, 100, 100, 100), Color.Black, 90)
             .Fill = New Fill(Color.Lavender, Color.White, 90)
 
         End With

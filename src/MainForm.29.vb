@@ -357,7 +357,7 @@ Partial Public Class MainForm
     ''' Keeps the knob and MemoryChannel in step and shows the stored frequency and mode of the
     ''' chosen memory.
     ''' </summary>
-    Private Sub MemoryChannelKnob_ValueChanged(ByVal ValueChangedEventHandler As Object) Handles MemoryChannelKnob.ValueChanged
+    Private Sub MemoryChannelKnob_ValueChanged(ByVal sender As Object) Handles MemoryChannelKnob.ValueChanged
         ' No MR exchange happens while the tab control is hidden.
         If TabControl1.Visible Then
             ' Assigning a different value raises MemoryChannel's own ValueChanged, which sends MR

@@ -45,13 +45,13 @@ Partial Public Class MainForm
         End If
 
         'add and initialize the lines.
-        Dim lw1o As C2DPushGraph.LineHandle = PushGraph1.AddLine(1, Color.White)
-        lw1o.Thickness = 2
-        lw1o.ShowAsBar = False
+        Dim SmeterLine As C2DPushGraph.LineHandle = PushGraph1.AddLine(1, Color.White)
+        SmeterLine.Thickness = 2
+        SmeterLine.ShowAsBar = False
 
-        Dim lw2l As C2DPushGraph.LineHandle = PushGraph1.AddLine(2, Color.Yellow)
-        lw2l.Thickness = 2
-        lw2l.ShowAsBar = False
+        Dim PowerLine As C2DPushGraph.LineHandle = PushGraph1.AddLine(2, Color.Yellow)
+        PowerLine.Thickness = 2
+        PowerLine.ShowAsBar = False
 
         '******************BANDSCOPE, CREATE GRAPHIC AREA
         BandSpeed = 25
