@@ -15,7 +15,7 @@ Partial Public Class MainForm
     ''' </summary>
     Public Sub RestoreMemFromSetting(ByVal MemNum)
         Dim MemStr As String
-        Dim tempStr(12) As String
+        Dim tempStr() As String
         Dim k As Byte
 
         MemStr = ""

@@ -806,14 +806,11 @@ Partial Public Class MainForm
 
     Private Sub AgcDelayTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgcDelayTrackBar.Scroll
 
-        Dim X As String
         Dim A As String
 
         ' The delay is truncated to a multiple of 20 and padded to four digits, for example 157
         ' gives 140 and then "0140". The label shows the value that was sent.
-        X = Int(AgcDelayTrackBar.Value / 20) * 20
-
-        A = X
+        A = Int(AgcDelayTrackBar.Value / 20) * 20
 
         If Val(A) < 10 Then
             A = "000" & A
@@ -833,15 +830,10 @@ Partial Public Class MainForm
 
     Private Sub AgcPeakTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgcPeakTrackBar.Scroll
 
-        Dim X As String
         Dim A As String
 
-        A = AgcPeakTrackBar.Value
-
         ' Same stepping as the delay: a value of 59 gives 40 and then "0040".
-        X = Int(AgcPeakTrackBar.Value / 20) * 20
-
-        A = X
+        A = Int(AgcPeakTrackBar.Value / 20) * 20
 
         If Val(A) < 10 Then
             A = "000" & A

@@ -491,7 +491,7 @@ Partial Public Class MainForm
 #Region "Menu"
 
     Private Sub DownloadButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DownloadButton.Click
-        Dim i As Byte, fin As Byte, Messagefichier() As String, Output As String, OutputFileName As String, Temp As String
+        Dim i As Byte, fin As Byte, Messagefichier() As String, Output As String, OutputFileName As String
         ' The timer is stopped before the read loop and is not restarted by this handler.
         Timer1.Enabled = False
         ' The array has slots 0 to 147. Slot 0 is the header and slots 1 to fin hold the replies.
@@ -518,8 +518,7 @@ Partial Public Class MainForm
             Output = "EX" & Output
 
             RS232.WriteLine(Output)
-            Temp = RS232.ReadLine
-            Messagefichier(i) = Temp
+            Messagefichier(i) = RS232.ReadLine
         Next
 
         'SaveFileDialog

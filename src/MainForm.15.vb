@@ -10,9 +10,8 @@ Partial Public Class MainForm
         Timer3.Enabled = False
         Timer4.Enabled = False
         Dim stat As String
-        ' The cases are 1-based tab positions. The string from ToString is converted back to a
-        ' number to match each Case, so tab index 0 runs Case 1.
-        Select Case (TabControl1.SelectedIndex + 1).ToString()
+        ' The cases are 1-based tab positions, so tab index 0 runs Case 1.
+        Select Case TabControl1.SelectedIndex + 1
             Case 1
             Case 2
                 ' Emptying both buffers before the first query means the next ReadLine returns the
@@ -477,13 +476,12 @@ Partial Public Class MainForm
         SplitLabel.Text = Val(Mid(q, 6, 3)) & " KHz"
     End Sub
     Public Sub ReadCurrentRtxTuningIndicator()
-        Dim s, ti As String
+        Dim s As String
         RS232.WriteLine(CatTuningIndicator)
         s = RS232.ReadLine()
         ' Character 6 selects which indicator button is highlighted. Any other value leaves all
         ' three unchanged.
-        ti = Mid(s, 6, 1)
-        Select Case ti
+        Select Case Mid(s, 6, 1)
             Case "0" 'CLAR off set
                 ClarOffsetButton.BackColor = Color.LightBlue
                 CwTuningButton.BackColor = Color.White

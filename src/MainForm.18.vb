@@ -227,7 +227,7 @@ Partial Public Class MainForm
     Sub ReadCurrentRtxCwDsp()
         'Get current RTX use of DSP for CW
         
-        Dim DspFilterType As Double = Nothing
+        Dim DspFilterType As Double
         
         'Does RTX is use DSP for CW?
         RS232.WriteLine("EX093")

@@ -25,10 +25,7 @@ Partial Public Class MainForm
         Dim AfGain As String
 
 
-        Dim delimStr As String = ","
-        Dim delimiter As Char() = delimStr.ToCharArray()
-
-        SingleSettingArray = InputString.Split(delimiter)
+        SingleSettingArray = InputString.Split(","c)
 
         ' Val gives 0 for a field that isn't numeric. TrackBar.Value throws
         ' ArgumentOutOfRangeException if the result is outside the bar's Minimum..Maximum. The

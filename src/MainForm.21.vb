@@ -18,7 +18,6 @@ Partial Public Class MainForm
 #Region "Menu & Settings"
 
     Private Sub MenuSelect_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSelect.ValueChanged
-        Dim JustMenuItem As String
         Dim t1, r As String
 
         ' Pads the menu number to three digits, so 7 becomes "007", 42 becomes "042" and 123 stays
@@ -39,8 +38,7 @@ Partial Public Class MainForm
         ' Mid is 1-based, so this drops the first five characters (the "EX" echo and the three
         ' digits) and keeps the value. A reply of "EX0071" gives "1", and a reply shorter than six
         ' characters gives an empty string.
-        JustMenuItem = Mid(r, 6)
-        RichTextBox6.Text = JustMenuItem
+        RichTextBox6.Text = Mid(r, 6)
 
     End Sub
 

@@ -515,7 +515,7 @@ Partial Public Class MainForm
 		vox.Rate = RateOfSpeech
 		' Speaking an empty string with the purge flag stops any speech still in progress before
 		' the greeting starts.
-		vox.Speak(("").ToString, SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
+		vox.Speak("", SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
 		
 		' Any caption other than "English" selects the Italian texts.
 		If LanguageButton.Text = "English" Then
@@ -541,9 +541,7 @@ Partial Public Class MainForm
 	
 	Private Sub SayTest_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SayTestButton.Click
 		vox.Rate = RateOfSpeech
-		Dim curUser As String
-		curUser = Environment.UserName.ToString
-		SayGreeting(curUser)
+		SayGreeting(Environment.UserName)
 	End Sub
 	
 	Private Sub tbarRateOfSpeech_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarRateOfSpeech.Scroll

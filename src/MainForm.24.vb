@@ -288,7 +288,7 @@ Partial Public Class MainForm
 
 
     Private Sub RptRevButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RptRevButton.Click
-        Dim Fr, RxFr, TxFr As String
+        Dim RxFr, TxFr As String
 
         ' Only the preset repeater buttons write an offset other than "OFFSET : 0", so reversing
         ' is skipped when no repeater offset is shown, and also while the TX field holds the
@@ -322,8 +322,7 @@ Partial Public Class MainForm
             End If
             ' After the swap the old TX digits become the receive frequency. For example RX 29.620
             ' / TX 29.520 becomes RX 29.520, and "FA29520000" is sent.
-            Fr = RxFr
-            RS232.WriteLine("FA29" & Fr & "000")
+            RS232.WriteLine("FA29" & RxFr & "000")
         End If
 
 

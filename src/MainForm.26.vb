@@ -171,8 +171,7 @@ Partial Public Class MainForm
 
         ' The question comes before any control is disabled; answering No leaves the form as it
         ' was.
-        Dim msgBoxResult As Integer = MsgBox("Are you really sure of what are you doing ?", vbYesNo, " WARNING !!!")
-        If msgBoxResult = vbYes Then
+        If MsgBox("Are you really sure of what are you doing ?", vbYesNo, " WARNING !!!") = vbYes Then
             ' The start button, the scan settings and the close box stay disabled while
             ' BackgroundWorker2 runs. Band, speed, ATU, goto and mode cannot change during
             ' transmission.

@@ -511,7 +511,7 @@ Partial Public Class MainForm
 
         ' reference line
         Dim myLine As New ZedGraph.LineObj(Color.Yellow, 0, 0, 80, 0)   ' This is a Line Object
-        myLine.Location.CoordinateFrame = CType(7, ZedGraph.CoordType)
+        myLine.Location.CoordinateFrame = ZedGraph.CoordType.XChartFractionYScale
         myPane.GraphObjList.Add(myLine)
 
         DrawPassBand()

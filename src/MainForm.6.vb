@@ -669,8 +669,8 @@ Partial Public Class MainForm
         Xa = 0
         Xb = 0
         Xc = 0
-        ' The counter is held as a string, starting at "0".
-        ReadRtxStatusCounter = "0"
+        ' The counter starts at 0.
+        ReadRtxStatusCounter = 0
         FoundEOM = False
         FmStartFrequencyKHz = 500
     End Sub

@@ -319,7 +319,7 @@ Partial Public Class MainForm
 
         'simple basic 00 formatting
         If Val(ContourGain) < 0 And Val(ContourGain) > -10 Then
-            ContourGain = "-0" + CStr(Mid(TrackBarContourGain.Value, 2, 1))
+            ContourGain = "-0" + Mid(TrackBarContourGain.Value, 2, 1)
         End If
 
         If Val(ContourGain) >= 0 And Val(ContourGain) < 10 Then
