@@ -247,10 +247,10 @@ Partial Public Class MainForm
         Dim value As String
         value = AfTrackBar2.Value
         AfTrackBar.Value = value
-        ' Pads to three digits (&HA = 10, &H64 = 100): 5 gives "005" and 42 gives "042", so AG0042
+        ' Pads to three digits: 5 gives "005" and 42 gives "042", so AG0042
         ' is sent.
-        If Val(value) < &HA Then value = "00" & value
-        If Val(value) >= &HA And Val(value) < &H64 Then value = "0" & value
+        If Val(value) < 10 Then value = "00" & value
+        If Val(value) >= 10 And Val(value) < 100 Then value = "0" & value
         RS232.WriteLine("AG0" & value)
     End Sub
 
@@ -319,8 +319,8 @@ Partial Public Class MainForm
         Dim ValueCursor2 As String
         ValueCursor2 = MicGainCursor2.Value
         MicGainCursor.Value = ValueCursor2
-        If Val(ValueCursor2) < &HA Then ValueCursor2 = "00" & ValueCursor2
-        If Val(ValueCursor2) >= &HA And Val(ValueCursor2) < &H64 Then ValueCursor2 = "0" & ValueCursor2
+        If Val(ValueCursor2) < 10 Then ValueCursor2 = "00" & ValueCursor2
+        If Val(ValueCursor2) >= 10 And Val(ValueCursor2) < 100 Then ValueCursor2 = "0" & ValueCursor2
         ' The level is sent only while the mic gain switch is on. It is stored in Memory(0, 10)
         ' either way.
         If MicGainRadioButton2.Checked = True Then
@@ -352,8 +352,8 @@ Partial Public Class MainForm
         Dim ValueCursor2 As String
         ValueCursor2 = ProcLevelCursor2.Value
         ProcLevelCursor.Value = ValueCursor2
-        If Val(ValueCursor2) < &HA Then ValueCursor2 = "00" & ValueCursor2
-        If Val(ValueCursor2) >= &HA And Val(ValueCursor2) < &H64 Then ValueCursor2 = "0" & ValueCursor2
+        If Val(ValueCursor2) < 10 Then ValueCursor2 = "00" & ValueCursor2
+        If Val(ValueCursor2) >= 10 And Val(ValueCursor2) < 100 Then ValueCursor2 = "0" & ValueCursor2
         If ProcessorLevelRadioButton2.Checked = True Then
             ProcessorLevelRadioButton.Checked = True
             Me.RS232.WriteLine("PL" & ValueCursor2)
@@ -382,8 +382,8 @@ Partial Public Class MainForm
     Private Sub MonitorTrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonitorTrackBar.Scroll
         Dim ValueCursor As String
         ValueCursor = MonitorTrackBar.Value
-        If Val(ValueCursor) < &HA Then ValueCursor = "00" & ValueCursor
-        If Val(ValueCursor) >= &HA And Val(ValueCursor) < &H64 Then ValueCursor = "0" & ValueCursor
+        If Val(ValueCursor) < 10 Then ValueCursor = "00" & ValueCursor
+        If Val(ValueCursor) >= 10 And Val(ValueCursor) < 100 Then ValueCursor = "0" & ValueCursor
         ' The monitor level goes out as ML1 plus three digits, only while the monitor switch is
         ' on.
         If MonitorRadioButton2.Checked = True Then

@@ -515,7 +515,6 @@ Partial Public Class MainForm
                     System.Threading.Thread.Sleep(1000)
                 Next
             Else
-                If FmStartFrequencyKHz = 700 Then FmStartFrequencyKHz = 500
                 Cycle = 0
                 Invoke(PbDelegate, New Object() {Cycle, Dl})
 

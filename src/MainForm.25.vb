@@ -657,7 +657,6 @@ Partial Public Class MainForm
             SignalCurve.Line.IsAntiAlias = True
             .Legend.IsVisible = False
             SignalCurve.Line.SmoothTension = 0.6F
-            .Legend.IsVisible = False
             SignalCurve.Line.StepType = StepType.NonStep
             .YAxis.MajorGrid.Color = Color.Beige
             .YAxis.MajorGrid.IsVisible = True

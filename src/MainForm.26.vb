@@ -90,10 +90,10 @@ Partial Public Class MainForm
         ' The key handlers below keep the same pairing.
         If TrackEnableRadioButton.Checked = False Then
             TrackEnableRadioButton.Checked = True
-            TrackEnableRadioButton.BackColor = (System.Drawing.Color.LightBlue)
+            TrackEnableRadioButton.BackColor = Color.LightBlue
         Else
             TrackEnableRadioButton.Checked = False
-            TrackEnableRadioButton.BackColor = (System.Drawing.Color.White)
+            TrackEnableRadioButton.BackColor = Color.White
         End If
 
     End Sub
@@ -102,7 +102,7 @@ Partial Public Class MainForm
         ' Any key pressed while Shift is down turns tracking on, not only Shift itself.
         If My.Computer.Keyboard.ShiftKeyDown() = True Then
             TrackEnableRadioButton.Checked = True
-            TrackEnableRadioButton.BackColor = (System.Drawing.Color.LightBlue)
+            TrackEnableRadioButton.BackColor = Color.LightBlue
         End If
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class MainForm
         ' is still down leaves it on.
         If My.Computer.Keyboard.ShiftKeyDown() = False Then
             TrackEnableRadioButton.Checked = False
-            TrackEnableRadioButton.BackColor = (System.Drawing.Color.White)
+            TrackEnableRadioButton.BackColor = Color.White
         End If
     End Sub
 
@@ -280,7 +280,6 @@ Partial Public Class MainForm
         Dim myCurve As LineItem = myPane.AddCurve("TraceA", pointPairListA, Color.Red, SymbolType.None)
         myCurve.Line.Width = 2.5
         myCurve.Line.IsAntiAlias = True
-        myPane.Legend.IsVisible = False
         myCurve.Line.IsSmooth = True
         myCurve.Line.SmoothTension = 0.5F
         myCurve.Line.StepType = StepType.NonStep
@@ -293,9 +292,9 @@ Partial Public Class MainForm
         myCurve1.Line.StepType = StepType.NonStep
 
         Invoke(New MethodInvoker(AddressOf SwrGraphControl.AxisChange))
-        ' State is saved only while GotoButtonPressed is 0. Every band button sets it back to 0,
-        ' so the first scan after choosing a band always saves the radio's current settings.
-        If GotoButtonPressed = 0 Then
+        ' State is saved only while GotoButtonPressed is False. Every band button sets it back to
+        ' False, so the first scan after choosing a band always saves the radio's current settings.
+        If GotoButtonPressed = False Then
             Call StoreModeFreqFastStep()
         End If
         If CarrierRttyButton.BackColor = Color.LightBlue Then
@@ -363,7 +362,7 @@ Partial Public Class MainForm
         RS232.WriteLine(CurrentKnobStep)   ' Restore dial knob step
         ' Characters 3 and 4 of the reply saved by StoreModeFreqFastStep are compared with Band.
         ' On the same band, the saved frequency and mode are sent back; otherwise the radio is
-        ' left at the start of the scanned band. When GotoButtonPressed was not 0, these saved
+        ' left at the start of the scanned band. When GotoButtonPressed was True, these saved
         ' values come from an earlier scan.
         If Mid(CurrentFreq, 3, 2) = Band Then
             RS232.WriteLine(CurrentFreq)
@@ -381,7 +380,7 @@ Partial Public Class MainForm
     Public Sub StoreModeFreqFastStep()
         ' This sub store current mode, frequency and fast step switch before any change of this.
         RS232.WriteLine("FS") ' read fast step
-        CurrentFastSwitch = (RS232.ReadLine())
+        CurrentFastSwitch = RS232.ReadLine()
         RS232.WriteLine(CatDialKnobStep) ' read current dial knob step
         CurrentKnobStep = RS232.ReadLine()
         RS232.WriteLine("MD0")  ' read current mode
@@ -510,7 +509,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' BandLowerLimitSwr is BandStartScan divided by 100, so "83000" gives 830. The upper limit is
     ''' taken from BandStopScan in the same way, and "79999" on the 3.5 MHz button gives 800. These
-    ''' two values are both the X axis range and the loop bounds in SwrScan. GotoButtonPressed = 0
+    ''' two values are both the X axis range and the loop bounds in SwrScan. GotoButtonPressed = False
     ''' makes the next scan save the radio's state first.
     ''' </summary>
     Private Sub SwrBandButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwrBandButton1.Click
@@ -525,7 +524,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 830
         BandHigerLimitSwr = 850
         SwrBandLabel.Text = "1.8 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -541,7 +540,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 500
         BandHigerLimitSwr = 800
         SwrBandLabel.Text = "3.5 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -557,7 +556,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 0
         BandHigerLimitSwr = 200
         SwrBandLabel.Text = "7.0 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -573,7 +572,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 100
         BandHigerLimitSwr = 150
         SwrBandLabel.Text = "10 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -589,7 +588,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 0
         BandHigerLimitSwr = 350
         SwrBandLabel.Text = "14 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -605,7 +604,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 68
         BandHigerLimitSwr = 168
         SwrBandLabel.Text = "18 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -618,10 +617,10 @@ Partial Public Class MainForm
         Band = "21"
         BandStartScan = "00000"
         BandStopScan = "44999"
-        BandLowerLimitSwr = 00
+        BandLowerLimitSwr = 0
         BandHigerLimitSwr = 450
         SwrBandLabel.Text = "21 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -637,7 +636,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 890
         BandHigerLimitSwr = 990
         SwrBandLabel.Text = "24 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -653,7 +652,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 0
         BandHigerLimitSwr = 999
         SwrBandLabel.Text = "28 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -666,10 +665,10 @@ Partial Public Class MainForm
         Band = "29"
         BandStartScan = "00000"
         BandStopScan = "49999"
-        BandLowerLimitSwr = 00
+        BandLowerLimitSwr = 0
         BandHigerLimitSwr = 500
         SwrBandLabel.Text = "29 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 
@@ -687,7 +686,7 @@ Partial Public Class MainForm
         BandLowerLimitSwr = 500
         BandHigerLimitSwr = 700
         SwrBandLabel.Text = "29.5 MHz"
-        GotoButtonPressed = 0
+        GotoButtonPressed = False
 
     End Sub
 

@@ -666,8 +666,8 @@ Partial Public Class MainForm
             MyGraphPane.ReverseTransform(screenPoints, x, y)
 
             ' Gain is held within ±200 graph units before it goes into the gain track bar.
-            If y > 200 Then y = 200
-            If y < -200 Then y = -200
+            If y > MaxAmplitude Then y = MaxAmplitude
+            If y < -MaxAmplitude Then y = -MaxAmplitude
 
             If SelectedEqCurve = 1 Then
 

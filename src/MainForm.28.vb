@@ -960,7 +960,6 @@ Partial Public Class MainForm
 
         Dim Mystringbuilder As New System.Text.StringBuilder
 
-        Mystringbuilder.Append("")
         Mystringbuilder.Append("On Screen Equalizer Editing")
         Mystringbuilder.Append(ControlChars.NewLine)
         Mystringbuilder.Append("---------------------------------------")

@@ -516,7 +516,6 @@ Partial Public Class MainForm
         temp = (Val(ClarTemp)) - ClarTrackBar.Value
         ' A difference of zero takes the Else branch and sends RU0000.
         If temp > 0 Then
-            temp = Math.Abs(temp)
             If temp > 9999 Then RS232.WriteLine("RD9999") : temp -= 9999
             If (temp) < 10 Then clarstring = "000" + CStr(temp)
             If temp >= 10 And temp < 100 Then clarstring = "00" + CStr(temp)

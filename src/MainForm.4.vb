@@ -13,7 +13,7 @@ Partial Public Class MainForm
         Dim SerialDebugLog As String  ' This a string with serial port status and other debug information usefull to analyze a crash
         Dim SerialStatusString As String  ' Generic string used to fill SerialDebug log
 
-        Try    ' Step 0 ------------------------------------------------------------------------------------------
+        Try
 
             With RS232
                 .PortName = ListBox1.Text() ' Communication port
@@ -39,7 +39,7 @@ Partial Public Class MainForm
             LastError = 1 ' Starting
 
             ' Open throws on a port that is already open, so it is closed first.
-            If RS232.IsOpen = True Then  'message A
+            If RS232.IsOpen = True Then
                 MsgBox("Attention :" & ListBox1.Text & " seems to be already open. Will try to free it.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "COM ERROR")
                 RS232.Close()
             End If
@@ -108,7 +108,6 @@ Partial Public Class MainForm
                 If MsgBox("Your Rig seems to not respondig with this setting. We can try to go on but FT-renvomex may crash." & ControlChars.Cr & "Try to conenct anyway ? ", MsgBoxStyle.YesNo, "WARNING : ") = vbNo Then End
             End If
 
-            ' Step 1------------
             LastError = 6
 
             If CurrentRtx = "FT 2000" Then
@@ -191,7 +190,6 @@ Partial Public Class MainForm
                 DimDispTrackBar.Enabled = False
                 DimLabel2.Visible = False
                 CarrierWaveShapeTrackBar.Enabled = False
-                NotImplementedLabel.Visible = True
                 MicSelGroupBox.Visible = False
                 VoxDelayTrackBar.Maximum = 300
                 VoxDelayTrackBar.Minimum = 3

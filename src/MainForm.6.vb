@@ -106,7 +106,6 @@ Partial Public Class MainForm
 
         bgp.YAxis.MajorGrid.IsVisible = True
         bgp.YAxis.MajorGrid.Color = Color.Beige
-        bgp.YAxis.MajorGrid.IsVisible = True
         bgp.XAxis.MajorGrid.IsVisible = True
         bgp.XAxis.MajorGrid.Color = Color.AntiqueWhite
 

@@ -347,7 +347,7 @@ Partial Public Class MainForm
             ContourQ = "0" + CStr(TrackBarContourQ.Value)
         End If
 
-        DisplayContourQ.Text = (TrackBarContourQ.Value)
+        DisplayContourQ.Text = TrackBarContourQ.Value
 
         'test to set the command when altering the Q 
         RS232.WriteLine(CatConBndw + ContourQ)
