@@ -229,8 +229,7 @@ Public Class ToolTabsTests
     Public Sub ClarifierMovesByMoreThan1000HzBothWays()
         Using s As New RigSession("2000")
             For Each hz In {1500, -250, 9999, -9999}
-                s.Form.ClarTrackBar.Value = hz
-                Fire(s.Form, "ClarTrackBar_Scroll")
+                RigSession.UserScroll(s.Form.ClarTrackBar, hz)
                 s.Ask("MD0")
                 Assert.Equal(hz, s.Rig.ClarOffset)
                 Assert.Equal(hz & " Hz", s.Form.ClarOffsetLabel.Text)
@@ -243,8 +242,7 @@ Public Class ToolTabsTests
         Using s = OnTab(12)
             For Each hz In {9999, -9999}
                 s.Form.ClearClarButton.PerformClick()
-                s.Form.ClarTrackBar.Value = hz
-                Fire(s.Form, "ClarTrackBar_Scroll")
+                RigSession.UserScroll(s.Form.ClarTrackBar, hz)
                 If hz > 0 Then s.Form.ClarIncButton.PerformClick() Else s.Form.ClarDecButton.PerformClick()
                 s.Ask("MD0")
                 Assert.Equal(hz, s.Rig.ClarOffset)

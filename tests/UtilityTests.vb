@@ -125,37 +125,26 @@ Public Class UtilityTests
     End Sub
 
     <Fact>
-    Public Sub ExportThenImportGivesTheSamePresets()
-        Using s As New RigSession("2000")
-            s.Form.TabControl1.SelectedTab = s.Form.TabPage5
-            s.Form.MemoryName(33) = "Exported 33"
-            s.Form.Memory(33, 10) = 44
-            Answer(Temp("eq.txt"))
-            s.Form.ExportButton.PerformClick()
-            s.Form.MemoryName(33) = "changed"
-            s.Form.Memory(33, 10) = 0
-            Answer(Temp("eq.txt"))
-            s.Form.ImportButton.PerformClick()
-            Assert.Equal("Exported 33", s.Form.MemoryName(33))
-            Assert.Equal(44, s.Form.Memory(33, 10))
-            Assert.Equal(1D, s.Form.UpDown1.Value)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ExportThenImportKeepsANameWithCommas()
+    Public Sub ExportThenImportGivesTheSamePresetsAndKeepsANameWithCommas()
         Using s As New RigSession("2000")
             s.Form.TabControl1.SelectedTab = s.Form.TabPage5
             s.Form.MemoryName(7) = "Low, warm, DX"
             s.Form.Memory(8, 10) = 44
+            s.Form.MemoryName(33) = "Exported 33"
+            s.Form.Memory(33, 10) = 44
             Answer(Temp("eq.txt"))
             s.Form.ExportButton.PerformClick()
             s.Form.MemoryName(7) = "changed"
             s.Form.Memory(8, 10) = 0
+            s.Form.MemoryName(33) = "changed"
+            s.Form.Memory(33, 10) = 0
             Answer(Temp("eq.txt"))
             s.Form.ImportButton.PerformClick()
             Assert.Equal("Low, warm, DX", s.Form.MemoryName(7))
             Assert.Equal(44, s.Form.Memory(8, 10))
+            Assert.Equal("Exported 33", s.Form.MemoryName(33))
+            Assert.Equal(44, s.Form.Memory(33, 10))
+            Assert.Equal(1D, s.Form.UpDown1.Value)
         End Using
     End Sub
 
